@@ -1,0 +1,533 @@
+Partial Public Class TestDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class sysoffice_pinDataTable
+        Inherits Global.System.Data.TypedTableBase(Of sysoffice_pinRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent sysoffice_pinRowDeleted(Me, New sysoffice_pinRowChangeEvent(CType(e.Row,sysoffice_pinRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent sysoffice_pinRowDeleting(Me, New sysoffice_pinRowChangeEvent(CType(e.Row,sysoffice_pinRow), e.Action))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub Removesysoffice_pinRow(ByVal row As sysoffice_pinRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As TestDataSet = New TestDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "sysoffice_pinDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class sysoffice_invoiceDataTable
+        Inherits Global.System.Data.TypedTableBase(Of sysoffice_invoiceRow)
+        
+        Private columndepart_date As Global.System.Data.DataColumn
+        
+        Private columndepart_from As Global.System.Data.DataColumn
+        
+        Private columndepart_time As Global.System.Data.DataColumn
+        
+        Private columnticket_number As Global.System.Data.DataColumn
+        
+        Private columnguest_name As Global.System.Data.DataColumn
+        
+        Private columnwna_adult As Global.System.Data.DataColumn
+        
+        Private columnwna_child As Global.System.Data.DataColumn
+        
+        Private columnwni_adult As Global.System.Data.DataColumn
+        
+        Private columnwni_child As Global.System.Data.DataColumn
+        
+        Private columnfoc As Global.System.Data.DataColumn
+        
+        Private columnguide As Global.System.Data.DataColumn
+        
+        Private columninfant As Global.System.Data.DataColumn
+        
+        Private columncargo As Global.System.Data.DataColumn
+        
+        Private columntype_trip As Global.System.Data.DataColumn
+        
+        Private columnnationality As Global.System.Data.DataColumn
+        
+        Private columnagent As Global.System.Data.DataColumn
+        
+        Private columnnominal_cancellatin_fee As Global.System.Data.DataColumn
+        
+        Private columnnominal_total_price As Global.System.Data.DataColumn
+        
+        Private columnnominal_collect_cash As Global.System.Data.DataColumn
+        
+        Private columnnominal_collect_BCA As Global.System.Data.DataColumn
+        
+        Private columnnominal_collect_BRI As Global.System.Data.DataColumn
+        
+        Private columnnominal_account As Global.System.Data.DataColumn
+        
+        Private columnnominal_fee As Global.System.Data.DataColumn
+        
+        Private columnInvoicePrintDate As Global.System.Data.DataColumn
+        
+        Private columnjumlah_bayar_account As Global.System.Data.DataColumn
+        
+        Private columnsisa_account As Global.System.Data.DataColumn
+        
+        Private columncontact_person As Global.System.Data.DataColumn
+        
+        Private columntelp As Global.System.Data.DataColumn
+        
+        Private columnoffice_address As Global.System.Data.DataColumn
+        
+        Private columninvoice_no As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "sysoffice_invoice"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property depart_dateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndepart_date
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property depart_fromColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndepart_from
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property depart_timeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndepart_time
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property ticket_numberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnticket_number
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property guest_nameColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnguest_name
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property wna_adultColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnwna_adult
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property wna_childColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnwna_child
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property wni_adultColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnwni_adult
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property wni_childColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnwni_child
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property focColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfoc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property guideColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnguide
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property infantColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninfant
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property cargoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncargo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property type_tripColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntype_trip
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nationalityColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnationality
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property agentColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnagent
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nominal_cancellatin_feeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnominal_cancellatin_fee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nominal_total_priceColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnominal_total_price
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nominal_collect_cashColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnominal_collect_cash
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nominal_collect_BCAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnominal_collect_BCA
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nominal_collect_BRIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnominal_collect_BRI
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nominal_accountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnominal_account
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property nominal_feeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnominal_fee
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property InvoicePrintDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvoicePrintDate
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property jumlah_bayar_accountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnjumlah_bayar_account
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property sisa_accountColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsisa_account
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property contact_personColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncontact_person
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property telpColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntelp
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property office_addressColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnoffice_address
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public ReadOnly Property invoice_noColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columninvoice_no
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As sysoffice_invoiceRow
+            Get
+                Return CType(Me.Rows(index),sysoffice_invoiceRow)
+            End Get
+        End Property
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event sysoffice_invoiceRowChanging As sysoffice_invoiceRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event sysoffice_invoiceRowChanged As sysoffice_invoiceRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event sysoffice_invoiceRowDeleting As sysoffice_invoiceRowChangeEventHandler
+        
+        <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Event sysoffice_invoiceRowDeleted As sysoffice_invoiceRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Sub Addsysoffice_invoiceRow(ByVal row As sysoffice_invoiceRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overloads Function Addsysoffice_invoiceRow(ByVal depart_date As String, ByVal depart_from As String, ByVal depart_time As String, ByVal ticket_number As String, ByVal guest_name As String, ByVal wna_adult As Integer, ByVal wna_child As Integer, ByVal wni_adult As Integer, ByVal wni_child As Integer, ByVal foc As Integer, ByVal guide As Integer, ByVal infant As Integer, ByVal cargo As Integer, ByVal type_trip As String, ByVal nationality As String, ByVal agent As String, ByVal nominal_cancellatin_fee As Integer, ByVal nominal_total_price As Integer, ByVal nominal_collect_cash As Integer, ByVal nominal_collect_BCA As Integer, ByVal nominal_collect_BRI As Integer, ByVal nominal_account As Integer, ByVal nominal_fee As Integer, ByVal InvoicePrintDate As Date, ByVal jumlah_bayar_account As Integer, ByVal sisa_account As Integer, ByVal contact_person As String, ByVal telp As String, ByVal office_address As String, ByVal invoice_no As String) As sysoffice_invoiceRow
+            Dim rowsysoffice_invoiceRow As sysoffice_invoiceRow = CType(Me.NewRow,sysoffice_invoiceRow)
+            Dim columnValuesArray() As Object = New Object() {depart_date, depart_from, depart_time, ticket_number, guest_name, wna_adult, wna_child, wni_adult, wni_child, foc, guide, infant, cargo, type_trip, nationality, agent, nominal_cancellatin_fee, nominal_total_price, nominal_collect_cash, nominal_collect_BCA, nominal_collect_BRI, nominal_account, nominal_fee, InvoicePrintDate, jumlah_bayar_account, sisa_account, contact_person, telp, office_address, invoice_no}
+            rowsysoffice_invoiceRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowsysoffice_invoiceRow)
+            Return rowsysoffice_invoiceRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As sysoffice_invoiceDataTable = CType(MyBase.Clone,sysoffice_invoiceDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New sysoffice_invoiceDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columndepart_date = MyBase.Columns("depart_date")
+            Me.columndepart_from = MyBase.Columns("depart_from")
+            Me.columndepart_time = MyBase.Columns("depart_time")
+            Me.columnticket_number = MyBase.Columns("ticket_number")
+            Me.columnguest_name = MyBase.Columns("guest_name")
+            Me.columnwna_adult = MyBase.Columns("wna_adult")
+            Me.columnwna_child = MyBase.Columns("wna_child")
+            Me.columnwni_adult = MyBase.Columns("wni_adult")
+            Me.columnwni_child = MyBase.Columns("wni_child")
+            Me.columnfoc = MyBase.Columns("foc")
+            Me.columnguide = MyBase.Columns("guide")
+            Me.columninfant = MyBase.Columns("infant")
+            Me.columncargo = MyBase.Columns("cargo")
+            Me.columntype_trip = MyBase.Columns("type_trip")
+            Me.columnnationality = MyBase.Columns("nationality")
+            Me.columnagent = MyBase.Columns("agent")
+            Me.columnnominal_cancellatin_fee = MyBase.Columns("nominal_cancellatin_fee")
+            Me.columnnominal_total_price = MyBase.Columns("nominal_total_price")
+            Me.columnnominal_collect_cash = MyBase.Columns("nominal_collect_cash")
+            Me.columnnominal_collect_BCA = MyBase.Columns("nominal_collect_BCA")
+            Me.columnnominal_collect_BRI = MyBase.Columns("nominal_collect_BRI")
+            Me.columnnominal_account = MyBase.Columns("nominal_account")
+            Me.columnnominal_fee = MyBase.Columns("nominal_fee")
+            Me.columnInvoicePrintDate = MyBase.Columns("InvoicePrintDate")
+            Me.columnjumlah_bayar_account = MyBase.Columns("jumlah_bayar_account")
+            Me.columnsisa_account = MyBase.Columns("sisa_account")
+            Me.columncontact_person = MyBase.Columns("contact_person")
+            Me.columntelp = MyBase.Columns("telp")
+            Me.columnoffice_address = MyBase.Columns("office_address")
+            Me.columninvoice_no = MyBase.Columns("invoice_no")
+        End Sub
+        
+    End Class
+    
+End Class

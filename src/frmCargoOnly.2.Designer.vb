@@ -1,0 +1,57 @@
+Partial Class frmCargoOnly
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents dtBookingDate As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBookedBy As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabPage2 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage5 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents XtraTabPage6 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnCetakForm As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtRemark As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbPaymentType As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTotalQty As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTotalHarga As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtHargaCargo1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtQtyCargo1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtItemCargo1 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtHargaCargo6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtQtyCargo6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtItemCargo6 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtHargaCargo5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtQtyCargo5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtItemCargo5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtHargaCargo4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtQtyCargo4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtItemCargo4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtHargaCargo3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtQtyCargo3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtItemCargo3 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtAlasanHilang As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents lblAlasanHilang As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnUpdate As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtKodeServer As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents btnSimpanCargo As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents txtHargaCargo2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtQtyCargo2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl34 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl33 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtItemCargo2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents dtDateDepart As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents cmbTimeDepart As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbDepart As DevExpress.XtraEditors.ComboBoxEdit
+End Class

@@ -1,0 +1,36 @@
+Imports Microsoft.Reporting.WinForms
+Imports System
+Public Class frmCetakBoarding
+    Private Sub frmCetakBoarding_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.sysoffice_checkinTableAdapter.Fill(Me.TestDataSet.sysoffice_checkin)
+        ReportViewer1.RefreshReport()
+
+        ' Close any running Foxit Reader and wait for it to exit, so boarding.pdf is not held open
+        ' when it is deleted below.
+        Dim Plg = Process.GetProcessesByName("FoxitReader")
+        For Each Rd In Plg
+            Rd.Kill()
+            Rd.WaitForExit()
+        Next
+
+        'delete file jika ada
+        Dim jmlh() As String = System.IO.Directory.GetFiles("E:\", "boarding.pdf")
+        If jmlh.Length > 0 Then
+            For i As Integer = 0 To jmlh.Length - 1
+                System.IO.File.Delete(jmlh(i))
+            Next i
+        End If
+
+        SavePDF(ReportViewer1, "E:\boarding.pdf")
+        Dim path As String = "E:\boarding.pdf"
+        WebBrowser1.Navigate(path)
+
+        ' Loading prints straight away; the Cetak button prints the same page again.
+        SimpleButton3_Click(sender, e)
+    End Sub
+
+    Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
+        WebBrowser1.Print()
+
+    End Sub
+End Class

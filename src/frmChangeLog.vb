@@ -1,0 +1,6 @@
+''' <summary>
+''' Change log text comes from the txtmemo.EditValue form resource, shown read-only.
+''' </summary>
+Public Class frmChangeLog
+
+End Class

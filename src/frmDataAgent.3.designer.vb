@@ -1,0 +1,4 @@
+Partial Class frmDataAgent
+    Inherits DevExpress.XtraEditors.XtraForm
+
+End Class

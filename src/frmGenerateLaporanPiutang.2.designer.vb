@@ -1,0 +1,52 @@
+Partial Class frmGenerateLaporanPiutang
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblDownPayment As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton6 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GridData As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblKeterangan As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbBulan As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbTahun As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents SimpleButton1 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents SimpleButton2 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBCALalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBCASebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBCABerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBCATotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBRITotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBRIBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBRISebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBriLalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCashTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCashBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCashSebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCashLalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSisaPiutanGTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaPiutangBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaPiutangSebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaPiutangLalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSisaFeeTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaFeeBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaFeeSebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaFeeLalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPembayaranFeeTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPembayaranFeeBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPembayaranFeeSebelum As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,50 @@
+Partial Class frmLaporanKeuangan
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbTahun As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents cmbBulan As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtTotalSaldo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSaldoCash As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSaldoBRI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSaldoBCA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txt3BulanSebelumTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt3BulanSebelumCash As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt3BulanSebelumBRI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txt3BulanSebelumBCA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBulanSebelumnyaTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBulanSebelumnyaCash As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBulanSebelumnyaBRI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBulanSebelumnyaBCA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl16 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TotalPiutangTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotalPiutangCash As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotalPiutangBRI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TotalPiutangBCA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl17 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtDepositBerjalanTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDepositBerjalanCash As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDepositBerjalanBRI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDepositBerjalanBCA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTotalBerjalanTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTotalBerjalanCash As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTotalBerjalanBRI As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTotalBerjalanBCA As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtInvoiceTotal As DevExpress.XtraEditors.TextEdit
+End Class

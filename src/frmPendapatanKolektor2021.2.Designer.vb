@@ -1,0 +1,49 @@
+Partial Class frmPendapatanKolektor2021
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents cmbFilterAgent As DevExpress.XtraEditors.ComboBoxEdit
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridData As DevExpress.XtraGrid.GridControl
+    Friend WithEvents dtTanggalBayarAkhir As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents ckAllTanggalBayar As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents dtTanggalBayarAwal As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SimpleButton3 As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents dtTanggalBrangkatAkhir As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents dtTanggalBrangkatAwal As DevExpress.XtraEditors.DateEdit
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents ckAllTanggalBerangkat As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents txtTotalGrandTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTotalBulanBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTotalBulanSebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTotalBulanLalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSisaFeeTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaFeeBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaFeeSebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaFeeLalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtPembayaranFeeTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPembayaranFeeBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPembayaranFeeSebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtPembayaranFeeLalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtSisaPiutanGTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaPiutangBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaPiutangSebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtSisaPiutangLalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtCashTotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCashBerjalan As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCashSebelum As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtCashLalu As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtBRITotal As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtBRIBerjalan As DevExpress.XtraEditors.TextEdit
+End Class

@@ -1,0 +1,51 @@
+Partial Class frmUtama
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents LblmemoryUsage As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItem1 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItem2 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblUserLogin As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents NavBarItem18 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem19 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnMonitoring As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem3 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItem4 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblServerRunning As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents NavSales As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItem1 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem20 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem21 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarStaticItem5 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarStaticItem6 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblJamCheckin As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NavBarItem22 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem23 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents btnActivityOnly As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem24 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem25 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem26 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents navOwner As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItem27 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem28 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem29 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem30 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem31 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavKolektor As DevExpress.XtraNavBar.NavBarGroup
+    Friend WithEvents NavBarItem32 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem33 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem34 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem35 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem36 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem37 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem38 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem39 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents BarStaticItem7 As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents lblLastUpdate As DevExpress.XtraBars.BarStaticItem
+    Friend WithEvents NavBarItem40 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem41 As DevExpress.XtraNavBar.NavBarItem
+    Friend WithEvents NavBarItem42 As DevExpress.XtraNavBar.NavBarItem
+End Class
