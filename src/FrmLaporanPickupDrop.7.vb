@@ -6,15 +6,6 @@ Imports DevExpress.XtraGrid.Views.Grid
 Partial Public Class frmLaporanPickupDrop
     Inherits DevExpress.XtraEditors.XtraForm
 
-    ''' <summary>
-    ''' Null or empty input comes back unchanged. Other text has its quotes escaped so it can sit
-    ''' inside a single-quoted SQL literal.
-    ''' </summary>
-    Private Function EscapeSqlText(ByVal value As String) As String
-        If String.IsNullOrEmpty(value) Then Return value
-        Return MySqlHelper.EscapeString(value)
-    End Function
-
     Private Sub SimpleButton8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton8.Click
         'proses update remark Driver Drop
 

@@ -483,8 +483,19 @@ Partial Module Module1
 
     End Function
 
+    ''' <summary>
+    ''' Brings TotalInvoice (receivable) and TotalFee of sysoffice_pendapatan up to date with the
+    ''' payments booked so far, with the same sums frmPendapatanKolektor2021 works out on its copy.
+    ''' </summary>
     Sub UpdateTotalFeePiutang()
-
+        Try
+            EksekusiQuery("update sysoffice_pendapatan set TotalInvoice = (nominal_account + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI) where (ticket_number like '%S%' or ticket_number like '%L%')")
+            EksekusiQuery("update sysoffice_pendapatan set TotalFee = (nominal_fee + FeePaidRp ) where (ticket_number like '%S%' or ticket_number like '%L%')")
+            EksekusiQuery("update sysoffice_pendapatan set TotalInvoice = (nominal_account + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI) where nominal_account>0 and ticket_number like '%P%'")
+            EksekusiQuery("update sysoffice_pendapatan set TotalFee = (nominal_fee + FeePaidRp ) where nominal_fee>0 and ticket_number like '%P%'")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Function ValidasiHarusSupervisor(ByVal NamaAgent As String) As Boolean

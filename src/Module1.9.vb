@@ -3,8 +3,25 @@ Imports MySql.Data.MySqlClient
 Module Module1
     Public sSql, xPassword As String
     Public StatusPayment As String
-    Public ObjKoneksiMySQL As MySqlConnection
-    Public ObjKoneksiMySQLPiutang As MySqlConnection
+
+    ''' <summary>
+    ''' Points every connection string, and the connection objects built from them, at one
+    ''' server: the choice frmKonfigurasiKoneksi stores in the registry under "Server".
+    ''' </summary>
+    Public Sub SetServer(IPServer As String)
+        SwitchIPLocal = IPServer
+        MySQL_ConnectionString = "server=" & IPServer & "; database=calvator_database; UID=calvator_user; password=YOUR_DB_PASSWORD;"
+        MySQL_ConnectionStringSync = MySQL_ConnectionString
+        MySQL_ConnectionStringAgent = MySQL_ConnectionString
+        MySQL_ConnectionStringLOCAL = MySQL_ConnectionString
+        SQLKOneksi = "Server=" & IPServer & "; Database=booking_database; User Id=booking_user; Password=YOUR_PASSWORD"
+        For Each Koneksi As MySqlConnection In {ObjKoneksiMySQL, ObjKoneksiMySQL2, ObjKoneksiMySQL9, ObjKoneksiMySQLSub, ObjKoneksiMySQLPiutang, ObjKoneksiMySQLFOC, ObjKoneksiMySQLx, ObjKoneksiMySQLSync, ObjKoneksiMySQLAgent, ObjKoneksiMySQLLOCAL}
+            Koneksi.Close()
+            Koneksi.ConnectionString = MySQL_ConnectionString
+        Next
+        OBJKoneksiSQL.Close()
+        OBJKoneksiSQL.ConnectionString = SQLKOneksi
+    End Sub
 
     Public Function GetDepart(xTicket As String) As String
         GetDepart = ""
@@ -52,6 +69,50 @@ Module Module1
         End Try
         ObjKoneksiMySQL.Close()
     End Function
+
+    ''' <summary>
+    ''' Posts the departures of one date (yyyy-MM-dd) to sysoffice_pendapatan: every checked-in
+    ''' ticket and every cargo-only ticket of that date that has no revenue row yet, as
+    ''' frmMonitoringAcc lists them and frmKonfirmMonitoringAcc pushes them one by one.
+    ''' </summary>
+    Public Sub PushBoatkePendapatan(xDate As String)
+        Dim TiketCheckin As New List(Of String)
+        Dim TiketCargo As New List(Of String)
+        Try
+            ObjKoneksiMySQLSub.Close()
+            ObjKoneksiMySQLSub.Open()
+            Dim Cmd As New MySqlCommand("select distinct TicketNumber from sysoffice_checkin where DateDeparture=@xDate and TicketNumber_Count=1 " &
+                                        "and TicketNumber not in (select ticket_number from sysoffice_pendapatan) and TicketNumber not like '%C%'", ObjKoneksiMySQLSub)
+            Cmd.Parameters.AddWithValue("@xDate", xDate)
+            Dim dr As MySqlDataReader = Cmd.ExecuteReader
+            While dr.Read
+                TiketCheckin.Add(dr.Item(0).ToString)
+            End While
+            dr.Close()
+
+            Dim CmdCargo As New MySqlCommand("select distinct TicketNumber from sysoffice_cargoonly where DateDeparture=@xDate " &
+                                             "and TicketNumber not in (select ticket_number from sysoffice_pendapatan) and TicketNumber not in (select TicketNumber from sysoffice_checkin)", ObjKoneksiMySQLSub)
+            CmdCargo.Parameters.AddWithValue("@xDate", xDate)
+            dr = CmdCargo.ExecuteReader
+            While dr.Read
+                TiketCargo.Add(dr.Item(0).ToString)
+            End While
+            dr.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        Finally
+            ObjKoneksiMySQLSub.Close()
+        End Try
+
+        For Each Tiket As String In TiketCheckin
+            GeneratePendapatanNew(Tiket)
+        Next
+        For Each Tiket As String In TiketCargo
+            GeneratePendapatanCargo(Tiket)
+        Next
+        PesanProses("Push ke pendapatan tanggal " & xDate & " sukses, " & (TiketCheckin.Count + TiketCargo.Count) & " tiket diproses")
+    End Sub
 
     Public Function CekAktifAgent(NamaAgent As String) As Boolean
         CekAktifAgent = False
@@ -233,6 +294,30 @@ Module Module1
                 isTiketDouble = True
             End If
             drtDouble.Close()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            ObjKoneksiMySQL.Close()
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' True when sysoffice_log holds an edit or update of this ticket by a named user, so there
+    ''' is a check-in change history to open from frmLogCheckin.
+    ''' </summary>
+    Public Function isEditDetail(ByVal TicketNumber As String) As Boolean
+        isEditDetail = False
+        Try
+            sSql = "select aktivitas from sysoffice_log where aktivitas like @tiket and nama_user <> '' and (aktivitas like '%edit%' or aktivitas like '%update%') limit 1"
+            Dim cmdEdit As New MySqlCommand(sSql, ObjKoneksiMySQL)
+            cmdEdit.Parameters.AddWithValue("@tiket", "%" & TicketNumber & "%")
+            ObjKoneksiMySQL.Open()
+            Dim drEdit As MySqlDataReader
+            drEdit = cmdEdit.ExecuteReader
+            If drEdit.Read Then
+                isEditDetail = True
+            End If
+            drEdit.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally

@@ -35,15 +35,15 @@ Partial Module Module1
     Public xNamaBerangkat As String
     Public xNamaAgentGlobal As String
     Public NextForm As String
-    Public xPassNameEmail As String
-    Public xSMPT As String
-    Public xEmail As String
+    Public xPassNameEmail As String = My.Settings.SMTPPassword
+    Public xSMPT As String = My.Settings.SMTPServer
+    Public xEmail As String = My.Settings.SMTPEmail
     Public xServerPing As String
-    Public xSSL As Boolean
+    Public xSSL As Boolean = My.Settings.SMTPSSL
     Public NextCheckInForm As String
     Public ValidasiJamCheckin As Integer
     Public ValidasiTanggalCheckin As Integer
-    Public xPort As Integer
+    Public xPort As Integer = My.Settings.SMTPPort
     Public xPingTime As Integer
     Public KodeAgent As String
     Public xKodeCargo As String
@@ -103,8 +103,10 @@ Partial Module Module1
     Public ObjKoneksiMySQLFOC As New MySql.Data.MySqlClient.MySqlConnection(MySQL_ConnectionString)
     Public ObjKoneksiMySQLx As New MySql.Data.MySqlClient.MySqlConnection(MySQL_ConnectionString)
 
-    Public ObjKoneksiOLEDB As New System.Data.OleDb.OleDbConnection(OLEDB_ConnectionString)
-    Public ObjKoneksiOLEDBSync As New System.Data.OleDb.OleDbConnection(OLEDB_ConnectionStringSync)
+    ' The OleDb connections are made on first use: a machine without an OleDb provider (Mono has
+    ' none) must still be able to start the program and reach MySQL.
+    Public ObjKoneksiOLEDB As System.Data.OleDb.OleDbConnection
+    Public ObjKoneksiOLEDBSync As System.Data.OleDb.OleDbConnection
 
 
     Public CheckinReturn As Boolean = False
@@ -137,6 +139,7 @@ Partial Module Module1
     End Sub
 
     Public Sub EksekusiQuerySQL(sSql As String)
+        If ObjKoneksiOLEDB Is Nothing Then ObjKoneksiOLEDB = New System.Data.OleDb.OleDbConnection(OLEDB_ConnectionString)
         ObjKoneksiOLEDB.Close()
         ObjKoneksiOLEDB.Open()
 
@@ -157,6 +160,7 @@ Partial Module Module1
     End Sub
 
     Public Sub EksekusiQuerySQLSync(sSql As String)
+        If ObjKoneksiOLEDBSync Is Nothing Then ObjKoneksiOLEDBSync = New System.Data.OleDb.OleDbConnection(OLEDB_ConnectionStringSync)
         ObjKoneksiOLEDBSync.Close()
         ObjKoneksiOLEDBSync.Open()
 
@@ -357,6 +361,8 @@ Partial Module Module1
     Public SelectedCargo As Integer
     Public SelectedAgentCargo As String
     Public AgentBalanceFeePiutang As String
+    Public NamaDriverbayar As String
+    Public Hendel_IsAirport As Integer
 
     Public BankEDC As String
     Public NominalEDC As Decimal
@@ -493,6 +499,33 @@ Partial Module Module1
     End Function
 
     Public Sub kirimEmail(penerima As String, subjek As String, isi As String)
+        ' Sent through the SMTP server of the settings (xSMPT, xPort); a failure is only written
+        ' to the console, as in ModuleEmail, so the saved transaction is not undone by it.
+        Try
+            Dim oMail As New EASendMail.SmtpMail("TryIt")
+            oMail.From = xEmail
+            oMail.To = penerima
+            oMail.Subject = subjek
+            oMail.TextBody = isi
+
+            Dim oServer As New EASendMail.SmtpServer(xSMPT)
+            If xPassNameEmail <> "" Then
+                oServer.User = xEmail
+                oServer.Password = xPassNameEmail
+            End If
+            oServer.Port = xPort
+            If xSSL Then
+                oServer.ConnectType = EASendMail.SmtpConnectType.ConnectSSLAuto
+            Else
+                oServer.ConnectType = EASendMail.SmtpConnectType.ConnectNormal
+            End If
+
+            Dim oSmtp As New EASendMail.SmtpClient()
+            oSmtp.SendMail(oServer, oMail)
+        Catch ep As Exception
+            Console.WriteLine("failed to send email with the following error:")
+            Console.WriteLine(ep.Message)
+        End Try
     End Sub
     Public Sub KirimLogOwner(supervisor As String, rincian As String, statusnya As String)
         sSql = "insert into sysoffice_log_owner values ('',now(),'" + MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(supervisor, "")) + "','" + MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(rincian, "")) + "','" + MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(statusnya, "")) + "')"

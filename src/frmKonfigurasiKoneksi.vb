@@ -10,13 +10,9 @@ Public Class frmKonfigurasiKoneksi
         If cmbServer.SelectedIndex = 0 Then
             IPServer = "192.168.9.2"
 
-            ' Every connection string is rebuilt from this one IP, so all of them point at the
-            ' same server.
-            SwitchIPLocal = IPServer
-            MySQL_ConnectionString = "server=" & IPServer & "; database=calvator_database; UID=calvator_user; password=YOUR_DB_PASSWORD;"
-            MySQL_ConnectionStringSync = "server=" & IPServer & "; database=calvator_database; UID=calvator_user; password=YOUR_DB_PASSWORD;"
-            MySQL_ConnectionStringAgent = "server=" & IPServer & "; database=calvator_database; UID=calvator_user; password=YOUR_DB_PASSWORD;"
-            MySQL_ConnectionStringLOCAL = "server=" & IPServer & "; database=calvator_database; UID=calvator_user; password=YOUR_DB_PASSWORD;"
+            ' Every connection string and connection object is rebuilt from this one IP, so all
+            ' of them point at the same server.
+            SetServer(IPServer)
             frmUtama.LblmemoryUsage.Caption = cmbServer.Text
             frmUtama.LblmemoryUsage.Refresh()
             ' Saving the IP makes the choice survive a restart, because Load reads this value
@@ -25,11 +21,7 @@ Public Class frmKonfigurasiKoneksi
         ElseIf cmbServer.SelectedIndex = 1 Then
             IPServer = "203.0.113.75"
 
-            SwitchIPLocal = IPServer
-            MySQL_ConnectionString = "server=" & IPServer & "; database=calvator_database; UID=calvator_user; password=YOUR_DB_PASSWORD;"
-            MySQL_ConnectionStringSync = "server=" & IPServer & "; database=calvator_database; UID=calvator_user; password=YOUR_DB_PASSWORD;"
-            MySQL_ConnectionStringAgent = "server=" & IPServer & "; database=calvator_database; UID=calvator_user; password=YOUR_DB_PASSWORD;"
-            MySQL_ConnectionStringLOCAL = "server=" & IPServer & "; database=calvator_database; UID=calvator_user; password=YOUR_DB_PASSWORD;"
+            SetServer(IPServer)
             frmUtama.LblmemoryUsage.Caption = cmbServer.Text
             frmUtama.LblmemoryUsage.Refresh()
             My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\TALVIVIA", "Server", IPServer)

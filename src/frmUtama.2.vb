@@ -44,6 +44,8 @@ Partial Public Class frmUtama
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lblLastUpdate.Caption = "HAPPY NEW YEAR!  ~  Update 1 Januari 2023 [ACCOUNTING FIX SORE]"
 
+        Dim IPServer As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TALVIVIA", "Server", Nothing)
+        If Not String.IsNullOrEmpty(IPServer) Then SetServer(IPServer)
         LoadPengaturan()
 
 

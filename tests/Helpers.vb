@@ -1,0 +1,95 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' What the tests share: the local database the program is pointed at (as the README's start
+''' does through the registry), calls into the forms' own handlers, and an answer for every modal
+''' dialog the program opens while a test runs.
+''' </summary>
+Public Module Helpers
+    Private Ready As Boolean
+
+    ''' <summary>Points the program at this machine's MariaDB, the way frmUtama's start does.</summary>
+    Public Sub UseLocalServer()
+        If Ready Then Return
+        Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\TALVIVIA", "Server", "127.0.0.1")
+        ZenneRix.Module1.SetServer("127.0.0.1")
+        Ready = True
+    End Sub
+
+    Public Function Sql(query As String, ParamArray values() As Object) As Integer
+        UseLocalServer()
+        Using cn As New MySqlConnection(ZenneRix.Module1.MySQL_ConnectionString), cmd As New MySqlCommand(query, cn)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Public Function Scalar(query As String, ParamArray values() As Object) As Object
+        UseLocalServer()
+        Using cn As New MySqlConnection(ZenneRix.Module1.MySQL_ConnectionString), cmd As New MySqlCommand(query, cn)
+            For i = 0 To values.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, values(i))
+            Next
+            cn.Open()
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    ''' <summary>Runs a form's own event handler (most are Private), as a click on it would.</summary>
+    Public Sub Handler(target As Object, name As String, Optional e As EventArgs = Nothing)
+        Dim m = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        Assert.True(m IsNot Nothing, name & " not found")
+        Dim args = m.GetParameters().Select(Function(p, i) If(i = 0, target, If(e, EventArgs.Empty))).ToArray()
+        If m.GetParameters().Length = 0 Then args = New Object() {}
+        Try
+            m.Invoke(target, args)
+        Catch ex As TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Runs act while answering every modal dialog: message boxes are recorded and answered with
+    ''' answer; any other modal form goes to onForm (then is closed if still open).
+    ''' </summary>
+    Public Function Dialogs(act As Action, Optional answer As DialogResult = DialogResult.Yes, Optional onForm As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim busy As Boolean
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If busy Then Return
+                               busy = True
+                               Try
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If Not f.Modal OrElse Not f.Visible Then Continue For
+                                       If f.GetType().FullName.Contains("MessageBox") Then
+                                           Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                           seen.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
+                                           f.DialogResult = answer
+                                       Else
+                                           seen.Add(f.Name)
+                                           If onForm IsNot Nothing Then onForm(f)
+                                           If f.Visible AndAlso f.Modal Then f.Close()
+                                       End If
+                                       Exit For
+                                   Next
+                               Finally
+                                   busy = False
+                               End Try
+                           End Sub
+        t.Start()
+        Try
+            act()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return seen
+    End Function
+End Module
