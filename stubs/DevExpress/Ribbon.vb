@@ -71,6 +71,7 @@ Namespace DevExpress.XtraBars.Ribbon
         Private ReadOnly _appButton As New Button With {.Text = "File", .Name = "ApplicationButton", .Height = 24, .Visible = False}
         Private ReadOnly _tabs As New TabControl With {.Dock = DockStyle.Fill}
         Private _initializing As Boolean
+        Private _autoHeight As Integer
         Private _appMenu As Object
         Private _appButtonText As String
 
@@ -232,7 +233,8 @@ Namespace DevExpress.XtraBars.Ribbon
             Next
             ' The ribbon takes the height its parts need: header strip, tab headers, one group.
             _header.Visible = _appMenu IsNot Nothing OrElse _pageHeaderLinks.Count > 0
-            Height = If(_header.Visible, _header.Height, 0) + Math.Max(_tabs.ItemSize.Height, 24) + RibbonGroupBox.BoxHeight + 14
+            _autoHeight = If(_header.Visible, _header.Height, 0) + Math.Max(_tabs.ItemSize.Height, 24) + RibbonGroupBox.BoxHeight + 14
+            Height = _autoHeight
             ResumeLayout(True)
         End Sub
 
@@ -251,6 +253,11 @@ Namespace DevExpress.XtraBars.Ribbon
         Protected Overrides Sub OnCreateControl()
             MyBase.OnCreateControl()
             If _tabs.TabPages.Count = 0 Then Rebuild()
+        End Sub
+
+        ' Once built, the ribbon keeps the height its parts need whatever the form's scaling asks.
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            MyBase.SetBoundsCore(x, y, width, If(_autoHeight > 0, _autoHeight, height), specified)
         End Sub
     End Class
 
@@ -556,15 +563,12 @@ Namespace DevExpress.XtraBars.Ribbon
     Public Class RibbonStatusBar
         Inherits Control
 
+        Private Const BarHeight As Integer = 26
         Private ReadOnly _links As New BarItemLinkCollection
-        Private ReadOnly _left As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .WrapContents = False}
-        Private ReadOnly _right As New FlowLayoutPanel With {.Dock = DockStyle.Right, .WrapContents = False, .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
 
         Public Sub New()
             Dock = DockStyle.Bottom
-            Height = 28
-            Controls.Add(_left)
-            Controls.Add(_right)
+            Height = BarHeight
             AddHandler _links.CollectionChanged, Sub(s, e) Rebuild()
         End Sub
 
@@ -578,19 +582,53 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Private Sub Rebuild()
             If IsDisposed Then Return
-            For Each panel In {_left, _right}
-                For i As Integer = panel.Controls.Count - 1 To 0 Step -1
-                    panel.Controls(i).Dispose()
-                Next
+            SuspendLayout()
+            For i As Integer = Controls.Count - 1 To 0 Step -1
+                Controls(i).Dispose()
             Next
             For Each l As BarItemLink In _links
                 If l.Item.Owner Is Nothing AndAlso Ribbon IsNot Nothing Then l.Item.Owner = Ribbon
                 Dim c = l.Item.CreateLinkControl(l)
-                c.Margin = New Padding(0)
                 Dim item = l.Item
-                item.Track(c, Sub() c.Visible = item.ShownAtRuntime)
-                If l.Item.Alignment = BarItemLinkAlignment.Right Then _right.Controls.Add(c) Else _left.Controls.Add(c)
+                item.Track(c, Sub()
+                                  c.Visible = item.ShownAtRuntime
+                                  PerformLayout()
+                              End Sub)
+                Controls.Add(c)
             Next
+            ResumeLayout(True)
+        End Sub
+
+        Private Shared Function IsShown(c As Control) As Boolean
+            Dim l = TryCast(c.Tag, BarItemLink)
+            Return l IsNot Nothing AndAlso l.Item.ShownAtRuntime
+        End Function
+
+        Private Shared Function IsRight(c As Control) As Boolean
+            Return DirectCast(c.Tag, BarItemLink).Item.Alignment = BarItemLinkAlignment.Right
+        End Function
+
+        ''' <summary>Left items from the left edge on, right-aligned ones packed against the right edge.</summary>
+        Protected Overrides Sub OnLayout(levent As LayoutEventArgs)
+            Dim shown = Controls.Cast(Of Control)().Where(AddressOf IsShown).ToList()
+            Dim x As Integer = 2
+            For Each c In shown.Where(Function(k) Not IsRight(k))
+                Dim w = c.GetPreferredSize(Size.Empty).Width
+                c.SetBounds(x, 0, w, ClientSize.Height)
+                x += w
+            Next
+            Dim r As Integer = ClientSize.Width - 2
+            For Each c In shown.Where(AddressOf IsRight).Reverse()
+                Dim w = c.GetPreferredSize(Size.Empty).Width
+                r -= w
+                c.SetBounds(r, 0, w, ClientSize.Height)
+            Next
+            MyBase.OnLayout(levent)
+        End Sub
+
+        ''' <summary>The bar keeps its own height whatever the form's scaling asks.</summary>
+        Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
+            MyBase.SetBoundsCore(x, y, width, BarHeight, specified)
         End Sub
     End Class
 
