@@ -41,11 +41,25 @@ Public Module Helpers
         End Using
     End Function
 
+    ''' <summary>A field or property of a form (its controls are often Private), by name.</summary>
+    Public Function Member(target As Object, name As String) As Object
+        Dim flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
+        Dim t = target.GetType()
+        While t IsNot Nothing
+            Dim p = t.GetProperty(name, flags Or BindingFlags.DeclaredOnly)
+            If p IsNot Nothing Then Return p.GetValue(target)
+            Dim f = t.GetField(name, flags Or BindingFlags.DeclaredOnly)
+            If f IsNot Nothing Then Return f.GetValue(target)
+            t = t.BaseType
+        End While
+        Throw New MissingMemberException(target.GetType().Name, name)
+    End Function
+
     ''' <summary>Runs a form's own event handler (most are Private), as a click on it would.</summary>
     Public Sub Handler(target As Object, name As String, Optional e As EventArgs = Nothing)
         Dim m = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
         Assert.True(m IsNot Nothing, name & " not found")
-        Dim args = m.GetParameters().Select(Function(p, i) If(i = 0, target, If(e, EventArgs.Empty))).ToArray()
+        Dim args = m.GetParameters().Select(Function(p, i) If(i = 0, target, CObj(e))).ToArray()
         If m.GetParameters().Length = 0 Then args = New Object() {}
         Try
             m.Invoke(target, args)

@@ -218,7 +218,7 @@ Namespace DevExpress.XtraBars
 
         Friend Overrides Function CreateLinkControl(link As BarItemLink) As Control
             Dim b As New Button With {.Name = Name, .Tag = link, .UseVisualStyleBackColor = True}
-            Dim large As Boolean = IsLarge
+            Dim large As Boolean = IsLarge AndAlso Not link.Small
             If large Then
                 b.Size = New Size(76, 78)
                 b.TextImageRelation = TextImageRelation.ImageAboveText
@@ -444,6 +444,9 @@ Namespace DevExpress.XtraBars
         End Property
 
         Public Property BeginGroup As Boolean
+
+        ''' <summary>True when shown in a one-line strip (page header, status bar): drawn small.</summary>
+        Friend Property Small As Boolean
     End Class
 
     Public Class BarItemLinkCollection

@@ -67,8 +67,8 @@ Namespace DevExpress.XtraBars.Ribbon
         Private ReadOnly _pageHeaderLinks As New BarItemLinkCollection
         Private ReadOnly _repositoryItems As New List(Of DevExpress.XtraEditors.Repository.RepositoryItem)
         Private ReadOnly _expandCollapse As New BarButtonItem With {.Visibility = BarItemVisibility.Never}
-        Private ReadOnly _header As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 26, .WrapContents = False, .Visible = False}
-        Private ReadOnly _appButton As New Button With {.Text = "File", .Name = "ApplicationButton", .Height = 24, .Visible = False}
+        Private ReadOnly _header As New FlowLayoutPanel With {.Dock = DockStyle.Top, .Height = 32, .WrapContents = False, .Visible = False}
+        Private ReadOnly _appButton As New Button With {.Text = "File", .Name = "ApplicationButton", .AutoSize = True, .MinimumSize = New Size(60, 26), .Visible = False}
         Private ReadOnly _tabs As New TabControl With {.Dock = DockStyle.Fill}
         Private _initializing As Boolean
         Private _autoHeight As Integer
@@ -207,6 +207,7 @@ Namespace DevExpress.XtraBars.Ribbon
                 If c IsNot _appButton Then c.Dispose()
             Next
             For Each l As BarItemLink In _pageHeaderLinks
+                l.Small = True
                 _header.Controls.Add(LinkControl(l))
             Next
             Dim old = _tabs.TabPages.Cast(Of TabPage)().ToList()
@@ -233,7 +234,7 @@ Namespace DevExpress.XtraBars.Ribbon
             Next
             ' The ribbon takes the height its parts need: header strip, tab headers, one group.
             _header.Visible = _appMenu IsNot Nothing OrElse _pageHeaderLinks.Count > 0
-            _autoHeight = If(_header.Visible, _header.Height, 0) + Math.Max(_tabs.ItemSize.Height, 24) + RibbonGroupBox.BoxHeight + 14
+            _autoHeight = If(_header.Visible, _header.Height, 0) + Math.Max(_tabs.ItemSize.Height, 24) + RibbonGroupBox.BoxHeight + 30
             Height = _autoHeight
             ResumeLayout(True)
         End Sub
@@ -588,6 +589,7 @@ Namespace DevExpress.XtraBars.Ribbon
             Next
             For Each l As BarItemLink In _links
                 If l.Item.Owner Is Nothing AndAlso Ribbon IsNot Nothing Then l.Item.Owner = Ribbon
+                l.Small = True
                 Dim c = l.Item.CreateLinkControl(l)
                 Dim item = l.Item
                 item.Track(c, Sub()
@@ -613,18 +615,25 @@ Namespace DevExpress.XtraBars.Ribbon
             Dim shown = Controls.Cast(Of Control)().Where(AddressOf IsShown).ToList()
             Dim x As Integer = 2
             For Each c In shown.Where(Function(k) Not IsRight(k))
-                Dim w = c.GetPreferredSize(Size.Empty).Width
+                Dim w = WidthOf(c)
                 c.SetBounds(x, 0, w, ClientSize.Height)
                 x += w
             Next
             Dim r As Integer = ClientSize.Width - 2
             For Each c In shown.Where(AddressOf IsRight).Reverse()
-                Dim w = c.GetPreferredSize(Size.Empty).Width
+                Dim w = WidthOf(c)
                 r -= w
                 c.SetBounds(r, 0, w, ClientSize.Height)
             Next
             MyBase.OnLayout(levent)
+            Invalidate(True)
         End Sub
+
+        ' A label's width from its text (the text changes while the program runs).
+        Private Shared Function WidthOf(c As Control) As Integer
+            If TypeOf c Is Label Then Return TextRenderer.MeasureText(c.Text, c.Font).Width + c.Padding.Horizontal + 2
+            Return c.GetPreferredSize(Size.Empty).Width
+        End Function
 
         ''' <summary>The bar keeps its own height whatever the form's scaling asks.</summary>
         Protected Overrides Sub SetBoundsCore(x As Integer, y As Integer, width As Integer, height As Integer, specified As BoundsSpecified)
