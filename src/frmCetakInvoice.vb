@@ -112,7 +112,7 @@ Public Class frmCetakInvoice
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
                                     "where id_laporan='" & TicketNumber & "'"
                                 EksekusiQuery(sSql)
-                                sSql = "insert into sysoffice_history_topup values ('','" & GetKodeAgent(cmbAgent.Text) & "','" & cmbAgent.Text & "','" & nominalarray * -1 & "',now(),'" & GetNama(xKodeLogin) & "','Untuk bayar Account Invoice : " & PIN & "')"
+                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominalarray & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
                                 EksekusiQuery(sSql)
 
                                 sSql = "update sysoffice_agent set saldo = saldo - " & nominalarray & " where nama_agent='" & cmbAgent.Text & "'"
@@ -128,7 +128,7 @@ Public Class frmCetakInvoice
                                   "where id_laporan='" & TicketNumber & "'"
                                 EksekusiQuery(sSql)
 
-                                sSql = "insert into sysoffice_history_topup values ('','" & GetKodeAgent(cmbAgent.Text) & "','" & cmbAgent.Text & "','" & nominaltotal * -1 & "',now(),'" & GetNama(xKodeLogin) & "','Untuk bayar Account Invoice : " & PIN & "')"
+                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominaltotal & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
                                 EksekusiQuery(sSql)
 
                                 sSql = "update sysoffice_agent set saldo = saldo - " & nominaltotal & " where nama_agent='" & cmbAgent.Text & "'"
@@ -140,7 +140,7 @@ Public Class frmCetakInvoice
                     End While
                     reader.Close()
 
-                    sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & keterangan & "','" & lblPrintDate.Text & "','" & CDbl(txtSisaPembayaran.Text) & "','" & cmbJenisPembayaran.Text & "','" & lblPrintBy.Text & "','ACCOUNT')"
+                    sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & keterangan & "','" & lblPrintDate.Text & "','" & CDbl(txtSisaPembayaran.Text) & "','" & cmbJenisPembayaran.Text & "','" & lblPrintBy.Text & "','ACCOUNT','" & cmbBank.Text & "')"
                     EksekusiQuery(sSql)
 
                     sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where nominal_account > 0 and depart_date >= '2020-08-01'"
@@ -190,7 +190,7 @@ Public Class frmCetakInvoice
                     End While
                     reader.Close()
 
-                    sSqlFee = "Insert into sysoffice_bayar_acc_fee value ('','" & keterangan & "','" & lblPrintDate.Text & "','" & CDbl(txtSisaPembayaran.Text) & "','" & cmbJenisPembayaran.Text & "','" & lblPrintBy.Text & "','FEE')"
+                    sSqlFee = "Insert into sysoffice_bayar_acc_fee value ('','" & keterangan & "','" & lblPrintDate.Text & "','" & CDbl(txtSisaPembayaran.Text) & "','" & cmbJenisPembayaran.Text & "','" & lblPrintBy.Text & "','FEE','" & cmbBank.Text & "')"
                     EksekusiQuery(sSqlFee)
                     sSqlFee = " update sysoffice_pendapatan set  nominal_fee =  (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) - nominal_total_price - FeePaidRp  where nominal_fee > 0 and depart_date >= '2020-08-01'"
                     EksekusiQuery(sSqlFee)

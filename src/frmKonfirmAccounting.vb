@@ -226,8 +226,8 @@ Public Class frmKonfirmAccounting
     End Sub
 
     Private Sub btnRePrint_Click(sender As Object, e As EventArgs) Handles btnRePrint.Click
-        ' Columns 35 and 16 are passed to the reprint form through shared variables.
-        NomerRePrint = frmPendapatan.GridView1.GetRowCellValue(frmPendapatan.GridView1.FocusedRowHandle, frmPendapatan.GridView1.Columns(35))
+        ' Columns 36 (invoice number) and 16 are passed to the reprint form through shared variables.
+        NomerRePrint = frmPendapatan.GridView1.GetRowCellValue(frmPendapatan.GridView1.FocusedRowHandle, frmPendapatan.GridView1.Columns(36))
         AgentReprint = frmPendapatan.GridView1.GetRowCellValue(frmPendapatan.GridView1.FocusedRowHandle, frmPendapatan.GridView1.Columns(16))
         frmReprintInvoice.ShowDialog()
     End Sub

@@ -164,9 +164,8 @@ Public Class frmPembayaranFeeAccount
                                 sSql = "update sysoffice_pendapatan set AccountPaidBySaldo =  AccountPaidBySaldo + '" & cSisaAcc & "', PaidBy='" & SqlTeks(NamaygLogin) & "', PaidDate ='" & Format(Now, "yyyy-MM-dd") & "' where id_laporan='" & SqlTeks(cID_Laporan) & "'"
                                 EksekusiQuery(sSql)
 
-                                ' The history records the draw as a negative top-up. Example:
-                                ' 150,000 * -1 is stored as -150000.
-                                sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(GetKodeAgent(Me.txtNamaAgent.Text)) & "','" & SqlTeks(Me.txtNamaAgent.Text) & "','" & cSisaAcc * -1 & "',now(),'" & SqlTeks(GetNama(xKodeLogin)) & "','Untuk bayar Account Invoice : " & SqlTeks(NomerInvoice) & "')"
+                                ' The history records the draw as SaldoOut of this ticket.
+                                sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(xTiket) & "','" & SqlTeks(Me.txtNamaAgent.Text) & "',now(),0,0,0,'" & cSisaAcc & "',0,'Untuk bayar Account Invoice : " & SqlTeks(NomerInvoice) & "','" & SqlTeks(GetNama(xKodeLogin)) & "')"
                                 EksekusiQuery(sSql)
 
                                 ' The balance is matched by agent name, so it changes on every
@@ -186,7 +185,7 @@ Public Class frmPembayaranFeeAccount
                                     sSql = "update sysoffice_pendapatan set AccountPaidBySaldo =  AccountPaidBySaldo + '" & cSisaDeposit & "', PaidBy='" & SqlTeks(NamaygLogin) & "', PaidDate ='" & Format(Now, "yyyy-MM-dd") & "' where id_laporan='" & SqlTeks(cID_Laporan) & "'"
                                     EksekusiQuery(sSql)
 
-                                    sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(GetKodeAgent(Me.txtNamaAgent.Text)) & "','" & SqlTeks(Me.txtNamaAgent.Text) & "','" & cSisaDeposit * -1 & "',now(),'" & SqlTeks(GetNama(xKodeLogin)) & "','Untuk bayar Account Invoice : " & SqlTeks(NomerInvoice) & "')"
+                                    sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(xTiket) & "','" & SqlTeks(Me.txtNamaAgent.Text) & "',now(),0,0,0,'" & cSisaDeposit & "',0,'Untuk bayar Account Invoice : " & SqlTeks(NomerInvoice) & "','" & SqlTeks(GetNama(xKodeLogin)) & "')"
                                     EksekusiQuery(sSql)
 
                                     sSql = "update sysoffice_agent set saldo = saldo - " & cSisaDeposit & " where nama_agent='" & SqlTeks(Me.txtNamaAgent.Text) & "'"

@@ -203,7 +203,8 @@ Namespace DevExpress.XtraEditors
                     Updating -= 1
                 End Try
             End If
-            If Not ValuesEqual(old, value) Then
+            ' No change events while the designer still initialises the Properties.
+            If Not ValuesEqual(old, value) AndAlso Not _properties.IsLoading Then
                 OnEditValueChanged(EventArgs.Empty)
                 MyBase.OnTextChanged(EventArgs.Empty)
             End If
@@ -493,7 +494,8 @@ Namespace DevExpress.XtraEditors
             Finally
                 Updating -= 1
             End Try
-            CheckIndexChanged()
+            ' New items give EditValue a new position without raising SelectedIndexChanged.
+            _lastIndex = IndexOfValue(EditValue)
         End Sub
 
         Protected Overrides Function ValueFromInner() As Object
@@ -533,6 +535,8 @@ Namespace DevExpress.XtraEditors
             Dim i As Integer = IndexOfValue(EditValue)
             If i <> _lastIndex Then
                 _lastIndex = i
+                ' No selection events while the designer still initialises the Properties.
+                If Properties.IsLoading Then Return
                 RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
                 RaiseEvent SelectedValueChanged(Me, EventArgs.Empty)
             End If

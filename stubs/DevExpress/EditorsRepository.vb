@@ -315,6 +315,13 @@ Namespace DevExpress.XtraEditors.Repository
             _initCount += 1
         End Sub
 
+        ''' <summary>True between BeginInit and EndInit (the designer is still setting it up).</summary>
+        Public ReadOnly Property IsLoading As Boolean
+            Get
+                Return _initCount > 0
+            End Get
+        End Property
+
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             _initCount = Math.Max(0, _initCount - 1)
             OnPropertiesChanged()
@@ -462,6 +469,11 @@ Namespace DevExpress.XtraEditors.Repository
         Private ReadOnly _vista As New RepositoryItemTimeEdit
         Private _minValue As DateTime = DateTime.MinValue
         Private _maxValue As DateTime = DateTime.MinValue
+
+        Public Sub New()
+            Mask.MaskType = MaskType.DateTime
+            Mask.EditMask = "d"
+        End Sub
 
         Public ReadOnly Property VistaTimeProperties As RepositoryItemTimeEdit
             Get

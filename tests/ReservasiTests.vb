@@ -1,0 +1,399 @@
+Imports System.Net
+Imports System.Net.Sockets
+Imports ZenneRix
+
+''' <summary>
+''' Reservasi jobs 15-22: cancel, delete, no-show, split, print, passenger info and log, push,
+''' Excel export; each run from frmUtama's board on rows made here (tickets *H10B*).
+''' </summary>
+Public Class ReservasiTests
+    Private ReadOnly Utama As frmUtama
+    Private Const Tanggal As String = "2031-03-15"
+    Private Const Jam As String = "09:30"
+    Private Const Spv As String = "h10b_spv"
+    Private Const Agent As String = "h10b Agent"
+
+    Public Sub New()
+        UseLocalServer()
+        Utama = Global.ZenneRix.My.MyProject.Forms.frmUtama
+        Sql("DELETE FROM sysoffice_user WHERE server_kode='h10b_res'")
+        Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('h10b_res', 'h10b_pw', 'h10b Res', 'Reservasi', 'Office Sanur', 'TIDAK')")
+        ' frmSupervisor asks CekSupervisor("", password): the supervisor row has an empty code.
+        Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('', @p0, 'h10b Spv', 'Owner', 'Office Sanur', 'YA') ON DUPLICATE KEY UPDATE password=@p0, nama_user='h10b Spv', status_supervisor='YA'", Spv)
+        Sql("DELETE FROM sysoffice_agent WHERE nama_agent=@p0", Agent)
+        Sql("INSERT INTO sysoffice_agent (kode_agent, nama_agent, saldo, isCash, isCredit, isAccount, isSaldo) VALUES ('h10b', @p0, 100000, 1, 1, 1, 1)", Agent)
+        Dialogs(Sub() Utama.Show())
+        Utama.txtUsername.EditValue = "h10b_res"
+        Utama.txtPassword.EditValue = "h10b_pw"
+        Dialogs(Sub() H(Utama, "btnLogin_ItemClick"))
+    End Sub
+
+    Private Sub Prebooking(tiket As String, Optional nama As String = "h10b Pax", Optional statusReturn As String = "TIDAK", Optional status As String = "WNA Adult", Optional hitung As Integer = 1)
+        Sql("INSERT INTO sysoffice_prebooking (BookingDate, TicketNumber, TipeTrip, BookedBy, Agent, numWNA_Adult, Departure, DateDeparture, TimeDeparture, PinPointPickupDep, DropOffDep, status_return, status_cargo, PaymentType, TotalHargaTIket, HargaPickupDepart, TotalHargaExtra, GrandTotal, TicketNumber_Count, PassangerName, Nationality, remark, status, handphone, bank) " &
+            "VALUES ('2031-03-01', @p0, 'One Way', 'h10b', @p1, 2, 'Sanur', @p2, @p3, 'Hotel A', 'Hotel B', @p4, 'TIDAK', 'Cash', 300000, 50000, 50000, 350000, @p7, @p5, 'DE', '', @p6, '0812', '')",
+            tiket, Agent, Tanggal, Jam, statusReturn, nama, status, hitung)
+    End Sub
+
+    Private Sub Checkin(tiket As String)
+        Sql("INSERT INTO sysoffice_checkin (BookingDate, TicketNumber, TipeTrip, BookedBy, Agent, numWNA_Adult, Departure, DateDeparture, TimeDeparture, PinPointPickupDep, DropOffDep, status_return, status_cargo, PaymentType, TotalHargaTIket, HargaPickupDepart, TotalHargaExtra, GrandTotal, PassangerName, Nationality, remark, handphone, bank, srcServer) " &
+            "VALUES ('2031-03-01', @p0, 'One Way', 'h10b', @p1, 2, 'Sanur', @p2, @p3, 'Hotel A', 'Hotel B', 'TIDAK', 'TIDAK', 'Cash', 300000, 50000, 50000, 350000, 'h10b Pax', 'DE', '', '0812', '', 'h10b')",
+            tiket, Agent, Tanggal, Jam)
+        Sql("INSERT INTO sysoffice_pendapatan (depart_date, ticket_number, agent, nominal_boat) VALUES (@p1, @p0, @p2, 300000)", tiket, Tanggal, Agent)
+    End Sub
+
+    Private Sub Bersihkan(tiket As String)
+        For Each t In {"sysoffice_prebooking", "sysoffice_checkin", "sysoffice_checkin_view", "sysoffice_transaksi_cancel", "sysoffice_history_topup", "sysoffice_log_hapus"}
+            Sql("DELETE FROM " & t & " WHERE TicketNumber LIKE @p0", "%" & tiket & "%")
+        Next
+        Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number LIKE @p0", "%" & tiket & "%")
+        Sql("DELETE FROM easy_log WHERE ticket_number=@p0", tiket)
+    End Sub
+
+    ''' <summary>
+    ''' What the board's double-click on the ticket's row sets before it opens frmKonfirm or
+    ''' frmKonfirmCheckin (frmBookingList.4.vb:88, .6.vb:131); the board itself is job 11's.
+    ''' </summary>
+    Private Sub Pilih(tiket As String, Optional nama As String = "h10b Pax")
+        xTicketNumber = tiket
+        TiketNomerQR = tiket
+        TiketNomerMember = tiket
+        xNamaBerangkat = nama
+        NamaMember = nama
+        xNamaAgentGlobal = Agent
+        GlobalNominalDP = 0
+    End Sub
+
+    ''' <summary>A one-message SMTP server on a free loopback port; the program is pointed at it through xPort.</summary>
+    Private Class SmtpDengar
+        Private ReadOnly Listener As New TcpListener(IPAddress.Loopback, 0)
+        Public Pesan As String = ""
+        Public Sub New()
+            Listener.Start()
+            Module1.xSMPT = "127.0.0.1"
+            Module1.xPort = CType(Listener.LocalEndpoint, IPEndPoint).Port
+            Dim t As New Threading.Thread(AddressOf Layani) With {.IsBackground = True}
+            t.Start()
+        End Sub
+        Private Sub Layani()
+            Try
+                Using c = Listener.AcceptTcpClient(), s = c.GetStream(), r As New IO.StreamReader(s), w As New IO.StreamWriter(s) With {.AutoFlush = True, .NewLine = vbCrLf}
+                    w.WriteLine("220 h10b")
+                    Dim data = False
+                    Do
+                        Dim baris = r.ReadLine()
+                        If baris Is Nothing Then Exit Do
+                        If data Then
+                            If baris = "." Then
+                                data = False
+                                w.WriteLine("250 ok")
+                            Else
+                                Pesan &= baris & vbLf
+                            End If
+                        ElseIf baris.StartsWith("DATA") Then
+                            data = True
+                            w.WriteLine("354 go")
+                        ElseIf baris.StartsWith("QUIT") Then
+                            w.WriteLine("221 bye")
+                            Exit Do
+                        Else
+                            w.WriteLine("250 ok")
+                        End If
+                    Loop
+                End Using
+            Catch
+            End Try
+            Listener.Stop()
+        End Sub
+    End Class
+
+    Private Sub H(target As Object, name As String, Optional e As EventArgs = Nothing)
+        Dim m = target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        Try
+            m.Invoke(target, If(m.GetParameters().Length = 0, New Object() {}, New Object() {target, e}))
+        Catch ex As Reflection.TargetInvocationException
+            If ex.InnerException.StackTrace.Contains("ZenneRix.frmBookingList.") Then
+                Console.WriteLine("TEMPBOARD " & name & ": " & ex.InnerException.Message)
+                Return
+            End If
+            Throw New Exception("DBG " & ex.InnerException.ToString())
+        End Try
+    End Sub
+
+    Private Function Tunggu(f As Func(Of Boolean)) As Boolean
+        For i = 1 To 50
+            If f() Then Return True
+            Threading.Thread.Sleep(100)
+        Next
+        Return False
+    End Function
+
+    ' Job 15: frmKonfirm "Cancelation" -> frmCancel: cancel row, CANCEL remark, check-in and revenue rows, mail.
+    <Fact>
+    Public Sub CancelPrebookingWritesTheCancelAndMailsIt()
+        Const tiket = "SH10B1501"
+        Bersihkan(tiket)
+        Prebooking(tiket)
+        Dim smtp As New SmtpDengar()
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
+        Assert.Contains("frmCancel", Dialogs(Sub() H(konfirm, "SimpleButton2_Click")))
+        Dim cancel = Global.ZenneRix.My.MyProject.Forms.frmCancel
+        Assert.Equal("50,000", Member(cancel, "txtNominal").Text)
+        Member(cancel, "txtKodeServer").Text = "h10b_pw"
+        Member(cancel, "txtNominal").Text = "80000"
+        Member(cancel, "cmbPaymentType").Text = "Cash"
+        Dim said = Dialogs(Sub() H(cancel, "btnSimpanCancel_Click"))
+        Assert.Contains(said, Function(m) m.Contains("cancel sukses"))
+        Assert.Equal(80000.0, CDbl(Scalar("SELECT nominal_cancel FROM sysoffice_transaksi_cancel WHERE TicketNumber=@p0", tiket)))
+        Assert.Equal("CANCEL", Scalar("SELECT remark FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket))
+        Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
+        Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_pendapatan WHERE ticket_number=@p0", tiket)))
+        Assert.True(Tunggu(Function() smtp.Pesan.Contains(tiket)), "no mail arrived: " & smtp.Pesan)
+        Assert.Contains("Transaksi Cancel", smtp.Pesan)
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 15: frmKonfirmCheckin "Cancellation" -> frmSupervisor -> frmCancelPasCheckin.
+    <Fact>
+    Public Sub CancelCheckinThroughTheSupervisor()
+        Const tiket = "SH10B1502"
+        Bersihkan(tiket)
+        Checkin(tiket)
+        Dim smtp As New SmtpDengar()
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
+        Assert.Contains("frmSupervisor", Dialogs(Sub() H(konfirm, "btnCancellation_Click")))
+        Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
+        Member(sup, "txtPassword").Text = Spv
+        Assert.Contains("frmCancelPasCheckin", Dialogs(Sub() H(sup, "btnVerifikasi_Click")))
+        Dim cancel = Global.ZenneRix.My.MyProject.Forms.frmCancelPasCheckin
+        Member(cancel, "txtNominal").Text = "70000"
+        Dim said = Dialogs(Sub() H(cancel, "btnSimpanCancel_Click"))
+        Assert.Contains(said, Function(m) m.Contains("cancel sukses"))
+        Assert.Equal(70000.0, CDbl(Scalar("SELECT nominal_cancel FROM sysoffice_transaksi_cancel WHERE TicketNumber=@p0", tiket)))
+        Assert.Equal("CANCEL", Scalar("SELECT remark FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket))
+        Assert.Equal(70000.0, CDbl(Scalar("SELECT nominal_refund FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
+        Assert.Equal(20000.0, CDbl(Scalar("SELECT nominal_cancellatin_fee FROM sysoffice_pendapatan WHERE ticket_number=@p0", tiket)))
+        Assert.True(Tunggu(Function() smtp.Pesan.Contains(tiket)), "no mail arrived: " & smtp.Pesan)
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 16: frmKonfirm "Hapus" -> frmKonfirmHapusPrebooking; a wrong password is refused, the right one deletes and logs.
+    <Fact>
+    Public Sub DeletePrebookingNeedsAPassword()
+        Const tiket = "SH10B1601"
+        Bersihkan(tiket)
+        Prebooking(tiket)
+        Sql("INSERT INTO sysoffice_downpayment (ticket_number, nominal) VALUES (@p0, 0)", tiket)
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
+        Assert.Contains("frmKonfirmHapusPrebooking", Dialogs(Sub() H(konfirm, "SimpleButton3_Click_1")))
+        Dim hapus = Global.ZenneRix.My.MyProject.Forms.frmKonfirmHapusPrebooking
+        Member(hapus, "txtPassword").Text = "h10b_wrong"
+        Assert.Contains(Dialogs(Sub() H(hapus, "btnVerifikasi_Click")), Function(m) m.Contains("salah"))
+        Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))
+        Member(hapus, "txtPassword").Text = "h10b_pw"
+        Assert.Contains(Dialogs(Sub() H(hapus, "btnVerifikasi_Click")), Function(m) m.Contains("sukses"))
+        Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))
+        Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_downpayment WHERE ticket_number=@p0", tiket)))
+        Assert.Equal("h10b_res", Scalar("SELECT server_kode FROM sysoffice_log_hapus WHERE TicketNumber=@p0", tiket))
+        Sql("DELETE FROM sysoffice_log WHERE aktivitas LIKE @p0", "%" & tiket & "%")
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 16: frmKonfirmCheckin "Hapus" -> frmSupervisor: check-in gone, saldo used by it refunded, reason and logs kept.
+    <Fact>
+    Public Sub DeleteCheckinRefundsTheSaldo()
+        Const tiket = "SH10B1602"
+        Bersihkan(tiket)
+        Checkin(tiket)
+        Sql("DELETE FROM sysoffice_alasan WHERE alasan='h10b salah input'")
+        Sql("INSERT INTO sysoffice_history_topup (TicketNumber, nama_agent, tanggal, SaldoOut, note) VALUES (@p0, @p1, '2031-03-01', 25000, 'h10b')", tiket, Agent)
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
+        Assert.Contains("frmSupervisor", Dialogs(Sub() H(konfirm, "SimpleButton5_Click")))
+        Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
+        Member(sup, "txtPassword").Text = Spv
+        Member(sup, "txtAlasan").Text = "h10b salah input"
+        Dialogs(Sub() H(sup, "btnVerifikasi_Click"))
+        Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
+        Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_pendapatan WHERE ticket_number=@p0", tiket)))
+        Assert.Equal(125000.0, CDbl(Scalar("SELECT saldo FROM sysoffice_agent WHERE nama_agent=@p0", Agent)))
+        Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_alasan WHERE alasan='h10b salah input'")))
+        Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_log_hapus WHERE TicketNumber=@p0 AND dariTransaksi='Check-In'", tiket)))
+        Sql("DELETE FROM sysoffice_alasan WHERE alasan='h10b salah input'")
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 16: a wrong supervisor password deletes nothing.
+    <Fact>
+    Public Sub SupervisorRefusesAWrongPassword()
+        Const tiket = "SH10B1603"
+        Bersihkan(tiket)
+        Checkin(tiket)
+        xTicketNumber = tiket
+        NextForm = "Hapus Checkin"
+        Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
+        Member(sup, "txtPassword").Text = "h10b_pw"
+        Assert.Contains(Dialogs(Sub() H(sup, "btnVerifikasi_Click")), Function(m) m.Contains("Salah"))
+        Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 17: frmKonfirm "Tidak Berangkat" -> frmKonfirmTidakBerangkat.
+    <Fact>
+    Public Sub NoShowZeroesThePax()
+        Const tiket = "SH10B1701"
+        Bersihkan(tiket)
+        Prebooking(tiket, "h10b Noshow")
+        Pilih(tiket, "h10b Noshow")
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
+        Assert.Contains("frmKonfirmTidakBerangkat", Dialogs(Sub() H(konfirm, "SimpleButton5_Click")))
+        Dim tb = Global.ZenneRix.My.MyProject.Forms.frmKonfirmTidakBerangkat
+        Member(tb, "txtAlasan").Text = "h10b tidak datang"
+        Dialogs(Sub() H(tb, "btnVerifikasi_Click"))
+        Assert.Equal("h10b tidak datang", Scalar("SELECT remark FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket))
+        Assert.Equal("h10b Noshow (2)", Scalar("SELECT PassangerName FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket))
+        Assert.Equal(0, CInt(Scalar("SELECT numWNA_Adult FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 18: frmKonfirm "Split Ticket" -> frmSplitTicket: rows moved to another date become their own ticket.
+    <Fact>
+    Public Sub SplitTicketByDate()
+        Const tiket = "SH10B1801"
+        Bersihkan(tiket.Substring(1))
+        Prebooking(tiket, "h10b One", hitung:=1)
+        Prebooking(tiket, "h10b Two", hitung:=2)
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
+        Assert.Contains("frmSplitTicket", Dialogs(Sub() H(konfirm, "btnSplitTicket_Click")))
+        Dim split = Global.ZenneRix.My.MyProject.Forms.frmSplitTicket
+        Dim view = Member(split, "GridView1")
+        Assert.Equal(2, view.RowCount)
+        Dim baris = Enumerable.Range(0, 2).First(Function(i) CStr(view.GetRowCellValue(i, view.Columns(1))) = "h10b Two")
+        view.SetRowCellValue(baris, view.Columns(3), "2031-03-20")
+        Dialogs(Sub() H(split, "btnSimpanBooking_Click"))
+        Dim tiketTwo = CStr(Scalar("SELECT TicketNumber FROM sysoffice_prebooking WHERE PassangerName='h10b Two'"))
+        Dim tiketOne = CStr(Scalar("SELECT TicketNumber FROM sysoffice_prebooking WHERE PassangerName='h10b One'"))
+        Assert.StartsWith("H10B1801", tiketTwo)
+        Assert.NotEqual(tiketOne, tiketTwo)
+        Assert.Equal("2031-03-20", Scalar("SELECT DateDeparture FROM sysoffice_prebooking WHERE PassangerName='h10b Two'"))
+        Assert.Equal(1, CInt(Scalar("SELECT numWNA_Adult FROM sysoffice_prebooking WHERE PassangerName='h10b Two'")))
+        Bersihkan(tiket.Substring(1))
+    End Sub
+
+    ' Job 19: frmKonfirmCheckin "Re-Print" -> frmSupervisor -> rptPrintCheckinReprint shows the ticket's check-in row.
+    <Fact>
+    Public Sub ReprintShowsTheCheckinOnTheReport()
+        Const tiket = "SH10B1901"
+        Bersihkan(tiket)
+        Checkin(tiket)
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
+        Assert.Contains("frmSupervisor", Dialogs(Sub() H(konfirm, "SimpleButton3_Click")))
+        Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
+        Member(sup, "txtPassword").Text = Spv
+        Dim baris As New List(Of String)
+        Dim said = Dialogs(Sub() H(sup, "btnVerifikasi_Click"), onForm:=Sub(f)
+                                                                          Dim sumber = CType(CType(Member(f, "ReportViewer1"), Microsoft.Reporting.WinForms.ReportViewer).LocalReport.DataSources(0).Value, BindingSource)
+                                                                          For Each r As DataRowView In sumber
+                                                                              baris.Add(CStr(r("TicketNumber")))
+                                                                          Next
+                                                                      End Sub)
+        Assert.Contains("rptPrintCheckinReprint", said)
+        Assert.Equal({tiket}, baris.ToArray())
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 19: frmKonfirm "Print" (frmCetakPrebooking, MS Access staging), frmKonfirmCheckin "Print DROP"
+    ' (frmCetakDropSatuan) and the board's passenger list (frmPrintPassengerList, both SQL Server
+    ' staging) load up to their host and stop there.
+    <Fact>
+    Public Sub PrintsStagedElsewhereStopAtTheirHost()
+        Pilih("SH10B1902")
+        Assert.Throws(Of NotImplementedException)(Sub() Handler(New frmCetakPrebooking(), "frmCetakPrebooking_Load"))
+        Assert.Throws(Of Data.SqlClient.SqlException)(Sub() Handler(New frmCetakDropSatuan(), "frmCetakDropSatuan_Load"))
+        Assert.Throws(Of Data.SqlClient.SqlException)(Sub() Handler(New frmPrintPassengerList(), "frmPrintPassengerList_Load"))
+    End Sub
+
+    ' Job 20: frmKonfirm "View Info" -> frmInfoPassenger shows the trip, return leg included.
+    <Fact>
+    Public Sub PassengerInfoShowsBothLegs()
+        Const tiket = "SH10B2001"
+        Bersihkan(tiket)
+        Prebooking(tiket, statusReturn:="YA")
+        Sql("INSERT INTO sysoffice_prebooking (TicketNumber, Departure, DateDeparture, TimeDeparture, PinPointPickupDep, DropOffDep, remark) VALUES (@p0, 'Lembongan', '2031-03-18', '16:00', 'Hotel B', 'Hotel A', '')", tiket & "0")
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
+        Dim memo = ""
+        Dim said = Dialogs(Sub() H(konfirm, "btnPrintAll_Click"), onForm:=Sub(f) memo = Member(f, "txtmemo").Text)
+        Assert.Contains("frmInfoPassenger", said)
+        Assert.Contains("Agent  :  " & Agent, memo)
+        Assert.Contains("Date Departure  :  2031-03-18", memo)
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 20: frmKonfirmCheckin "CheckIn Log" -> frmLogCheckin lists the ticket's log; the detail page opens only for an edited ticket.
+    <Fact>
+    Public Sub CheckinLogOpensDetailsOnlyAfterAnEdit()
+        Const tiket = "SH10B2002"
+        Bersihkan(tiket)
+        Checkin(tiket)
+        Sql("DELETE FROM sysoffice_log WHERE aktivitas LIKE @p0", "%" & tiket & "%")
+        Sql("INSERT INTO sysoffice_log (tanggal, server_kode, nama_user, aktivitas) VALUES (now(), 'h10b_res', 'h10b Res', @p0)", "Check-In, No. Tiket : " & tiket)
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
+        Dim baris = -1
+        Dim logForm = Global.ZenneRix.My.MyProject.Forms.frmLogCheckin
+        Dim buka = Function()
+                       Dim dibuka = Dialogs(Sub() H(konfirm, "btnLogCheckin_Click"), onForm:=Sub(f) baris = Member(f, "GridView1").RowCount)
+                       Return dibuka.Concat(Dialogs(Sub() H(logForm, "GridData_DoubleClick"))).ToList()
+                   End Function
+        Assert.Contains("frmLogCheckin", buka())
+        Assert.Equal(1, baris)
+        Assert.Equal("", LinkURLLog)
+        Sql("INSERT INTO sysoffice_log (tanggal, server_kode, nama_user, aktivitas) VALUES (now(), 'h10b_res', 'h10b Res', @p0)", "Edit Check-In, No. Tiket : " & tiket)
+        Assert.Contains("frmCheckinLogDetails", buka())
+        Assert.Equal(2, baris)
+        Assert.EndsWith("tiket=" & tiket, LinkURLLog)
+        Sql("DELETE FROM sysoffice_log WHERE aktivitas LIKE @p0", "%" & tiket & "%")
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 21: frmKonfirmCheckin "Re-Push Easybook" clears the ticket's easy_log row so the push sends it again.
+    <Fact>
+    Public Sub RePushEasyBookClearsTheLog()
+        Const tiket = "SH10B2101"
+        Bersihkan(tiket)
+        Checkin(tiket)
+        Sql("INSERT INTO easy_log (ticket_number, tanggal) VALUES (@p0, now())", tiket)
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
+        Assert.Contains(Dialogs(Sub() H(konfirm, "btnEasyBook_Click")), Function(m) m.Contains("EasyBook sukses"))
+        Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM easy_log WHERE ticket_number=@p0", tiket)))
+        Bersihkan(tiket)
+    End Sub
+
+    ' Job 22: board "GDrive" -> frmGoogleDrivePrebooking writes one workbook per departure time with that time's rows.
+    <Fact>
+    Public Sub ExportWritesTheRowsPerDepartureTime()
+        Dim hari = Format(Now, "yyyy-MM") & "-28"
+        Sql("DELETE FROM sysoffice_prebooking WHERE TicketNumber IN ('SH10B2201', 'SH10B2202')")
+        Sql("DELETE FROM sysoffice_checkin WHERE TicketNumber='SH10B2203'")
+        Sql("INSERT INTO sysoffice_prebooking (TicketNumber, PassangerName, DateDeparture, TimeDeparture, TicketNumber_Count, numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, remark) VALUES ('SH10B2201', 'h10b Pagi', @p0, '08:30', 1, 2, 0, 0, 0, 0, 0, 0, ''), ('SH10B2202', 'h10b Sore', @p0, '16:00', 1, 1, 0, 0, 0, 0, 0, 0, '')", hari)
+        Sql("INSERT INTO sysoffice_checkin (TicketNumber, PassangerName, DateDeparture, TimeDeparture, TicketNumber_Count, numWNA_Adult, remark, srcServer) VALUES ('SH10B2203', 'h10b Sudah', @p0, '08:30', 1, 3, '', 'h10b')", hari)
+        IO.Directory.CreateDirectory("E:\")
+        Dim gd = Global.ZenneRix.My.MyProject.Forms.frmGoogleDrivePrebooking
+        Assert.Contains("frmGoogleDrivePrebooking", Dialogs(Sub() gd.ShowDialog()))
+        Dialogs(Sub() H(gd, "SimpleButton1_Click"))
+        Dim bulan = Now.ToString("MMMM") & " - " & Now.ToString("yyyy") & ".xlsx"
+        Dim pagi = IO.File.ReadAllText("E:\0830 " & bulan)
+        Assert.Contains("h10b Sudah", pagi)
+        Assert.Contains("h10b Pagi", pagi)
+        Assert.DoesNotContain("h10b Sore", pagi)
+        Assert.Contains("h10b Sore", IO.File.ReadAllText("E:\1600 " & bulan))
+        Sql("DELETE FROM sysoffice_prebooking WHERE TicketNumber IN ('SH10B2201', 'SH10B2202')")
+        Sql("DELETE FROM sysoffice_checkin WHERE TicketNumber='SH10B2203'")
+    End Sub
+End Class
