@@ -491,12 +491,12 @@ CREATE TABLE IF NOT EXISTS sysoffice_area (
 ) DEFAULT CHARSET=utf8mb4;
 
 -- Pickup time per area and trip (frmPopupAreaDetail):
--- values ('', keterangan_waktu, jam_penjemputan, nama_lokasi).
+-- values ('', nama_lokasi, keterangan_waktu, jam_penjemputan).
 CREATE TABLE IF NOT EXISTS sysoffice_area_detail (
   id_area_detail INT NOT NULL AUTO_INCREMENT,
+  nama_lokasi VARCHAR(255) DEFAULT '',
   keterangan_waktu VARCHAR(100) DEFAULT '',
   jam_penjemputan VARCHAR(50) DEFAULT '',
-  nama_lokasi VARCHAR(255) DEFAULT '',
   PRIMARY KEY (id_area_detail)
 ) DEFAULT CHARSET=utf8mb4;
 
@@ -556,7 +556,7 @@ CREATE TABLE IF NOT EXISTS sysoffice_country (
 -- status_, kitas_ktp, jenis_kelamin, tgl_expire, diskon, 'Belum', '0', free check-ins,
 -- tanggal_lahir); the grid formats columns 9 and 14 with "yyyy-MM-dd".
 CREATE TABLE IF NOT EXISTS sysoffice_member (
-  nomer_member INT NOT NULL,
+  nomer_member VARCHAR(20) NOT NULL,
   agent VARCHAR(255) DEFAULT '',
   nama_member VARCHAR(255) DEFAULT '',
   company VARCHAR(255) DEFAULT '',

@@ -113,14 +113,18 @@ Partial Module Module1
             Next
             sSql = "insert into sysoffice_prebooking values(" & String.Join(",", ParamNames.ToArray()) & ")"
 
+            ' The rows go to the Access staging table the delete above emptied (frmCetakPrebooking
+            ' prints from it), not back into the MySQL table they were read from.
+            ObjKoneksiOLEDB.Open()
             For Each Values As Object() In Rows
-                Using objInsert As New MySqlCommand(sSql, ObjKoneksiMySQL)
+                Using objInsert As New OleDb.OleDbCommand(sSql, ObjKoneksiOLEDB)
                     For i As Integer = 0 To Values.Length - 1
                         objInsert.Parameters.AddWithValue("@p" & i, Values(i))
                     Next
                     objInsert.ExecuteNonQuery()
                 End Using
             Next
+            ObjKoneksiOLEDB.Close()
         Catch ex As Exception
         Finally
             ' Closes the shared connection even when a step fails. Errors are not passed to the

@@ -84,7 +84,7 @@ Partial Module Module1
             Dim dr As MySqlDataReader = cmd.ExecuteReader
             ' The inserts are queued and only run after the reader is closed, because a
             ' Connector/NET connection cannot run another command while a reader is open on it.
-            Dim InsertCommands As New List(Of MySqlCommand)
+            Dim InsertCommands As New List(Of OleDb.OleDbCommand)
             'pengisian data yang diambil di database sysoffice_checkin
             While dr.Read
                 Dim Keterangan, InsertCopy, TyTour As String
@@ -136,8 +136,9 @@ Partial Module Module1
                 Nilai.Add("" & RemarkDepart)
                 Nilai.Add("" & RemarkPulang)
 
-                Dim InsertCmd As New MySqlCommand()
-                InsertCmd.Connection = ObjKoneksiMySQL
+                ' The copy goes to the Access staging table the delete above emptied.
+                Dim InsertCmd As New OleDb.OleDbCommand()
+                InsertCmd.Connection = ObjKoneksiOLEDB
                 Dim NamaParam As New List(Of String)
                 For j As Integer = 0 To Nilai.Count - 1
                     NamaParam.Add("@p" & j)
@@ -153,9 +154,11 @@ Partial Module Module1
 
             dr.Close()
 
-            For Each InsertCmd As MySqlCommand In InsertCommands
+            ObjKoneksiOLEDB.Open()
+            For Each InsertCmd As OleDb.OleDbCommand In InsertCommands
                 InsertCmd.ExecuteNonQuery()
             Next
+            ObjKoneksiOLEDB.Close()
         Catch ex As Exception
         Finally
 

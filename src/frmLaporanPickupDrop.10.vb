@@ -72,7 +72,7 @@ Partial Public Class frmLaporanPickupDrop
             ' Only a positive fee gets a new row, so entering 0 clears the old fee.
             chk = (nom > 0.0)
             If chk = True Then
-                sSql = "insert into sysoffice_driver_nominal " & _
+                sSql = "insert into sysoffice_driver_nominal (id_driver_nominal, depart_date, depart_time, nama_driver, tanggal_input, tiket_nomer, area, drop_off, pax, hotel, nominal, statusnya)" & _
                         " values ('','" & SqlText(inv) & "','" & SqlText(boat) & "','" & SqlText(vdriver) & "',now(),'" & SqlText(tiket_nomer) & "','" & SqlText(drv) & _
                         "','" & SqlText(plat) & "','" & SqlText([type]) & "','" & SqlText(nom1) & "','" & Convert.ToDouble(nom) & "','PICKUP')"
                 EksekusiQuery(sSql)

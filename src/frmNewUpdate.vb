@@ -4,7 +4,8 @@ Imports DevExpress.Utils
 Public Class frmNewUpdate
 
     Private Sub SimpleButton3_Click(sender As Object, e As EventArgs) Handles SimpleButton3.Click
-        Me.Dispose()
+        ' Close ends the modal loop; under Mono, Dispose inside ShowDialog left the main window disabled.
+        Me.Close()
     End Sub
 
     Private Sub btnUpdate_Click(sender As Object, e As EventArgs) Handles btnUpdate.Click

@@ -93,7 +93,7 @@ Public Class frmPopupAgent
         ElseIf Text = "Pre-Booking New Journey | Data Agent" Then
             frmDirectBookingNewJourney.cmbAgent.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
         ElseIf Text = "Checkin New Journey | Data Agent" Then
-            frmCheckInNewJourneyBaru.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
+            frmCheckInNewJourneyBaru.cmbAgent.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
         End If
 
         Me.Dispose()

@@ -434,7 +434,7 @@ Public Class frmTransaksiPengeluaranAccounting
 
         While dr.Read = True
             tNumber = dr("ticket_nomer")
-            tanggalBayar = dr("tangal_bayar")
+            tanggalBayar = Format(dr("tangal_bayar"), "yyyy-MM-dd")
             nominalFee = dr("nominal")
             paymentType = dr("payment_type")
             Server = dr("server")

@@ -62,14 +62,59 @@ Public Class AccountingTests
         Throw New InvalidOperationException(value & " not in the grid")
     End Sub
 
+    ''' <summary>
+    ''' Helpers.Dialogs for dialogs opened from a dialog: runs act and answers the topmost modal
+    ''' form that was not yet open when it started (message boxes with Yes, other forms to onForm,
+    ''' then closed), so a dialog further out is left to its own runner.
+    ''' </summary>
+    Private Function Answer(act As Action, Optional onForm As Action(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim before = Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal AndAlso x.Visible).ToList()
+        Dim busy As Boolean
+        Dim fault As Exception = Nothing
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               If busy Then Return
+                               busy = True
+                               Try
+                                   Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                   If f Is Nothing OrElse before.Contains(f) Then Return
+                                   If f.GetType().FullName.Contains("MessageBox") Then
+                                       Dim fld = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                       seen.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
+                                       f.DialogResult = DialogResult.Yes
+                                   Else
+                                       seen.Add(f.Name)
+                                       Try
+                                           If onForm IsNot Nothing Then onForm(f)
+                                       Catch ex As Exception
+                                           fault = If(fault, ex)
+                                       End Try
+                                       If f.Visible AndAlso f.Modal Then f.Close()
+                                   End If
+                               Finally
+                                   busy = False
+                               End Try
+                           End Sub
+        t.Start()
+        Try
+            act()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        If fault IsNot Nothing Then Throw fault
+        Return seen
+    End Function
+
     ''' <summary>Runs a handler of a form as a click does, answering its message boxes.</summary>
     Private Sub Click(target As Object, name As String)
-        Said.AddRange(Dialogs(Sub() Handler(target, name)))
+        Said.AddRange(Answer(Sub() Handler(target, name)))
     End Sub
 
     ''' <summary>Shows a modal form of the program and runs inner on it (inner clicks through Click).</summary>
     Private Sub Modal(Of T As Form)(show As Action, inner As Action(Of T))
-        Said.AddRange(Dialogs(show, , Sub(d) inner(CType(d, T))))
+        Said.AddRange(Answer(show, Sub(d) inner(CType(d, T))))
     End Sub
 
     ''' <summary>Runs act and returns what it threw (the report staging in MS Access fails here).</summary>
@@ -277,7 +322,7 @@ Public Class AccountingTests
         Assert.Equal(200000, Num("SELECT SUM(SaldoOut) FROM sysoffice_history_topup WHERE nama_agent=@p0", Agent))
         Assert.Equal(2, Num("SELECT COUNT(*) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer IN ('H12A-S40A','H12A-S40B') AND payment_type='Saldo'"))
         ' The receipt is staged in MS Access (sysoffice_pendapatan_lunas), which this machine lacks.
-        Assert.NotNull(failed)
+        Assert.Contains("OleDb", failed?.Message)
     End Sub
 
     <Fact>
@@ -348,19 +393,23 @@ Public Class AccountingTests
                                     Click(b, "btnRefresh_Click")
                                     shown = Tickets(b.GridData)
                                     piutang = b.txtSisaPiutang.Text : fee = b.txtSisaFee.Text : sisa = b.txtSisa.Text
-                                    failed = Thrown(Sub() Modal(Of frmVerifikasiAccounting)(Sub() Handler(b, "SimpleButton2_Click"),
-                                                                                           Sub(v)
-                                                                                               v.txtPassword.Text = "pw_h12a_akunting"
-                                                                                               Click(v, "btnVerifikasi_Click")
-                                                                                           End Sub))
                                 End Sub)
+        ' "Cetak Invoice" asks for an accounting password first.
+        Dim c As New frmBalanceAcc()
+        c.cmbAgent.Text = Agent
+        c.dtDateDepartFilter.Text = Tgl
+        failed = Thrown(Sub() Modal(Of frmVerifikasiAccounting)(Sub() Handler(c, "SimpleButton2_Click"),
+                                                               Sub(v)
+                                                                   v.txtPassword.Text = "pw_h12a_akunting"
+                                                                   Click(v, "btnVerifikasi_Click")
+                                                               End Sub))
         Assert.Equal({"H12A-S41A", "H12A-S41B"}, shown.OrderBy(Function(t) t).ToArray())
         Assert.Equal(90000, CDbl(piutang))
         Assert.Equal(30000, CDbl(fee))
         Assert.Equal(60000, CDbl(sisa))
         Assert.True(StatusAccounting)
         ' The invoice rows are staged in MS Access first; the counter moves only after they are.
-        Assert.NotNull(failed)
+        Assert.Contains("OleDb", failed?.Message)
         Assert.Equal(before, Num("SELECT num_invoice_piutang FROM sysoffice_invoice"))
     End Sub
 
@@ -403,7 +452,7 @@ Public Class AccountingTests
                                                                     failed = Thrown(Sub() Click(r, "btnVerifikasi_Click"))
                                                                 End Sub))
         Assert.Equal("H12A/AC/41", nomer)
-        Assert.NotNull(failed)
+        Assert.Contains("OleDb", failed?.Message)
     End Sub
 
     ' ---- 42 receivable and fee collection board ----

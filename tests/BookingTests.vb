@@ -24,7 +24,7 @@ Public Class BookingTests
         Sql("INSERT INTO sysoffice_country (country) SELECT 'Germany' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM sysoffice_country WHERE country='Germany')")
         Sql("DELETE FROM sysoffice_agent WHERE nama_agent=@p0", Agent)
         Sql("INSERT INTO sysoffice_agent (nama_agent, alamat, telp, wna_ow_adult_exclude, status_aktif) VALUES (@p0, 'Jl. H10A', '0361', 150000, 'AKTIF')", Agent)
-        For Each t In {"sysoffice_prebooking", "sysoffice_checkin"}
+        For Each t In {"sysoffice_prebooking", "sysoffice_checkin", "sysoffice_checkin_view"}
             Sql("DELETE FROM " & t & " WHERE Agent=@p0", Agent)
         Next
         Sql("DELETE FROM sysoffice_pendapatan WHERE agent=@p0", Agent)
@@ -35,11 +35,25 @@ Public Class BookingTests
         Utama.txtUsername.EditValue = "h10a"
         Utama.txtPassword.EditValue = Pw
         Dialogs(Sub() Handler(Utama, "btnLogin_ItemClick"))
-        Dialogs(Sub() Handler(Utama, "inboxItem_LinkClicked"))
+        ' Each test opens the board afresh, as from a closed window.
+        Global.ZenneRix.My.MyProject.Forms.frmBookingList = Nothing
+        Dialogs(Sub()
+                    Try
+                        Utama.GetType().GetMethod("inboxItem_LinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Utama, New Object() {Utama, Nothing})
+                    Catch ex As Exception
+                        Throw New Exception("DBG " & ex.InnerException.ToString())
+                    End Try
+                End Sub)
         Dim b = Global.ZenneRix.My.MyProject.Forms.frmBookingList
         b.dtDateDepartFilter.Text = Hari
         b.cmbTimeDepartFilter.Text = Jam
-        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Dialogs(Sub()
+                    Try
+                        b.GetType().GetMethod("SimpleButton3_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(b, New Object() {b, Nothing})
+                    Catch ex As Exception
+                        Throw New Exception("DBG " & ex.InnerException.ToString())
+                    End Try
+                End Sub)
         Return b
     End Function
 
@@ -50,25 +64,74 @@ Public Class BookingTests
         End Get
     End Property
 
+    ''' <summary>
+    ''' Runs act while serving the newest modal window: message boxes are recorded and answered,
+    ''' another form goes to onForm (whose own dialogs need a nested Modal: a timer does not tick
+    ''' again under Mono while its handler runs).
+    ''' </summary>
+    Private Function Modal(act As Action, Optional onForm As Action(Of Form) = Nothing, Optional answer As DialogResult = DialogResult.Yes) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim served As New HashSet(Of Form)
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                               If f Is Nothing OrElse served.Contains(f) Then Return
+                               served.Add(f)
+                               If f.GetType().FullName.Contains("MessageBox") Then
+                                   Dim fld = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                   seen.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
+                                   f.DialogResult = answer
+                               Else
+                                   seen.Add(f.Name)
+                                   Try
+                                       If onForm IsNot Nothing Then onForm(f)
+                                   Catch ex As Exception
+                                       seen.Add(ex.ToString())
+                                   End Try
+                                   If Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal Then f.Close()
+                               End If
+                           End Sub
+        t.Start()
+        Try
+            act()
+        Finally
+            t.Stop()
+            t.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    ''' <summary>Runs a handler of an entry form, also one its base frmDirectBooking declares privately.</summary>
+    Private Sub Klik(f As Form, name As String)
+        Dim m = GetType(frmDirectBooking).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
+        Try
+            m.Invoke(f, New Object() {f, EventArgs.Empty})
+        Catch ex As Reflection.TargetInvocationException
+            Throw ex.InnerException
+        End Try
+    End Sub
+
     Private Function Rows(grid As Object) As DataTable
         Return CType(grid.DataSource, DataTable)
     End Function
 
     ''' <summary>Fills the entry form's header and one passenger, then saves with the server code.</summary>
-    Private Function Isi(f As frmDirectBooking, bookedBy As String, Optional kode As String = Pw) As List(Of String)
-        f.cmbAgent.Text = Agent
+    Private Function Isi(f As frmDirectBooking, bookedBy As String, Optional kode As String = Pw, Optional pax As Boolean = True) As List(Of String)
+        If pax Then f.cmbAgent.Text = Agent
         f.txtBookedBy.Text = bookedBy
         f.cmbTrip.Text = "Ticket Only (Stay)"
         f.cmbDepart.Text = "Sanur"
         f.dtDateDepart.EditValue = Now
         f.cmbTimeDepart.Text = Jam
         f.cmbPaymentType.Text = "Cash"
-        f.txtNamaPass.Text = bookedBy & " pax"
-        f.cmbStatusPass.Text = "WNA Adult"
-        f.cmbNationality.Text = "Germany"
-        Dialogs(Sub() Handler(f, "btnTambahPax_Click"))
+        If pax Then
+            f.txtNamaPass.Text = bookedBy & " pax"
+            f.cmbStatusPass.Text = "WNA Adult"
+            f.cmbNationality.Text = "Germany"
+            Modal(Sub() Klik(f, "btnTambahPax_Click"))
+        End If
         f.txtKodeServer.Text = kode
-        Return Dialogs(Sub() Handler(f, "btnSimpan_Click"))
+        Return Modal(Sub() Klik(f, "btnSimpan_Click"))
     End Function
 
     ' Issue 8 / job 12: a new prebooking from "Add Booking" shows on the booking board.
@@ -76,12 +139,184 @@ Public Class BookingTests
     Public Sub NewPrebookingShowsOnTheBoard()
         Dim b = Board()
         Dim said As List(Of String) = Nothing
-        Dialogs(Sub() Handler(b, "SimpleButton1_Click"), onForm:=Sub(f) said = Isi(CType(f, frmDirectBooking), "h10a new"))
+        Modal(Sub() Handler(b, "SimpleButton1_Click"), Sub(f) said = Isi(CType(f, frmDirectBooking), "h10a new"))
         Assert.Contains(said, Function(m) m.Contains("Simpan Prebooking sukses"))
         Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_prebooking WHERE BookedBy='h10a new'"))
         Assert.StartsWith("P", tiket)
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Assert.Single(Rows(b.GridData).Select("TicketNumber='" & tiket & "'"))
         Assert.Equal(150000.0, CDbl(Scalar("SELECT GrandTotal FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))
+    End Sub
+
+    ''' <summary>A prebooking made through frmDirectBooking on the board; returns its ticket.</summary>
+    Private Function Prebooking(b As frmBookingList, bookedBy As String) As String
+        Modal(Sub() Handler(b, "SimpleButton1_Click"), Sub(f) Isi(CType(f, frmDirectBooking), bookedBy))
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Return CStr(Scalar("SELECT TicketNumber FROM sysoffice_prebooking WHERE BookedBy=@p0", bookedBy))
+    End Function
+
+    ''' <summary>Puts the focus of a board grid on the row of a ticket.</summary>
+    Private Sub Fokus(grid As Object, view As Object, tiket As String)
+        Dim t = Rows(grid)
+        view.FocusedRowHandle = t.Rows.IndexOf(t.Select("TicketNumber='" & tiket & "'")(0))
+    End Sub
+
+    ' Issue 8 / job 13: double-click on the booking, frmKonfirm "CheckIn", frmCheckIn saves it;
+    ' it leaves the booking grid, shows in the check-in grid and is in the revenue.
+    <Fact>
+    Public Sub CheckinOfAPrebookingMovesItToCheckinAndRevenue()
+        Dim b = Board()
+        Dim pre = Prebooking(b, "h10a ci")
+        Fokus(b.GridData, b.GridView1, pre)
+        Dim said As New List(Of String)
+        said.AddRange(Modal(Sub() Handler(b, "GridData_DoubleClick"),
+                            Sub(k) said.AddRange(Modal(Sub() Handler(k, "SimpleButton1_Click"),
+                                                       Sub(c)
+                                                           CType(c, frmCheckIn).txtKodeServer.Text = Pw
+                                                           said.AddRange(Modal(Sub() Klik(c, "btnSimpan_Click")))
+                                                       End Sub))))
+        Assert.Contains("frmKonfirm", said)
+        Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
+        Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE srcServer=@p0", pre))
+        Assert.StartsWith("S", tiket)
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Assert.Empty(Rows(b.GridData).Select("TicketNumber='" & pre & "'"))
+        Assert.Single(Rows(b.GridDataCheckin).Select("TicketNumber='" & tiket & "'"))
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_pendapatan WHERE ticket_number=@p0", tiket)))
+    End Sub
+    ' Issue 8 / job 12: a walk-in from "Direct Checkin" and a member from "Member" each show in
+    ' the check-in grid of the board.
+    <Fact>
+    Public Sub DirectAndMemberCheckinShowOnTheBoard()
+        Sql("DELETE FROM sysoffice_member WHERE nomer_member='H10AM1'")
+        Sql("INSERT INTO sysoffice_member (nomer_member, agent, nama_member, nationality, status_, jenis_kelamin, tgl_expire, status_validasi) VALUES ('H10AM1', @p0, 'h10a Member', 'Germany', 'WNA Adult', 'Male', '2099-12-31', 'Sudah')", Agent)
+        Dim b = Board()
+        Dim said As New List(Of String)
+        Modal(Sub() Handler(b, "SimpleButton2_Click"), Sub(f) said.AddRange(Isi(CType(f, frmDirectBooking), "h10a direct")))
+        Modal(Sub() Handler(b, "btnMember_Click"),
+              Sub(f)
+                  Dim m = CType(f, frmCheckinMember)
+                  m.txtKodeMember.Text = "H10AM1"
+                  said.AddRange(Modal(Sub() m.btnAdd_Click(m, EventArgs.Empty)))
+                  said.AddRange(Isi(m, "h10a member", pax:=False))
+              End Sub)
+        Assert.True(2 = said.Where(Function(m) m.Contains("Simpan Check-In sukses")).Count(), String.Join(" / ", said))
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Dim grid = Rows(b.GridDataCheckin)
+        Dim direct = grid.Select("BookedBy='h10a direct'")
+        Assert.Single(direct)
+        Assert.StartsWith("S", CStr(direct(0)("TicketNumber")))
+        Dim member = grid.Select("BookedBy='h10a member'")
+        Assert.Single(member)
+        Assert.Contains("MEMBER", CStr(member(0)("PassangerName")))
+        Assert.Equal(Agent, CStr(member(0)("Agent")))
+    End Sub
+
+    ' Issue 8 / job 14: frmKonfirm "Edit Booking" opens frmEditBooking on the chosen booking; the
+    ' change shows on the board under the same ticket.
+    <Fact>
+    Public Sub EditBookingShowsOnTheBoard()
+        Dim b = Board()
+        Dim pre = Prebooking(b, "h10a ed")
+        Fokus(b.GridData, b.GridView1, pre)
+        Dim said As New List(Of String)
+        Modal(Sub() Handler(b, "GridData_DoubleClick"),
+              Sub(k) said.AddRange(Modal(Sub() Handler(k, "SimpleButton4_Click"),
+                                         Sub(f)
+                                             Dim e = CType(f, frmEditBooking)
+                                             Assert.Equal(pre, e.txtTicketNumber.Text)
+                                             e.txtBookedBy.Text = "h10a edited"
+                                             e.txtKodeServer.Text = Pw
+                                             said.AddRange(Modal(Sub() Klik(e, "btnSimpan_Click")))
+                                         End Sub)))
+        Assert.True(said.Any(Function(m) m.Contains("Simpan Prebooking sukses")), String.Join(" / ", said))
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Dim shown = Rows(b.GridData).Select("TicketNumber='" & pre & "'")
+        Assert.Single(shown)
+        Assert.Equal("h10a edited", CStr(shown(0)("BookedBy")))
+    End Sub
+
+    ' Issue 8: a save with a required field left empty is refused with the program's warning,
+    ' and so is a wrong server code.
+    <Fact>
+    Public Sub SaveWithoutBookedByOrWithWrongServerCodeIsRefused()
+        Dim b = Board()
+        Dim said As New List(Of String)
+        Modal(Sub() Handler(b, "SimpleButton1_Click"), Sub(f) said.AddRange(Isi(CType(f, frmDirectBooking), "")))
+        Assert.Contains("Booked By masih kosong", said)
+        Modal(Sub() Handler(b, "SimpleButton1_Click"), Sub(f) said.AddRange(Isi(CType(f, frmDirectBooking), "h10a wrong", "no-such-code")))
+        Assert.Contains("Kode SERVER salah.", said)
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_prebooking WHERE Agent=@p0", Agent)))
+    End Sub
+    ' Job 11: the board counts the slot's passengers, finds a booking by keyword, saves the boat
+    ' of the slot to sysoffice_boat_mapping and downloads the booking grid to Excel.
+    <Fact>
+    Public Sub BoardCountsSearchesSavesTheBoatAndDownloads()
+        Sql("INSERT INTO sysoffice_boat (nama_boat, kapasitas) SELECT 'H10A Boat', 120 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM sysoffice_boat WHERE nama_boat='H10A Boat')")
+        Dim b = Board()
+        Dim sebelum = CInt(b.txtJumlahPenumpangBooking.Text)
+        Dim pre = Prebooking(b, "h10a board")
+        Assert.Equal(sebelum + 1, CInt(b.txtJumlahPenumpangBooking.Text))
+
+        b.txtKataKunci.Text = "h10a board pax"
+        Dialogs(Sub() Handler(b, "txtKataKunci_KeyDown", New KeyEventArgs(Keys.Enter)))
+        Dim found = Rows(b.GridData)
+        Assert.Single(found.Rows)
+        Assert.Equal(pre, CStr(found.Rows(0)("TicketNumber")))
+
+        b.cmbBoat.Text = "H10A Boat"
+        Dialogs(Sub() Handler(b, "btnSaveBooking_Click"))
+        Assert.Equal(120, CInt(Scalar("SELECT kapasitas_max FROM sysoffice_boat_mapping WHERE date_depart=@p0 AND time_depart=@p1 AND nama_boat='H10A Boat'", Hari, Jam)))
+
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "h10a_board.xlsx")
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+        Modal(Sub() Handler(b, "SimpleButton6_Click"), Sub(f) SimpanSebagai(f, file))
+        Assert.Contains("h10a board pax", IO.File.ReadAllText(file))
+    End Sub
+
+    ''' <summary>Types a file name into the (Mono) save-file dialog and presses its Save button.</summary>
+    Private Sub SimpanSebagai(f As Form, file As String)
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+        Dim dialog = f.GetType().GetFields(flags).Select(Function(x) x.GetValue(f)).OfType(Of FileDialog)().First()
+        Dim fd = GetType(FileDialog)
+        CType(fd.GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
+        CType(fd.GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+    End Sub
+
+    ' Job 14: a check-in opened from the check-in grid (frmKonfirmCheckin) gets its pickup driver
+    ' in frmEditDriver and its passenger name in frmEditDataPassengerName; the board shows both.
+    <Fact>
+    Public Sub EditDriverAndPassengerNameOfACheckinShowOnTheBoard()
+        Dim b = Board()
+        Modal(Sub() Handler(b, "SimpleButton2_Click"), Sub(f) Isi(CType(f, frmDirectBooking), "h10a drv"))
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE BookedBy='h10a drv'"))
+        Fokus(b.GridDataCheckin, b.GridView2, tiket)
+        Dim said As New List(Of String)
+        Modal(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
+              Sub(k)
+                  said.Add(k.Name)
+                  Modal(Sub() Handler(k, "SimpleButton6_Click"),
+                        Sub(p)
+                            Dim g = CType(Member(p, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView)
+                            g.SetRowCellValue(0, g.Columns(2), "h10a renamed")
+                            said.AddRange(Modal(Sub() Handler(p, "btnSimpan_Click")))
+                        End Sub)
+                  Modal(Sub() Handler(k, "SimpleButton2_Click"),
+                        Sub(d)
+                            CType(d, frmEditDriver).txtDriverPinPoinDepart.Text = "H10A Driver"
+                            said.AddRange(Modal(Sub() Handler(d, "SimpleButton1_Click")))
+                        End Sub)
+              End Sub)
+        Assert.Contains("frmKonfirmCheckin", said)
+        Assert.Contains("Update Nama Passenger Sukses!!", said)
+        ' The slot's list comes from sysoffice_checkin_view (rebuilt by "Update Checkin View");
+        ' the check-in search reads sysoffice_checkin itself.
+        b.txtKodePencarianChekcin.Text = tiket
+        Dialogs(Sub() Handler(b, "txtKodePencarianChekcin_KeyDown", New KeyEventArgs(Keys.Enter)))
+        Dim shown = Rows(b.GridDataCheckin).Select("TicketNumber='" & tiket & "'")
+        Assert.Single(shown)
+        Assert.Equal("H10A Driver", CStr(shown(0)("DriverPinPointDep")))
+        Assert.Equal("h10a renamed", CStr(shown(0)("PassangerName")))
     End Sub
 End Class

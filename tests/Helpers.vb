@@ -70,40 +70,51 @@ Public Module Helpers
 
     ''' <summary>
     ''' Runs act while answering every modal dialog: message boxes are recorded and answered with
-    ''' answer; any other modal form goes to onForm (then is closed if still open).
+    ''' answer; any other modal form goes to onForm (then is ended if still open). A failure inside
+    ''' onForm is thrown again once act returns.
     ''' </summary>
     Public Function Dialogs(act As Action, Optional answer As DialogResult = DialogResult.Yes, Optional onForm As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
-        Dim busy As Boolean
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               If busy Then Return
-                               busy = True
-                               Try
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                       If Not f.Modal OrElse Not f.Visible Then Continue For
-                                       If f.GetType().FullName.Contains("MessageBox") Then
-                                           Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
-                                           seen.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
-                                           f.DialogResult = answer
-                                       Else
-                                           seen.Add(f.Name)
-                                           If onForm IsNot Nothing Then onForm(f)
-                                           If f.Visible AndAlso f.Modal Then f.Close()
-                                       End If
-                                       Exit For
-                                   Next
-                               Finally
-                                   busy = False
-                               End Try
-                           End Sub
-        t.Start()
+        Dim served As New HashSet(Of Form)
+        Dim timers As New List(Of Timer)
+        Dim failure As Exception = Nothing
+        ' Mono never re-enters a timer whose Tick is still running, so each form handed to onForm
+        ' gets a fresh timer to serve the dialogs it opens.
+        Dim serve As Action = Nothing
+        serve = Sub()
+                    Dim t As New Timer With {.Interval = 50}
+                    timers.Add(t)
+                    AddHandler t.Tick, Sub()
+                                           Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                           If f Is Nothing OrElse served.Contains(f) Then Return
+                                           served.Add(f)
+                                           If f.GetType().FullName.Contains("MessageBox") Then
+                                               Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
+                                               seen.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
+                                               f.DialogResult = answer
+                                           Else
+                                               seen.Add(f.Name)
+                                               serve()
+                                               Try
+                                                   If onForm IsNot Nothing Then onForm(f)
+                                               Catch ex As Exception
+                                                   If failure Is Nothing Then failure = ex
+                                               End Try
+                                               If Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal Then f.DialogResult = DialogResult.Cancel
+                                           End If
+                                       End Sub
+                    t.Start()
+                End Sub
+        serve()
         Try
             act()
         Finally
-            t.Stop()
-            t.Dispose()
+            For Each t In timers
+                t.Stop()
+                t.Dispose()
+            Next
         End Try
+        If failure IsNot Nothing Then Throw failure
         Return seen
     End Function
 End Module

@@ -40,14 +40,13 @@ Public Class LedgerSalesTests
         Handler(saldo, "btnSemuaAgent_Click")
         Dim view = Member(saldo, "GridView1")
         view.FocusedRowHandle = Rows(Member(saldo, "GridData")).Rows.IndexOf(Rows(Member(saldo, "GridData")).Select("nama_agent='H12B Topup'")(0))
-        Dim said As List(Of String) = Nothing
-        Dialogs(Sub() Handler(saldo, "GridData_DoubleClick"), onForm:=Sub(f)
-                                                                          Dim add = CType(f, frmAddSaldoAgent)
-                                                                          add.txtNominal.Text = "250000"
-                                                                          add.cmbTypeBayar.Text = "BANK BCA"
-                                                                          add.txtPersentaseDiskon.Text = "5"
-                                                                          said = Dialogs(Sub() Handler(add, "btnSimpan_Click"))
-                                                                      End Sub)
+        Dim said = Dialogs(Sub() Handler(saldo, "GridData_DoubleClick"), onForm:=Sub(f)
+                                                                                    Dim add = CType(f, frmAddSaldoAgent)
+                                                                                    add.txtNominal.Text = "250000"
+                                                                                    add.cmbTypeBayar.Text = "BANK BCA"
+                                                                                    add.txtPersentaseDiskon.Text = "5"
+                                                                                    Handler(add, "btnSimpan_Click")
+                                                                                End Sub)
         Assert.Contains(said, Function(m) m.Contains("Sukses"))
         Assert.Equal(350000.0, CDbl(Scalar("SELECT saldo FROM sysoffice_agent WHERE nama_agent='H12B Topup'")))
         Assert.Equal(350000.0, CDbl(Scalar("SELECT SisaSaldo FROM sysoffice_history_topup WHERE nama_agent='H12B Topup' AND topup_bca=250000")))
@@ -60,5 +59,201 @@ Public Class LedgerSalesTests
         Dim shown = Rows(Member(laporan, "GridData"))
         Assert.Equal(1, shown.Rows.Count)
         Assert.Equal(250000.0, CDbl(shown.Rows(0)("topup_bca")))
+    End Sub
+
+    ' Job 46: the financial summary of one month adds up that month's revenue, top-ups and payments.
+    <Fact>
+    Public Sub LaporanKeuanganSumsTheMonth()
+        Login("Akunting")
+        Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number LIKE 'H12B-K%'")
+        Sql("DELETE FROM sysoffice_history_topup WHERE nama_agent='H12B Keuangan'")
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE 'H12B-K%'")
+        Sql("INSERT INTO sysoffice_pendapatan (ticket_number, depart_date, agent, nominal_total_price, nominal_fee, nominal_account, nominal_collect_BCA) VALUES ('H12B-K1', '2037-07-10', 'H12B Keuangan', 1000000, 100000, 300000, 200000)")
+        Sql("INSERT INTO sysoffice_pendapatan (ticket_number, depart_date, agent, nominal_total_price) VALUES ('H12B-K0', '2037-06-10', 'H12B Keuangan', 400000)")
+        Sql("INSERT INTO sysoffice_history_topup (nama_agent, tanggal, topup_bca) VALUES ('H12B Keuangan', '2037-07-11', 500000)")
+        Sql("INSERT INTO sysoffice_bayar_acc_fee (ticket_nomer, tangal_bayar, nominal, payment_type, jenis_payment, bank) VALUES ('H12B-K0', '2037-07-12', 400000, 'Cash', 'ACCOUNT', '')")
+        Handler(Utama, "NavBarItem46_LinkClicked")
+        Dim f = Global.ZenneRix.My.MyProject.Forms.frmLaporanKeuangan
+        f.cmbBulan.SelectedIndex = 6
+        f.cmbTahun.Text = "2037"
+        Dim said = Dialogs(Sub() Handler(f, "SimpleButton3_Click"))
+        Assert.Empty(said)
+        Assert.Equal("1,000,000", f.txtNet.Text)
+        Assert.Equal("100,000", f.txtTotalKomisiAwal.Text)
+        Assert.Equal("300,000", f.txtSisaPiutang.Text)
+        Assert.Equal("500,000", f.txtSaldoBCA.Text)
+        Assert.Equal("200,000", f.txtCollectBCA.Text)
+        Assert.Equal("400,000", f.txtBulanSebelumnyaCash.Text)
+        Assert.Equal("1,100,000", f.txtTotal.Text)
+    End Sub
+
+    ' Job 47 (hidden items): the net report per departure slot and the gross report per date.
+    <Fact>
+    Public Sub LaporanNetDanBrutoShowTheDay()
+        Login("Owner")
+        Sql("DELETE FROM persentation_nett0930 WHERE depart_date='2037-08-03'")
+        Sql("INSERT INTO persentation_nett0930 (depart_date, depart_time, nominal_total_price, wna_adult, total) VALUES ('2037-08-03', '09:30', 750000, 3, 3)")
+        Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number='H12B-B1'")
+        Sql("INSERT INTO sysoffice_pendapatan (ticket_number, depart_date, depart_time, nominal_collect_cash, nominal_fee) VALUES ('H12B-B1', '2037-08-03', '08:30', 450000, 50000)")
+
+        Handler(Utama, "NavBarItem12_LinkClicked")
+        Dim net = Rows(Member(Global.ZenneRix.My.MyProject.Forms.frmLaporanNet, "GridData")).Select("depart_date='2037-08-03'")
+        Assert.Single(net)
+        Assert.Equal(750000.0, CDbl(net(0)("Nett_2")))
+        Assert.Equal(3, CInt(net(0)("WNA_Adult_2")))
+
+        Handler(Utama, "NavBarItem13_LinkClicked")
+        Dim bruto = Global.ZenneRix.My.MyProject.Forms.frmLaporanBruto
+        bruto.CKAll.Checked = False
+        bruto.dtDateDepartFilter.Text = "2037-08-01"
+        bruto.dtDateDepartFilterAkhir.Text = "2037-08-31"
+        Handler(bruto, "SimpleButton3_Click")
+        Dim shown = Rows(Member(bruto, "GridData"))
+        Assert.Equal(1, shown.Rows.Count)
+        Assert.Equal(450000.0, CDbl(shown.Rows(0)(1)))
+    End Sub
+
+    Private Sub Pilih(f As Form, kolom As String, nilai As String)
+        Dim t = Rows(Member(f, "GridData"))
+        Member(f, "GridView1").FocusedRowHandle = t.Rows.IndexOf(t.Select(kolom & "='" & nilai & "'")(0))
+        Handler(f, "GridData_DoubleClick")
+    End Sub
+
+    ' Job 48: a new expense category, then an expense of that category bought by a chosen user.
+    <Fact>
+    Public Sub PengeluaranWithItsCategoryAndBuyer()
+        Login("Akunting")
+        Sql("DELETE FROM accounting_master_pengeluaran WHERE nama_pengeluaran='H12B Bensin'")
+        Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B solar'")
+        Dim warned = Dialogs(Sub() Handler(Utama, "NavBarItem49_LinkClicked"), onForm:=Sub(f)
+                                                                                         Dim m = CType(f, frmMasterPengeluaran)
+                                                                                         Handler(m, "btnSimpan_Click")
+                                                                                         m.txtKategori.Text = "H12B Bensin"
+                                                                                         m.cmbTIpe.Text = "Pengeluaran"
+                                                                                         Handler(m, "btnSimpan_Click")
+                                                                                     End Sub)
+        Assert.Contains(warned, Function(m) m.Contains("Kategori tidak boleh kosong"))
+        Assert.Equal("Pengeluaran", Scalar("SELECT flag FROM accounting_master_pengeluaran WHERE nama_pengeluaran='H12B Bensin'"))
+
+        Handler(Utama, "NavBarItem50_LinkClicked")
+        Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
+        Dialogs(Sub() Handler(t, "txtKategoriPengeluaran_Click"), onForm:=Sub(f) Pilih(f, "nama_pengeluaran", "H12B Bensin"))
+        Dialogs(Sub() Handler(t, "txtUserBelanja_Click"), onForm:=Sub(f) Pilih(f, "nama_user", "h12b_akunting"))
+        Assert.Equal("H12B Bensin", t.txtKategoriPengeluaran.Text)
+        Assert.Equal("Pengeluaran", t.lblStatus.Text)
+        t.txtItemPengeluaran.Text = "H12B solar"
+        t.txtQTY.Text = "2"
+        t.txtHargaSatuan.Text = "15000"
+        Dim said = Dialogs(Sub() Handler(t, "btnSimpanTransaksi_Click"))
+        Assert.Contains(said, Function(m) m.Contains("sukses SIMPAN"))
+        Assert.Equal(30000.0, CDbl(Scalar("SELECT sub_total FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B solar' AND user_belanja='h12b_akunting' AND tanggal_transaksi=CURDATE()")))
+        Assert.Single(Rows(Member(t, "GridData")).Select("item_pengeluaran='H12B solar'"))
+    End Sub
+
+    ' Job 48: "Tarik Data Fee" copies the month's paid agent fees into the expenses.
+    <Fact>
+    Public Sub TarikDataFeeCopiesPaidFees()
+        Login("Akunting")
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12B-F1'")
+        Sql("DELETE FROM sysoffice_checkin_view WHERE TicketNumber='H12B-F1'")
+        Sql("INSERT INTO sysoffice_bayar_acc_fee (ticket_nomer, tangal_bayar, nominal, payment_type, server, jenis_payment) VALUES ('H12B-F1', '2037-09-05', 75000, 'Cash', 'h12b_akunting', 'FEE')")
+        Sql("INSERT INTO sysoffice_checkin_view (TicketNumber, DateDeparture, agent, remark) VALUES ('H12B-F1', '2037-09-04', 'H12B Fee Agent', 'ok')")
+        Handler(Utama, "NavBarItem50_LinkClicked")
+        Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
+        t.cmbBulan.SelectedIndex = 8
+        t.cmbTahun.Text = "2037"
+        Dim said = Dialogs(Sub() Handler(t, "btnTarikDataFee_Click"))
+        Assert.Contains(said, Function(m) m.Contains("Load Pembayaran Fee sukses"))
+        Dim shown = Rows(Member(t, "GridData")).Select("kategori_pengeluaran='Pengeluaran FEE (ACC)' AND item_pengeluaran LIKE '%H12B-F1%'")
+        Assert.Single(shown)
+        Assert.Equal(75000.0, CDbl(shown(0)("sub_total")))
+        Assert.Equal(#9/5/2037#, CDate(shown(0)("tanggal_transaksi")))
+    End Sub
+
+    ' Job 49: the month's journal is built from expenses and fee payments, and the recap sums it.
+    <Fact>
+    Public Sub JurnalCashBankAndItsRecap()
+        Login("Akunting")
+        Sql("DELETE FROM accounting_master_pengeluaran WHERE nama_pengeluaran='H12B Listrik'")
+        Sql("INSERT INTO accounting_master_pengeluaran (nama_pengeluaran, flag) VALUES ('H12B Listrik', 'Pengeluaran')")
+        Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B PLN'")
+        Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, item_pengeluaran, qty, harga_satuan, sub_total, bank) VALUES ('2037-10-05', 'Pengeluaran', 'H12B Listrik', 'H12B PLN', 1, 120000, 120000, 'BCA')")
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12B-J1'")
+        Sql("INSERT INTO sysoffice_bayar_acc_fee (ticket_nomer, tangal_bayar, nominal, payment_type, jenis_payment) VALUES ('H12B-J1', '2037-10-06', 30000, 'Cash', 'FEE')")
+        Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number='H12B-J1'")
+        Sql("INSERT INTO sysoffice_pendapatan (ticket_number, depart_date) VALUES ('H12B-J1', '2037-09-20')")
+
+        Handler(Utama, "NavBarItem51_LinkClicked")
+        Dim jurnal = Global.ZenneRix.My.MyProject.Forms.frmJurnalCashBank
+        jurnal.cmbBulan.SelectedIndex = 9
+        jurnal.cmbTahun.Text = "2037"
+        Dim said = Dialogs(Sub() Handler(jurnal, "SimpleButton3_Click"))
+        Assert.Contains(said, Function(m) m.Contains("sukses"))
+        Assert.Equal(2, Rows(Member(jurnal, "GridData")).Rows.Count)
+
+        Handler(Utama, "NavBarItem52_LinkClicked")
+        Dim rekap = Global.ZenneRix.My.MyProject.Forms.frmRekapanCashdanBank
+        rekap.cmbBulan.SelectedIndex = 9
+        rekap.cmbTahun.Text = "2037"
+        Handler(rekap, "SimpleButton2_Click")
+        Dim shown = Rows(Member(rekap, "GridData"))
+        Assert.Equal(120000.0, CDbl(shown.Select("transaksi_kategori='H12B Listrik'")(0)("Total")))
+        Assert.Equal(30000.0, CDbl(shown.Select("transaksi_kategori='Fee Bulan Lalu'")(0)("Total")))
+    End Sub
+
+    ' Job 51 (hidden items): re-work one agent's account and fee, and delete a 2020 opening row.
+    <Fact>
+    Public Sub KolektorLeftovers()
+        Login("Owner")
+        Agent("H12B Update Fee")
+        ZenneRix.Module1.FilterJourneyDepart = ""
+        Sql("DELETE FROM sysoffice_pendapatan WHERE agent='H12B Update Fee'")
+        Sql("INSERT INTO sysoffice_pendapatan (ticket_number, agent, depart_date, nominal_total_price, nominal_collect_cash) VALUES ('H12B-S1', 'H12B Update Fee', CURDATE(), 500000, 200000)")
+        Sql("INSERT INTO sysoffice_pendapatan (ticket_number, agent, depart_date, nominal_total_price, nominal_collect_BCA, FeePaidRp) VALUES ('H12B-L2', 'H12B Update Fee', CURDATE(), 300000, 400000, 30000)")
+        Dim shown As Integer
+        Dim said = Dialogs(Sub() Handler(Utama, "NavBarItem36_LinkClicked"), onForm:=Sub(f)
+                                                                                       If TypeOf f Is frmPopupAgent Then
+                                                                                           Pilih(f, "nama_agent", "H12B Update Fee")
+                                                                                       Else
+                                                                                           Handler(f, "cmbAgent_Click")
+                                                                                           shown = Rows(Member(f, "GridData")).Rows.Count
+                                                                                           Handler(f, "SimpleButton3_Click")
+                                                                                       End If
+                                                                                   End Sub)
+        Assert.Equal(2, shown)
+        Assert.Contains(said, Function(m) m.Contains("Update fee account sukses"))
+        Assert.Equal(300000.0, CDbl(Scalar("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12B-S1'")))
+        Assert.Equal(70000.0, CDbl(Scalar("SELECT nominal_fee FROM sysoffice_pendapatan WHERE ticket_number='H12B-L2'")))
+
+        Sql("DELETE FROM sysoffice_pendapatan_2020 WHERE agent='H12B Awal'")
+        Sql("INSERT INTO sysoffice_pendapatan_2020 (id_laporan, agent, depart_date, TotalInvoice) VALUES (912012, 'H12B Awal', '2020-05-01', 80000)")
+        Handler(Utama, "NavBarItem37_LinkClicked")
+        Dim v = Global.ZenneRix.My.MyProject.Forms.frmViewInputPendapatan
+        Handler(v, "SimpleButton3_Click")
+        Dim hapus = Dialogs(Sub() Pilih(v, "agent", "H12B Awal"))
+        Assert.Contains(hapus, Function(m) m.Contains("Hapus sukses"))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_pendapatan_2020 WHERE agent='H12B Awal'")))
+        Assert.Empty(Rows(Member(v, "GridData")).Select("agent='H12B Awal'"))
+    End Sub
+
+    ' Job 50: the recap page opens the report link kept in the accounting settings, or none.
+    <Fact>
+    Public Sub RekapLaporanOpensTheStoredLink()
+        Login("Akunting")
+        Dim page = IO.Path.Combine(IO.Path.GetTempPath(), "h12b_laporan.html")
+        IO.File.WriteAllText(page, "<html><body>Rekap H12B</body></html>")
+        Dim link = New Uri(page).AbsoluteUri
+        Sql("DELETE FROM sysoffice_pengaturan_accounting")
+        Try
+            Assert.Empty(Dialogs(Sub() Handler(Utama, "NavBarItem53_LinkClicked")))
+            Assert.Null(Member(Global.ZenneRix.My.MyProject.Forms.frmRekapLaporan, "URLLaporan"))
+            Global.ZenneRix.My.MyProject.Forms.frmRekapLaporan.Close()
+
+            Sql("INSERT INTO sysoffice_pengaturan_accounting (link_laporan) VALUES (@p0)", link)
+            Assert.Empty(Dialogs(Sub() Handler(Utama, "NavBarItem53_LinkClicked")))
+            Assert.Equal(link, Member(Global.ZenneRix.My.MyProject.Forms.frmRekapLaporan, "URLLaporan"))
+        Finally
+            Sql("DELETE FROM sysoffice_pengaturan_accounting")
+        End Try
     End Sub
 End Class

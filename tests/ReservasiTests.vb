@@ -25,7 +25,7 @@ Public Class ReservasiTests
         Dialogs(Sub() Utama.Show())
         Utama.txtUsername.EditValue = "h10b_res"
         Utama.txtPassword.EditValue = "h10b_pw"
-        Dialogs(Sub() H(Utama, "btnLogin_ItemClick"))
+        Dialogs(Sub() Handler(Utama, "btnLogin_ItemClick"))
     End Sub
 
     Private Sub Prebooking(tiket As String, Optional nama As String = "h10b Pax", Optional statusReturn As String = "TIDAK", Optional status As String = "WNA Adult", Optional hitung As Integer = 1)
@@ -47,6 +47,17 @@ Public Class ReservasiTests
         Next
         Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number LIKE @p0", "%" & tiket & "%")
         Sql("DELETE FROM easy_log WHERE ticket_number=@p0", tiket)
+    End Sub
+
+    ''' <summary>The board (Reservation nav item) open on the test's departure date and time, as when a user picks a row.</summary>
+    Private Sub Papan()
+        For Each waktu In {"08:30", "09:30", "12:30", "13:30", "16:00", "17:00"}
+            Sql("INSERT INTO sysoffice_trip (str_time) SELECT @p0 FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM sysoffice_trip WHERE str_time=@p0)", waktu)
+        Next
+        Dialogs(Sub() Handler(Utama, "inboxItem_LinkClicked"))
+        Dim board = Global.ZenneRix.My.MyProject.Forms.frmBookingList
+        board.dtDateDepartFilter.Text = Tanggal
+        board.cmbTimeDepartFilter.Text = Jam
     End Sub
 
     ''' <summary>
@@ -106,19 +117,6 @@ Public Class ReservasiTests
         End Sub
     End Class
 
-    Private Sub H(target As Object, name As String, Optional e As EventArgs = Nothing)
-        Dim m = target.GetType().GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-        Try
-            m.Invoke(target, If(m.GetParameters().Length = 0, New Object() {}, New Object() {target, e}))
-        Catch ex As Reflection.TargetInvocationException
-            If ex.InnerException.StackTrace.Contains("ZenneRix.frmBookingList.") Then
-                Console.WriteLine("TEMPBOARD " & name & ": " & ex.InnerException.Message)
-                Return
-            End If
-            Throw New Exception("DBG " & ex.InnerException.ToString())
-        End Try
-    End Sub
-
     Private Function Tunggu(f As Func(Of Boolean)) As Boolean
         For i = 1 To 50
             If f() Then Return True
@@ -134,15 +132,16 @@ Public Class ReservasiTests
         Bersihkan(tiket)
         Prebooking(tiket)
         Dim smtp As New SmtpDengar()
+        Papan()
         Pilih(tiket)
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
-        Assert.Contains("frmCancel", Dialogs(Sub() H(konfirm, "SimpleButton2_Click")))
+        Assert.Contains("frmCancel", Dialogs(Sub() Handler(konfirm, "SimpleButton2_Click")))
         Dim cancel = Global.ZenneRix.My.MyProject.Forms.frmCancel
         Assert.Equal("50,000", Member(cancel, "txtNominal").Text)
         Member(cancel, "txtKodeServer").Text = "h10b_pw"
         Member(cancel, "txtNominal").Text = "80000"
         Member(cancel, "cmbPaymentType").Text = "Cash"
-        Dim said = Dialogs(Sub() H(cancel, "btnSimpanCancel_Click"))
+        Dim said = Dialogs(Sub() Handler(cancel, "btnSimpanCancel_Click"))
         Assert.Contains(said, Function(m) m.Contains("cancel sukses"))
         Assert.Equal(80000.0, CDbl(Scalar("SELECT nominal_cancel FROM sysoffice_transaksi_cancel WHERE TicketNumber=@p0", tiket)))
         Assert.Equal("CANCEL", Scalar("SELECT remark FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket))
@@ -160,15 +159,16 @@ Public Class ReservasiTests
         Bersihkan(tiket)
         Checkin(tiket)
         Dim smtp As New SmtpDengar()
+        Papan()
         Pilih(tiket)
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
-        Assert.Contains("frmSupervisor", Dialogs(Sub() H(konfirm, "btnCancellation_Click")))
+        Assert.Contains("frmSupervisor", Dialogs(Sub() Handler(konfirm, "btnCancellation_Click")))
         Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
         Member(sup, "txtPassword").Text = Spv
-        Assert.Contains("frmCancelPasCheckin", Dialogs(Sub() H(sup, "btnVerifikasi_Click")))
+        Assert.Contains("frmCancelPasCheckin", Dialogs(Sub() Handler(sup, "btnVerifikasi_Click")))
         Dim cancel = Global.ZenneRix.My.MyProject.Forms.frmCancelPasCheckin
         Member(cancel, "txtNominal").Text = "70000"
-        Dim said = Dialogs(Sub() H(cancel, "btnSimpanCancel_Click"))
+        Dim said = Dialogs(Sub() Handler(cancel, "btnSimpanCancel_Click"))
         Assert.Contains(said, Function(m) m.Contains("cancel sukses"))
         Assert.Equal(70000.0, CDbl(Scalar("SELECT nominal_cancel FROM sysoffice_transaksi_cancel WHERE TicketNumber=@p0", tiket)))
         Assert.Equal("CANCEL", Scalar("SELECT remark FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket))
@@ -185,15 +185,16 @@ Public Class ReservasiTests
         Bersihkan(tiket)
         Prebooking(tiket)
         Sql("INSERT INTO sysoffice_downpayment (ticket_number, nominal) VALUES (@p0, 0)", tiket)
+        Papan()
         Pilih(tiket)
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
-        Assert.Contains("frmKonfirmHapusPrebooking", Dialogs(Sub() H(konfirm, "SimpleButton3_Click_1")))
+        Assert.Contains("frmKonfirmHapusPrebooking", Dialogs(Sub() Handler(konfirm, "SimpleButton3_Click_1")))
         Dim hapus = Global.ZenneRix.My.MyProject.Forms.frmKonfirmHapusPrebooking
         Member(hapus, "txtPassword").Text = "h10b_wrong"
-        Assert.Contains(Dialogs(Sub() H(hapus, "btnVerifikasi_Click")), Function(m) m.Contains("salah"))
+        Assert.Contains(Dialogs(Sub() Handler(hapus, "btnVerifikasi_Click")), Function(m) m.Contains("salah"))
         Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))
         Member(hapus, "txtPassword").Text = "h10b_pw"
-        Assert.Contains(Dialogs(Sub() H(hapus, "btnVerifikasi_Click")), Function(m) m.Contains("sukses"))
+        Assert.Contains(Dialogs(Sub() Handler(hapus, "btnVerifikasi_Click")), Function(m) m.Contains("sukses"))
         Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))
         Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_downpayment WHERE ticket_number=@p0", tiket)))
         Assert.Equal("h10b_res", Scalar("SELECT server_kode FROM sysoffice_log_hapus WHERE TicketNumber=@p0", tiket))
@@ -209,13 +210,14 @@ Public Class ReservasiTests
         Checkin(tiket)
         Sql("DELETE FROM sysoffice_alasan WHERE alasan='h10b salah input'")
         Sql("INSERT INTO sysoffice_history_topup (TicketNumber, nama_agent, tanggal, SaldoOut, note) VALUES (@p0, @p1, '2031-03-01', 25000, 'h10b')", tiket, Agent)
+        Papan()
         Pilih(tiket)
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
-        Assert.Contains("frmSupervisor", Dialogs(Sub() H(konfirm, "SimpleButton5_Click")))
+        Assert.Contains("frmSupervisor", Dialogs(Sub() Handler(konfirm, "SimpleButton5_Click")))
         Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
         Member(sup, "txtPassword").Text = Spv
         Member(sup, "txtAlasan").Text = "h10b salah input"
-        Dialogs(Sub() H(sup, "btnVerifikasi_Click"))
+        Dialogs(Sub() Handler(sup, "btnVerifikasi_Click"))
         Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
         Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_pendapatan WHERE ticket_number=@p0", tiket)))
         Assert.Equal(125000.0, CDbl(Scalar("SELECT saldo FROM sysoffice_agent WHERE nama_agent=@p0", Agent)))
@@ -235,7 +237,7 @@ Public Class ReservasiTests
         NextForm = "Hapus Checkin"
         Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
         Member(sup, "txtPassword").Text = "h10b_pw"
-        Assert.Contains(Dialogs(Sub() H(sup, "btnVerifikasi_Click")), Function(m) m.Contains("Salah"))
+        Assert.Contains(Dialogs(Sub() Handler(sup, "btnVerifikasi_Click")), Function(m) m.Contains("Salah"))
         Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
         Bersihkan(tiket)
     End Sub
@@ -246,12 +248,13 @@ Public Class ReservasiTests
         Const tiket = "SH10B1701"
         Bersihkan(tiket)
         Prebooking(tiket, "h10b Noshow")
+        Papan()
         Pilih(tiket, "h10b Noshow")
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
-        Assert.Contains("frmKonfirmTidakBerangkat", Dialogs(Sub() H(konfirm, "SimpleButton5_Click")))
+        Assert.Contains("frmKonfirmTidakBerangkat", Dialogs(Sub() Handler(konfirm, "SimpleButton5_Click")))
         Dim tb = Global.ZenneRix.My.MyProject.Forms.frmKonfirmTidakBerangkat
         Member(tb, "txtAlasan").Text = "h10b tidak datang"
-        Dialogs(Sub() H(tb, "btnVerifikasi_Click"))
+        Dialogs(Sub() Handler(tb, "btnVerifikasi_Click"))
         Assert.Equal("h10b tidak datang", Scalar("SELECT remark FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket))
         Assert.Equal("h10b Noshow (2)", Scalar("SELECT PassangerName FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket))
         Assert.Equal(0, CInt(Scalar("SELECT numWNA_Adult FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))
@@ -265,15 +268,16 @@ Public Class ReservasiTests
         Bersihkan(tiket.Substring(1))
         Prebooking(tiket, "h10b One", hitung:=1)
         Prebooking(tiket, "h10b Two", hitung:=2)
+        Papan()
         Pilih(tiket)
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
-        Assert.Contains("frmSplitTicket", Dialogs(Sub() H(konfirm, "btnSplitTicket_Click")))
+        Assert.Contains("frmSplitTicket", Dialogs(Sub() Handler(konfirm, "btnSplitTicket_Click")))
         Dim split = Global.ZenneRix.My.MyProject.Forms.frmSplitTicket
         Dim view = Member(split, "GridView1")
         Assert.Equal(2, view.RowCount)
         Dim baris = Enumerable.Range(0, 2).First(Function(i) CStr(view.GetRowCellValue(i, view.Columns(1))) = "h10b Two")
         view.SetRowCellValue(baris, view.Columns(3), "2031-03-20")
-        Dialogs(Sub() H(split, "btnSimpanBooking_Click"))
+        Dialogs(Sub() Handler(split, "btnSimpanBooking_Click"))
         Dim tiketTwo = CStr(Scalar("SELECT TicketNumber FROM sysoffice_prebooking WHERE PassangerName='h10b Two'"))
         Dim tiketOne = CStr(Scalar("SELECT TicketNumber FROM sysoffice_prebooking WHERE PassangerName='h10b One'"))
         Assert.StartsWith("H10B1801", tiketTwo)
@@ -291,11 +295,11 @@ Public Class ReservasiTests
         Checkin(tiket)
         Pilih(tiket)
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
-        Assert.Contains("frmSupervisor", Dialogs(Sub() H(konfirm, "SimpleButton3_Click")))
+        Assert.Contains("frmSupervisor", Dialogs(Sub() Handler(konfirm, "SimpleButton3_Click")))
         Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
         Member(sup, "txtPassword").Text = Spv
         Dim baris As New List(Of String)
-        Dim said = Dialogs(Sub() H(sup, "btnVerifikasi_Click"), onForm:=Sub(f)
+        Dim said = Dialogs(Sub() Handler(sup, "btnVerifikasi_Click"), onForm:=Sub(f)
                                                                           Dim sumber = CType(CType(Member(f, "ReportViewer1"), Microsoft.Reporting.WinForms.ReportViewer).LocalReport.DataSources(0).Value, BindingSource)
                                                                           For Each r As DataRowView In sumber
                                                                               baris.Add(CStr(r("TicketNumber")))
@@ -327,7 +331,7 @@ Public Class ReservasiTests
         Pilih(tiket)
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
         Dim memo = ""
-        Dim said = Dialogs(Sub() H(konfirm, "btnPrintAll_Click"), onForm:=Sub(f) memo = Member(f, "txtmemo").Text)
+        Dim said = Dialogs(Sub() Handler(konfirm, "btnPrintAll_Click"), onForm:=Sub(f) memo = Member(f, "txtmemo").Text)
         Assert.Contains("frmInfoPassenger", said)
         Assert.Contains("Agent  :  " & Agent, memo)
         Assert.Contains("Date Departure  :  2031-03-18", memo)
@@ -347,8 +351,8 @@ Public Class ReservasiTests
         Dim baris = -1
         Dim logForm = Global.ZenneRix.My.MyProject.Forms.frmLogCheckin
         Dim buka = Function()
-                       Dim dibuka = Dialogs(Sub() H(konfirm, "btnLogCheckin_Click"), onForm:=Sub(f) baris = Member(f, "GridView1").RowCount)
-                       Return dibuka.Concat(Dialogs(Sub() H(logForm, "GridData_DoubleClick"))).ToList()
+                       Dim dibuka = Dialogs(Sub() Handler(konfirm, "btnLogCheckin_Click"), onForm:=Sub(f) baris = Member(f, "GridView1").RowCount)
+                       Return dibuka.Concat(Dialogs(Sub() Handler(logForm, "GridData_DoubleClick"))).ToList()
                    End Function
         Assert.Contains("frmLogCheckin", buka())
         Assert.Equal(1, baris)
@@ -370,7 +374,7 @@ Public Class ReservasiTests
         Sql("INSERT INTO easy_log (ticket_number, tanggal) VALUES (@p0, now())", tiket)
         Pilih(tiket)
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
-        Assert.Contains(Dialogs(Sub() H(konfirm, "btnEasyBook_Click")), Function(m) m.Contains("EasyBook sukses"))
+        Assert.Contains(Dialogs(Sub() Handler(konfirm, "btnEasyBook_Click")), Function(m) m.Contains("EasyBook sukses"))
         Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM easy_log WHERE ticket_number=@p0", tiket)))
         Bersihkan(tiket)
     End Sub
@@ -383,10 +387,9 @@ Public Class ReservasiTests
         Sql("DELETE FROM sysoffice_checkin WHERE TicketNumber='SH10B2203'")
         Sql("INSERT INTO sysoffice_prebooking (TicketNumber, PassangerName, DateDeparture, TimeDeparture, TicketNumber_Count, numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, remark) VALUES ('SH10B2201', 'h10b Pagi', @p0, '08:30', 1, 2, 0, 0, 0, 0, 0, 0, ''), ('SH10B2202', 'h10b Sore', @p0, '16:00', 1, 1, 0, 0, 0, 0, 0, 0, '')", hari)
         Sql("INSERT INTO sysoffice_checkin (TicketNumber, PassangerName, DateDeparture, TimeDeparture, TicketNumber_Count, numWNA_Adult, remark, srcServer) VALUES ('SH10B2203', 'h10b Sudah', @p0, '08:30', 1, 3, '', 'h10b')", hari)
-        IO.Directory.CreateDirectory("E:\")
         Dim gd = Global.ZenneRix.My.MyProject.Forms.frmGoogleDrivePrebooking
         Assert.Contains("frmGoogleDrivePrebooking", Dialogs(Sub() gd.ShowDialog()))
-        Dialogs(Sub() H(gd, "SimpleButton1_Click"))
+        Dialogs(Sub() Handler(gd, "SimpleButton1_Click"))
         Dim bulan = Now.ToString("MMMM") & " - " & Now.ToString("yyyy") & ".xlsx"
         Dim pagi = IO.File.ReadAllText("E:\0830 " & bulan)
         Assert.Contains("h10b Sudah", pagi)

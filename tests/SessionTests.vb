@@ -120,15 +120,15 @@ Public Class SessionTests
         Login("h9_owner", "pw9")
         AddCheckin("H9PUSH01", Tanggal, "09:30", "h9 Push", 2, "h9 Drop")
         Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number='H9PUSH01'")
-        Dim said As New List(Of String)
         Try
-            said = Dialogs(Sub() Handler(Utama, "BarButtonItem2_ItemClick"), onForm:=
+            Dim said = Dialogs(Sub() Handler(Utama, "BarButtonItem2_ItemClick"), onForm:=
                 Sub(f)
+                    If f.Name <> "frmPengaturan" Then Return
                     CType(Member(f, "cmbJamCheckin"), DevExpress.XtraEditors.ComboBoxEdit).Text = "Abaikan Jam Check-In"
-                    said.AddRange(Dialogs(Sub() Handler(f, "btnCetakForm_Click")))
+                    Handler(f, "btnCetakForm_Click")
                     CType(Member(f, "dtTanggalPendapatan"), DevExpress.XtraEditors.DateEdit).Text = Tanggal
-                    said.AddRange(Dialogs(Sub() Handler(f, "SimpleButton1_Click")))
-                End Sub).Concat(said).ToList()
+                    Handler(f, "SimpleButton1_Click")
+                End Sub)
             Assert.Contains("frmPengaturan", said)
             Assert.Contains("Update pengaturan sukses", said)
             Assert.Equal(0, CInt(Scalar("SELECT ruleJamCheckin FROM sysoffice_settings LIMIT 1")))
@@ -160,13 +160,16 @@ Public Class SessionTests
             Sql("UPDATE calvator_version SET versi='V.99.h9'")
             Dim said = Dialogs(Sub() Handler(Utama, "Form1_Load", EventArgs.Empty), onForm:=
                 Sub(f)
+                    If f.Name <> "frmNewUpdate" Then Return
                     dilihat = CType(Member(f, "lblVersi"), Control).Text
                     ' "Download Update" opens the updater; its download is not started here.
-                    Dialogs(Sub() Handler(f, "btnUpdate_Click"))
+                    Handler(f, "btnUpdate_Click")
                     Handler(f, "SimpleButton3_Click")
                 End Sub)
-            Assert.Equal({"frmNewUpdate"}, said.ToArray())
+            Assert.Equal({"frmNewUpdate", "frmUpdateSistem"}, said.ToArray())
             Assert.Equal("V.99.h9", dilihat)
+            ' "Abaikan" gives the main window back.
+            Assert.True(Utama.Enabled)
             Sql("UPDATE calvator_version SET versi=@p0", versi)
             Assert.Empty(Dialogs(Sub() Handler(Utama, "Form1_Load", EventArgs.Empty)))
         Finally
@@ -203,9 +206,9 @@ Public Class SessionTests
                 Sub(f)
                     CType(Member(f, "dtDateDepartFilter"), DevExpress.XtraEditors.DateEdit).Text = Tanggal
                     CType(Member(f, "cmbTimeDepartFilter"), DevExpress.XtraEditors.ComboBoxEdit).Text = "09:30"
-                    Dialogs(Sub() Handler(f, "btnTambahAgent_Click"))
+                    Handler(f, "btnTambahAgent_Click")
                     ' A second run adds no second row for a ticket already in the view.
-                    Dialogs(Sub() Handler(f, "btnTambahAgent_Click"))
+                    Handler(f, "btnTambahAgent_Click")
                 End Sub)
             Assert.Contains("frmCheckinProblem", said)
             Assert.Equal(1, CInt(Scalar("SELECT count(*) FROM sysoffice_checkin_view WHERE TicketNumber='H9VIEW01'")))
@@ -283,7 +286,7 @@ Public Class SessionTests
                     Dim tabel = CType(CType(Member(f, "GridData"), DevExpress.XtraGrid.GridControl).DataSource, DataTable)
                     tiket.AddRange(tabel.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
                     ' The passenger list is staged on SQL Server, which this machine lacks.
-                    gagal = Record.Exception(Sub() Dialogs(Sub() Handler(f, "btnPrintPassengerList_Click")))
+                    gagal = Record.Exception(Sub() Handler(f, "btnPrintPassengerList_Click"))
                 End Sub)
             Assert.Contains("frmMonitoringEasybook", said)
             Assert.Contains("H9EASY01", tiket)

@@ -182,6 +182,8 @@ Namespace DevExpress.XtraGrid
         Private Sub IkatData()
             Tabel.CancelEdit()
             Try
+                ' Mono's DataGridView throws when the old focused row is past the end of the new rows.
+                If Sumber.Position > 0 Then Sumber.Position = 0
                 Sumber.RemoveFilter()
                 Sumber.RemoveSort()
             Catch ex As Exception
