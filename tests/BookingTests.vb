@@ -37,23 +37,11 @@ Public Class BookingTests
         Dialogs(Sub() Handler(Utama, "btnLogin_ItemClick"))
         ' Each test opens the board afresh, as from a closed window.
         Global.ZenneRix.My.MyProject.Forms.frmBookingList = Nothing
-        Dialogs(Sub()
-                    Try
-                        Utama.GetType().GetMethod("inboxItem_LinkClicked", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(Utama, New Object() {Utama, Nothing})
-                    Catch ex As Exception
-                        Throw New Exception("DBG " & ex.InnerException.ToString())
-                    End Try
-                End Sub)
+        Dialogs(Sub() Handler(Utama, "inboxItem_LinkClicked"))
         Dim b = Global.ZenneRix.My.MyProject.Forms.frmBookingList
         b.dtDateDepartFilter.Text = Hari
         b.cmbTimeDepartFilter.Text = Jam
-        Dialogs(Sub()
-                    Try
-                        b.GetType().GetMethod("SimpleButton3_Click", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(b, New Object() {b, Nothing})
-                    Catch ex As Exception
-                        Throw New Exception("DBG " & ex.InnerException.ToString())
-                    End Try
-                End Sub)
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Return b
     End Function
 
@@ -318,5 +306,6 @@ Public Class BookingTests
         Assert.Single(shown)
         Assert.Equal("H10A Driver", CStr(shown(0)("DriverPinPointDep")))
         Assert.Equal("h10a renamed", CStr(shown(0)("PassangerName")))
+        Dialogs(Sub() Handler(b, "PictureBox1_Click"))
     End Sub
 End Class

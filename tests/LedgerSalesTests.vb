@@ -236,6 +236,46 @@ Public Class LedgerSalesTests
         Assert.Empty(Rows(Member(v, "GridData")).Select("agent='H12B Awal'"))
     End Sub
 
+    ' Types a file name into the (Mono) save-file dialog and presses its Save button.
+    Private Sub SimpanSebagai(f As Form, file As String)
+        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+        Dim dialog = f.GetType().GetFields(flags).Select(Function(x) x.GetValue(f)).OfType(Of FileDialog)().First()
+        CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
+        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+    End Sub
+
+    ' Job 52: a Sales user deactivates an agent, edits its net prices and exports the list.
+    <Fact>
+    Public Sub DataAgentStatusPricesAndExcel()
+        Login("Sales")
+        Agent("H12B Agent Net")
+        Handler(Utama, "NavBarItem20_LinkClicked")
+        Dim cetak = Global.ZenneRix.My.MyProject.Forms.frmCetakDataAgent
+        Handler(cetak, "SimpleButton3_Click")
+        Dim said = Dialogs(Sub() Pilih(cetak, "nama_agent", "H12B Agent Net"), onForm:=Sub(f)
+                                                                                        If TypeOf f Is frmSetAktifTidakAktif Then
+                                                                                            Handler(f, "SimpleButton3_Click")
+                                                                                            Handler(f, "SimpleButton2_Click")
+                                                                                        Else
+                                                                                            Dim d = CType(f, frmDataAgent)
+                                                                                            Assert.Equal("H12B Agent Net", d.txtNamaAgent.Text)
+                                                                                            d.txtWNAOWAdultInclude.Text = "350000"
+                                                                                            d.txtPaket1.Text = "90000"
+                                                                                            Handler(d, "btnSimpanBooking_Click")
+                                                                                        End If
+                                                                                    End Sub)
+        Assert.Equal({"frmSetAktifTidakAktif", "frmDataAgent", "Update Sukses "}, said.ToArray())
+        Assert.Equal(350000.0, CDbl(Scalar("SELECT wna_ow_adult_include FROM sysoffice_agent WHERE nama_agent='H12B Agent Net'")))
+        Assert.Equal(90000.0, CDbl(Scalar("SELECT paket1 FROM sysoffice_agent WHERE nama_agent='H12B Agent Net'")))
+        Assert.Equal("TIDAK AKTIF", Rows(Member(cetak, "GridData")).Select("nama_agent='H12B Agent Net'")(0)("status_aktif"))
+
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "h12b_agent.xlsx")
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+        Dim ex = Dialogs(Sub() Handler(cetak, "SimpleButton1_Click"), onForm:=Sub(f) SimpanSebagai(f, file))
+        IO.File.WriteAllText("/tmp/h12b_dbg5.txt", String.Join("|", ex))
+        Assert.Contains("H12B Agent Net", IO.File.ReadAllText(file))
+    End Sub
+
     ' Job 50: the recap page opens the report link kept in the accounting settings, or none.
     <Fact>
     Public Sub RekapLaporanOpensTheStoredLink()
@@ -247,7 +287,7 @@ Public Class LedgerSalesTests
         Try
             Assert.Empty(Dialogs(Sub() Handler(Utama, "NavBarItem53_LinkClicked")))
             Assert.Null(Member(Global.ZenneRix.My.MyProject.Forms.frmRekapLaporan, "URLLaporan"))
-            Global.ZenneRix.My.MyProject.Forms.frmRekapLaporan.Close()
+            Global.ZenneRix.My.MyProject.Forms.frmRekapLaporan.Dispose()
 
             Sql("INSERT INTO sysoffice_pengaturan_accounting (link_laporan) VALUES (@p0)", link)
             Assert.Empty(Dialogs(Sub() Handler(Utama, "NavBarItem53_LinkClicked")))

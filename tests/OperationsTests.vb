@@ -435,8 +435,10 @@ Public Class OperationsTests
     <Fact>
     Public Sub MemberIsRegisteredDeactivatedGetsABarcodeAndTheCardStopsAtTheAccessStaging()
         Sql("DELETE FROM sysoffice_member WHERE nama_member='h11b Member'")
-        Nav("NavBarItem47_LinkClicked")
+        Login("h11", Pw)
+        Dim dbg = Dialogs(Sub() Handler(Utama, "NavBarItem47_LinkClicked"))
         Dim m = Global.ZenneRix.My.MyProject.Forms.frmMember
+        Assert.True(False, String.Join(" | ", dbg) & " rows=" & m.GridView1.RowCount & " trips=" & m.cmbTimeNew.Properties.Items.Count & " created=" & m.IsHandleCreated & " vis=" & m.Visible)
         ' The form proposes "DC" + the next number; a code of this file's own keeps the shared table's other rows apart.
         Dim kode = "DC99011"
         Sql("DELETE FROM sysoffice_member WHERE nomer_member=@p0", kode)
@@ -449,6 +451,7 @@ Public Class OperationsTests
         m.dtExpire.Text = "2031-12-31"
         m.txtDiskonMember.Text = "10"
         m.txtJumlahFreeCheckin.Text = "3"
+        Assert.Equal("1990-05-05 2031-12-31 " & m.dtExpire.Properties.DisplayFormat.FormatString & m.dtExpire.Properties.Mask.EditMask, m.dtTanggalLahir.Text & " " & m.dtExpire.Text)
         Dialogs(Sub() Handler(m, "btnSimpan_Click"))
         Assert.Equal(kode & " Belum 2031-12-31", CStr(Scalar("SELECT concat(nomer_member, ' ', status_validasi, ' ', tgl_expire) FROM sysoffice_member WHERE nama_member='h11b Member'")))
 
