@@ -52,43 +52,6 @@ Public Class BookingTests
         End Get
     End Property
 
-    ''' <summary>
-    ''' Runs act while serving the newest modal window: message boxes are recorded and answered,
-    ''' another form goes to onForm (whose own dialogs need a nested Modal: a timer does not tick
-    ''' again under Mono while its handler runs).
-    ''' </summary>
-    Private Function Modal(act As Action, Optional onForm As Action(Of Form) = Nothing, Optional answer As DialogResult = DialogResult.Yes) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim served As New HashSet(Of Form)
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick, Sub()
-                               Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                               If f Is Nothing OrElse served.Contains(f) Then Return
-                               served.Add(f)
-                               If f.GetType().FullName.Contains("MessageBox") Then
-                                   Dim fld = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
-                                   seen.Add(If(fld IsNot Nothing, CStr(fld.GetValue(f)), f.Text))
-                                   f.DialogResult = answer
-                               Else
-                                   seen.Add(f.Name)
-                                   Try
-                                       If onForm IsNot Nothing Then onForm(f)
-                                   Catch ex As Exception
-                                       seen.Add(ex.ToString())
-                                   End Try
-                                   If Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal Then f.Close()
-                               End If
-                           End Sub
-        t.Start()
-        Try
-            act()
-        Finally
-            t.Stop()
-            t.Dispose()
-        End Try
-        Return seen
-    End Function
-
     ''' <summary>Runs a handler of an entry form, also one its base frmDirectBooking declares privately.</summary>
     Private Sub Klik(f As Form, name As String)
         Dim m = GetType(frmDirectBooking).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
@@ -104,7 +67,7 @@ Public Class BookingTests
     End Function
 
     ''' <summary>Fills the entry form's header and one passenger, then saves with the server code.</summary>
-    Private Function Isi(f As frmDirectBooking, bookedBy As String, Optional kode As String = Pw, Optional pax As Boolean = True) As List(Of String)
+    Private Sub Isi(f As frmDirectBooking, bookedBy As String, Optional kode As String = Pw, Optional pax As Boolean = True)
         If pax Then f.cmbAgent.Text = Agent
         f.txtBookedBy.Text = bookedBy
         f.cmbTrip.Text = "Ticket Only (Stay)"
@@ -116,18 +79,17 @@ Public Class BookingTests
             f.txtNamaPass.Text = bookedBy & " pax"
             f.cmbStatusPass.Text = "WNA Adult"
             f.cmbNationality.Text = "Germany"
-            Modal(Sub() Klik(f, "btnTambahPax_Click"))
+            Klik(f, "btnTambahPax_Click")
         End If
         f.txtKodeServer.Text = kode
-        Return Modal(Sub() Klik(f, "btnSimpan_Click"))
-    End Function
+        Klik(f, "btnSimpan_Click")
+    End Sub
 
     ' Issue 8 / job 12: a new prebooking from "Add Booking" shows on the booking board.
     <Fact>
     Public Sub NewPrebookingShowsOnTheBoard()
         Dim b = Board()
-        Dim said As List(Of String) = Nothing
-        Modal(Sub() Handler(b, "SimpleButton1_Click"), Sub(f) said = Isi(CType(f, frmDirectBooking), "h10a new"))
+        Dim said = Dialogs(Sub() Handler(b, "SimpleButton1_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), "h10a new"))
         Assert.Contains(said, Function(m) m.Contains("Simpan Prebooking sukses"))
         Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_prebooking WHERE BookedBy='h10a new'"))
         Assert.StartsWith("P", tiket)
@@ -138,7 +100,7 @@ Public Class BookingTests
 
     ''' <summary>A prebooking made through frmDirectBooking on the board; returns its ticket.</summary>
     Private Function Prebooking(b As frmBookingList, bookedBy As String) As String
-        Modal(Sub() Handler(b, "SimpleButton1_Click"), Sub(f) Isi(CType(f, frmDirectBooking), bookedBy))
+        Dialogs(Sub() Handler(b, "SimpleButton1_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), bookedBy))
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Return CStr(Scalar("SELECT TicketNumber FROM sysoffice_prebooking WHERE BookedBy=@p0", bookedBy))
     End Function
@@ -156,13 +118,14 @@ Public Class BookingTests
         Dim b = Board()
         Dim pre = Prebooking(b, "h10a ci")
         Fokus(b.GridData, b.GridView1, pre)
-        Dim said As New List(Of String)
-        said.AddRange(Modal(Sub() Handler(b, "GridData_DoubleClick"),
-                            Sub(k) said.AddRange(Modal(Sub() Handler(k, "SimpleButton1_Click"),
-                                                       Sub(c)
-                                                           CType(c, frmCheckIn).txtKodeServer.Text = Pw
-                                                           said.AddRange(Modal(Sub() Klik(c, "btnSimpan_Click")))
-                                                       End Sub))))
+        Dim said = Dialogs(Sub() Handler(b, "GridData_DoubleClick"),
+                           onForm:=Sub(f)
+                                       If TypeOf f Is frmKonfirm Then Handler(f, "SimpleButton1_Click")
+                                       If TypeOf f Is frmCheckIn Then
+                                           CType(f, frmCheckIn).txtKodeServer.Text = Pw
+                                           Klik(f, "btnSimpan_Click")
+                                       End If
+                                   End Sub)
         Assert.Contains("frmKonfirm", said)
         Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
         Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE srcServer=@p0", pre))
@@ -179,15 +142,14 @@ Public Class BookingTests
         Sql("DELETE FROM sysoffice_member WHERE nomer_member='H10AM1'")
         Sql("INSERT INTO sysoffice_member (nomer_member, agent, nama_member, nationality, status_, jenis_kelamin, tgl_expire, status_validasi) VALUES ('H10AM1', @p0, 'h10a Member', 'Germany', 'WNA Adult', 'Male', '2099-12-31', 'Sudah')", Agent)
         Dim b = Board()
-        Dim said As New List(Of String)
-        Modal(Sub() Handler(b, "SimpleButton2_Click"), Sub(f) said.AddRange(Isi(CType(f, frmDirectBooking), "h10a direct")))
-        Modal(Sub() Handler(b, "btnMember_Click"),
-              Sub(f)
-                  Dim m = CType(f, frmCheckinMember)
-                  m.txtKodeMember.Text = "H10AM1"
-                  said.AddRange(Modal(Sub() m.btnAdd_Click(m, EventArgs.Empty)))
-                  said.AddRange(Isi(m, "h10a member", pax:=False))
-              End Sub)
+        Dim said = Dialogs(Sub() Handler(b, "SimpleButton2_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), "h10a direct"))
+        said.AddRange(Dialogs(Sub() Handler(b, "btnMember_Click"),
+                              onForm:=Sub(f)
+                                          Dim m = CType(f, frmCheckinMember)
+                                          m.txtKodeMember.Text = "H10AM1"
+                                          m.btnAdd_Click(m, EventArgs.Empty)
+                                          Isi(m, "h10a member", pax:=False)
+                                      End Sub))
         Assert.True(2 = said.Where(Function(m) m.Contains("Simpan Check-In sukses")).Count(), String.Join(" / ", said))
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Dim grid = Rows(b.GridDataCheckin)
@@ -207,16 +169,17 @@ Public Class BookingTests
         Dim b = Board()
         Dim pre = Prebooking(b, "h10a ed")
         Fokus(b.GridData, b.GridView1, pre)
-        Dim said As New List(Of String)
-        Modal(Sub() Handler(b, "GridData_DoubleClick"),
-              Sub(k) said.AddRange(Modal(Sub() Handler(k, "SimpleButton4_Click"),
-                                         Sub(f)
-                                             Dim e = CType(f, frmEditBooking)
-                                             Assert.Equal(pre, e.txtTicketNumber.Text)
-                                             e.txtBookedBy.Text = "h10a edited"
-                                             e.txtKodeServer.Text = Pw
-                                             said.AddRange(Modal(Sub() Klik(e, "btnSimpan_Click")))
-                                         End Sub)))
+        Dim said = Dialogs(Sub() Handler(b, "GridData_DoubleClick"),
+                           onForm:=Sub(f)
+                                       If TypeOf f Is frmKonfirm Then Handler(f, "SimpleButton4_Click")
+                                       If TypeOf f Is frmEditBooking Then
+                                           Dim e = CType(f, frmEditBooking)
+                                           Assert.Equal(pre, e.txtTicketNumber.Text)
+                                           e.txtBookedBy.Text = "h10a edited"
+                                           e.txtKodeServer.Text = Pw
+                                           Klik(e, "btnSimpan_Click")
+                                       End If
+                                   End Sub)
         Assert.True(said.Any(Function(m) m.Contains("Simpan Prebooking sukses")), String.Join(" / ", said))
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Dim shown = Rows(b.GridData).Select("TicketNumber='" & pre & "'")
@@ -229,10 +192,9 @@ Public Class BookingTests
     <Fact>
     Public Sub SaveWithoutBookedByOrWithWrongServerCodeIsRefused()
         Dim b = Board()
-        Dim said As New List(Of String)
-        Modal(Sub() Handler(b, "SimpleButton1_Click"), Sub(f) said.AddRange(Isi(CType(f, frmDirectBooking), "")))
+        Dim said = Dialogs(Sub() Handler(b, "SimpleButton1_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), ""))
         Assert.Contains("Booked By masih kosong", said)
-        Modal(Sub() Handler(b, "SimpleButton1_Click"), Sub(f) said.AddRange(Isi(CType(f, frmDirectBooking), "h10a wrong", "no-such-code")))
+        said.AddRange(Dialogs(Sub() Handler(b, "SimpleButton1_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), "h10a wrong", "no-such-code")))
         Assert.Contains("Kode SERVER salah.", said)
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_prebooking WHERE Agent=@p0", Agent)))
     End Sub
@@ -258,7 +220,7 @@ Public Class BookingTests
 
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "h10a_board.xlsx")
         If IO.File.Exists(file) Then IO.File.Delete(file)
-        Modal(Sub() Handler(b, "SimpleButton6_Click"), Sub(f) SimpanSebagai(f, file))
+        Dialogs(Sub() Handler(b, "SimpleButton6_Click"), onForm:=Sub(f) SimpanSebagai(f, file))
         Assert.Contains("h10a board pax", IO.File.ReadAllText(file))
     End Sub
 
@@ -269,6 +231,8 @@ Public Class BookingTests
         Dim fd = GetType(FileDialog)
         CType(fd.GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
         CType(fd.GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+        ' Hidden with its result set, so Dialogs does not turn the result into Cancel.
+        If f.DialogResult = DialogResult.OK Then f.Hide()
     End Sub
 
     ' Job 14: a check-in opened from the check-in grid (frmKonfirmCheckin) gets its pickup driver
@@ -276,26 +240,25 @@ Public Class BookingTests
     <Fact>
     Public Sub EditDriverAndPassengerNameOfACheckinShowOnTheBoard()
         Dim b = Board()
-        Modal(Sub() Handler(b, "SimpleButton2_Click"), Sub(f) Isi(CType(f, frmDirectBooking), "h10a drv"))
+        Dialogs(Sub() Handler(b, "SimpleButton2_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), "h10a drv"))
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE BookedBy='h10a drv'"))
         Fokus(b.GridDataCheckin, b.GridView2, tiket)
-        Dim said As New List(Of String)
-        Modal(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
-              Sub(k)
-                  said.Add(k.Name)
-                  Modal(Sub() Handler(k, "SimpleButton6_Click"),
-                        Sub(p)
-                            Dim g = CType(Member(p, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView)
-                            g.SetRowCellValue(0, g.Columns(2), "h10a renamed")
-                            said.AddRange(Modal(Sub() Handler(p, "btnSimpan_Click")))
-                        End Sub)
-                  Modal(Sub() Handler(k, "SimpleButton2_Click"),
-                        Sub(d)
-                            CType(d, frmEditDriver).txtDriverPinPoinDepart.Text = "H10A Driver"
-                            said.AddRange(Modal(Sub() Handler(d, "SimpleButton1_Click")))
-                        End Sub)
-              End Sub)
+        Dim said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
+                           onForm:=Sub(f)
+                                       Select Case f.Name
+                                           Case "frmKonfirmCheckin"
+                                               Handler(f, "SimpleButton6_Click")
+                                               Handler(f, "SimpleButton2_Click")
+                                           Case "frmEditDataPassengerName"
+                                               Dim g = CType(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView)
+                                               g.SetRowCellValue(0, g.Columns(2), "h10a renamed")
+                                               Handler(f, "btnSimpan_Click")
+                                           Case "frmEditDriver"
+                                               CType(f, frmEditDriver).txtDriverPinPoinDepart.Text = "H10A Driver"
+                                               Handler(f, "SimpleButton1_Click")
+                                       End Select
+                                   End Sub)
         Assert.Contains("frmKonfirmCheckin", said)
         Assert.Contains("Update Nama Passenger Sukses!!", said)
         ' The slot's list comes from sysoffice_checkin_view (rebuilt by "Update Checkin View");

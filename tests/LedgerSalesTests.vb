@@ -61,6 +61,28 @@ Public Class LedgerSalesTests
         Assert.Equal(250000.0, CDbl(shown.Rows(0)("topup_bca")))
     End Sub
 
+    ' A top-up of 0 is refused and leaves the saldo alone (the discount percent is still stored).
+    <Fact>
+    Public Sub TopupOfZeroIsRefused()
+        Login("Akunting")
+        Agent("H12B Topup Nol", 40000)
+        Sql("DELETE FROM sysoffice_history_topup WHERE nama_agent='H12B Topup Nol'")
+        Handler(Utama, "NavBarItem14_LinkClicked")
+        Dim saldo = Global.ZenneRix.My.MyProject.Forms.frmSaldoAgent
+        Handler(saldo, "SimpleButton3_Click")
+        Dim said = Dialogs(Sub() Pilih(saldo, "nama_agent", "H12B Topup Nol"), onForm:=Sub(f)
+                                                                                           Dim add = CType(f, frmAddSaldoAgent)
+                                                                                           add.txtNominal.Text = "0"
+                                                                                           add.cmbTypeBayar.Text = "Cash"
+                                                                                           add.txtPersentaseDiskon.Text = "7"
+                                                                                           Handler(add, "btnSimpan_Click")
+                                                                                       End Sub)
+        Assert.Contains("Silahkan periksa kolom nominal", said)
+        Assert.Equal(40000.0, CDbl(Scalar("SELECT saldo FROM sysoffice_agent WHERE nama_agent='H12B Topup Nol'")))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_history_topup WHERE nama_agent='H12B Topup Nol'")))
+        Assert.Equal(7.0, CDbl(Scalar("SELECT persentase_diskon FROM sysoffice_diskon_saldo WHERE nama_agent='H12B Topup Nol'")))
+    End Sub
+
     ' Job 46: the financial summary of one month adds up that month's revenue, top-ups and payments.
     <Fact>
     Public Sub LaporanKeuanganSumsTheMonth()
@@ -170,6 +192,40 @@ Public Class LedgerSalesTests
         Assert.Equal(#9/5/2037#, CDate(shown(0)("tanggal_transaksi")))
     End Sub
 
+    ' Expenses: the required fields are checked; only this month's rows can be edited.
+    <Fact>
+    Public Sub PengeluaranRequiredFieldsAndMonthRule()
+        Login("Akunting")
+        Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran LIKE 'H12B edit%'")
+        Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, accounting_simpan, user_belanja, item_pengeluaran, qty, harga_satuan, sub_total, bank, keterangan) VALUES (CURDATE(), 'Pengeluaran', 'H12B Bensin', 'x', 'x', 'H12B edit ini', 1, 5000, 5000, 'Cash', '-')")
+        Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, item_pengeluaran, qty, harga_satuan, sub_total, bank) VALUES (CURDATE() - INTERVAL 1 MONTH, 'Pengeluaran', 'H12B Bensin', 'H12B edit lalu', 1, 5000, 5000, 'Cash')")
+        Handler(Utama, "NavBarItem50_LinkClicked")
+        Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
+        Handler(t, "btnClear_Click")
+        t.txtKategoriPengeluaran.Text = "H12B Bensin"
+        Assert.Equal({"Item Pengeluaran / Penerimaan tidak boleh kosong"}, Dialogs(Sub() Handler(t, "btnSimpanTransaksi_Click")).ToArray())
+        t.txtItemPengeluaran.Text = "H12B edit baru"
+        Assert.Equal({"Harga Satuan tidak boleh 0"}, Dialogs(Sub() Handler(t, "btnSimpanTransaksi_Click")).ToArray())
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B edit baru'")))
+
+        Dim bulanLalu = Today.AddMonths(-1)
+        t.cmbBulan.SelectedIndex = bulanLalu.Month - 1
+        t.cmbTahun.Text = CStr(bulanLalu.Year)
+        Handler(t, "SimpleButton3_Click")
+        Dim said = Dialogs(Sub() Pilih(t, "item_pengeluaran", "H12B edit lalu"))
+        Assert.Contains("Transaksi ini tidak boleh di Edit karena berbeda Bulan", said)
+        Assert.Equal("OTOMATIS", t.txtKodeTransaksiHidden.Text)
+
+        t.cmbBulan.SelectedIndex = Today.Month - 1
+        t.cmbTahun.Text = CStr(Today.Year)
+        Handler(t, "SimpleButton3_Click")
+        Dialogs(Sub() Pilih(t, "item_pengeluaran", "H12B edit ini"))
+        t.txtHargaSatuan.Text = "7000"
+        said = Dialogs(Sub() Handler(t, "btnSimpanTransaksi_Click"))
+        Assert.Contains(said, Function(m) m.Contains("sukses UPDATE"))
+        Assert.Equal(7000.0, CDbl(Scalar("SELECT sub_total FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B edit ini'")))
+    End Sub
+
     ' Job 49: the month's journal is built from expenses and fee payments, and the recap sums it.
     <Fact>
     Public Sub JurnalCashBankAndItsRecap()
@@ -242,6 +298,8 @@ Public Class LedgerSalesTests
         Dim dialog = f.GetType().GetFields(flags).Select(Function(x) x.GetValue(f)).OfType(Of FileDialog)().First()
         CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
         CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+        ' Hidden with its result set, so Dialogs does not turn the result into Cancel.
+        If f.DialogResult = DialogResult.OK Then f.Hide()
     End Sub
 
     ' Job 52: a Sales user deactivates an agent, edits its net prices and exports the list.
@@ -271,9 +329,133 @@ Public Class LedgerSalesTests
 
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "h12b_agent.xlsx")
         If IO.File.Exists(file) Then IO.File.Delete(file)
-        Dim ex = Dialogs(Sub() Handler(cetak, "SimpleButton1_Click"), onForm:=Sub(f) SimpanSebagai(f, file))
-        IO.File.WriteAllText("/tmp/h12b_dbg5.txt", String.Join("|", ex))
+        Dialogs(Sub() Handler(cetak, "SimpleButton1_Click"), onForm:=Sub(f) SimpanSebagai(f, file))
         Assert.Contains("H12B Agent Net", IO.File.ReadAllText(file))
+    End Sub
+
+    ' Job 53: an agent joins the promo group, the group's prices are set, then it leaves the group.
+    <Fact>
+    Public Sub GroupAgentPromoPrices()
+        Login("Owner")
+        Agent("H12B Promo")
+        Dim kode = CStr(Scalar("SELECT kode_agent FROM sysoffice_agent WHERE nama_agent='H12B Promo'"))
+        Dim said = Dialogs(Sub() Handler(Utama, "NavBarItem1_LinkClicked"), onForm:=Sub(f)
+                                                                                     If TypeOf f Is frmPopupAgentGroup Then
+                                                                                         CType(f, frmPopupAgentGroup).txtCari.Text = "H12B Promo"
+                                                                                         Pilih(f, "nama_agent", "H12B Promo")
+                                                                                         Return
+                                                                                     End If
+                                                                                     Dim g = CType(f, frmGroupAgent)
+                                                                                     Handler(g, "btnTambahAgent_Click")
+                                                                                     Assert.Single(Rows(Member(g, "GridData")).Select("kode_Agent='" & kode & "'"))
+                                                                                     g.txtNominalAdultOW.Text = "210000"
+                                                                                     g.txtNominalChildOw.Text = "150000"
+                                                                                     g.txtNominalAdultReturn.Text = "400000"
+                                                                                     g.txtNominalChildReturn.Text = "280000"
+                                                                                     g.txtSnorkeling.Text = "100000"
+                                                                                     g.txtFullDay.Text = "500000"
+                                                                                     g.txtNusaCeningan.Text = "300000"
+                                                                                     g.txtNusaPenidaWestTrip.Text = "650000"
+                                                                                     Handler(g, "btnSimpan_Click")
+                                                                                     Pilih(g, "kode_Agent", kode)
+                                                                                 End Sub)
+        Assert.Contains(said, Function(m) m.Contains("Update Promo grup Agent Sukses"))
+        Assert.Equal(210000.0, CDbl(Scalar("SELECT wna_ow_adult_exclude FROM sysoffice_agent WHERE kode_agent=@p0", kode)))
+        Assert.Equal(650000.0, CDbl(Scalar("SELECT paket5 FROM sysoffice_agent WHERE kode_agent=@p0", kode)))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_groupagent WHERE kode_Agent=@p0", kode)))
+    End Sub
+
+    ' Job 54: an agent activity's net price is changed, a direct-passenger activity is deleted.
+    <Fact>
+    Public Sub NetActivityOnlyUpdateAndDelete()
+        Login("Sales")
+        Sql("DELETE FROM sysoffice_activity_only WHERE nama_act LIKE 'H12B %'")
+        Sql("DELETE FROM sysoffice_activity_only_direct WHERE nama_act='H12B Snorkel Direct'")
+        Sql("INSERT INTO sysoffice_activity_only (nama_act, harga) VALUES ('H12B Snorkel', 100000)")
+        Sql("INSERT INTO sysoffice_activity_only_direct (nama_act, harga) VALUES ('H12B Snorkel Direct', 150000)")
+        Handler(Utama, "btnActivityOnly_LinkClicked")
+        Dim f = Global.ZenneRix.My.MyProject.Forms.frmNetActivityOnly
+        Pilih(f, "nama_act", "H12B Snorkel")
+        f.txtharga.Text = "125000"
+        Dim said = Dialogs(Sub() Handler(f, "SimpleButton3_Click_1"))
+        Assert.Contains(said, Function(m) m.Contains("Update Net H12B Snorkel, sukses"))
+        Assert.Equal(125000.0, CDbl(Rows(Member(f, "GridData")).Select("nama_act='H12B Snorkel'")(0)("harga")))
+
+        Dim direct = Rows(f.GridDataDirect)
+        f.GridView2.FocusedRowHandle = direct.Rows.IndexOf(direct.Select("nama_act='H12B Snorkel Direct'")(0))
+        Handler(f, "GridDataDirect_DoubleClick")
+        Assert.Equal("150,000", f.txtHargaDirect.Text)
+        Dialogs(Sub() Handler(f, "SimpleButton2_Click"))
+        Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_activity_only_direct WHERE nama_act='H12B Snorkel Direct'")))
+        Assert.Empty(Rows(f.GridDataDirect).Select("nama_act='H12B Snorkel Direct'"))
+    End Sub
+
+    ' Job 55: pax per agent and trip type of one sales person, without locals and cargo.
+    <Fact>
+    Public Sub PaxSalesOfOneSalesPerson()
+        Login("Sales")
+        Agent("H12B Pax Agent")
+        Agent("H12B Pax Other")
+        Sql("UPDATE sysoffice_agent SET nama_sales='H12B Sales' WHERE nama_agent='H12B Pax Agent'")
+        Sql("UPDATE sysoffice_agent SET nama_sales='H12B Sales Lain' WHERE nama_agent='H12B Pax Other'")
+        Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number LIKE 'H12B-P%'")
+        Dim tambah = Sub(tiket As String, agent As String, nat As String, trip As String, adult As Integer)
+                         Sql("INSERT INTO sysoffice_pendapatan (ticket_number, depart_date, agent, nationality, type_trip, wna_adult) VALUES (@p0, '2037-11-05', @p1, @p2, @p3, @p4)", tiket, agent, nat, trip, adult)
+                     End Sub
+        tambah("H12B-P1", "H12B Pax Agent - Sanur", "Australia", "Return", 2)
+        tambah("H12B-P2", "H12B Pax Agent - Sanur", "France", "Return", 3)
+        tambah("H12B-P3", "H12B Pax Agent - Sanur", "Bali", "Return", 4)
+        tambah("H12B-P4", "H12B Pax Agent - Sanur", "Australia", "CARGO", 1)
+        tambah("H12B-P5", "H12B Pax Other", "Australia", "Return", 6)
+        Handler(Utama, "NavBarItem25_LinkClicked")
+        Dim f = Global.ZenneRix.My.MyProject.Forms.frmlaporanPaxSales
+        f.cmbSales.Text = "H12B Sales"
+        f.dtDateDepartFilter.Text = "2037-11-01"
+        f.dtDateDepartAkhir.Text = "2037-11-30"
+        Handler(f, "btnCetakForm_Click")
+        Dim shown = Rows(Member(f, "GridData"))
+        Assert.Equal(1, shown.Rows.Count)
+        Assert.Equal("H12B Pax Agent - Sanur", shown.Rows(0)("agent"))
+        Assert.Equal(5, CInt(shown.Rows(0)("WNAAdult")))
+    End Sub
+
+    ' Job 56: the Owner renames an agent everywhere, then reads a user's log for a day.
+    <Fact>
+    Public Sub OwnerRenamesAgentAndReadsLog()
+        Login("Owner")
+        Sql("DELETE FROM sysoffice_agent WHERE nama_agent='H12B Nama Baru'")
+        Agent("H12B Nama Lama")
+        For Each tabel In {"sysoffice_prebooking", "sysoffice_checkin", "sysoffice_cargo"}
+            Sql("DELETE FROM " & tabel & " WHERE TicketNumber='H12B-N1'")
+            Sql("INSERT INTO " & tabel & " (TicketNumber, Agent) VALUES ('H12B-N1', 'H12B Nama Lama')")
+        Next
+        Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number='H12B-N1'")
+        Sql("INSERT INTO sysoffice_pendapatan (ticket_number, agent) VALUES ('H12B-N1', 'H12B Nama Lama')")
+        Dim said = Dialogs(Sub() Handler(Utama, "NavBarItem27_LinkClicked"), onForm:=Sub(f)
+                                                                                      Pilih(f, "nama_agent", "H12B Nama Lama")
+                                                                                      CType(f, frmEditNamaAgent).txtNamaAgent.Text = "H12B Nama Baru"
+                                                                                      Handler(f, "btnSimpan_Click")
+                                                                                  End Sub)
+        Assert.Contains("Update Nama Agent Sukses", said)
+        Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_agent WHERE nama_agent='H12B Nama Baru'")))
+        For Each tabel In {"sysoffice_prebooking", "sysoffice_checkin", "sysoffice_cargo"}
+            Assert.Equal("H12B Nama Baru", Scalar("SELECT Agent FROM " & tabel & " WHERE TicketNumber='H12B-N1'"))
+        Next
+        Assert.Equal("H12B Nama Baru", Scalar("SELECT agent FROM sysoffice_pendapatan WHERE ticket_number='H12B-N1'"))
+
+        Sql("DELETE FROM sysoffice_log WHERE nama_user='h12b_owner'")
+        Sql("INSERT INTO sysoffice_log (tanggal, server_kode, nama_user, aktivitas) VALUES ('2037-12-02 10:00:00', 'h12b_owner', 'h12b_owner', 'H12B hari ini')")
+        Sql("INSERT INTO sysoffice_log (tanggal, server_kode, nama_user, aktivitas) VALUES ('2037-12-05 10:00:00', 'h12b_owner', 'h12b_owner', 'H12B hari lain')")
+        Handler(Utama, "NavBarItem28_LinkClicked")
+        Dim log = Global.ZenneRix.My.MyProject.Forms.frmLog
+        log.cmbPengguna.Text = "h12b_owner"
+        log.CKAll.Checked = False
+        log.dtDateDepartFilter.Text = "2037-12-01"
+        log.dtDateDepartFilterAkhir.Text = "2037-12-03"
+        Handler(log, "SimpleButton3_Click")
+        Dim shown = Rows(Member(log, "GridData"))
+        Assert.Equal(1, shown.Rows.Count)
+        Assert.Equal("H12B hari ini", shown.Rows(0)("aktivitas"))
     End Sub
 
     ' Job 50: the recap page opens the report link kept in the accounting settings, or none.

@@ -435,14 +435,13 @@ Public Class OperationsTests
     <Fact>
     Public Sub MemberIsRegisteredDeactivatedGetsABarcodeAndTheCardStopsAtTheAccessStaging()
         Sql("DELETE FROM sysoffice_member WHERE nama_member='h11b Member'")
-        Login("h11", Pw)
-        Dim dbg = Dialogs(Sub() Handler(Utama, "NavBarItem47_LinkClicked"))
+        ' Member codes are "DC" + 5 digits (GenerateKodeMember); BookingTests leaves a row 'H10AM1'
+        ' whose code can't be numbered, which stops frmMember's Load. It is made again by that test.
+        Sql("DELETE FROM sysoffice_member WHERE nomer_member='H10AM1'")
+        Nav("NavBarItem47_LinkClicked")
         Dim m = Global.ZenneRix.My.MyProject.Forms.frmMember
-        Assert.True(False, String.Join(" | ", dbg) & " rows=" & m.GridView1.RowCount & " trips=" & m.cmbTimeNew.Properties.Items.Count & " created=" & m.IsHandleCreated & " vis=" & m.Visible)
-        ' The form proposes "DC" + the next number; a code of this file's own keeps the shared table's other rows apart.
-        Dim kode = "DC99011"
-        Sql("DELETE FROM sysoffice_member WHERE nomer_member=@p0", kode)
-        m.txtKodeMember.Text = kode
+        Dim kode = m.txtKodeMember.Text
+        Assert.Matches("^DC\d{5}$", kode)
         m.cmbAgent.Text = "h11 Agent"
         m.txtNamaMember.Text = "h11b Member"
         m.cmbStatus.Text = "WNA Adult"
@@ -451,7 +450,6 @@ Public Class OperationsTests
         m.dtExpire.Text = "2031-12-31"
         m.txtDiskonMember.Text = "10"
         m.txtJumlahFreeCheckin.Text = "3"
-        Assert.Equal("1990-05-05 2031-12-31 " & m.dtExpire.Properties.DisplayFormat.FormatString & m.dtExpire.Properties.Mask.EditMask, m.dtTanggalLahir.Text & " " & m.dtExpire.Text)
         Dialogs(Sub() Handler(m, "btnSimpan_Click"))
         Assert.Equal(kode & " Belum 2031-12-31", CStr(Scalar("SELECT concat(nomer_member, ' ', status_validasi, ' ', tgl_expire) FROM sysoffice_member WHERE nama_member='h11b Member'")))
 
