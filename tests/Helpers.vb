@@ -100,7 +100,7 @@ Public Module Helpers
                                                Catch ex As Exception
                                                    If failure Is Nothing Then failure = ex
                                                End Try
-                                               If Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal Then f.DialogResult = DialogResult.Cancel
+                                               If Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
                                            End If
                                        End Sub
                     t.Start()

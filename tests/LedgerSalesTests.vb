@@ -38,9 +38,7 @@ Public Class LedgerSalesTests
         Handler(Utama, "NavBarItem14_LinkClicked")
         Dim saldo = Global.ZenneRix.My.MyProject.Forms.frmSaldoAgent
         Handler(saldo, "btnSemuaAgent_Click")
-        Dim view = Member(saldo, "GridView1")
-        view.FocusedRowHandle = Rows(Member(saldo, "GridData")).Rows.IndexOf(Rows(Member(saldo, "GridData")).Select("nama_agent='H12B Topup'")(0))
-        Dim said = Dialogs(Sub() Handler(saldo, "GridData_DoubleClick"), onForm:=Sub(f)
+        Dim said = Dialogs(Sub() Pilih(saldo, "nama_agent", "H12B Topup"), onForm:=Sub(f)
                                                                                     Dim add = CType(f, frmAddSaldoAgent)
                                                                                     add.txtNominal.Text = "250000"
                                                                                     add.cmbTypeBayar.Text = "BANK BCA"
@@ -298,8 +296,6 @@ Public Class LedgerSalesTests
         Dim dialog = f.GetType().GetFields(flags).Select(Function(x) x.GetValue(f)).OfType(Of FileDialog)().First()
         CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
         CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-        ' Hidden with its result set, so Dialogs does not turn the result into Cancel.
-        If f.DialogResult = DialogResult.OK Then f.Hide()
     End Sub
 
     ' Job 52: a Sales user deactivates an agent, edits its net prices and exports the list.
