@@ -23,10 +23,10 @@ Public Class AccountingTests
 
     Private Sub LoginAs(status As String)
         Dim kode = AddUser(status)
-        Dialogs(Sub() Utama.Show())
+        Answer(Sub() Utama.Show())
         Utama.txtUsername.EditValue = kode
         Utama.txtPassword.EditValue = "pw_" & kode
-        Assert.Contains(Dialogs(Sub() Handler(Utama, "btnLogin_ItemClick")), Function(m) m.Contains("Login sukses"))
+        Assert.Contains(Answer(Sub() Handler(Utama, "btnLogin_ItemClick")), Function(m) m.Contains("Login sukses"))
     End Sub
 
     Private Shared Function AddUser(status As String) As String
@@ -78,6 +78,7 @@ Public Class AccountingTests
                                busy = True
                                Try
                                    Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
+                                   IO.File.AppendAllText("/tmp/h12a_dbg.txt", t.GetHashCode() & " " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name & If(x.Modal, "M", "") & If(x.Visible, "V", "") & If(x.IsDisposed, "D", ""))) & " before=" & String.Join(",", before.Select(Function(x) x.Name)) & vbLf)
                                    If f Is Nothing OrElse before.Contains(f) Then Return
                                    If f.GetType().FullName.Contains("MessageBox") Then
                                        Dim fld = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
@@ -90,6 +91,9 @@ Public Class AccountingTests
                                        Catch ex As Exception
                                            fault = If(fault, ex)
                                        End Try
+                                       ' A form a nested dialog disposed itself in may ignore Close under Mono; its
+                                       ' DialogResult still ends the modal loop.
+                                       If f.Visible AndAlso f.Modal Then f.DialogResult = DialogResult.Cancel
                                        If f.Visible AndAlso f.Modal Then f.Close()
                                    End If
                                Finally
@@ -129,12 +133,12 @@ Public Class AccountingTests
 
     Private Function OpenPendapatan() As frmPendapatan
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmPendapatan
-        Dialogs(Sub() Handler(Utama, "NavBarItem7_LinkClicked"))
+        Answer(Sub() Handler(Utama, "NavBarItem7_LinkClicked"))
         f.dtDateDepartFilter.Text = Tgl
         f.dtDateDepartFilterAkhir.Text = Tgl
         f.cmbFilterAgent.Text = Agent
         ' "Tampilkan"; other tests' check-ins may raise the "not yet in revenue" warning and its monitor.
-        Dim shown = Dialogs(Sub() Handler(f, "SimpleButton3_Click"))
+        Dim shown = Answer(Sub() Handler(f, "SimpleButton3_Click"))
         Assert.All(shown, Sub(m) Assert.True(m.Contains("belum masuk") OrElse m = "frmMonitoringAcc", m))
         Return f
     End Function
@@ -148,7 +152,7 @@ Public Class AccountingTests
 
     Private Function OpenKolektorBoard(navItem As String) As frmPendapatanKolektor2021
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmPendapatanKolektor2021
-        Dialogs(Sub() Handler(Utama, navItem))
+        Answer(Sub() Handler(Utama, navItem))
         f.cmbBulan.SelectedIndex = Now.Month - 1
         f.cmbTahun.Text = Format(Now, "yyyy")
         f.cmbFilterAgent.Text = Agent
@@ -356,6 +360,7 @@ Public Class AccountingTests
         Sql("DELETE FROM sysoffice_history_topup WHERE nama_agent=@p0", Agent)
         Sql("UPDATE sysoffice_agent SET saldo=100000 WHERE nama_agent=@p0", Agent)
         Sql("UPDATE sysoffice_pendapatan SET nominal_account=0 WHERE agent=@p0", Agent)
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE '%H12A-S40E%'")
         AddPendapatan("H12A-S40E", 60000, 0)
         TanggalCetakMulai = Tgl
         TanggalCetakSelesai = Tgl
@@ -467,7 +472,7 @@ Public Class AccountingTests
         Dim f = OpenKolektorBoard("NavBarItem8_LinkClicked")
         Dim rows = CType(f.GridData.DataSource, DataTable).Rows.Cast(Of DataRow).ToDictionary(Function(r) CStr(r("ticket_number")))
         Assert.True(rows.ContainsKey("H12A-S42A"))
-        Assert.Equal(45000, CDbl(rows("H12A-S42B")("InvBCA")))
+        Assert.Equal(45000, CDbl(rows("H12A-S42B")("InvoicePayment_BCA")))
         Assert.True(f.SimpleButton1.Enabled)
         f.Close()
 
@@ -484,7 +489,7 @@ Public Class AccountingTests
         AddPendapatan("H12A-S42C", 0, 0)
         Sql("INSERT INTO sysoffice_bayar_acc_fee VALUES ('', 'H12A-S42C', @p0, 5000, 'Cash', 'h12a', 'ACCOUNT', '')", Today)
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmPendapatanKolektor
-        Dialogs(Sub() Handler(Utama, "NavBarItem40_LinkClicked"))
+        Answer(Sub() Handler(Utama, "NavBarItem40_LinkClicked"))
         f.dtDateDepartFilter.Text = Today
         f.dtDateDepartFilterAkhir.Text = Today
         f.cmbFilterAgent.Text = Agent
@@ -521,7 +526,7 @@ Public Class AccountingTests
         LoginAs("Akunting")
         AddPendapatan("H12A-S43A", 55000, 0)
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmLaporanPiutang2021
-        Dialogs(Sub() Handler(Utama, "NavBarItem11_LinkClicked"))
+        Answer(Sub() Handler(Utama, "NavBarItem11_LinkClicked"))
         Assert.True(f.SimpleButton6.Enabled)
         f.cmbBulan.SelectedIndex = Now.Month - 1
         f.cmbTahun.Text = Format(Now, "yyyy")
@@ -531,7 +536,7 @@ Public Class AccountingTests
 
         LoginAs("Collector")
         Dim g = Global.ZenneRix.My.MyProject.Forms.frmLaporanPiutang2021
-        Dialogs(Sub() Handler(Utama, "NavBarItem34_LinkClicked"))
+        Answer(Sub() Handler(Utama, "NavBarItem34_LinkClicked"))
         Assert.False(g.SimpleButton6.Enabled)
         g.Close()
     End Sub

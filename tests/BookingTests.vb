@@ -53,19 +53,6 @@ Public Class BookingTests
     End Property
 
     ''' <summary>Runs a handler of an entry form, also one its base frmDirectBooking declares privately.</summary>
-    Private Sub Klik(f As Form, name As String)
-        Dim m = GetType(frmDirectBooking).GetMethod(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic)
-        Try
-            m.Invoke(f, New Object() {f, EventArgs.Empty})
-        Catch ex As Reflection.TargetInvocationException
-            Throw ex.InnerException
-        End Try
-    End Sub
-
-    Private Function Rows(grid As Object) As DataTable
-        Return CType(grid.DataSource, DataTable)
-    End Function
-
     ''' <summary>Fills the entry form's header and one passenger, then saves with the server code.</summary>
     Private Sub Isi(f As frmDirectBooking, bookedBy As String, Optional kode As String = Pw, Optional pax As Boolean = True)
         If pax Then f.cmbAgent.Text = Agent
@@ -79,10 +66,10 @@ Public Class BookingTests
             f.txtNamaPass.Text = bookedBy & " pax"
             f.cmbStatusPass.Text = "WNA Adult"
             f.cmbNationality.Text = "Germany"
-            Klik(f, "btnTambahPax_Click")
+            Handler(f, "btnTambahPax_Click")
         End If
         f.txtKodeServer.Text = kode
-        Klik(f, "btnSimpan_Click")
+        Handler(f, "btnSimpan_Click")
     End Sub
 
     ' Issue 8 / job 12: a new prebooking from "Add Booking" shows on the booking board.
@@ -105,6 +92,13 @@ Public Class BookingTests
         Return CStr(Scalar("SELECT TicketNumber FROM sysoffice_prebooking WHERE BookedBy=@p0", bookedBy))
     End Function
 
+    ''' <summary>A walk-in check-in made through frmDirectCheckin on the board; returns its ticket.</summary>
+    Private Function Checkin(b As frmBookingList, bookedBy As String) As String
+        Dialogs(Sub() Handler(b, "SimpleButton2_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), bookedBy))
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Return CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE BookedBy=@p0", bookedBy))
+    End Function
+
     ''' <summary>Puts the focus of a board grid on the row of a ticket.</summary>
     Private Sub Fokus(grid As Object, view As Object, tiket As String)
         Dim t = Rows(grid)
@@ -123,7 +117,7 @@ Public Class BookingTests
                                        If TypeOf f Is frmKonfirm Then Handler(f, "SimpleButton1_Click")
                                        If TypeOf f Is frmCheckIn Then
                                            CType(f, frmCheckIn).txtKodeServer.Text = Pw
-                                           Klik(f, "btnSimpan_Click")
+                                           Handler(f, "btnSimpan_Click")
                                        End If
                                    End Sub)
         Assert.Contains("frmKonfirm", said)
@@ -171,13 +165,16 @@ Public Class BookingTests
         Fokus(b.GridData, b.GridView1, pre)
         Dim said = Dialogs(Sub() Handler(b, "GridData_DoubleClick"),
                            onForm:=Sub(f)
-                                       If TypeOf f Is frmKonfirm Then Handler(f, "SimpleButton4_Click")
+                                       If TypeOf f Is frmKonfirm Then
+                                           Handler(f, "SimpleButton4_Click")
+                                           Handler(f, "PictureBox1_Click")
+                                       End If
                                        If TypeOf f Is frmEditBooking Then
                                            Dim e = CType(f, frmEditBooking)
                                            Assert.Equal(pre, e.txtTicketNumber.Text)
                                            e.txtBookedBy.Text = "h10a edited"
                                            e.txtKodeServer.Text = Pw
-                                           Klik(e, "btnSimpan_Click")
+                                           Handler(e, "btnSimpan_Click")
                                        End If
                                    End Sub)
         Assert.True(said.Any(Function(m) m.Contains("Simpan Prebooking sukses")), String.Join(" / ", said))
@@ -224,25 +221,12 @@ Public Class BookingTests
         Assert.Contains("h10a board pax", IO.File.ReadAllText(file))
     End Sub
 
-    ''' <summary>Types a file name into the (Mono) save-file dialog and presses its Save button.</summary>
-    Private Sub SimpanSebagai(f As Form, file As String)
-        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
-        Dim dialog = f.GetType().GetFields(flags).Select(Function(x) x.GetValue(f)).OfType(Of FileDialog)().First()
-        Dim fd = GetType(FileDialog)
-        CType(fd.GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
-        CType(fd.GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
-        ' Hidden with its result set, so Dialogs does not turn the result into Cancel.
-        If f.DialogResult = DialogResult.OK Then f.Hide()
-    End Sub
-
     ' Job 14: a check-in opened from the check-in grid (frmKonfirmCheckin) gets its pickup driver
     ' in frmEditDriver and its passenger name in frmEditDataPassengerName; the board shows both.
     <Fact>
     Public Sub EditDriverAndPassengerNameOfACheckinShowOnTheBoard()
         Dim b = Board()
-        Dialogs(Sub() Handler(b, "SimpleButton2_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), "h10a drv"))
-        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
-        Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE BookedBy='h10a drv'"))
+        Dim tiket = Checkin(b, "h10a drv")
         Fokus(b.GridDataCheckin, b.GridView2, tiket)
         Dim said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
                            onForm:=Sub(f)
@@ -250,6 +234,7 @@ Public Class BookingTests
                                            Case "frmKonfirmCheckin"
                                                Handler(f, "SimpleButton6_Click")
                                                Handler(f, "SimpleButton2_Click")
+                                               Handler(f, "PictureBox1_Click")
                                            Case "frmEditDataPassengerName"
                                                Dim g = CType(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView)
                                                g.SetRowCellValue(0, g.Columns(2), "h10a renamed")
@@ -270,5 +255,123 @@ Public Class BookingTests
         Assert.Equal("H10A Driver", CStr(shown(0)("DriverPinPointDep")))
         Assert.Equal("h10a renamed", CStr(shown(0)("PassangerName")))
         Dialogs(Sub() Handler(b, "PictureBox1_Click"))
+    End Sub
+
+    ''' <summary>The password of the supervisor row frmSupervisor checks (CekSupervisor("", password)).</summary>
+    Private Function Supervisor() As String
+        Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('', 'h10c_spv', 'h10c Spv', 'Owner', 'Office Sanur', 'YA') ON DUPLICATE KEY UPDATE status_supervisor='YA'")
+        Return CStr(Scalar("SELECT password FROM sysoffice_user WHERE server_kode=''"))
+    End Function
+
+    ' Job 14: frmKonfirmCheckin "Edit Data" is refused to a non-owner for another day's check-in;
+    ' on the day itself the supervisor opens frmCheckIn on it and the edit shows on the board.
+    <Fact>
+    Public Sub EditDataOfACheckinNeedsTheSameDayAndTheSupervisor()
+        Dim spv = Supervisor()
+        Dim b = Board()
+        Dim tiket = Checkin(b, "h10c edit")
+        Fokus(b.GridDataCheckin, b.GridView2, tiket)
+        Sql("UPDATE sysoffice_checkin SET DateDeparture=@p0 WHERE TicketNumber=@p1", Format(Now.AddDays(-1), "yyyy-MM-dd"), tiket)
+        Dim said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"), onForm:=Sub(f) If f.Name = "frmKonfirmCheckin" Then Handler(f, "SimpleButton1_Click") : Handler(f, "PictureBox1_Click"))
+        Assert.Contains(said, Function(m) m.StartsWith("Edit data checkin hanya bisa dilakukan pada hari yang sama!"))
+        Assert.DoesNotContain("frmSupervisor", said)
+
+        Sql("UPDATE sysoffice_checkin SET DateDeparture=@p0 WHERE TicketNumber=@p1", Hari, tiket)
+        said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
+                       onForm:=Sub(f)
+                                   Select Case f.Name
+                                       Case "frmKonfirmCheckin"
+                                           Handler(f, "SimpleButton1_Click")
+                                           Handler(f, "PictureBox1_Click")
+                                       Case "frmSupervisor"
+                                           CType(Member(f, "txtPassword"), Control).Text = spv
+                                           Handler(f, "btnVerifikasi_Click")
+                                       Case "frmCheckIn"
+                                           Dim c = CType(f, frmCheckIn)
+                                           Assert.Equal(tiket, c.txtTicketNumber.Text)
+                                           c.txtBookedBy.Text = "h10c edited"
+                                           c.txtKodeServer.Text = Pw
+                                           Handler(c, "btnSimpan_Click")
+                                   End Select
+                               End Sub)
+        Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Dim shown = Rows(b.GridDataCheckin).Select("TicketNumber='" & tiket & "'")
+        Assert.Single(shown)
+        Assert.Equal("h10c edited", CStr(shown(0)("BookedBy")))
+    End Sub
+
+    ' Job 14: frmKonfirmCheckin "Edit Drop" -> frmEditInfoDrop; the hotel picked in
+    ' frmInfoLokasi_Edit becomes the check-in's drop-off.
+    <Fact>
+    Public Sub EditDropOfACheckinTakesTheHotelPicked()
+        For Each harga In {0, 50000}
+            Sql("DELETE FROM sysoffice_extra WHERE lokasi=@p0", "H10C Area " & harga)
+            Sql("INSERT INTO sysoffice_extra (lokasi, harga, keterangan) VALUES (@p0, @p1, 'Lembongan')", "H10C Area " & harga, harga)
+            Sql("DELETE FROM sysoffice_hotels WHERE str_nama_hotel=@p0", "H10C Hotel " & harga)
+            Sql("INSERT INTO sysoffice_hotels (str_lokasi, str_nama_hotel) VALUES (@p0, @p1)", "H10C Area " & harga, "H10C Hotel " & harga)
+        Next
+        Dim b = Board()
+        Dim tiket = Checkin(b, "h10c drop")
+        Fokus(b.GridDataCheckin, b.GridView2, tiket)
+        Dim dipilih As String = Nothing
+        Dim said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
+                           onForm:=Sub(f)
+                                       Select Case f.Name
+                                           Case "frmKonfirmCheckin"
+                                               Handler(f, "SimpleButton8_Click")
+                                               Handler(f, "PictureBox1_Click")
+                                           Case "frmEditInfoDrop"
+                                               Handler(f, "cmbDropOffDepart_Click")
+                                               Handler(f, "SimpleButton1_Click")
+                                           Case "frmInfoLokasi_Edit"
+                                               Dim t = Rows(Member(f, "GridData"))
+                                               Dim r = t.Select("str_nama_hotel LIKE 'H10C Hotel%'")(0)
+                                               dipilih = CStr(r(0))
+                                               CType(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView).FocusedRowHandle = t.Rows.IndexOf(r)
+                                               Handler(f, "GridData_DoubleClick")
+                                       End Select
+                                   End Sub)
+        Assert.Contains("Informasi Lokasi Drop sukses", said)
+        Assert.Equal(dipilih, CStr(Scalar("SELECT DropOffDep FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
+    End Sub
+
+    ' Job 14: a member's check-in opens frmKonfirmCheckinMember; "Edit CheckIn" -> frmEditMember
+    ' saves the change under the same ticket and the board shows it.
+    <Fact>
+    Public Sub EditMemberCheckinShowsOnTheBoard()
+        Sql("DELETE FROM sysoffice_member WHERE nomer_member='H10CM1'")
+        Sql("INSERT INTO sysoffice_member (nomer_member, agent, nama_member, nationality, status_, jenis_kelamin, tgl_expire, status_validasi) VALUES ('H10CM1', @p0, 'h10c Member', 'Germany', 'WNA Adult', 'Male', '2099-12-31', 'Sudah')", Agent)
+        Dim b = Board()
+        Dialogs(Sub() Handler(b, "btnMember_Click"),
+                onForm:=Sub(f)
+                            Dim m = CType(f, frmCheckinMember)
+                            m.txtKodeMember.Text = "H10CM1"
+                            m.btnAdd_Click(m, EventArgs.Empty)
+                            Isi(m, "h10c member", pax:=False)
+                        End Sub)
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE BookedBy='h10c member'"))
+        Fokus(b.GridDataCheckin, b.GridView2, tiket)
+        Dim said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
+                           onForm:=Sub(f)
+                                       Select Case f.Name
+                                           Case "frmKonfirmCheckinMember"
+                                               Handler(f, "SimpleButton1_Click")
+                                               Handler(f, "PictureBox1_Click")
+                                           Case "frmEditMember"
+                                               Dim e = CType(f, frmEditMember)
+                                               Assert.Equal(tiket, e.txtTicketNumber.Text)
+                                               e.txtBookedBy.Text = "h10c member edited"
+                                               e.txtKodeServer.Text = Pw
+                                               Handler(e, "btnSimpan_Click")
+                                       End Select
+                                   End Sub)
+        Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Dim shown = Rows(b.GridDataCheckin).Select("TicketNumber='" & tiket & "'")
+        Assert.Single(shown)
+        Assert.Equal("h10c member edited", CStr(shown(0)("BookedBy")))
+        Assert.Contains("MEMBER", CStr(shown(0)("PassangerName")))
     End Sub
 End Class

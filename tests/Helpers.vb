@@ -57,7 +57,12 @@ Public Module Helpers
 
     ''' <summary>Runs a form's own event handler (most are Private), as a click on it would.</summary>
     Public Sub Handler(target As Object, name As String, Optional e As EventArgs = Nothing)
-        Dim m = target.GetType().GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+        Dim m As MethodInfo = Nothing
+        Dim t = target.GetType()
+        While m Is Nothing AndAlso t IsNot Nothing
+            m = t.GetMethod(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.DeclaredOnly)
+            t = t.BaseType
+        End While
         Assert.True(m IsNot Nothing, name & " not found")
         Dim args = m.GetParameters().Select(Function(p, i) If(i = 0, target, CObj(e))).ToArray()
         If m.GetParameters().Length = 0 Then args = New Object() {}
@@ -68,6 +73,19 @@ Public Module Helpers
         End Try
     End Sub
 
+    ''' <summary>The rows a grid control is bound to.</summary>
+    Public Function Rows(grid As Object) As DataTable
+        Return CType(grid.DataSource, DataTable)
+    End Function
+
+    ''' <summary>Types a file name into the (Mono) save-file dialog f and presses its Save button.</summary>
+    Public Sub SimpanSebagai(f As Form, file As String)
+        Dim flags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim dialog = f.GetType().GetFields(flags).Select(Function(x) x.GetValue(f)).OfType(Of FileDialog)().First()
+        CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
+        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
+    End Sub
+
     ''' <summary>
     ''' Runs act while answering every modal dialog: message boxes are recorded and answered with
     ''' answer; any other modal form goes to onForm (then is ended if still open). A failure inside
@@ -76,6 +94,7 @@ Public Module Helpers
     Public Function Dialogs(act As Action, Optional answer As DialogResult = DialogResult.Yes, Optional onForm As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Dim served As New HashSet(Of Form)
+        Dim done As New HashSet(Of Form)
         Dim timers As New List(Of Timer)
         Dim failure As Exception = Nothing
         ' Mono never re-enters a timer whose Tick is still running, so each form handed to onForm
@@ -86,7 +105,13 @@ Public Module Helpers
                     timers.Add(t)
                     AddHandler t.Tick, Sub()
                                            Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                                           If f Is Nothing OrElse served.Contains(f) Then Return
+                                           If f Is Nothing Then Return
+                                           If done.Contains(f) Then
+                                               ' Mono can lose a result set while the dialog was still being shown: set it again.
+                                               f.DialogResult = If(f.DialogResult = DialogResult.None, DialogResult.Cancel, f.DialogResult)
+                                               Return
+                                           End If
+                                           If served.Contains(f) Then Return
                                            served.Add(f)
                                            If f.GetType().FullName.Contains("MessageBox") Then
                                                Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -102,6 +127,7 @@ Public Module Helpers
                                                End Try
                                                If Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
                                            End If
+                                           done.Add(f)
                                        End Sub
                     t.Start()
                 End Sub

@@ -24,10 +24,6 @@ Public Class LedgerSalesTests
         Sql("INSERT INTO sysoffice_agent (nama_agent, alamat, telp, saldo) VALUES (@p0, 'Jl. Test', '0361', @p1)", nama, saldo)
     End Sub
 
-    Private Function Rows(grid As Object) As DataTable
-        Return CType(grid.DataSource, DataTable)
-    End Function
-
     ' Job 45: top up an agent's saldo from frmSaldoAgent, then see it in frmLaporanSaldo.
     <Fact>
     Public Sub TopupSaldoAgentShowsInLaporanSaldo()
@@ -288,14 +284,6 @@ Public Class LedgerSalesTests
         Assert.Contains(hapus, Function(m) m.Contains("Hapus sukses"))
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_pendapatan_2020 WHERE agent='H12B Awal'")))
         Assert.Empty(Rows(Member(v, "GridData")).Select("agent='H12B Awal'"))
-    End Sub
-
-    ' Types a file name into the (Mono) save-file dialog and presses its Save button.
-    Private Sub SimpanSebagai(f As Form, file As String)
-        Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
-        Dim dialog = f.GetType().GetFields(flags).Select(Function(x) x.GetValue(f)).OfType(Of FileDialog)().First()
-        CType(GetType(FileDialog).GetField("fileNameComboBox", flags).GetValue(dialog), ComboBox).Text = file
-        CType(GetType(FileDialog).GetField("openSaveButton", flags).GetValue(dialog), Button).PerformClick()
     End Sub
 
     ' Job 52: a Sales user deactivates an agent, edits its net prices and exports the list.

@@ -450,30 +450,13 @@ Namespace DevExpress.XtraBars
     End Class
 
     Public Class BarItemLinkCollection
-        Inherits Collection(Of BarItemLink)
-
-        Friend Event CollectionChanged As EventHandler
+        Inherits DevExpress.Utils.NotifyingCollection(Of BarItemLink)
 
         Public Overloads Function Add(item As BarItem) As BarItemLink
             Dim l As New BarItemLink(item)
             MyBase.Add(l)
             Return l
         End Function
-
-        Protected Overrides Sub InsertItem(index As Integer, item As BarItemLink)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
     End Class
 
     ''' <summary>The items a ribbon owns; an added item reports its clicks to the ribbon.</summary>

@@ -425,55 +425,17 @@ Namespace DevExpress.XtraNavBar
     End Class
 
     Public Class NavBarItemLinkCollection
-        Inherits Collection(Of NavBarItemLink)
-
-        Friend Event CollectionChanged As EventHandler
+        Inherits DevExpress.Utils.NotifyingCollection(Of NavBarItemLink)
 
         Public Overloads Function Add(item As NavBarItem) As NavBarItemLink
             Dim l As New NavBarItemLink(item)
             MyBase.Add(l)
             Return l
         End Function
-
-        Public Sub AddRange(links As NavBarItemLink())
-            For Each l In links
-                Items.Add(l)
-            Next
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As NavBarItemLink)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
     End Class
 
     Public Class NavBarGroupCollection
-        Inherits Collection(Of NavBarGroup)
-
-        Friend Event CollectionChanged As EventHandler
-
-        Public Sub AddRange(groups As NavBarGroup())
-            For Each g In groups
-                Items.Add(g)
-            Next
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As NavBarGroup)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
+        Inherits DevExpress.Utils.NotifyingCollection(Of NavBarGroup)
     End Class
 
     Public Class NavBarItemCollection

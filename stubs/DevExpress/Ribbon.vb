@@ -468,49 +468,11 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class RibbonPageCollection
-        Inherits Collection(Of RibbonPage)
-
-        Friend Event CollectionChanged As EventHandler
-
-        Public Sub AddRange(pages As RibbonPage())
-            For Each p In pages
-                Items.Add(p)
-            Next
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPage)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
+        Inherits DevExpress.Utils.NotifyingCollection(Of RibbonPage)
     End Class
 
     Public Class RibbonPageGroupCollection
-        Inherits Collection(Of RibbonPageGroup)
-
-        Friend Event CollectionChanged As EventHandler
-
-        Public Sub AddRange(groups As RibbonPageGroup())
-            For Each g In groups
-                Items.Add(g)
-            Next
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RibbonPageGroup)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
+        Inherits DevExpress.Utils.NotifyingCollection(Of RibbonPageGroup)
     End Class
 
     ''' <summary>The menu of the application button: its item links in a drop-down menu.</summary>
@@ -744,26 +706,7 @@ Namespace DevExpress.XtraBars.Ribbon
     End Class
 
     Public Class GalleryItemGroupCollection
-        Inherits Collection(Of GalleryItemGroup)
-
-        Friend Event CollectionChanged As EventHandler
-
-        Public Sub AddRange(groups As GalleryItemGroup())
-            For Each g In groups
-                Items.Add(g)
-            Next
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As GalleryItemGroup)
-            MyBase.InsertItem(index, item)
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
-        End Sub
+        Inherits DevExpress.Utils.NotifyingCollection(Of GalleryItemGroup)
     End Class
 
 End Namespace

@@ -465,4 +465,32 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
+    ''' <summary>A list that tells its owner (the ribbon, bar or nav bar drawing it) when it changes.</summary>
+    Public Class NotifyingCollection(Of T)
+        Inherits System.Collections.ObjectModel.Collection(Of T)
+
+        Friend Event CollectionChanged As EventHandler
+
+        Public Sub AddRange(values As T())
+            For Each v In values
+                Items.Add(v)
+            Next
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub InsertItem(index As Integer, item As T)
+            MyBase.InsertItem(index, item)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Protected Overrides Sub ClearItems()
+            MyBase.ClearItems()
+            RaiseEvent CollectionChanged(Me, EventArgs.Empty)
+        End Sub
+    End Class
 End Namespace
