@@ -15,6 +15,15 @@ Public Class AccountingTests
     Public Sub New()
         UseLocalServer()
         Utama = Global.ZenneRix.My.MyProject.Forms.frmUtama
+        ' Mono may leave a window disabled when a dialog of an earlier test was ended from outside.
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Enabled = True
+        Next
+        With Global.ZenneRix.My.MyProject.Forms
+            .frmBayarPiutangsatuan = Nothing
+            .frmBayarFeeSatuan = Nothing
+            .frmKonfirmKolektor = Nothing
+        End With
         Sql("INSERT INTO sysoffice_trip (str_rute, str_destination, str_time) SELECT 'Sanur', 'Lembongan', '09:30' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM sysoffice_trip WHERE str_time='09:30')")
         If CInt(Scalar("SELECT COUNT(*) FROM sysoffice_agent WHERE nama_agent=@p0", Agent)) = 0 Then
             Sql("INSERT INTO sysoffice_agent (nama_agent, alamat, telp, status_verifikasi) VALUES (@p0, 'Jl. H12A', '0361', 'Sudah')", Agent)
@@ -78,7 +87,6 @@ Public Class AccountingTests
                                busy = True
                                Try
                                    Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                                   IO.File.AppendAllText("/tmp/h12a_dbg.txt", t.GetHashCode() & " " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.Name & If(x.Modal, "M", "") & If(x.Visible, "V", "") & If(x.IsDisposed, "D", ""))) & " before=" & String.Join(",", before.Select(Function(x) x.Name)) & vbLf)
                                    If f Is Nothing OrElse before.Contains(f) Then Return
                                    If f.GetType().FullName.Contains("MessageBox") Then
                                        Dim fld = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
@@ -147,6 +155,8 @@ Public Class AccountingTests
     Private Sub Konfirm(ticket As String, inner As Action(Of frmKonfirmAccounting))
         Dim f = OpenPendapatan()
         Focus(f.GridView1, "ticket_number", ticket)
+        ' A fresh dialog each time, as after a restart (the last one may have been ended by DialogResult).
+        Global.ZenneRix.My.MyProject.Forms.frmKonfirmAccounting = Nothing
         Modal(Of frmKonfirmAccounting)(Sub() Handler(f, "GridData_DoubleClick"), inner)
     End Sub
 
