@@ -8,6 +8,9 @@ Partial Public Class frmPendapatan
     Inherits DevExpress.XtraEditors.XtraForm
 
     Public Sub IsiGrid()
+        ' The payment forms refresh this grid after a save, also when the board was never filtered
+        ' (a Collector pays from frmPendapatanKolektor2021): there is nothing to show then.
+        If Result = "" Then Exit Sub
         ' A fresh DataSet keeps Tables(0) pointing at this query's "Data" table alone.
         objDataSet = New DataSet
         ObjKoneksiMySQL.Close()
@@ -16,8 +19,8 @@ Partial Public Class frmPendapatan
             sSql = sSql & "  and depart_date between @DepartAwal and @DepartAkhir"
         End If
 
-        ' Result is spliced into the SQL as it stands, so it must already be a non-empty,
-        ' comma-separated list of SQL literals; an empty value leaves "in ()" behind.
+        ' Result is spliced into the SQL as it stands: a non-empty, comma-separated list of SQL
+        ' literals.
         sSql = sSql & " and depart_time in (" & Result & ")"
         If cmbFilterAgent.Text <> "" And cmbFilterAgent.Text <> "-" Then
             sSql = sSql & " and agent = @Agent"

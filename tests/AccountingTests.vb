@@ -13,37 +13,12 @@ Public Class AccountingTests
     Private ReadOnly Said As New List(Of String)
 
     Public Sub New()
-        UseLocalServer()
-        Utama = Global.ZenneRix.My.MyProject.Forms.frmUtama
-        ' Mono may leave a window disabled when a dialog of an earlier test was ended from outside.
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Enabled = True
-        Next
-        With Global.ZenneRix.My.MyProject.Forms
-            .frmBayarPiutangsatuan = Nothing
-            .frmBayarFeeSatuan = Nothing
-            .frmKonfirmKolektor = Nothing
-        End With
+        Utama = Helpers.Utama()
         Sql("INSERT INTO sysoffice_trip (str_rute, str_destination, str_time) SELECT 'Sanur', 'Lembongan', '09:30' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM sysoffice_trip WHERE str_time='09:30')")
         If CInt(Scalar("SELECT COUNT(*) FROM sysoffice_agent WHERE nama_agent=@p0", Agent)) = 0 Then
             Sql("INSERT INTO sysoffice_agent (nama_agent, alamat, telp, status_verifikasi) VALUES (@p0, 'Jl. H12A', '0361', 'Sudah')", Agent)
         End If
     End Sub
-
-    Private Sub LoginAs(status As String)
-        Dim kode = AddUser(status)
-        Answer(Sub() Utama.Show())
-        Utama.txtUsername.EditValue = kode
-        Utama.txtPassword.EditValue = "pw_" & kode
-        Assert.Contains(Answer(Sub() Handler(Utama, "btnLogin_ItemClick")), Function(m) m.Contains("Login sukses"))
-    End Sub
-
-    Private Shared Function AddUser(status As String) As String
-        Dim kode = "h12a_" & status.ToLower()
-        Sql("DELETE FROM sysoffice_user WHERE server_kode=@p0", kode)
-        Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES (@p0, @p1, @p0, @p2, 'Office Sanur', 'TIDAK')", kode, "pw_" & kode, status)
-        Return kode
-    End Function
 
     ''' <summary>One income row of this class: ticket, account (receivable) and fee amounts.</summary>
     Private Shared Sub AddPendapatan(ticket As String, account As Double, fee As Double, Optional collectBca As Double = 0)
@@ -60,21 +35,11 @@ Public Class AccountingTests
         Return CType(grid.DataSource, DataTable).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(field))).ToList()
     End Function
 
-    ''' <summary>Puts the grid's focus on the row whose field holds value, as a click on it does.</summary>
-    Private Shared Sub Focus(view As GridView, field As String, value As String)
-        For i = 0 To view.RowCount - 1
-            If CStr(view.GetRowCellValue(i, field)) = value Then
-                view.FocusedRowHandle = i
-                Return
-            End If
-        Next
-        Throw New InvalidOperationException(value & " not in the grid")
-    End Sub
-
     ''' <summary>
-    ''' Helpers.Dialogs for dialogs opened from a dialog: runs act and answers the topmost modal
-    ''' form that was not yet open when it started (message boxes with Yes, other forms to onForm,
-    ''' then closed), so a dialog further out is left to its own runner.
+    ''' Dialogs for a dialog opened from a dialog: runs act and answers only the modal forms that
+    ''' were not open when it started (message boxes with Yes, other forms to onForm, then closed).
+    ''' Helpers.Dialogs serves every modal form, so run from inside an onForm it would also answer
+    ''' and end the dialog further out, which this file's nested Modal/Click steps still use.
     ''' </summary>
     Private Function Answer(act As Action, Optional onForm As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
@@ -129,24 +94,14 @@ Public Class AccountingTests
         Said.AddRange(Answer(show, Sub(d) inner(CType(d, T))))
     End Sub
 
-    ''' <summary>Runs act and returns what it threw (the report staging in MS Access fails here).</summary>
-    Private Shared Function Thrown(act As Action) As Exception
-        Try
-            act()
-        Catch ex As Exception
-            Return ex
-        End Try
-        Return Nothing
-    End Function
-
     Private Function OpenPendapatan() As frmPendapatan
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmPendapatan
-        Answer(Sub() Handler(Utama, "NavBarItem7_LinkClicked"))
+        Dialogs(Sub() Handler(Utama, "NavBarItem7_LinkClicked"))
         f.dtDateDepartFilter.Text = Tgl
         f.dtDateDepartFilterAkhir.Text = Tgl
         f.cmbFilterAgent.Text = Agent
         ' "Tampilkan"; other tests' check-ins may raise the "not yet in revenue" warning and its monitor.
-        Dim shown = Answer(Sub() Handler(f, "SimpleButton3_Click"))
+        Dim shown = Dialogs(Sub() Handler(f, "SimpleButton3_Click"))
         Assert.All(shown, Sub(m) Assert.True(m.Contains("belum masuk") OrElse m = "frmMonitoringAcc", m))
         Return f
     End Function
@@ -154,7 +109,7 @@ Public Class AccountingTests
     ''' <summary>Double-clicks a ticket of the revenue grid and runs inner on frmKonfirmAccounting.</summary>
     Private Sub Konfirm(ticket As String, inner As Action(Of frmKonfirmAccounting))
         Dim f = OpenPendapatan()
-        Focus(f.GridView1, "ticket_number", ticket)
+        Fokus(f.GridView1, "ticket_number", ticket)
         ' A fresh dialog each time, as after a restart (the last one may have been ended by DialogResult).
         Global.ZenneRix.My.MyProject.Forms.frmKonfirmAccounting = Nothing
         Modal(Of frmKonfirmAccounting)(Sub() Handler(f, "GridData_DoubleClick"), inner)
@@ -162,7 +117,7 @@ Public Class AccountingTests
 
     Private Function OpenKolektorBoard(navItem As String) As frmPendapatanKolektor2021
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmPendapatanKolektor2021
-        Answer(Sub() Handler(Utama, navItem))
+        Dialogs(Sub() Handler(Utama, navItem))
         f.cmbBulan.SelectedIndex = Now.Month - 1
         f.cmbTahun.Text = Format(Now, "yyyy")
         f.cmbFilterAgent.Text = Agent
@@ -233,7 +188,7 @@ Public Class AccountingTests
         Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39F'")
         AddPendapatan("H12A-S39F", 40000, 0)
         Dim f = OpenKolektorBoard("NavBarItem32_LinkClicked")
-        Focus(f.GridView1, "ticket_number", "H12A-S39F")
+        Fokus(f.GridView1, "ticket_number", "H12A-S39F")
         Modal(Of frmKonfirmKolektor)(Sub() Handler(f, "GridData_DoubleClick"),
                                      Sub(k) Modal(Of frmBayarPiutangsatuan)(Sub() Handler(k, "SimpleButton2_Click"),
                                                                             Sub(b)
@@ -319,7 +274,7 @@ Public Class AccountingTests
                                           Sub(p)
                                               Modal(Of frmCariNoInvoice)(Sub() Handler(p, "btnHitungPiutangFeeAwal_Click"),
                                                                          Sub(cari)
-                                                                             Focus(cari.GridView1, "InvoiceNo", Inv)
+                                                                             Fokus(cari.GridView1, "InvoiceNo", Inv)
                                                                              Click(cari, "GridData_DoubleClick")
                                                                          End Sub)
                                               Click(p, "btnRefresh_Click")
@@ -327,7 +282,7 @@ Public Class AccountingTests
                                               kewajiban = p.txtTotalKewajiban.Text
                                               p.cmbJenisPembayaran.Text = "Saldo"
                                               p.txtJumlahBayar.Text = "200000"
-                                              failed = Thrown(Sub() Click(p, "SimpleButton2_Click"))
+                                              failed = Record.Exception(Sub() Click(p, "SimpleButton2_Click"))
                                           End Sub)
         Assert.Equal(Agent, agentShown)
         Assert.Equal(200000, CDbl(kewajiban))
@@ -413,9 +368,9 @@ Public Class AccountingTests
         Dim c As New frmBalanceAcc()
         c.cmbAgent.Text = Agent
         c.dtDateDepartFilter.Text = Tgl
-        failed = Thrown(Sub() Modal(Of frmVerifikasiAccounting)(Sub() Handler(c, "SimpleButton2_Click"),
+        failed = Record.Exception(Sub() Modal(Of frmVerifikasiAccounting)(Sub() Handler(c, "SimpleButton2_Click"),
                                                                Sub(v)
-                                                                   v.txtPassword.Text = "pw_h12a_akunting"
+                                                                   v.txtPassword.Text = "pw_t_akunting"
                                                                    Click(v, "btnVerifikasi_Click")
                                                                End Sub))
         Assert.Equal({"H12A-S41A", "H12A-S41B"}, shown.OrderBy(Function(t) t).ToArray())
@@ -464,7 +419,7 @@ Public Class AccountingTests
         Konfirm("H12A-S41C", Sub(k) Modal(Of frmReprintInvoice)(Sub() Handler(k, "btnRePrint_Click"),
                                                                 Sub(r)
                                                                     nomer = r.txtNomerInvoice.Text
-                                                                    failed = Thrown(Sub() Click(r, "btnVerifikasi_Click"))
+                                                                    failed = Record.Exception(Sub() Click(r, "btnVerifikasi_Click"))
                                                                 End Sub))
         Assert.Equal("H12A/AC/41", nomer)
         Assert.Contains("OleDb", failed?.Message)
@@ -499,7 +454,7 @@ Public Class AccountingTests
         AddPendapatan("H12A-S42C", 0, 0)
         Sql("INSERT INTO sysoffice_bayar_acc_fee VALUES ('', 'H12A-S42C', @p0, 5000, 'Cash', 'h12a', 'ACCOUNT', '')", Today)
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmPendapatanKolektor
-        Answer(Sub() Handler(Utama, "NavBarItem40_LinkClicked"))
+        Dialogs(Sub() Handler(Utama, "NavBarItem40_LinkClicked"))
         f.dtDateDepartFilter.Text = Today
         f.dtDateDepartFilterAkhir.Text = Today
         f.cmbFilterAgent.Text = Agent
@@ -521,7 +476,7 @@ Public Class AccountingTests
         Dim detail As New List(Of String)
         Modal(Of frmBalanceAccFee)(Sub() Handler(f, "SimpleButton9_Click"),
                                    Sub(bal)
-                                       Focus(bal.GridView1, "agent", Agent)
+                                       Fokus(bal.GridView1, "agent", Agent)
                                        Modal(Of frmDetailAccFee)(Sub() Handler(bal, "GridData_DoubleClick"), Sub(d) detail = Tickets(d.GridData))
                                    End Sub)
         Assert.Contains("H12A-S42D", detail)
@@ -536,7 +491,7 @@ Public Class AccountingTests
         LoginAs("Akunting")
         AddPendapatan("H12A-S43A", 55000, 0)
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmLaporanPiutang2021
-        Answer(Sub() Handler(Utama, "NavBarItem11_LinkClicked"))
+        Dialogs(Sub() Handler(Utama, "NavBarItem11_LinkClicked"))
         Assert.True(f.SimpleButton6.Enabled)
         f.cmbBulan.SelectedIndex = Now.Month - 1
         f.cmbTahun.Text = Format(Now, "yyyy")
@@ -546,7 +501,7 @@ Public Class AccountingTests
 
         LoginAs("Collector")
         Dim g = Global.ZenneRix.My.MyProject.Forms.frmLaporanPiutang2021
-        Answer(Sub() Handler(Utama, "NavBarItem34_LinkClicked"))
+        Dialogs(Sub() Handler(Utama, "NavBarItem34_LinkClicked"))
         Assert.False(g.SimpleButton6.Enabled)
         g.Close()
     End Sub
@@ -564,7 +519,7 @@ Public Class AccountingTests
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmLaporanPiutangEDC
         Modal(Of frmLaporanPiutangEDC)(Sub() Handler(Utama, "NavBarItem43_LinkClicked"),
                                        Sub(l)
-                                           Focus(l.GridView1, "ticketnumber", ticket)
+                                           Fokus(l.GridView1, "ticketnumber", ticket)
                                            Modal(Of frmKonfirmPiutangEDC)(Sub() Handler(l, "GridData_DoubleClick"), inner)
                                        End Sub)
     End Sub

@@ -5,14 +5,14 @@ Imports ZenneRix
 ''' prebooking, edits), run from frmUtama's "Reservation" item as a user runs them.
 ''' </summary>
 Public Class BookingTests
+    Implements IDisposable
     Private ReadOnly Utama As frmUtama
     Private Const Pw As String = "h10a_pw"
     Private Const Agent As String = "H10A Agent"
     Private ReadOnly Hari As String = Format(Now, "yyyy-MM-dd")
 
     Public Sub New()
-        UseLocalServer()
-        Utama = Global.ZenneRix.My.MyProject.Forms.frmUtama
+        Utama = Helpers.Utama()
         Sql("DELETE FROM sysoffice_user WHERE server_kode='h10a'")
         Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('h10a', @p0, 'h10a user', 'Reservasi', 'Office Sanur', 'TIDAK')", Pw)
         For Each waktu In {"08:30", "09:30", "12:30", "13:30", "16:00", "17:00"}
@@ -31,10 +31,7 @@ Public Class BookingTests
     End Sub
 
     Private Function Board() As frmBookingList
-        Dialogs(Sub() Utama.Show())
-        Utama.txtUsername.EditValue = "h10a"
-        Utama.txtPassword.EditValue = Pw
-        Dialogs(Sub() Handler(Utama, "btnLogin_ItemClick"))
+        Login("h10a", Pw)
         ' Each test opens the board afresh, as from a closed window.
         Global.ZenneRix.My.MyProject.Forms.frmBookingList = Nothing
         Dialogs(Sub() Handler(Utama, "inboxItem_LinkClicked"))
@@ -44,6 +41,19 @@ Public Class BookingTests
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Return b
     End Function
+
+    ''' <summary>
+    ''' A member of this class's agent. Its code is one the program's own numbering (GenerateKodeMember,
+    ''' "DC" + 5 digits) reads on, and it is removed again after the test.
+    ''' </summary>
+    Private Sub AddMember(kode As String, nama As String)
+        Sql("DELETE FROM sysoffice_member WHERE nomer_member=@p0", kode)
+        Sql("INSERT INTO sysoffice_member (nomer_member, agent, nama_member, nationality, status_, jenis_kelamin, tgl_expire, status_validasi) VALUES (@p0, @p1, @p2, 'Germany', 'WNA Adult', 'Male', '2099-12-31', 'Sudah')", kode, Agent, nama)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Sql("DELETE FROM sysoffice_member WHERE nomer_member IN ('DC91001', 'DC91002')")
+    End Sub
 
     ''' <summary>The departure time the check-in rule allows now (frmUtama's lblJamCheckin).</summary>
     Private ReadOnly Property Jam As String
@@ -100,18 +110,13 @@ Public Class BookingTests
     End Function
 
     ''' <summary>Puts the focus of a board grid on the row of a ticket.</summary>
-    Private Sub Fokus(grid As Object, view As Object, tiket As String)
-        Dim t = Rows(grid)
-        view.FocusedRowHandle = t.Rows.IndexOf(t.Select("TicketNumber='" & tiket & "'")(0))
-    End Sub
-
     ' Issue 8 / job 13: double-click on the booking, frmKonfirm "CheckIn", frmCheckIn saves it;
     ' it leaves the booking grid, shows in the check-in grid and is in the revenue.
     <Fact>
     Public Sub CheckinOfAPrebookingMovesItToCheckinAndRevenue()
         Dim b = Board()
         Dim pre = Prebooking(b, "h10a ci")
-        Fokus(b.GridData, b.GridView1, pre)
+        Fokus(b.GridView1, "TicketNumber", pre)
         Dim said = Dialogs(Sub() Handler(b, "GridData_DoubleClick"),
                            onForm:=Sub(f)
                                        If TypeOf f Is frmKonfirm Then Handler(f, "SimpleButton1_Click")
@@ -133,14 +138,13 @@ Public Class BookingTests
     ' the check-in grid of the board.
     <Fact>
     Public Sub DirectAndMemberCheckinShowOnTheBoard()
-        Sql("DELETE FROM sysoffice_member WHERE nomer_member='H10AM1'")
-        Sql("INSERT INTO sysoffice_member (nomer_member, agent, nama_member, nationality, status_, jenis_kelamin, tgl_expire, status_validasi) VALUES ('H10AM1', @p0, 'h10a Member', 'Germany', 'WNA Adult', 'Male', '2099-12-31', 'Sudah')", Agent)
+        AddMember("DC91001", "h10a Member")
         Dim b = Board()
         Dim said = Dialogs(Sub() Handler(b, "SimpleButton2_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), "h10a direct"))
         said.AddRange(Dialogs(Sub() Handler(b, "btnMember_Click"),
                               onForm:=Sub(f)
                                           Dim m = CType(f, frmCheckinMember)
-                                          m.txtKodeMember.Text = "H10AM1"
+                                          m.txtKodeMember.Text = "DC91001"
                                           m.btnAdd_Click(m, EventArgs.Empty)
                                           Isi(m, "h10a member", pax:=False)
                                       End Sub))
@@ -162,7 +166,7 @@ Public Class BookingTests
     Public Sub EditBookingShowsOnTheBoard()
         Dim b = Board()
         Dim pre = Prebooking(b, "h10a ed")
-        Fokus(b.GridData, b.GridView1, pre)
+        Fokus(b.GridView1, "TicketNumber", pre)
         Dim said = Dialogs(Sub() Handler(b, "GridData_DoubleClick"),
                            onForm:=Sub(f)
                                        If TypeOf f Is frmKonfirm Then
@@ -227,7 +231,7 @@ Public Class BookingTests
     Public Sub EditDriverAndPassengerNameOfACheckinShowOnTheBoard()
         Dim b = Board()
         Dim tiket = Checkin(b, "h10a drv")
-        Fokus(b.GridDataCheckin, b.GridView2, tiket)
+        Fokus(b.GridView2, "TicketNumber", tiket)
         Dim said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
                            onForm:=Sub(f)
                                        Select Case f.Name
@@ -270,7 +274,7 @@ Public Class BookingTests
         Dim spv = Supervisor()
         Dim b = Board()
         Dim tiket = Checkin(b, "h10c edit")
-        Fokus(b.GridDataCheckin, b.GridView2, tiket)
+        Fokus(b.GridView2, "TicketNumber", tiket)
         Sql("UPDATE sysoffice_checkin SET DateDeparture=@p0 WHERE TicketNumber=@p1", Format(Now.AddDays(-1), "yyyy-MM-dd"), tiket)
         Dim said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"), onForm:=Sub(f) If f.Name = "frmKonfirmCheckin" Then Handler(f, "SimpleButton1_Click") : Handler(f, "PictureBox1_Click"))
         Assert.Contains(said, Function(m) m.StartsWith("Edit data checkin hanya bisa dilakukan pada hari yang sama!"))
@@ -313,7 +317,7 @@ Public Class BookingTests
         Next
         Dim b = Board()
         Dim tiket = Checkin(b, "h10c drop")
-        Fokus(b.GridDataCheckin, b.GridView2, tiket)
+        Fokus(b.GridView2, "TicketNumber", tiket)
         Dim dipilih As String = Nothing
         Dim said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
                            onForm:=Sub(f)
@@ -340,19 +344,18 @@ Public Class BookingTests
     ' saves the change under the same ticket and the board shows it.
     <Fact>
     Public Sub EditMemberCheckinShowsOnTheBoard()
-        Sql("DELETE FROM sysoffice_member WHERE nomer_member='H10CM1'")
-        Sql("INSERT INTO sysoffice_member (nomer_member, agent, nama_member, nationality, status_, jenis_kelamin, tgl_expire, status_validasi) VALUES ('H10CM1', @p0, 'h10c Member', 'Germany', 'WNA Adult', 'Male', '2099-12-31', 'Sudah')", Agent)
+        AddMember("DC91002", "h10c Member")
         Dim b = Board()
         Dialogs(Sub() Handler(b, "btnMember_Click"),
                 onForm:=Sub(f)
                             Dim m = CType(f, frmCheckinMember)
-                            m.txtKodeMember.Text = "H10CM1"
+                            m.txtKodeMember.Text = "DC91002"
                             m.btnAdd_Click(m, EventArgs.Empty)
                             Isi(m, "h10c member", pax:=False)
                         End Sub)
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE BookedBy='h10c member'"))
-        Fokus(b.GridDataCheckin, b.GridView2, tiket)
+        Fokus(b.GridView2, "TicketNumber", tiket)
         Dim said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"),
                            onForm:=Sub(f)
                                        Select Case f.Name

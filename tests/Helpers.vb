@@ -41,6 +41,65 @@ Public Module Helpers
         End Using
     End Function
 
+    ''' <summary>A user of the role status (any office test user: kantor Office Sanur, no supervisor).</summary>
+    Public Sub AddUser(kode As String, password As String, status As String)
+        Sql("DELETE FROM sysoffice_user WHERE server_kode=@p0", kode)
+        Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES (@p0, @p1, @p0, @p2, 'Office Sanur', 'TIDAK')", kode, password, status)
+    End Sub
+
+    ''' <summary>The user "t_" + role of the role status (password "pw_" + code); returns the code.</summary>
+    Public Function AddUser(status As String) As String
+        Dim kode = "t_" & status.ToLower()
+        AddUser(kode, "pw_" & kode, status)
+        Return kode
+    End Function
+
+    ''' <summary>
+    ''' frmUtama as a test starts from, as after a restart: every other window of the program is
+    ''' gone (its default instance is made afresh when next used, so no Load is skipped and no field
+    ''' of an earlier test is left), and frmUtama is shown and enabled.
+    ''' </summary>
+    Public Function Utama() As ZenneRix.frmUtama
+        Dim forms = Global.ZenneRix.My.MyProject.Forms
+        For Each fld In forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+            Dim f = TryCast(fld.GetValue(forms), Form)
+            If f Is Nothing OrElse TypeOf f Is ZenneRix.frmUtama Then Continue For
+            Dialogs(Sub() f.Dispose())
+            fld.SetValue(forms, Nothing)
+        Next
+        Return Tampil()
+    End Function
+
+    ''' <summary>
+    ''' frmUtama shown and enabled. Mono can leave it disabled when a dialog was ended from outside,
+    ''' and then none of its controls reads as enabled.
+    ''' </summary>
+    Private Function Tampil() As ZenneRix.frmUtama
+        UseLocalServer()
+        Dim f = Global.ZenneRix.My.MyProject.Forms.frmUtama
+        Dialogs(Sub() f.Show())
+        For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
+            o.Enabled = True
+        Next
+        Return f
+    End Function
+
+    ''' <summary>Types kode and password into frmUtama's login editors and presses Login; returns what it said.</summary>
+    Public Function Login(kode As String, password As String) As List(Of String)
+        Dim f = Tampil()
+        f.txtUsername.EditValue = kode
+        f.txtPassword.EditValue = password
+        Return Dialogs(Sub() Handler(f, "btnLogin_ItemClick"))
+    End Function
+
+    ''' <summary>Logs in as the user AddUser(status) makes; returns what the login said.</summary>
+    Public Function LoginAs(status As String) As List(Of String)
+        Dim kode = AddUser(status)
+        Dim said = Login(kode, "pw_" & kode)
+        Assert.Contains(said, Function(m) m.Contains("Login sukses"))
+        Return said
+    End Function
+
     ''' <summary>A field or property of a form (its controls are often Private), by name.</summary>
     Public Function Member(target As Object, name As String) As Object
         Dim flags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
@@ -77,6 +136,17 @@ Public Module Helpers
     Public Function Rows(grid As Object) As DataTable
         Return CType(grid.DataSource, DataTable)
     End Function
+
+    ''' <summary>Puts the grid view's focus on the row whose field holds value, as a click on it does.</summary>
+    Public Sub Fokus(view As DevExpress.XtraGrid.Views.Grid.GridView, field As String, value As String)
+        For i = 0 To view.RowCount - 1
+            If CStr(view.GetRowCellValue(i, field)) = value Then
+                view.FocusedRowHandle = i
+                Return
+            End If
+        Next
+        Throw New InvalidOperationException(value & " not in the grid")
+    End Sub
 
     ''' <summary>Types a file name into the (Mono) save-file dialog f and presses its Save button.</summary>
     Public Sub SimpanSebagai(f As Form, file As String)

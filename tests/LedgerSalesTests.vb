@@ -5,18 +5,7 @@ Public Class LedgerSalesTests
     Private ReadOnly Utama As frmUtama
 
     Public Sub New()
-        UseLocalServer()
-        Utama = Global.ZenneRix.My.MyProject.Forms.frmUtama
-    End Sub
-
-    Private Sub Login(status As String)
-        Dim kode = "h12b_" & status.ToLower()
-        Sql("DELETE FROM sysoffice_user WHERE server_kode=@p0", kode)
-        Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES (@p0, 'pw', @p0, @p1, 'Office Sanur', 'TIDAK')", kode, status)
-        Dialogs(Sub() Utama.Show())
-        Utama.txtUsername.EditValue = kode
-        Utama.txtPassword.EditValue = "pw"
-        Dialogs(Sub() Handler(Utama, "btnLogin_ItemClick"))
+        Utama = Helpers.Utama()
     End Sub
 
     Private Sub Agent(nama As String, Optional saldo As Double = 0)
@@ -27,7 +16,7 @@ Public Class LedgerSalesTests
     ' Job 45: top up an agent's saldo from frmSaldoAgent, then see it in frmLaporanSaldo.
     <Fact>
     Public Sub TopupSaldoAgentShowsInLaporanSaldo()
-        Login("Akunting")
+        LoginAs("Akunting")
         Agent("H12B Topup", 100000)
         Sql("DELETE FROM sysoffice_history_topup WHERE nama_agent='H12B Topup'")
         Sql("DELETE FROM sysoffice_diskon_saldo WHERE nama_agent='H12B Topup'")
@@ -58,7 +47,7 @@ Public Class LedgerSalesTests
     ' A top-up of 0 is refused and leaves the saldo alone (the discount percent is still stored).
     <Fact>
     Public Sub TopupOfZeroIsRefused()
-        Login("Akunting")
+        LoginAs("Akunting")
         Agent("H12B Topup Nol", 40000)
         Sql("DELETE FROM sysoffice_history_topup WHERE nama_agent='H12B Topup Nol'")
         Handler(Utama, "NavBarItem14_LinkClicked")
@@ -80,7 +69,7 @@ Public Class LedgerSalesTests
     ' Job 46: the financial summary of one month adds up that month's revenue, top-ups and payments.
     <Fact>
     Public Sub LaporanKeuanganSumsTheMonth()
-        Login("Akunting")
+        LoginAs("Akunting")
         Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number LIKE 'H12B-K%'")
         Sql("DELETE FROM sysoffice_history_topup WHERE nama_agent='H12B Keuangan'")
         Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE 'H12B-K%'")
@@ -106,7 +95,7 @@ Public Class LedgerSalesTests
     ' Job 47 (hidden items): the net report per departure slot and the gross report per date.
     <Fact>
     Public Sub LaporanNetDanBrutoShowTheDay()
-        Login("Owner")
+        LoginAs("Owner")
         Sql("DELETE FROM persentation_nett0930 WHERE depart_date='2037-08-03'")
         Sql("INSERT INTO persentation_nett0930 (depart_date, depart_time, nominal_total_price, wna_adult, total) VALUES ('2037-08-03', '09:30', 750000, 3, 3)")
         Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number='H12B-B1'")
@@ -130,15 +119,14 @@ Public Class LedgerSalesTests
     End Sub
 
     Private Sub Pilih(f As Form, kolom As String, nilai As String)
-        Dim t = Rows(Member(f, "GridData"))
-        Member(f, "GridView1").FocusedRowHandle = t.Rows.IndexOf(t.Select(kolom & "='" & nilai & "'")(0))
+        Fokus(Member(f, "GridView1"), kolom, nilai)
         Handler(f, "GridData_DoubleClick")
     End Sub
 
     ' Job 48: a new expense category, then an expense of that category bought by a chosen user.
     <Fact>
     Public Sub PengeluaranWithItsCategoryAndBuyer()
-        Login("Akunting")
+        LoginAs("Akunting")
         Sql("DELETE FROM accounting_master_pengeluaran WHERE nama_pengeluaran='H12B Bensin'")
         Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B solar'")
         Dim warned = Dialogs(Sub() Handler(Utama, "NavBarItem49_LinkClicked"), onForm:=Sub(f)
@@ -154,7 +142,7 @@ Public Class LedgerSalesTests
         Handler(Utama, "NavBarItem50_LinkClicked")
         Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
         Dialogs(Sub() Handler(t, "txtKategoriPengeluaran_Click"), onForm:=Sub(f) Pilih(f, "nama_pengeluaran", "H12B Bensin"))
-        Dialogs(Sub() Handler(t, "txtUserBelanja_Click"), onForm:=Sub(f) Pilih(f, "nama_user", "h12b_akunting"))
+        Dialogs(Sub() Handler(t, "txtUserBelanja_Click"), onForm:=Sub(f) Pilih(f, "nama_user", "t_akunting"))
         Assert.Equal("H12B Bensin", t.txtKategoriPengeluaran.Text)
         Assert.Equal("Pengeluaran", t.lblStatus.Text)
         t.txtItemPengeluaran.Text = "H12B solar"
@@ -162,17 +150,17 @@ Public Class LedgerSalesTests
         t.txtHargaSatuan.Text = "15000"
         Dim said = Dialogs(Sub() Handler(t, "btnSimpanTransaksi_Click"))
         Assert.Contains(said, Function(m) m.Contains("sukses SIMPAN"))
-        Assert.Equal(30000.0, CDbl(Scalar("SELECT sub_total FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B solar' AND user_belanja='h12b_akunting' AND tanggal_transaksi=CURDATE()")))
+        Assert.Equal(30000.0, CDbl(Scalar("SELECT sub_total FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B solar' AND user_belanja='t_akunting' AND tanggal_transaksi=CURDATE()")))
         Assert.Single(Rows(Member(t, "GridData")).Select("item_pengeluaran='H12B solar'"))
     End Sub
 
     ' Job 48: "Tarik Data Fee" copies the month's paid agent fees into the expenses.
     <Fact>
     Public Sub TarikDataFeeCopiesPaidFees()
-        Login("Akunting")
+        LoginAs("Akunting")
         Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12B-F1'")
         Sql("DELETE FROM sysoffice_checkin_view WHERE TicketNumber='H12B-F1'")
-        Sql("INSERT INTO sysoffice_bayar_acc_fee (ticket_nomer, tangal_bayar, nominal, payment_type, server, jenis_payment) VALUES ('H12B-F1', '2037-09-05', 75000, 'Cash', 'h12b_akunting', 'FEE')")
+        Sql("INSERT INTO sysoffice_bayar_acc_fee (ticket_nomer, tangal_bayar, nominal, payment_type, server, jenis_payment) VALUES ('H12B-F1', '2037-09-05', 75000, 'Cash', 't_akunting', 'FEE')")
         Sql("INSERT INTO sysoffice_checkin_view (TicketNumber, DateDeparture, agent, remark) VALUES ('H12B-F1', '2037-09-04', 'H12B Fee Agent', 'ok')")
         Handler(Utama, "NavBarItem50_LinkClicked")
         Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
@@ -189,7 +177,7 @@ Public Class LedgerSalesTests
     ' Expenses: the required fields are checked; only this month's rows can be edited.
     <Fact>
     Public Sub PengeluaranRequiredFieldsAndMonthRule()
-        Login("Akunting")
+        LoginAs("Akunting")
         Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran LIKE 'H12B edit%'")
         Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, accounting_simpan, user_belanja, item_pengeluaran, qty, harga_satuan, sub_total, bank, keterangan) VALUES (CURDATE(), 'Pengeluaran', 'H12B Bensin', 'x', 'x', 'H12B edit ini', 1, 5000, 5000, 'Cash', '-')")
         Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, item_pengeluaran, qty, harga_satuan, sub_total, bank) VALUES (CURDATE() - INTERVAL 1 MONTH, 'Pengeluaran', 'H12B Bensin', 'H12B edit lalu', 1, 5000, 5000, 'Cash')")
@@ -223,7 +211,7 @@ Public Class LedgerSalesTests
     ' Job 49: the month's journal is built from expenses and fee payments, and the recap sums it.
     <Fact>
     Public Sub JurnalCashBankAndItsRecap()
-        Login("Akunting")
+        LoginAs("Akunting")
         Sql("DELETE FROM accounting_master_pengeluaran WHERE nama_pengeluaran='H12B Listrik'")
         Sql("INSERT INTO accounting_master_pengeluaran (nama_pengeluaran, flag) VALUES ('H12B Listrik', 'Pengeluaran')")
         Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B PLN'")
@@ -254,7 +242,7 @@ Public Class LedgerSalesTests
     ' Job 51 (hidden items): re-work one agent's account and fee, and delete a 2020 opening row.
     <Fact>
     Public Sub KolektorLeftovers()
-        Login("Owner")
+        LoginAs("Owner")
         Agent("H12B Update Fee")
         ZenneRix.Module1.FilterJourneyDepart = ""
         Sql("DELETE FROM sysoffice_pendapatan WHERE agent='H12B Update Fee'")
@@ -289,7 +277,7 @@ Public Class LedgerSalesTests
     ' Job 52: a Sales user deactivates an agent, edits its net prices and exports the list.
     <Fact>
     Public Sub DataAgentStatusPricesAndExcel()
-        Login("Sales")
+        LoginAs("Sales")
         Agent("H12B Agent Net")
         Handler(Utama, "NavBarItem20_LinkClicked")
         Dim cetak = Global.ZenneRix.My.MyProject.Forms.frmCetakDataAgent
@@ -320,7 +308,7 @@ Public Class LedgerSalesTests
     ' Job 53: an agent joins the promo group, the group's prices are set, then it leaves the group.
     <Fact>
     Public Sub GroupAgentPromoPrices()
-        Login("Owner")
+        LoginAs("Owner")
         Agent("H12B Promo")
         Dim kode = CStr(Scalar("SELECT kode_agent FROM sysoffice_agent WHERE nama_agent='H12B Promo'"))
         Dim said = Dialogs(Sub() Handler(Utama, "NavBarItem1_LinkClicked"), onForm:=Sub(f)
@@ -352,7 +340,7 @@ Public Class LedgerSalesTests
     ' Job 54: an agent activity's net price is changed, a direct-passenger activity is deleted.
     <Fact>
     Public Sub NetActivityOnlyUpdateAndDelete()
-        Login("Sales")
+        LoginAs("Sales")
         Sql("DELETE FROM sysoffice_activity_only WHERE nama_act LIKE 'H12B %'")
         Sql("DELETE FROM sysoffice_activity_only_direct WHERE nama_act='H12B Snorkel Direct'")
         Sql("INSERT INTO sysoffice_activity_only (nama_act, harga) VALUES ('H12B Snorkel', 100000)")
@@ -377,7 +365,7 @@ Public Class LedgerSalesTests
     ' Job 55: pax per agent and trip type of one sales person, without locals and cargo.
     <Fact>
     Public Sub PaxSalesOfOneSalesPerson()
-        Login("Sales")
+        LoginAs("Sales")
         Agent("H12B Pax Agent")
         Agent("H12B Pax Other")
         Sql("UPDATE sysoffice_agent SET nama_sales='H12B Sales' WHERE nama_agent='H12B Pax Agent'")
@@ -406,7 +394,7 @@ Public Class LedgerSalesTests
     ' Job 56: the Owner renames an agent everywhere, then reads a user's log for a day.
     <Fact>
     Public Sub OwnerRenamesAgentAndReadsLog()
-        Login("Owner")
+        LoginAs("Owner")
         Sql("DELETE FROM sysoffice_agent WHERE nama_agent='H12B Nama Baru'")
         Agent("H12B Nama Lama")
         For Each tabel In {"sysoffice_prebooking", "sysoffice_checkin", "sysoffice_cargo"}
@@ -427,12 +415,12 @@ Public Class LedgerSalesTests
         Next
         Assert.Equal("H12B Nama Baru", Scalar("SELECT agent FROM sysoffice_pendapatan WHERE ticket_number='H12B-N1'"))
 
-        Sql("DELETE FROM sysoffice_log WHERE nama_user='h12b_owner'")
-        Sql("INSERT INTO sysoffice_log (tanggal, server_kode, nama_user, aktivitas) VALUES ('2037-12-02 10:00:00', 'h12b_owner', 'h12b_owner', 'H12B hari ini')")
-        Sql("INSERT INTO sysoffice_log (tanggal, server_kode, nama_user, aktivitas) VALUES ('2037-12-05 10:00:00', 'h12b_owner', 'h12b_owner', 'H12B hari lain')")
+        Sql("DELETE FROM sysoffice_log WHERE nama_user='t_owner'")
+        Sql("INSERT INTO sysoffice_log (tanggal, server_kode, nama_user, aktivitas) VALUES ('2037-12-02 10:00:00', 't_owner', 't_owner', 'H12B hari ini')")
+        Sql("INSERT INTO sysoffice_log (tanggal, server_kode, nama_user, aktivitas) VALUES ('2037-12-05 10:00:00', 't_owner', 't_owner', 'H12B hari lain')")
         Handler(Utama, "NavBarItem28_LinkClicked")
         Dim log = Global.ZenneRix.My.MyProject.Forms.frmLog
-        log.cmbPengguna.Text = "h12b_owner"
+        log.cmbPengguna.Text = "t_owner"
         log.CKAll.Checked = False
         log.dtDateDepartFilter.Text = "2037-12-01"
         log.dtDateDepartFilterAkhir.Text = "2037-12-03"
@@ -445,7 +433,7 @@ Public Class LedgerSalesTests
     ' Job 50: the recap page opens the report link kept in the accounting settings, or none.
     <Fact>
     Public Sub RekapLaporanOpensTheStoredLink()
-        Login("Akunting")
+        LoginAs("Akunting")
         Dim page = IO.Path.Combine(IO.Path.GetTempPath(), "h12b_laporan.html")
         IO.File.WriteAllText(page, "<html><body>Rekap H12B</body></html>")
         Dim link = New Uri(page).AbsoluteUri

@@ -6,8 +6,7 @@ Public Class OperationsTests
     Private Const Pw As String = "h11pw"
 
     Public Sub New()
-        UseLocalServer()
-        Utama = Global.ZenneRix.My.MyProject.Forms.frmUtama
+        Utama = Helpers.Utama()
         Sql("INSERT IGNORE INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('h11', @p0, 'h11 user', 'Owner', 'Office Sanur', 'YA')", Pw)
         Sql("INSERT IGNORE INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('', 'h11spv', 'h11 spv', 'Owner', 'Office Sanur', 'YA')")
     End Sub
@@ -18,13 +17,6 @@ Public Class OperationsTests
             Return CStr(Scalar("SELECT password FROM sysoffice_user WHERE server_kode=''"))
         End Get
     End Property
-
-    Private Function Login(kode As String, password As String) As List(Of String)
-        Dialogs(Sub() Utama.Show())
-        Utama.txtUsername.EditValue = kode
-        Utama.txtPassword.EditValue = password
-        Return Dialogs(Sub() Handler(Utama, "btnLogin_ItemClick"))
-    End Function
 
     Private Sub Nav(name As String)
         Login("h11", Pw)
@@ -435,9 +427,6 @@ Public Class OperationsTests
     <Fact>
     Public Sub MemberIsRegisteredDeactivatedGetsABarcodeAndTheCardStopsAtTheAccessStaging()
         Sql("DELETE FROM sysoffice_member WHERE nama_member='h11b Member'")
-        ' Member codes are "DC" + 5 digits (GenerateKodeMember); BookingTests leaves a row 'H10AM1'
-        ' whose code can't be numbered, which stops frmMember's Load. It is made again by that test.
-        Sql("DELETE FROM sysoffice_member WHERE nomer_member='H10AM1'")
         Nav("NavBarItem47_LinkClicked")
         Dim m = Global.ZenneRix.My.MyProject.Forms.frmMember
         Dim kode = m.txtKodeMember.Text

@@ -14,18 +14,14 @@ Public Class ReservasiTests
     Private Const Agent As String = "h10b Agent"
 
     Public Sub New()
-        UseLocalServer()
-        Utama = Global.ZenneRix.My.MyProject.Forms.frmUtama
+        Utama = Helpers.Utama()
         Sql("DELETE FROM sysoffice_user WHERE server_kode='h10b_res'")
         Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('h10b_res', 'h10b_pw', 'h10b Res', 'Reservasi', 'Office Sanur', 'TIDAK')")
         ' frmSupervisor asks CekSupervisor("", password): the supervisor row has an empty code.
         Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('', @p0, 'h10b Spv', 'Owner', 'Office Sanur', 'YA') ON DUPLICATE KEY UPDATE password=@p0, nama_user='h10b Spv', status_supervisor='YA'", Spv)
         Sql("DELETE FROM sysoffice_agent WHERE nama_agent=@p0", Agent)
         Sql("INSERT INTO sysoffice_agent (kode_agent, nama_agent, saldo, isCash, isCredit, isAccount, isSaldo) VALUES ('h10b', @p0, 100000, 1, 1, 1, 1)", Agent)
-        Dialogs(Sub() Utama.Show())
-        Utama.txtUsername.EditValue = "h10b_res"
-        Utama.txtPassword.EditValue = "h10b_pw"
-        Dialogs(Sub() Handler(Utama, "btnLogin_ItemClick"))
+        Login("h10b_res", "h10b_pw")
     End Sub
 
     Private Sub Prebooking(tiket As String, Optional nama As String = "h10b Pax", Optional statusReturn As String = "TIDAK", Optional status As String = "WNA Adult", Optional hitung As Integer = 1)

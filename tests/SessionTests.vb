@@ -6,21 +6,8 @@ Public Class SessionTests
     Private Const Tanggal As String = "2031-03-09"
 
     Public Sub New()
-        UseLocalServer()
-        Utama = Global.ZenneRix.My.MyProject.Forms.frmUtama
+        Utama = Helpers.Utama()
     End Sub
-
-    Private Sub AddUser(kode As String, password As String, status As String)
-        Sql("DELETE FROM sysoffice_user WHERE server_kode=@p0", kode)
-        Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES (@p0, @p1, @p0, @p2, 'Office Sanur', 'TIDAK')", kode, password, status)
-    End Sub
-
-    Private Function Login(kode As String, password As String) As List(Of String)
-        Dialogs(Sub() Utama.Show())
-        Utama.txtUsername.EditValue = kode
-        Utama.txtPassword.EditValue = password
-        Return Dialogs(Sub() Handler(Utama, "btnLogin_ItemClick"))
-    End Function
 
     ''' <summary>A check-in row (the ticket's first line) with the pax counts given.</summary>
     Private Sub AddCheckin(tiket As String, tanggal As String, jam As String, nama As String, wnaAdult As Integer, drop As String)
@@ -33,8 +20,7 @@ Public Class SessionTests
 
     <Fact>
     Public Sub LoginShowsTheGroupsOfTheRole()
-        AddUser("t_akunting", "pw1", "Akunting")
-        Dim said = Login("t_akunting", "pw1")
+        Dim said = LoginAs("Akunting")
         Assert.Contains(said, Function(m) m.Contains("Login sukses"))
         Assert.True(Member(Utama, "navBarControl").Enabled)
         Assert.True(Utama.navAccounting.Visible)
@@ -46,13 +32,12 @@ Public Class SessionTests
 
     <Fact>
     Public Sub AutoLoginUsesTheSavedLoginUntilLogout()
-        AddUser("h9_owner", "pw9", "Owner")
-        Login("h9_owner", "pw9")
+        LoginAs("Owner")
         Dim kunci = "HKEY_CURRENT_USER\SOFTWARE\TALVIVIA"
-        Assert.Equal("h9_owner", CStr(Microsoft.Win32.Registry.GetValue(kunci, "User", "")))
+        Assert.Equal("t_owner", CStr(Microsoft.Win32.Registry.GetValue(kunci, "User", "")))
         Dim simpan = CStr(Microsoft.Win32.Registry.GetValue(kunci, "Password", ""))
         Assert.NotEqual("", simpan)
-        Assert.NotEqual("pw9", simpan)
+        Assert.NotEqual("pw_t_owner", simpan)
         ' The next start: nav bar off until the saved login is restored.
         Member(Utama, "navBarControl").Enabled = False
         Utama.navOwner.Visible = False
@@ -69,13 +54,13 @@ Public Class SessionTests
 
     <Fact>
     Public Sub WrongOrMissingLoginIsRefused()
-        AddUser("h9_owner", "pw9", "Owner")
-        Dim said = Login("h9_owner", "salah")
+        AddUser("Owner")
+        Dim said = Login("t_owner", "salah")
         Assert.Contains(said, Function(m) m.Contains("Login GAGAL"))
         Assert.False(Member(Utama, "navBarControl").Enabled)
         Assert.True(Utama.btnLogin.Enabled)
-        Assert.Contains(Login("", "pw9"), Function(m) m.Contains("Kode Server masih kosong"))
-        Assert.Contains(Login("h9_owner", ""), Function(m) m.Contains("Password masih kosong"))
+        Assert.Contains(Login("", "pw_t_owner"), Function(m) m.Contains("Kode Server masih kosong"))
+        Assert.Contains(Login("t_owner", ""), Function(m) m.Contains("Password masih kosong"))
         Assert.False(Member(Utama, "navBarControl").Enabled)
     End Sub
 
@@ -116,8 +101,7 @@ Public Class SessionTests
 
     <Fact>
     Public Sub SettingsAreSavedAndPushToPendapatan()
-        AddUser("h9_owner", "pw9", "Owner")
-        Login("h9_owner", "pw9")
+        LoginAs("Owner")
         AddCheckin("H9PUSH01", Tanggal, "09:30", "h9 Push", 2, "h9 Drop")
         Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number='H9PUSH01'")
         Try
@@ -143,8 +127,7 @@ Public Class SessionTests
 
     <Fact>
     Public Sub SettingsAreForOwnerOnly()
-        AddUser("h9_sales", "pw9", "Sales")
-        Login("h9_sales", "pw9")
+        LoginAs("Sales")
         Dim said = Dialogs(Sub() Handler(Utama, "BarButtonItem2_ItemClick"))
         Assert.Contains("Menu ini hanya boleh untuk owner", said)
         Assert.DoesNotContain("frmPengaturan", said)
@@ -153,7 +136,6 @@ Public Class SessionTests
 
     <Fact>
     Public Sub UpdateDialogOpensWhenServerVersionDiffers()
-        Dialogs(Sub() Utama.Show())
         Dim versi = CStr(Scalar("SELECT versi FROM calvator_version LIMIT 1"))
         Dim dilihat As String = Nothing
         Try
@@ -300,7 +282,6 @@ Public Class SessionTests
 
     <Fact>
     Public Sub ExitAsksEveryWindowToClose()
-        Dialogs(Sub() Utama.Show())
         Dim alasan As CloseReason = CloseReason.None
         Dim Tahan As FormClosingEventHandler = Sub(s, e)
                                                    alasan = e.CloseReason
