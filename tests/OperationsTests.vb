@@ -448,8 +448,6 @@ Public Class OperationsTests
         Dialogs(Sub() Handler(m, "btnHapus_Click"))
         Assert.Equal("Tidak Aktif", CStr(Scalar("SELECT status_validasi FROM sysoffice_member WHERE nomer_member=@p0", kode)))
 
-        ' E:\ is the office's data drive; under Mono the path is a name in the working folder.
-        IO.Directory.CreateDirectory("E:\")
         m.txtKodeMember.Text = kode
         Dialogs(Sub() Handler(m, "btnDownload_Click"))
         Assert.True(IO.File.Exists("E:\BC" & kode & ".jpeg"))
