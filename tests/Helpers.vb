@@ -16,8 +16,10 @@ Public Module Helpers
         If Ready Then Return
         Microsoft.Win32.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\TALVIVIA", "Server", "127.0.0.1")
         ZenneRix.Module1.SetServer("127.0.0.1")
-        ' The office's data drive E:\, where the program writes its files: under Mono a folder of the
-        ' working folder, as the README's start makes it.
+        ' The office's data drive E:\, where the program writes its files: under Mono folders of the
+        ' working folder, as the README's start makes them ("E:" where MONO_IOMAP turns the
+        ' backslash into a separator, "E:\" where Mono takes the path as it is).
+        IO.Directory.CreateDirectory("E:")
         IO.Directory.CreateDirectory("E:\")
         Ready = True
     End Sub

@@ -149,11 +149,6 @@ Namespace DevExpress.XtraBars
             OnChanged()
         End Sub
 
-        ''' <summary>Raises ItemClick as a click on the item does.</summary>
-        Public Sub PerformClick()
-            PerformClick(Nothing)
-        End Sub
-
         Friend Sub PerformClick(link As BarItemLink)
             If Not _enabled Then Return
             Dim e As New ItemClickEventArgs(Me, link)

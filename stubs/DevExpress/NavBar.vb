@@ -417,11 +417,6 @@ Namespace DevExpress.XtraNavBar
                 Return Item.Enabled
             End Get
         End Property
-
-        ''' <summary>Clicks the link: LinkPressed then LinkClicked, on the item and on its bar.</summary>
-        Public Sub PerformClick()
-            Item.PerformClick(Me)
-        End Sub
     End Class
 
     Public Class NavBarItemLinkCollection
