@@ -72,6 +72,9 @@ Public Module Helpers
             Dialogs(Sub() f.Dispose())
             fld.SetValue(forms, Nothing)
         Next
+        ' A restart also starts with the shared connections closed (an earlier test's failed step
+        ' may have left one open).
+        ZenneRix.Module1.SetServer("127.0.0.1")
         Return Tampil()
     End Function
 
