@@ -62,12 +62,11 @@ Public Class BookingTests
         End Get
     End Property
 
-    ''' <summary>Runs a handler of an entry form, also one its base frmDirectBooking declares privately.</summary>
     ''' <summary>Fills the entry form's header and one passenger, then saves with the server code.</summary>
-    Private Sub Isi(f As frmDirectBooking, bookedBy As String, Optional kode As String = Pw, Optional pax As Boolean = True)
+    Private Sub Isi(f As frmDirectBooking, bookedBy As String, Optional kode As String = Pw, Optional pax As Boolean = True, Optional trip As String = "Ticket Only (Stay)")
         If pax Then f.cmbAgent.Text = Agent
         f.txtBookedBy.Text = bookedBy
-        f.cmbTrip.Text = "Ticket Only (Stay)"
+        f.cmbTrip.Text = trip
         f.cmbDepart.Text = "Sanur"
         f.dtDateDepart.EditValue = Now
         f.cmbTimeDepart.Text = Jam
@@ -109,7 +108,6 @@ Public Class BookingTests
         Return CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE BookedBy=@p0", bookedBy))
     End Function
 
-    ''' <summary>Puts the focus of a board grid on the row of a ticket.</summary>
     ' Issue 8 / job 13: double-click on the booking, frmKonfirm "CheckIn", frmCheckIn saves it;
     ' it leaves the booking grid, shows in the check-in grid and is in the revenue.
     <Fact>
@@ -376,5 +374,59 @@ Public Class BookingTests
         Assert.Single(shown)
         Assert.Equal("h10c member edited", CStr(shown(0)("BookedBy")))
         Assert.Contains("MEMBER", CStr(shown(0)("PassangerName")))
+    End Sub
+
+    ' Issue 8: board "AccOnly" -> frmActivityOnly books an activity of sysoffice_activity_only
+    ' without a boat trip: an "A" ticket at the activity's price, shown in the check-in grid.
+    <Fact>
+    Public Sub ActivityOnlyShowsOnTheBoardWithAnATicket()
+        Sql("DELETE FROM sysoffice_activity_only WHERE nama_act='H18 Snorkel'")
+        Sql("INSERT INTO sysoffice_activity_only (nama_act, harga) VALUES ('H18 Snorkel', 175000)")
+        Try
+            Dim b = Board()
+            Dim said = Dialogs(Sub() Handler(b, "AccOnlyToolStripMenuItem_Click"), onForm:=Sub(f) Isi(CType(f, frmActivityOnly), "h18 act", trip:="H18 Snorkel"))
+            Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
+            Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+            Dim shown = Rows(b.GridDataCheckin).Select("BookedBy='h18 act'")
+            Assert.Single(shown)
+            Assert.StartsWith("A", CStr(shown(0)("TicketNumber")))
+            Assert.Equal("H18 Snorkel", CStr(shown(0)("TipeTrip")))
+            Assert.Equal(175000.0, CDbl(Scalar("SELECT GrandTotal FROM sysoffice_checkin WHERE BookedBy='h18 act'")))
+        Finally
+            Sql("DELETE FROM sysoffice_activity_only WHERE nama_act='H18 Snorkel'")
+        End Try
+    End Sub
+
+    ' Issue 8: frmKonfirm "CheckIn*" -> frmCheckInNewJourneyBaru checks a prebooking in on the
+    ' Sanur - Nusa Penida route of sysoffice_trip; the check-in gets an "N" ticket on the board.
+    <Fact>
+    Public Sub CheckinNewJourneyGetsAnNTicketOnTheBoard()
+        Sql("DELETE FROM sysoffice_trip WHERE str_rute='Sanur' AND str_destination='Nusa Penida' AND str_time=@p0", Jam)
+        Sql("INSERT INTO sysoffice_trip (str_rute, str_destination, str_time) VALUES ('Sanur', 'Nusa Penida', @p0)", Jam)
+        Try
+            Dim b = Board()
+            Dim pre = Prebooking(b, "h18 nj")
+            Fokus(b.GridView1, "TicketNumber", pre)
+            Dim said = Dialogs(Sub() Handler(b, "GridData_DoubleClick"),
+                               onForm:=Sub(f)
+                                           If TypeOf f Is frmKonfirm Then Handler(f, "btnCheckinNew_Click")
+                                           If TypeOf f Is frmCheckInNewJourneyBaru Then
+                                               Dim c = CType(f, frmCheckInNewJourneyBaru)
+                                               c.cmbJourney.Text = "Sanur - Nusa Penida"
+                                               Assert.Contains(Jam, c.cmbTimeDepart.Properties.Items.Cast(Of Object).Select(Function(x) CStr(x)))
+                                               c.cmbTimeDepart.Text = Jam
+                                               c.txtKodeServer.Text = Pw
+                                               Handler(c, "btnSimpan_Click")
+                                           End If
+                                       End Sub)
+            Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
+            Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE srcServer=@p0", pre))
+            Assert.StartsWith("N", tiket)
+            Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+            Assert.Empty(Rows(b.GridData).Select("TicketNumber='" & pre & "'"))
+            Assert.Single(Rows(b.GridDataCheckin).Select("TicketNumber='" & tiket & "'"))
+        Finally
+            Sql("DELETE FROM sysoffice_trip WHERE str_rute='Sanur' AND str_destination='Nusa Penida' AND str_time=@p0", Jam)
+        End Try
     End Sub
 End Class
