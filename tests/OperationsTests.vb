@@ -9,6 +9,8 @@ Public Class OperationsTests
         Utama = Helpers.Utama()
         Sql("INSERT IGNORE INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('h11', @p0, 'h11 user', 'Owner', 'Office Sanur', 'YA')", Pw)
         Sql("INSERT IGNORE INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('', 'h11spv', 'h11 spv', 'Owner', 'Office Sanur', 'YA')")
+        ' The pickup report's time lists come from the trips (a new database has none).
+        Sql("INSERT INTO sysoffice_trip (str_rute, str_destination, str_time) SELECT 'Sanur', 'Lembongan', '09:30' FROM DUAL WHERE NOT EXISTS (SELECT 1 FROM sysoffice_trip WHERE str_time='09:30')")
     End Sub
 
     ''' <summary>The supervisor password (the row with an empty server_kode that frmSupervisor checks).</summary>
