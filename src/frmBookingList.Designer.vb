@@ -1098,7 +1098,7 @@ Partial Class frmBookingList
         '
         'CKAll
         '
-        Me.CKAll.EditValue = True
+        Me.CKAll.EditValue = False
         Me.CKAll.Location = New System.Drawing.Point(462, 96)
         Me.CKAll.Margin = New System.Windows.Forms.Padding(3, 4, 3, 4)
         Me.CKAll.Name = "CKAll"

@@ -19,11 +19,18 @@ Partial Public Class frmDataAgent
     End Sub
 
     Private Sub btnSimpanBooking_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSimpanBooking.Click
-        ' "OTOMATIS" is the code Kosong puts in place for an agent not yet saved. Any other code
-        ' takes the update path.
+        ' "OTOMATIS" is the code Kosong puts in place for an agent not yet saved: the database
+        ' gives the new row its kode_agent (auto-increment). Any other code takes the update path.
         If txtKodeAgent.Text = "OTOMATIS" Then
             If XtraMessageBox.Show("Apakah semua data sudah lengkap dan diisi dengan benar ?", "Konfirmasi Simpan", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                sSql = "insert into sysoffice_agent values ('','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','','')"
+                ' The new row gets the columns the update below sets, from the same fields; the
+                ' other columns keep their defaults.
+                Dim Kolom() As String = Split("nama_agent,alamat,telp,email,tgl_kontrak,wna_ow_adult_include,wna_ow_child_include,wna_rt_adult_include,wna_rt_child_include,wna_ow_adult_exclude,wna_ow_child_exclude,wna_rt_adult_exclude,wna_rt_child_exclude,wni_ow_adult_include,wni_ow_child_include,wni_rt_adult_include,wni_rt_child_include,wni_ow_adult_exclude,wni_ow_child_exclude,wni_rt_adult_exclude,wni_rt_child_exclude,hotels,activities,paket1,paket2,paket3,paket4,paket5,paket_extra", ",")
+                Dim Nilai() As Object = {txtNamaAgent.Text, txtAlamat.Text, txtPhone.Text, txtEmail.Text, dtTanggalKontrak.Text, CDbl(txtWNAOWAdultInclude.Text), CDbl(txtWNAOWChildInclude.Text), CDbl(txtWNARTAdultInclude.Text), CDbl(txtWNARTChildInclude.Text), CDbl(txtWNAOWAdultEx.Text), CDbl(txtWNAOWChildEx.Text), CDbl(txtWNARTAdultEx.Text), CDbl(txtWNARTChildEx.Text), CDbl(txtWNIOWAdultInclude.Text), CDbl(txtWNIOWChildInclude.Text), CDbl(txtWNIRTAdultInclude.Text), CDbl(txtWNIRTChildInclude.Text), CDbl(txtWNIOWAdultEx.Text), CDbl(txtWNIOWChildEx.Text), CDbl(txtWNIRTAdultEx.Text), CDbl(txtWNIRTChildEx.Text), CDbl(txtHotel.Text), CDbl(txtActivities.Text), CDbl(txtPaket1.Text), CDbl(txtPaket2.Text), CDbl(txtPaket3.Text), CDbl(txtPaket4.Text), CDbl(txtPaket5.Text), CDbl(txtPaketSpesial.Text)}
+                sSql = "insert into sysoffice_agent (" & Join(Kolom, ",") & ") values (@" & Join(Kolom, ",@") & ")"
+                Dim CmdAgent As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                For i As Integer = 0 To Kolom.Length - 1 : CmdAgent.Parameters.AddWithValue("@" & Kolom(i), Nilai(i)) : Next
+                ObjKoneksiMySQL9.Close() : ObjKoneksiMySQL9.Open() : CmdAgent.ExecuteNonQuery() : ObjKoneksiMySQL9.Close()
             End If
 
         Else

@@ -31,7 +31,7 @@ Public Class frmlaporanPaxSales
         ' the connection is left closed after Fill.
         ObjKoneksiMySQL.Close()
 
-        sSql = "SELECT agent, type_trip, SUM(wna_adult) AS 'WNAAdult', SUM(wna_child) AS 'WNAChild', SUM(wni_adult) AS 'WNIAdult', SUM(wni_child) AS 'WNIChild', nominal_boat, nominal_activity " & _
+        sSql = "SELECT agent, type_trip, SUM(wna_adult) AS 'WNAAdult', SUM(wna_child) AS 'WNAChild', SUM(wni_adult) AS 'WNIAdult', SUM(wni_child) AS 'WNIChild', SUM(nominal_boat) AS 'nominal_boat', SUM(nominal_activity) AS 'nominal_activity' " & _
                "FROM sysoffice_pendapatan " & _
                "WHERE depart_date BETWEEN @tglAwal and @tglAkhir and Nationality not in ('Bali', 'Lembongan') and type_trip <> 'CARGO'"
 

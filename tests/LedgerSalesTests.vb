@@ -281,7 +281,24 @@ Public Class LedgerSalesTests
         Agent("H12B Agent Net")
         Handler(Utama, "NavBarItem20_LinkClicked")
         Dim cetak = Global.ZenneRix.My.MyProject.Forms.frmCetakDataAgent
+        Sql("DELETE FROM sysoffice_agent WHERE nama_agent='H12B Agent Baru'")
+        Dim baru = Dialogs(Sub() Handler(cetak, "SimpleButton2_Click"), onForm:=Sub(f)
+                                                                             Dim d = CType(f, frmDataAgent)
+                                                                             Assert.Equal("OTOMATIS", d.txtKodeAgent.Text)
+                                                                             d.txtNamaAgent.Text = "H12B Agent Baru"
+                                                                             d.txtWNAOWAdultInclude.Text = "325000"
+                                                                             d.txtPaket5.Text = "610000"
+                                                                             For Each box In d.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Select(Function(x) x.GetValue(d)).OfType(Of DevExpress.XtraEditors.TextEdit)().Where(Function(t) t.Text = "")
+                                                                                 box.Text = "0"
+                                                                             Next
+                                                                             Handler(d, "btnSimpanBooking_Click")
+                                                                         End Sub)
+        Assert.Equal({"frmDataAgent", "Apakah semua data sudah lengkap dan diisi dengan benar ?"}, baru.ToArray())
         Handler(cetak, "SimpleButton3_Click")
+        Dim row = Rows(Member(cetak, "GridData")).Select("nama_agent='H12B Agent Baru'").Single()
+        Assert.Equal(325000.0, CDbl(row("wna_ow_adult_include")))
+        Assert.Equal(610000.0, CDbl(row("paket5")))
+        Assert.Equal("AKTIF", row("status_aktif"))
         Dim said = Dialogs(Sub() Pilih(cetak, "nama_agent", "H12B Agent Net"), onForm:=Sub(f)
                                                                                         If TypeOf f Is frmSetAktifTidakAktif Then
                                                                                             Handler(f, "SimpleButton3_Click")
@@ -371,14 +388,14 @@ Public Class LedgerSalesTests
         Sql("UPDATE sysoffice_agent SET nama_sales='H12B Sales' WHERE nama_agent='H12B Pax Agent'")
         Sql("UPDATE sysoffice_agent SET nama_sales='H12B Sales Lain' WHERE nama_agent='H12B Pax Other'")
         Sql("DELETE FROM sysoffice_pendapatan WHERE ticket_number LIKE 'H12B-P%'")
-        Dim tambah = Sub(tiket As String, agent As String, nat As String, trip As String, adult As Integer)
-                         Sql("INSERT INTO sysoffice_pendapatan (ticket_number, depart_date, agent, nationality, type_trip, wna_adult) VALUES (@p0, '2037-11-05', @p1, @p2, @p3, @p4)", tiket, agent, nat, trip, adult)
+        Dim tambah = Sub(tiket As String, agent As String, nat As String, trip As String, adult As Integer, boat As Double)
+                         Sql("INSERT INTO sysoffice_pendapatan (ticket_number, depart_date, agent, nationality, type_trip, wna_adult, nominal_boat, nominal_activity) VALUES (@p0, '2037-11-05', @p1, @p2, @p3, @p4, @p5, @p5 / 10)", tiket, agent, nat, trip, adult, boat)
                      End Sub
-        tambah("H12B-P1", "H12B Pax Agent - Sanur", "Australia", "Return", 2)
-        tambah("H12B-P2", "H12B Pax Agent - Sanur", "France", "Return", 3)
-        tambah("H12B-P3", "H12B Pax Agent - Sanur", "Bali", "Return", 4)
-        tambah("H12B-P4", "H12B Pax Agent - Sanur", "Australia", "CARGO", 1)
-        tambah("H12B-P5", "H12B Pax Other", "Australia", "Return", 6)
+        tambah("H12B-P1", "H12B Pax Agent - Sanur", "Australia", "Return", 2, 300000)
+        tambah("H12B-P2", "H12B Pax Agent - Sanur", "France", "Return", 3, 500000)
+        tambah("H12B-P3", "H12B Pax Agent - Sanur", "Bali", "Return", 4, 700000)
+        tambah("H12B-P4", "H12B Pax Agent - Sanur", "Australia", "CARGO", 1, 900000)
+        tambah("H12B-P5", "H12B Pax Other", "Australia", "Return", 6, 1100000)
         Handler(Utama, "NavBarItem25_LinkClicked")
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmlaporanPaxSales
         f.cmbSales.Text = "H12B Sales"
@@ -389,6 +406,8 @@ Public Class LedgerSalesTests
         Assert.Equal(1, shown.Rows.Count)
         Assert.Equal("H12B Pax Agent - Sanur", shown.Rows(0)("agent"))
         Assert.Equal(5, CInt(shown.Rows(0)("WNAAdult")))
+        Assert.Equal(800000.0, CDbl(shown.Rows(0)("nominal_boat")))
+        Assert.Equal(80000.0, CDbl(shown.Rows(0)("nominal_activity")))
     End Sub
 
     ' Job 56: the Owner renames an agent everywhere, then reads a user's log for a day.

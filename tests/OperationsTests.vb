@@ -51,8 +51,7 @@ Public Class OperationsTests
         Assert.Contains(Enumerable.Range(0, view.RowCount), Function(r) CStr(view.GetRowCellValue(r, view.Columns(0))) = ticket)
 
         view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).First(Function(r) CStr(view.GetRowCellValue(r, view.Columns(0))) = ticket)
-        ' frmSupervisor refreshes the booking board after a delete, so the board is open as in use.
-        Dialogs(Sub() Handler(Utama, "inboxItem_LinkClicked"))
+        ' The delete comes from this list with the Reservation board not open.
         Dialogs(Sub() Handler(list, "GridData_DoubleClick"),
               onForm:=Sub(f)
                   If TypeOf f Is frmConfirmChartered Then Handler(f, "SimpleButton3_Click")
