@@ -105,7 +105,7 @@ Partial Public Class frmCargoOnly
             End If
         End If
 
-        ' Only the first item row is required. Rows 2 to 5 are each optional and are handled
+        ' Only the first item row is required. Rows 2 to 6 are each optional and are handled
         ' independently.
         If txtItemCargo1.Text = "" Then
             Peringatan("Minimal harus isi 1 Item Cargo")
@@ -286,7 +286,7 @@ Partial Public Class frmCargoOnly
             End If
 
             If Not txtItemCargo5.Text = "" Then
-                sSql = "insert into sysoffice_cargoonly_detail values ('','" & Esc(NoTicket) & "','" & Esc(txtItemCargo4.Text) & "','" & Esc(txtQtyCargo4.Text) & "','" & CDbl(txtHargaCargo4.Text) & "')"
+                sSql = "insert into sysoffice_cargoonly_detail values ('','" & Esc(NoTicket) & "','" & Esc(txtItemCargo5.Text) & "','" & Esc(txtQtyCargo5.Text) & "','" & CDbl(txtHargaCargo5.Text) & "')"
                 EksekusiQuery(sSql)
 
                 For i As Integer = 1 To CInt(txtQtyCargo5.Text)
@@ -294,6 +294,19 @@ Partial Public Class frmCargoOnly
                     Esc(dtDateDepart.Text) & "','" & Esc(cmbTimeDepart.Text) & "','" & Esc(cmbAgent.Text) & "','" & Esc(txtBookedBy.Text) & "','" & Esc(txtHPBooked.Text) & "','" & Esc(txtPengirim.Text) & "','" & _
                     Esc(txtPenerima.Text) & "','" & hitungQty & "','" & Esc(cmbPaymentType.Text) & "','" & CDbl(txtTotalHarga.Text) & "','" & Esc(txtRemark.Text) & "','" & _
                     Esc(namaServer) & "',now(),'" & Esc(GlobalServerUse) & "','" & Esc(txtItemCargo5.Text) & "','" & 1 & "','" & Esc(Barang) & "')"
+                    EksekusiQuerySQL(sSql)
+                Next
+            End If
+
+            If Not txtItemCargo6.Text = "" Then
+                sSql = "insert into sysoffice_cargoonly_detail values ('','" & Esc(NoTicket) & "','" & Esc(txtItemCargo6.Text) & "','" & Esc(txtQtyCargo6.Text) & "','" & CDbl(txtHargaCargo6.Text) & "')"
+                EksekusiQuery(sSql)
+
+                For i As Integer = 1 To CInt(txtQtyCargo6.Text)
+                    sSql = "insert into sysoffice_cargo_receipt values ('','" & Esc(dtBookingDate.Text) & "','" & Esc(NoTicket) & "','" & Esc(cmbDepart.Text) & "','" & _
+                    Esc(dtDateDepart.Text) & "','" & Esc(cmbTimeDepart.Text) & "','" & Esc(cmbAgent.Text) & "','" & Esc(txtBookedBy.Text) & "','" & Esc(txtHPBooked.Text) & "','" & Esc(txtPengirim.Text) & "','" & _
+                    Esc(txtPenerima.Text) & "','" & hitungQty & "','" & Esc(cmbPaymentType.Text) & "','" & CDbl(txtTotalHarga.Text) & "','" & Esc(txtRemark.Text) & "','" & _
+                    Esc(namaServer) & "',now(),'" & Esc(GlobalServerUse) & "','" & Esc(txtItemCargo6.Text) & "','" & 1 & "','" & Esc(Barang) & "')"
                     EksekusiQuerySQL(sSql)
                 Next
             End If

@@ -328,12 +328,25 @@ Public Class OperationsTests
         Pickup("H11B2901", "2031-04-02", "h11b Hotel29", "h11b Payee")
         Sql("INSERT INTO sysoffice_driver_nominal (depart_date, depart_time, nama_driver, tiket_nomer, hotel, nominal, statusnya) VALUES ('2031-04-02', '09:30', 'h11b Payee', 'H11B2901', 'h11b Hotel29', 40011, 'PICKUP')")
         Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='Pengeluaran Transport untuk FL' AND sub_total=40011")
+        ' A 09:30 drop-off lands on the Lembongan tab, with the fee the drop grid stores as 'DROP'.
+        Sql("DELETE FROM sysoffice_checkin WHERE TicketNumber='H11B2902'")
+        Sql("DELETE FROM sysoffice_driver_nominal WHERE tiket_nomer='H11B2902'")
+        Sql("INSERT INTO sysoffice_checkin (TicketNumber, TicketNumber_Count, DateDeparture, TimeDeparture, PassangerName, DropOffDep) VALUES ('H11B2902', 1, '2031-04-02', '09:30', 'h11b guest', 'h11b Hotel29')")
+        Sql("INSERT INTO sysoffice_driver_nominal (tiket_nomer, nominal, statusnya) VALUES ('H11B2902', 40012, 'DROP')")
         Nav("NavBarItem17_LinkClicked")
         Dim rep = Global.ZenneRix.My.MyProject.Forms.frmLaporanUmumDriver
+        Dim lv = rep.GridView3
+        Dim dropFee = Function()
+                          Dialogs(Sub() Handler(rep, "SimpleButton3_Click"))
+                          Dim r = RowOf(lv, 12, "H11B2902")
+                          Return String.Concat(lv.GetRowCellValue(r, lv.Columns(0)), " ", lv.GetRowCellValue(r, lv.Columns(14)))
+                      End Function
+        ' The form opens with All checked (one query), and the dates narrow it (the other).
+        Assert.Equal("DROP 40012", dropFee())
         rep.CKAll.Checked = False
         rep.dtAwal.Text = "2031-04-02"
         rep.dtAkhir.Text = "2031-04-02"
-        Dialogs(Sub() Handler(rep, "SimpleButton3_Click"))
+        Assert.Equal("DROP 40012", dropFee())
         rep.GridView1.FocusedRowHandle = RowOf(rep.GridView1, 1, "H11B2901")
         Assert.True(rep.GridView1.FocusedRowHandle >= 0)
         Dim shown = -1
