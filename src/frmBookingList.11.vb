@@ -118,6 +118,18 @@ Partial Public Class frmBookingList
         frmActivityOnly.ShowDialog()
     End Sub
 
+    ' MenuStrip1 is hidden and Mono runs no shortcut keys of a hidden menu, so the form runs the
+    ' item whose ShortcutKeys match the key pressed.
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+        For Each item In MenuStrip1.Items.OfType(Of ToolStripMenuItem)()
+            If item.ShortcutKeys = keyData Then
+                item.PerformClick()
+                Return True
+            End If
+        Next
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
+
     Private Sub GridView1_RowStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles GridView1.RowStyle
 
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)

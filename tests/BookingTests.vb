@@ -376,15 +376,17 @@ Public Class BookingTests
         Assert.Contains("MEMBER", CStr(shown(0)("PassangerName")))
     End Sub
 
-    ' Issue 8: board "AccOnly" -> frmActivityOnly books an activity of sysoffice_activity_only
-    ' without a boat trip: an "A" ticket at the activity's price, shown in the check-in grid.
+    ' Issue 8, 18: board "AccOnly" (F4 of its hidden menu) -> frmActivityOnly books an activity of
+    ' sysoffice_activity_only without a boat trip: an "A" ticket at the activity's price, shown in
+    ' the check-in grid.
     <Fact>
     Public Sub ActivityOnlyShowsOnTheBoardWithAnATicket()
         Sql("DELETE FROM sysoffice_activity_only WHERE nama_act='H18 Snorkel'")
         Sql("INSERT INTO sysoffice_activity_only (nama_act, harga) VALUES ('H18 Snorkel', 175000)")
         Try
             Dim b = Board()
-            Dim said = Dialogs(Sub() Handler(b, "AccOnlyToolStripMenuItem_Click"), onForm:=Sub(f) Isi(CType(f, frmActivityOnly), "h18 act", trip:="H18 Snorkel"))
+            ' F4 pressed in the grid (a WM_KEYDOWN through the controls' own key processing).
+            Dim said = Dialogs(Sub() b.GridData.PreProcessMessage(Message.Create(b.GridData.Handle, &H100, New IntPtr(Keys.F4), IntPtr.Zero)), onForm:=Sub(f) Isi(CType(f, frmActivityOnly), "h18 act", trip:="H18 Snorkel"))
             Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
             Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
             Dim shown = Rows(b.GridDataCheckin).Select("BookedBy='h18 act'")
