@@ -8,6 +8,8 @@ Imports MySql.Data.MySqlClient
 Public Class frmKontrolNewTrip
     ''' <summary>The str_time of the row picked from the grid; "" while a new trip is typed.</summary>
     Dim JamLama As String = ""
+    ''' <summary>The num_kode_trip of that row, the key its update and delete go by.</summary>
+    Dim KodeTrip As String = ""
 
     Private Sub frmKontrolNewTrip_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Bersihkan()
@@ -17,7 +19,7 @@ Public Class frmKontrolNewTrip
     Sub IsiGrid()
         objDataSet = New DataSet
         ObjKoneksiMySQL.Close()
-        sSql = "select str_time, str_rute, str_destination from sysoffice_trip " & _
+        sSql = "select str_time, str_rute, str_destination, num_kode_trip from sysoffice_trip " & _
                " where concat(str_rute, ' - ', str_destination) not in ('Sanur - Lembongan', 'Lembongan - Sanur') order by str_rute, str_time"
         objDataAdapter = New MySqlDataAdapter(sSql, ObjKoneksiMySQL)
         objDataAdapter.Fill(objDataSet, "Data")
@@ -35,6 +37,7 @@ Public Class frmKontrolNewTrip
                 .Columns(i).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains
                 .Columns(i).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
             Next
+            .Columns(3).Visible = False
             .BestFitColumns()
             .OptionsView.ShowAutoFilterRow = True
             .GroupPanelText = "Drag Salah Satu Kolom Kesini, Untuk Group Berdasarkan Kolom Tersebut."
@@ -51,14 +54,15 @@ Public Class frmKontrolNewTrip
     Private Sub GridData_DoubleClick(sender As Object, e As EventArgs) Handles GridData.DoubleClick
         If GridView1.FocusedRowHandle < 0 Then Exit Sub
         JamLama = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)).ToString
+        KodeTrip = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(3)).ToString
         txtJam.Text = JamLama
         cmbRute.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1)).ToString
         cmbTujuan.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2)).ToString
     End Sub
 
     ''' <summary>
-    ''' A picked row is updated in place (trips are found by their time, as GetMasterTrip does);
-    ''' otherwise a new trip is added.
+    ''' A picked row is updated in place, found by its num_kode_trip (a trip of another route may
+    ''' have the same time); otherwise a new trip is added.
     ''' </summary>
     Private Sub btnSimpan_Click(sender As Object, e As EventArgs) Handles btnSimpan.Click
         If txtJam.Text = "" Or cmbRute.Text = "" Or cmbTujuan.Text = "" Then
@@ -69,8 +73,8 @@ Public Class frmKontrolNewTrip
         If JamLama = "" Then
             Cmd = New MySqlCommand("insert into sysoffice_trip (str_time, str_rute, str_destination) values (@jam, @rute, @tujuan)", ObjKoneksiMySQL)
         Else
-            Cmd = New MySqlCommand("update sysoffice_trip set str_time=@jam, str_rute=@rute, str_destination=@tujuan where str_time=@jamLama", ObjKoneksiMySQL)
-            Cmd.Parameters.AddWithValue("@jamLama", JamLama)
+            Cmd = New MySqlCommand("update sysoffice_trip set str_time=@jam, str_rute=@rute, str_destination=@tujuan where num_kode_trip=@kode", ObjKoneksiMySQL)
+            Cmd.Parameters.AddWithValue("@kode", KodeTrip)
         End If
         Cmd.Parameters.AddWithValue("@jam", txtJam.Text)
         Cmd.Parameters.AddWithValue("@rute", cmbRute.Text)
@@ -100,8 +104,8 @@ Public Class frmKontrolNewTrip
         Try
             ObjKoneksiMySQL.Close()
             ObjKoneksiMySQL.Open()
-            Dim Cmd As New MySqlCommand("delete from sysoffice_trip where str_time=@jam", ObjKoneksiMySQL)
-            Cmd.Parameters.AddWithValue("@jam", JamLama)
+            Dim Cmd As New MySqlCommand("delete from sysoffice_trip where num_kode_trip=@kode", ObjKoneksiMySQL)
+            Cmd.Parameters.AddWithValue("@kode", KodeTrip)
             Cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)

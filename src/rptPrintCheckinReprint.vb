@@ -24,17 +24,21 @@ Public Class rptPrintCheckinReprint
         Me.ReportViewer1.RefreshReport()
     End Sub
 
+    ''' <summary>The browser the saved PDF is printed from, as in the neighbouring print forms.</summary>
+    Dim WebBrowser1 As New WebBrowser
+
     ''' <summary>
-    ''' Prints as the neighbouring print forms do: the report is saved as E:\boarding.pdf and the
-    ''' file is handed to the printer.
+    ''' Prints as the neighbouring print forms do: the report is saved as E:\boarding.pdf, opened
+    ''' in the browser and printed from it. A failed print (under Mono the browser cannot print)
+    ''' is told and the form stays open.
     ''' </summary>
     Private Sub SimpleButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SimpleButton3.Click
         SavePDF(ReportViewer1, "E:\boarding.pdf")
-        Dim sInfo As New ProcessStartInfo()
-        sInfo.UseShellExecute = True
-        sInfo.Verb = "print"
-        sInfo.WindowStyle = ProcessWindowStyle.Hidden
-        sInfo.FileName = "E:\boarding.pdf"
-        Process.Start(sInfo)
+        Try
+            WebBrowser1.Navigate("E:\boarding.pdf")
+            WebBrowser1.Print()
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 End Class

@@ -216,8 +216,12 @@ Public Class OperationsTests
     <Fact>
     Public Sub NewJourneyTripIsAddedAndDeleted()
         Sql("DELETE FROM sysoffice_trip WHERE str_time='h11 07:15'")
+        ' A Sanur - Lembongan trip at the same time: not shown here, and left as it is.
+        Sql("INSERT INTO sysoffice_trip (str_time, str_rute, str_destination) VALUES ('h11 07:15', 'Sanur', 'Lembongan')")
+        Const Tujuan = "SELECT group_concat(str_destination ORDER BY str_destination) FROM sysoffice_trip WHERE str_time='h11 07:15'"
         Login("h11", Pw)
         Dim listed, after As Integer
+        Dim edited = ""
         Dialogs(Sub() Handler(Utama, "NavBarItem54_LinkClicked"),
               onForm:=Sub(f)
                   Dim k = DirectCast(f, frmKontrolNewTrip)
@@ -228,12 +232,19 @@ Public Class OperationsTests
                   k.GridView1.FocusedRowHandle = RowOf(k.GridView1, 0, "h11 07:15")
                   listed = k.GridView1.FocusedRowHandle
                   Handler(k, "GridData_DoubleClick")
+                  k.cmbTujuan.Text = "Gili"
+                  Handler(k, "btnSimpan_Click")
+                  edited = CStr(Scalar(Tujuan))
+                  k.GridView1.FocusedRowHandle = RowOf(k.GridView1, 0, "h11 07:15")
+                  Handler(k, "GridData_DoubleClick")
                   Handler(k, "btnHapus_Click")
                   after = RowOf(k.GridView1, 0, "h11 07:15")
               End Sub)
         Assert.True(listed >= 0)
+        Assert.Equal("Gili,Lembongan", edited)
         Assert.Equal(-1, after)
-        Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_trip WHERE str_time='h11 07:15'")))
+        Assert.Equal("Lembongan", Scalar(Tujuan))
+        Sql("DELETE FROM sysoffice_trip WHERE str_time='h11 07:15'")
     End Sub
 
     ''' <summary>A hotel (str_nama_hotel) in an area of sysoffice_extra with its morning pickup time.</summary>

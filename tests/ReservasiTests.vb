@@ -295,18 +295,18 @@ Public Class ReservasiTests
         Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
         Member(sup, "txtPassword").Text = Spv
         Dim baris As New List(Of String)
-        Dim pdf = IO.Path.GetTempFileName()
+        IO.File.Delete("E:\boarding.pdf")
         Dim said = Dialogs(Sub() Handler(sup, "btnVerifikasi_Click"), onForm:=Sub(f)
                                                                           Dim viewer = CType(Member(f, "ReportViewer1"), Microsoft.Reporting.WinForms.ReportViewer)
                                                                           For Each r As DataRowView In CType(viewer.LocalReport.DataSources(0).Value, BindingSource)
                                                                               baris.Add(CStr(r("TicketNumber")))
                                                                           Next
-                                                                          ' The report's PDF, as its "Cetak" saves it before printing.
-                                                                          ZenneRix.Module1.SavePDF(viewer, pdf)
+                                                                          ' "Cetak" saves the report's PDF and prints it, and returns.
+                                                                          Handler(f, "SimpleButton3_Click")
                                                                       End Sub)
         Assert.Contains("rptPrintCheckinReprint", said)
         Assert.Equal({tiket}, baris.ToArray())
-        Dim isi = IO.File.ReadAllText(pdf)
+        Dim isi = IO.File.ReadAllText("E:\boarding.pdf")
         Assert.StartsWith("%PDF", isi)
         Assert.Contains(tiket, isi)
         Bersihkan(tiket)
