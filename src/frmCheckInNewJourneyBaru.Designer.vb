@@ -15,9 +15,6 @@ Partial Class frmCheckInNewJourneyBaru
         '
         'frmCheckInNewJourneyBaru
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(995, 675)
         Me.Name = "frmCheckInNewJourneyBaru"
         Me.Text = "Check-In New Journey"
         Me.ResumeLayout(False)

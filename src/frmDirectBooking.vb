@@ -295,10 +295,11 @@ Public Class frmDirectBooking
         If DariCheckin Then SrcServerAsal = "" & r("srcServer")
 
         EksekusiParam("delete from sysoffice_pass_temp where random_id=@p0", RandomID)
+        ' A member is saved only as "nama_member (MEMBER)" of its agent; its code is found from that.
         For Each p As DataRow In Baris.Rows
-            EksekusiParam("insert into sysoffice_pass_temp (random_id, no, nama_pass, status, nationaliti, jenis_kelamin, kode_member) values (@p0,@p1,@p2,@p3,@p4,@p5,@p6)",
+            EksekusiParam("insert into sysoffice_pass_temp (random_id, no, nama_pass, status, nationaliti, jenis_kelamin, kode_member) values (@p0,@p1,@p2,@p3,@p4,@p5,(select ifnull(max(nomer_member),'') from sysoffice_member where concat(nama_member,' (MEMBER)')=@p2 and agent=@p6))",
                           RandomID, p("TicketNumber_Count"), "" & p("PassangerName"), "" & p("status"), "" & p("Nationality"),
-                          If(DariCheckin, "" & p("jenis_kelamin"), ""), "")
+                          If(DariCheckin, "" & p("jenis_kelamin"), ""), "" & p("Agent"))
         Next
 
         ' The cargo of a prebooking sits in the _prebooking cargo tables.

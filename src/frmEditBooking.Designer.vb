@@ -15,9 +15,6 @@ Partial Class frmEditBooking
         '
         'frmEditBooking
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(995, 675)
         Me.Name = "frmEditBooking"
         Me.Text = "Edit Booking"
         Me.ResumeLayout(False)

@@ -43,12 +43,12 @@ Public Class BookingTests
     End Function
 
     ''' <summary>
-    ''' A member of this class's agent. Its code is one the program's own numbering (GenerateKodeMember,
-    ''' "DC" + 5 digits) reads on, and it is removed again after the test.
+    ''' A member of this class's agent, with 10% member discount. Its code is one the program's own
+    ''' numbering (GenerateKodeMember, "DC" + 5 digits) reads on, and it is removed again after the test.
     ''' </summary>
     Private Sub AddMember(kode As String, nama As String)
         Sql("DELETE FROM sysoffice_member WHERE nomer_member=@p0", kode)
-        Sql("INSERT INTO sysoffice_member (nomer_member, agent, nama_member, nationality, status_, jenis_kelamin, tgl_expire, status_validasi) VALUES (@p0, @p1, @p2, 'Germany', 'WNA Adult', 'Male', '2099-12-31', 'Sudah')", kode, Agent, nama)
+        Sql("INSERT INTO sysoffice_member (nomer_member, agent, nama_member, nationality, status_, jenis_kelamin, tgl_expire, status_validasi, diskon) VALUES (@p0, @p1, @p2, 'Germany', 'WNA Adult', 'Male', '2099-12-31', 'Sudah', 10)", kode, Agent, nama)
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -339,7 +339,7 @@ Public Class BookingTests
     End Sub
 
     ' Job 14: a member's check-in opens frmKonfirmCheckinMember; "Edit CheckIn" -> frmEditMember
-    ' saves the change under the same ticket and the board shows it.
+    ' saves the change under the same ticket at the member price and the board shows it.
     <Fact>
     Public Sub EditMemberCheckinShowsOnTheBoard()
         AddMember("DC91002", "h10c Member")
@@ -364,6 +364,7 @@ Public Class BookingTests
                                                Dim e = CType(f, frmEditMember)
                                                Assert.Equal(tiket, e.txtTicketNumber.Text)
                                                e.txtBookedBy.Text = "h10c member edited"
+                                               Handler(e, "btnHitung_Click")
                                                e.txtKodeServer.Text = Pw
                                                Handler(e, "btnSimpan_Click")
                                        End Select
@@ -374,6 +375,8 @@ Public Class BookingTests
         Assert.Single(shown)
         Assert.Equal("h10c member edited", CStr(shown(0)("BookedBy")))
         Assert.Contains("MEMBER", CStr(shown(0)("PassangerName")))
+        ' The loaded member keeps the member discount when the price is counted again.
+        Assert.Equal(135000.0, CDbl(Scalar("SELECT GrandTotal FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
     End Sub
 
     ' Issue 8: board "AccOnly" -> frmActivityOnly books an activity of sysoffice_activity_only
