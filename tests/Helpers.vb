@@ -78,17 +78,11 @@ Public Module Helpers
         Return Tampil()
     End Function
 
-    ''' <summary>
-    ''' frmUtama shown and enabled. Mono can leave it disabled when a dialog was ended from outside,
-    ''' and then none of its controls reads as enabled.
-    ''' </summary>
+    ''' <summary>frmUtama shown.</summary>
     Private Function Tampil() As ZenneRix.frmUtama
         UseLocalServer()
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmUtama
         Dialogs(Sub() f.Show())
-        For Each o As Form In Application.OpenForms.Cast(Of Form).ToList()
-            o.Enabled = True
-        Next
         Return f
     End Function
 
@@ -172,7 +166,6 @@ Public Module Helpers
     Public Function Dialogs(act As Action, Optional answer As DialogResult = DialogResult.Yes, Optional onForm As Action(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Dim served As New HashSet(Of Form)
-        Dim done As New HashSet(Of Form)
         Dim timers As New List(Of Timer)
         Dim failure As Exception = Nothing
         ' Mono never re-enters a timer whose Tick is still running, so each form handed to onForm
@@ -183,13 +176,7 @@ Public Module Helpers
                     timers.Add(t)
                     AddHandler t.Tick, Sub()
                                            Dim f = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(x) x.Modal AndAlso x.Visible)
-                                           If f Is Nothing Then Return
-                                           If done.Contains(f) Then
-                                               ' Mono can lose a result set while the dialog was still being shown: set it again.
-                                               f.DialogResult = If(f.DialogResult = DialogResult.None, DialogResult.Cancel, f.DialogResult)
-                                               Return
-                                           End If
-                                           If served.Contains(f) Then Return
+                                           If f Is Nothing OrElse served.Contains(f) Then Return
                                            served.Add(f)
                                            If f.GetType().FullName.Contains("MessageBox") Then
                                                Dim fld = f.GetType().GetField("msgbox_text", BindingFlags.Instance Or BindingFlags.NonPublic)
@@ -205,7 +192,6 @@ Public Module Helpers
                                                End Try
                                                If Not f.IsDisposed AndAlso f.Visible AndAlso f.Modal AndAlso f.DialogResult = DialogResult.None Then f.DialogResult = DialogResult.Cancel
                                            End If
-                                           done.Add(f)
                                        End Sub
                     t.Start()
                 End Sub

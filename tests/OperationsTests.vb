@@ -427,11 +427,19 @@ Public Class OperationsTests
     <Fact>
     Public Sub MemberIsRegisteredDeactivatedGetsABarcodeAndTheCardStopsAtTheAccessStaging()
         Sql("DELETE FROM sysoffice_member WHERE nama_member='h11b Member'")
+        Sql("DELETE FROM sysoffice_agent WHERE nama_agent='h11b Agent'")
+        Sql("INSERT INTO sysoffice_agent (nama_agent, status_verifikasi) VALUES ('h11b Agent', 'Sudah')")
         Nav("NavBarItem47_LinkClicked")
         Dim m = Global.ZenneRix.My.MyProject.Forms.frmMember
         Dim kode = m.txtKodeMember.Text
         Assert.Matches("^DC\d{5}$", kode)
-        m.cmbAgent.Text = "h11 Agent"
+        ' The agent is picked by a double-click in the popup, which ends itself (Me.Dispose()).
+        Dialogs(Sub() Handler(m, "cmbAgent_Click"), onForm:=Sub(p)
+                                                                Fokus(Member(p, "GridView1"), "nama_agent", "h11b Agent")
+                                                                Handler(p, "GridData_DoubleClick")
+                                                            End Sub)
+        Assert.Equal("h11b Agent", m.cmbAgent.Text)
+        Assert.True(Utama.Enabled)
         m.txtNamaMember.Text = "h11b Member"
         m.cmbStatus.Text = "WNA Adult"
         m.txtKTPKitas.Text = "K-h11b"

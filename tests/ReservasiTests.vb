@@ -247,10 +247,13 @@ Public Class ReservasiTests
         Papan()
         Pilih(tiket, "h10b Noshow")
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
-        Assert.Contains("frmKonfirmTidakBerangkat", Dialogs(Sub() Handler(konfirm, "SimpleButton5_Click")))
-        Dim tb = Global.ZenneRix.My.MyProject.Forms.frmKonfirmTidakBerangkat
-        Member(tb, "txtAlasan").Text = "h10b tidak datang"
-        Dialogs(Sub() Handler(tb, "btnVerifikasi_Click"))
+        ' Saved in the shown dialog, which ends itself (Me.Dispose()); frmUtama takes clicks again.
+        Dim said = Dialogs(Sub() Handler(konfirm, "SimpleButton5_Click"), onForm:=Sub(tb)
+                                                                            Member(tb, "txtAlasan").Text = "h10b tidak datang"
+                                                                            Handler(tb, "btnVerifikasi_Click")
+                                                                        End Sub)
+        Assert.Contains("frmKonfirmTidakBerangkat", said)
+        Assert.True(Utama.Enabled)
         Assert.Equal("h10b tidak datang", Scalar("SELECT remark FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket))
         Assert.Equal("h10b Noshow (2)", Scalar("SELECT PassangerName FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket))
         Assert.Equal(0, CInt(Scalar("SELECT numWNA_Adult FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))

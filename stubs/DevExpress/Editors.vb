@@ -23,6 +23,43 @@ Namespace DevExpress.XtraEditors
         Private Sub AppearanceChanged(sender As Object, e As EventArgs) Handles _appearance.Changed
             _appearance.ApplyTo(Me)
         End Sub
+
+        ''' <summary>Set when the form disposed itself while shown modally: it is disposed once ShowDialog has returned.</summary>
+        Private _buangNanti As Boolean
+
+        Public Overloads Function ShowDialog() As DialogResult
+            Return ShowDialog(Nothing)
+        End Function
+
+        ''' <summary>Starts with no result, as on Windows (Mono keeps the one of the form's last showing).</summary>
+        Public Overloads Function ShowDialog(owner As IWin32Window) As DialogResult
+            DialogResult = DialogResult.None
+            Dim hasil = MyBase.ShowDialog(owner)
+            If _buangNanti Then MyBase.Dispose()
+            Return hasil
+        End Function
+
+        ''' <summary>
+        ''' A form shown modally that disposes itself ends its dialog, as on Windows; Mono's modal loop
+        ''' would never end on a disposed form (and its controls would still be in their own handlers).
+        ''' </summary>
+        Public Overloads Sub Dispose()
+            If Modal Then
+                _buangNanti = True
+                Hide()
+            Else
+                MyBase.Dispose()
+            End If
+        End Sub
+
+        ''' <summary>
+        ''' A modal form that hides itself ends its dialog with Cancel, as on Windows: Mono enables the
+        ''' windows below a dialog again only when a result closes it.
+        ''' </summary>
+        Protected Overrides Sub SetVisibleCore(value As Boolean)
+            If Not value AndAlso Modal AndAlso DialogResult = DialogResult.None Then DialogResult = DialogResult.Cancel
+            MyBase.SetVisibleCore(value)
+        End Sub
     End Class
 
     Public NotInheritable Class XtraMessageBox

@@ -93,10 +93,15 @@ Namespace DevExpress.XtraGrid
                                         Dim v = TryCast(_mainView, GridView)
                                         If v IsNot Nothing Then v.NaikkanClick(e)
                                     End Sub
+            ' Raised once the inner grid has finished its own mouse handling: a handler may close or
+            ' dispose the form the grid sits on.
             AddHandler Tabel.DoubleClick, Sub(s, e)
-                                              OnDoubleClick(e)
-                                              Dim v = TryCast(_mainView, GridView)
-                                              If v IsNot Nothing Then v.NaikkanDoubleClick(e)
+                                              BeginInvoke(New Action(Sub()
+                                                                         If IsDisposed Then Return
+                                                                         OnDoubleClick(e)
+                                                                         Dim v = TryCast(_mainView, GridView)
+                                                                         If v IsNot Nothing Then v.NaikkanDoubleClick(e)
+                                                                     End Sub))
                                           End Sub
             AddHandler Tabel.MouseDown, Sub(s, e)
                                             OnMouseDown(e)
