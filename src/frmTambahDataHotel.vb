@@ -147,10 +147,10 @@ Public Class frmTambahDataHotel
 
     Private Sub GridData_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridData.DoubleClick
         txtID.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0))
-        cmbLokasi.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
         txtNamaHotel.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
         txtLink.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(3))
         txtHP.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(4))
+        cmbLokasi.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
         
         ' This must be captured before the user edits the name, because it is the key the rename
         ' updates search for.

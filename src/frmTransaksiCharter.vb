@@ -63,8 +63,8 @@ Public Class frmTransaksiCharter
 
 
     Private Sub frmTransaksiCharter_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Kosong()
         If Not EditChartered Then
-            Kosong()
             btnSimpanCargo.Text = "Simpan Transaksi"
         Else
             btnSimpanCargo.Text = "Update Transaksi"

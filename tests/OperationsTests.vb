@@ -36,6 +36,7 @@ Public Class OperationsTests
                              t.cmbBoatBrangkat.Text = "h11 Boat"
                              t.cmbAgent.Text = "h11 Agent"
                              t.txtBookedBy.Text = "h11 charter"
+                             t.dtDateDepart.Text = "2031-12-18"
                              t.cmbDepart.Text = "Sanur"
                              t.cmbTimeDepart.Text = "09:30"
                              t.txtDestination.Text = "Lembongan"
@@ -51,6 +52,13 @@ Public Class OperationsTests
         Assert.Equal(1500000D, CDec(Scalar("SELECT sum(nominal_total_price) FROM sysoffice_pendapatan WHERE ticket_number=@p0", ticket)))
         Dim view = list.GridView1
         Assert.Contains(Enumerable.Range(0, view.RowCount), Function(r) CStr(view.GetRowCellValue(r, view.Columns(0))) = ticket)
+
+        ' An edit saved as loaded keeps the departure date in the check-in and revenue rows.
+        view.FocusedRowHandle = RowOf(view, 0, ticket)
+        Dialogs(Sub() Handler(list, "GridData_DoubleClick"), onForm:=Sub(f) Handler(f, "SimpleButton4_Click"))
+        Global.ZenneRix.My.MyProject.Forms.frmTransaksiCharter.txtKodeServer.Text = Pw
+        Dialogs(Sub() Handler(Global.ZenneRix.My.MyProject.Forms.frmTransaksiCharter, "btnSimpanCargo_Click"))
+        Assert.Equal("2031-12-18 2031-12-18", CStr(Scalar("SELECT concat(c.DateDeparture, ' ', p.depart_date) FROM sysoffice_checkin c JOIN sysoffice_pendapatan p ON p.ticket_number=c.TicketNumber WHERE c.TicketNumber=@p0", ticket)))
 
         view.FocusedRowHandle = Enumerable.Range(0, view.RowCount).First(Function(r) CStr(view.GetRowCellValue(r, view.Columns(0))) = ticket)
         ' The delete comes from this list with the Reservation board not open.
@@ -420,9 +428,11 @@ Public Class OperationsTests
 
     <Fact>
     Public Sub HotelIsAddedInAnAreaAndARenameFollowsIntoBookings()
-        Sql("DELETE FROM sysoffice_hotels WHERE str_nama_hotel IN ('h11b Inn', 'h11b Inn Baru')")
+        Sql("DELETE FROM sysoffice_hotels WHERE str_nama_hotel IN ('h11b Inn', 'h11b Inn Baru', 'h11b Aaa')")
         Sql("DELETE FROM sysoffice_extra WHERE lokasi='h11b Villas'")
         Sql("INSERT INTO sysoffice_extra (lokasi, harga, keterangan) VALUES ('h11b Villas', 0, 'Sanur')")
+        ' Listed first in its area, so the area's refill of the grid at a double-click focuses it.
+        Sql("INSERT INTO sysoffice_hotels (str_lokasi, str_nama_hotel, str_link_lokasi, str_hp) VALUES ('h11b Villas', 'h11b Aaa', 'maps/aaa', '0362')")
         Pickup("H11B3101", "2031-04-04", "h11b Inn")
         Sql("INSERT INTO sysoffice_checkin (TicketNumber, TicketNumber_Count, Departure, DateDeparture, TimeDeparture, DropOffDep) VALUES ('H11B3101', 1, 'Lembongan', '2031-04-04', '08:30', 'h11b Inn')")
         Nav("NavBarItem4_LinkClicked")
@@ -442,6 +452,7 @@ Public Class OperationsTests
 
         h.GridView1.FocusedRowHandle = RowOf(h.GridView1, 2, "h11b Inn")
         Handler(h, "GridData_DoubleClick")
+        Assert.Equal("h11b Inn||0361", h.txtNamaHotel.Text & "|" & h.txtLink.Text & "|" & h.txtHP.Text)
         h.txtNamaHotel.Text = "h11b Inn Baru"
         Dialogs(Sub() Handler(h, "SimpleButton3_Click"))
         Assert.Equal("h11b Inn Baru", CStr(Scalar("SELECT PinPointPickupDep FROM sysoffice_prebooking WHERE TicketNumber='H11B3101'")))
