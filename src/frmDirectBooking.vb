@@ -301,6 +301,9 @@ Public Class frmDirectBooking
                           RandomID, p("TicketNumber_Count"), "" & p("PassangerName"), "" & p("status"), "" & p("Nationality"),
                           If(DariCheckin, "" & p("jenis_kelamin"), ""), "" & p("Agent"))
         Next
+        ' The ticket's members also go into sysoffice_temp_member as Add puts them, so Add's duplicate and same-agent checks see them.
+        EksekusiParam("delete from sysoffice_temp_member where random_id=@p0", RandomID)
+        EksekusiParam("insert into sysoffice_temp_member (random_id, kode_member, agent, status_) select @p0, nomer_member, agent, status_ from sysoffice_member where nomer_member in (select kode_member from sysoffice_pass_temp where random_id=@p0)", RandomID)
 
         ' The cargo of a prebooking sits in the _prebooking cargo tables.
         Dim Detail As DataTable = AmbilTabel("select * from " & If(DariCheckin, "sysoffice_cargoonly_detail", "sysoffice_cargoonly_detail_prebooking") & " where TicketNumber=@p0", TicketNumber)

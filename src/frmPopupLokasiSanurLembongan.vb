@@ -162,6 +162,22 @@ Public Class frmPopupLokasiSanurLembongan
             frmDirectBookingNewJourney.cmbPinPoinPickupReturn.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
         ElseIf Me.Text = "Pre-Booking New Journey | Cari Lokasi Pickup Drop" Then
             frmDirectBookingNewJourney.cmbDropOffReturn.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
+
+            'Checkin New Journey
+        ElseIf Me.Text = "Checkin New Journey | Cari Lokasi Pickup" Then
+            frmCheckInNewJourneyBaru.cmbPinPoinPickupDepart.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
+        ElseIf Me.Text = "Checkin New Journey | Cari Lokasi Drop" Then
+            frmCheckInNewJourneyBaru.cmbDropOffDepart.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
+        ElseIf Me.Text = "Checkin New Journey | Cari Lokasi Pickup Drop" Then
+            frmCheckInNewJourneyBaru.cmbPinPoinPickupReturn.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
+
+            'Member Checkin New Journey
+        ElseIf Me.Text = "Member Checkin New Journey | Cari Lokasi Pickup" Then
+            frmCheckinMemberNewJourney.cmbPinPoinPickupDepart.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
+        ElseIf Me.Text = "Member Checkin New Journey | Cari Lokasi Drop" Then
+            frmCheckinMemberNewJourney.cmbDropOffDepart.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
+        ElseIf Me.Text = "Member Checkin New Journey | Cari Lokasi Pickup Drop" Then
+            frmCheckinMemberNewJourney.cmbPinPoinPickupReturn.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
         End If
         ' Any double-click on the grid ends the pop-up, whether or not a value was copied.
         Me.Dispose()

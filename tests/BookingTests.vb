@@ -364,12 +364,17 @@ Public Class BookingTests
                                                Dim e = CType(f, frmEditMember)
                                                Assert.Equal(tiket, e.txtTicketNumber.Text)
                                                e.txtBookedBy.Text = "h10c member edited"
+                                               ' The loaded member cannot be added a second time.
+                                               e.txtKodeMember.Text = "DC91002"
+                                               e.btnAdd_Click(e, EventArgs.Empty)
                                                Handler(e, "btnHitung_Click")
                                                e.txtKodeServer.Text = Pw
                                                Handler(e, "btnSimpan_Click")
                                        End Select
                                    End Sub)
         Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
+        Assert.Contains("Member ini sudah ada di daftar", said)
+        Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Dim shown = Rows(b.GridDataCheckin).Select("TicketNumber='" & tiket & "'")
         Assert.Single(shown)
@@ -420,13 +425,21 @@ Public Class BookingTests
                                                c.cmbJourney.Text = "Sanur - Nusa Penida"
                                                Assert.Contains(Jam, c.cmbTimeDepart.Properties.Items.Cast(Of Object).Select(Function(x) CStr(x)))
                                                c.cmbTimeDepart.Text = Jam
+                                               ' The pickup picked in the location popup is copied into the form.
+                                               Handler(c, "cmbPinPoinPickupDepart_Click")
+                                               Assert.Equal("OT", c.cmbPinPoinPickupDepart.Text)
                                                c.txtKodeServer.Text = Pw
                                                Handler(c, "btnSimpan_Click")
+                                           End If
+                                           If TypeOf f Is frmPopupLokasiSanurLembongan Then
+                                               Fokus(CType(Member(f, "GridView1"), DevExpress.XtraGrid.Views.Grid.GridView), "str_nama_hotel", " OT")
+                                               Handler(f, "GridData_DoubleClick")
                                            End If
                                        End Sub)
             Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
             Dim tiket = CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE srcServer=@p0", pre))
             Assert.StartsWith("N", tiket)
+            Assert.Equal("OT", CStr(Scalar("SELECT PinPointPickupDep FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
             Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
             Assert.Empty(Rows(b.GridData).Select("TicketNumber='" & pre & "'"))
             Assert.Single(Rows(b.GridDataCheckin).Select("TicketNumber='" & tiket & "'"))
