@@ -174,7 +174,9 @@ Public Class frmCetakDataAgent
     End Sub
 
     Private Sub SimpleButton2_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton2.Click
-        ' Opens the add-agent form modally. New agents appear only after the next Search.
+        ' Opens the add-agent form modally. New agents appear only after the next Search. The
+        ' agent code is cleared so the form opens for a new agent, not the last one double-clicked.
+        KodeAgent = ""
         frmDataAgent.ShowDialog()
     End Sub
 End Class

@@ -274,13 +274,26 @@ Public Class LedgerSalesTests
         Assert.Empty(Rows(Member(v, "GridData")).Select("agent='H12B Awal'"))
     End Sub
 
-    ' Job 52: a Sales user deactivates an agent, edits its net prices and exports the list.
+    ' Job 52: a Sales user deactivates an agent, edits its net prices, adds a new agent and exports the list.
     <Fact>
     Public Sub DataAgentStatusPricesAndExcel()
         LoginAs("Sales")
         Agent("H12B Agent Net")
         Handler(Utama, "NavBarItem20_LinkClicked")
         Dim cetak = Global.ZenneRix.My.MyProject.Forms.frmCetakDataAgent
+        Dim said = Dialogs(Sub() Pilih(cetak, "nama_agent", "H12B Agent Net"), onForm:=Sub(f)
+                                                                                        If TypeOf f Is frmSetAktifTidakAktif Then
+                                                                                            Handler(f, "SimpleButton3_Click")
+                                                                                            Handler(f, "SimpleButton2_Click")
+                                                                                        Else
+                                                                                            Dim d = CType(f, frmDataAgent)
+                                                                                            Assert.Equal("H12B Agent Net", d.txtNamaAgent.Text)
+                                                                                            d.txtWNAOWAdultInclude.Text = "350000"
+                                                                                            d.txtPaket1.Text = "90000"
+                                                                                            Handler(d, "btnSimpanBooking_Click")
+                                                                                        End If
+                                                                                    End Sub)
+        Assert.Equal({"frmSetAktifTidakAktif", "frmDataAgent", "Update Sukses "}, said.ToArray())
         Sql("DELETE FROM sysoffice_agent WHERE nama_agent='H12B Agent Baru'")
         Dim baru = Dialogs(Sub() Handler(cetak, "SimpleButton2_Click"), onForm:=Sub(f)
                                                                              Dim d = CType(f, frmDataAgent)
@@ -299,19 +312,6 @@ Public Class LedgerSalesTests
         Assert.Equal(325000.0, CDbl(row("wna_ow_adult_include")))
         Assert.Equal(610000.0, CDbl(row("paket5")))
         Assert.Equal("AKTIF", row("status_aktif"))
-        Dim said = Dialogs(Sub() Pilih(cetak, "nama_agent", "H12B Agent Net"), onForm:=Sub(f)
-                                                                                        If TypeOf f Is frmSetAktifTidakAktif Then
-                                                                                            Handler(f, "SimpleButton3_Click")
-                                                                                            Handler(f, "SimpleButton2_Click")
-                                                                                        Else
-                                                                                            Dim d = CType(f, frmDataAgent)
-                                                                                            Assert.Equal("H12B Agent Net", d.txtNamaAgent.Text)
-                                                                                            d.txtWNAOWAdultInclude.Text = "350000"
-                                                                                            d.txtPaket1.Text = "90000"
-                                                                                            Handler(d, "btnSimpanBooking_Click")
-                                                                                        End If
-                                                                                    End Sub)
-        Assert.Equal({"frmSetAktifTidakAktif", "frmDataAgent", "Update Sukses "}, said.ToArray())
         Assert.Equal(350000.0, CDbl(Scalar("SELECT wna_ow_adult_include FROM sysoffice_agent WHERE nama_agent='H12B Agent Net'")))
         Assert.Equal(90000.0, CDbl(Scalar("SELECT paket1 FROM sysoffice_agent WHERE nama_agent='H12B Agent Net'")))
         Assert.Equal("TIDAK AKTIF", Rows(Member(cetak, "GridData")).Select("nama_agent='H12B Agent Net'")(0)("status_aktif"))
