@@ -288,13 +288,13 @@ Public Class frmCancelPasCheckin
                     "DriverDropOffDep='" & EscapeSql(txtDriverDropOffDepart) & "', " &
                     "status_return='" & EscapeSql(cmbAdaReturn) & "', " &
                     "status_cargo='" & EscapeSql(cmbAdaCargo) & "', " &
-                    "PaymentType='" & EscapeSql(cmbPaymentTypeCollect) & "', " &
+                    "PaymentType='" & EscapeSql(cmbPaymentType.Text) & "', " &
                     "ServerID='" & EscapeSql(xKodeLogin) & "', " &
                     "TotalHargaTIket='0', " &
                     "HargaPickupDepart='" & HargaPickupDepart & "'," &
                     "HargaPickupReturn='0', " &
                     "TotalHargaExtra='" & HargaPickupDepart & "', " &
-                    "PaymentTypeExtra='" & EscapeSql(cmbPaymentTypeCollect) & "', " &
+                    "PaymentTypeExtra='" & EscapeSql(cmbPaymentType.Text) & "', " &
                     " GrandTotal='" & HargaPickupDepart & "', " &
                     "GrandTotalCargo='0', " &
                     "nominal_bayar_piutang='0', " &

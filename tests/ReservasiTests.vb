@@ -164,11 +164,13 @@ Public Class ReservasiTests
         Assert.Contains("frmCancelPasCheckin", Dialogs(Sub() Handler(sup, "btnVerifikasi_Click")))
         Dim cancel = Global.ZenneRix.My.MyProject.Forms.frmCancelPasCheckin
         Member(cancel, "txtNominal").Text = "70000"
+        Member(cancel, "cmbPaymentType").Text = "Credit"
         Dim said = Dialogs(Sub() Handler(cancel, "btnSimpanCancel_Click"))
         Assert.Contains(said, Function(m) m.Contains("cancel sukses"))
         Assert.Equal(70000.0, CDbl(Scalar("SELECT nominal_cancel FROM sysoffice_transaksi_cancel WHERE TicketNumber=@p0", tiket)))
         Assert.Equal("CANCEL", Scalar("SELECT remark FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket))
         Assert.Equal(70000.0, CDbl(Scalar("SELECT nominal_refund FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
+        Assert.Equal("Credit Credit", Scalar("SELECT concat(PaymentType, ' ', PaymentTypeExtra) FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket))
         Assert.Equal(20000.0, CDbl(Scalar("SELECT nominal_cancellatin_fee FROM sysoffice_pendapatan WHERE ticket_number=@p0", tiket)))
         Assert.True(Tunggu(Function() smtp.Pesan.Contains(tiket)), "no mail arrived: " & smtp.Pesan)
         Bersihkan(tiket)
@@ -306,12 +308,18 @@ Public Class ReservasiTests
                                                                           Next
                                                                           ' "Cetak" saves the report's PDF and prints it, and returns.
                                                                           Handler(f, "SimpleButton3_Click")
+                                                                          ' A click into the report's grid.
+                                                                          Assert.True(CType(viewer.Controls(0), TabControl).SelectedTab.Controls(0).Focus())
                                                                       End Sub)
         Assert.Contains("rptPrintCheckinReprint", said)
         Assert.Equal({tiket}, baris.ToArray())
         Dim isi = IO.File.ReadAllText("E:\boarding.pdf")
         Assert.StartsWith("%PDF", isi)
         Assert.Contains(tiket, isi)
+        ' A second re-print, after the click into the grid, shows the report again.
+        Dialogs(Sub() Handler(konfirm, "SimpleButton3_Click"))
+        Member(Global.ZenneRix.My.MyProject.Forms.frmSupervisor, "txtPassword").Text = Spv
+        Assert.Contains("rptPrintCheckinReprint", Dialogs(Sub() Handler(Global.ZenneRix.My.MyProject.Forms.frmSupervisor, "btnVerifikasi_Click")))
         Bersihkan(tiket)
     End Sub
 

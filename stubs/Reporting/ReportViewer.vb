@@ -28,6 +28,9 @@ Namespace Microsoft.Reporting.WinForms
 
         ''' <summary>Lays out one read-only grid per data source, bound to its value.</summary>
         Public Sub RefreshReport()
+            ' The focus leaves the pages for the tab strip first: taken from a removed page, Mono's
+            ' TabControl would enter itself on a page index it no longer has.
+            If _tabs.Contains(ActiveControl) Then ActiveControl = _tabs
             _tabs.TabPages.Clear()
             For Each ds As ReportDataSource In _localReport.DataSources
                 Dim page As New TabPage(ds.Name)
