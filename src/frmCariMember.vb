@@ -137,12 +137,16 @@ Public Class frmCariMember
 
     Private Sub GridData_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridData.DoubleClick
         ' The caller picks the target screen by setting this form's Text to exactly "Member New
-        ' Journey". Any other caption sends the code to frmCheckinMember.
+        ' Journey", or "Edit Member Checkin" for frmEditMember. Any other caption sends the code to
+        ' frmCheckinMember.
         If Me.Text = "Member New Journey" Then
             ' Column 0 holds the member code. Whatever row is focused when the grid is
             ' double-clicked is the one passed on.
             frmCheckinMemberNewJourney.txtKodeMember.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0))
             frmCheckinMemberNewJourney.btnAdd_Click(sender, e)
+        ElseIf Me.Text = "Edit Member Checkin" Then
+            frmEditMember.txtKodeMember.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0))
+            frmEditMember.btnAdd_Click(sender, e)
         Else
             frmCheckinMember.txtKodeMember.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0))
             frmCheckinMember.btnAdd_Click(sender, e)

@@ -52,7 +52,7 @@ Public Class BookingTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Sql("DELETE FROM sysoffice_member WHERE nomer_member IN ('DC91001', 'DC91002')")
+        Sql("DELETE FROM sysoffice_member WHERE nomer_member IN ('DC91001', 'DC91002', 'DC91003')")
     End Sub
 
     ''' <summary>The departure time the check-in rule allows now (frmUtama's lblJamCheckin).</summary>
@@ -343,6 +343,7 @@ Public Class BookingTests
     <Fact>
     Public Sub EditMemberCheckinShowsOnTheBoard()
         AddMember("DC91002", "h10c Member")
+        AddMember("DC91003", "h25 Member")
         Dim b = Board()
         Dialogs(Sub() Handler(b, "btnMember_Click"),
                 onForm:=Sub(f)
@@ -367,21 +368,32 @@ Public Class BookingTests
                                                ' The loaded member cannot be added a second time.
                                                e.txtKodeMember.Text = "DC91002"
                                                e.btnAdd_Click(e, EventArgs.Empty)
+                                               ' Issue 25: a member picked in the list comes to this form; one removed can come back.
+                                               e.txtKodeMember.Text = ""
+                                               e.btnAdd_Click(e, EventArgs.Empty)
+                                               Fokus(e.GridView1, "nama_pass", "h25 Member (MEMBER)")
+                                               Handler(e, "btnHapusPax_Click")
+                                               e.txtKodeMember.Text = "DC91003"
+                                               e.btnAdd_Click(e, EventArgs.Empty)
                                                Handler(e, "btnHitung_Click")
                                                e.txtKodeServer.Text = Pw
                                                Handler(e, "btnSimpan_Click")
+                                           Case "frmCariMember"
+                                               Fokus(CType(f, frmCariMember).GridView1, "nomer_member", "DC91003")
+                                               Handler(f, "GridData_DoubleClick")
                                        End Select
                                    End Sub)
         Assert.True(said.Any(Function(m) m.Contains("Simpan Check-In sukses")), String.Join(" / ", said))
-        Assert.Contains("Member ini sudah ada di daftar", said)
-        Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
+        Assert.Single(said.Where(Function(m) m = "Member ini sudah ada di daftar"))
+        ' One row a member, under the same ticket.
+        Assert.Equal(2L, CLng(Scalar("SELECT count(*) FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Dim shown = Rows(b.GridDataCheckin).Select("TicketNumber='" & tiket & "'")
         Assert.Single(shown)
         Assert.Equal("h10c member edited", CStr(shown(0)("BookedBy")))
         Assert.Contains("MEMBER", CStr(shown(0)("PassangerName")))
-        ' The loaded member keeps the member discount when the price is counted again.
-        Assert.Equal(135000.0, CDbl(Scalar("SELECT GrandTotal FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
+        ' Both members keep the member discount when the price is counted again.
+        Assert.Equal(270000.0, CDbl(Scalar("SELECT GrandTotal FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
     End Sub
 
     ' Issue 8, 18: board "AccOnly" (F4 of its hidden menu) -> frmActivityOnly books an activity of
