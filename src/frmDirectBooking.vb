@@ -373,8 +373,9 @@ Public Class frmDirectBooking
     Private Sub btnHapusPax_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnHapusPax.Click
         If GridView1.RowCount = 0 Then Exit Sub
         If KonfirmasiHapusPax() Then
-            EksekusiParam("delete from sysoffice_temp_member where random_id=@p0 and kode_member=(select kode_member from sysoffice_pass_temp where random_id=@p0 and no=@p1)", RandomID, GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
-            EksekusiParam("delete from sysoffice_pass_temp where random_id=@p0 and no=@p1", RandomID, GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
+            Dim Nomer As Object = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0))
+            EksekusiParam("delete from sysoffice_temp_member where random_id=@p0 and kode_member=(select kode_member from sysoffice_pass_temp where random_id=@p0 and no=@p1)", RandomID, Nomer)
+            EksekusiParam("delete from sysoffice_pass_temp where random_id=@p0 and no=@p1", RandomID, Nomer)
             IsiGridPassDetail()
         End If
     End Sub
