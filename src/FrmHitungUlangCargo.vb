@@ -74,6 +74,7 @@ Public Class frmHitungUlangCargo
             MyDatareadsub.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ObjKoneksiMySQLSub.Close()
         End Try
