@@ -169,8 +169,8 @@ Partial Module Module1
             Call EksekusiQuery(QueryTambah5)
 
             'piutang lama
-            Dim Bulan_Bulan_Lalu As Integer
-            Dim Tahun_Bulan_Lalu As Integer
+            Dim Bulan_Bulan_Lalu As Integer = Bulan3
+            Dim Tahun_Bulan_Lalu As Integer = Tahun4
 
             Sqls = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent = '" & CariAgentSql & "' and depart_date < '" & Tahun4 & "-" & Bulan_Bulan_Lalu & "-01'"
             Dim perintah3a As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
@@ -525,7 +525,7 @@ Partial Module Module1
 
 
             ' This runs after the BCA block and writes the same edc_kemarin column. When both sums
-            ' are positive, the BRI amount is what stays stored.
+            ' are positive, their sum is what stays stored.
             Dim UangEpayBRI As Decimal = 0
             Sqls = " SELECT IFNULL(sum(InvoicePayment_BRI),0) as 'Jum' FROM sysoffice_pendapatan where  MONTH(depart_date)='" & Bulan2 & "' and YEAR(depart_date)='" & Tahun3 & "' and guest_name like '%Settlement EDC%' and agent='" & CariAgentSql & "'"
             Dim perintahUangEpayBRI As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
@@ -540,7 +540,7 @@ Partial Module Module1
 
             If UangEpayBRI > 0 Then
                 Call EksekusiQuery("update calvator_piutang_2021 set piutang_kemarin = '0' where nama_agent='" & CariAgentSql & "' and periode_bulan='" & Periode & "' and periode_tahun='" & TahunBuatan & "'")
-                Call EksekusiQuery("update calvator_piutang_2021 set edc_kemarin = '" & UangEpayBRI & "' where nama_agent='" & CariAgentSql & "' and periode_bulan='" & Periode & "' and periode_tahun='" & TahunBuatan & "'")
+                Call EksekusiQuery("update calvator_piutang_2021 set edc_kemarin = '" & (UangEpay + UangEpayBRI) & "' where nama_agent='" & CariAgentSql & "' and periode_bulan='" & Periode & "' and periode_tahun='" & TahunBuatan & "'")
             End If
 
 
