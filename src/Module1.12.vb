@@ -27,11 +27,12 @@ Partial Module Module1
             Reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return hasil
         Finally
             ObjKoneksiMySQL.Close()
         End Try
-        ' An empty MaxKode is also what a failed query leaves, so an error restarts numbering at
-        ' DC00001.
+        ' An empty MaxKode here comes only from an empty table, so numbering starts at
+        ' DC00001. A failed query returns "" above.
         If MaxKode = "" Then MaxKode = "0000000"
 
         ' For example, "DC00041" gives "00041", then 41 + 1 = 42, which becomes "DC00042". A
@@ -259,15 +260,18 @@ Partial Module Module1
         ' with more than one row counts as a duplicate.
         sSql = "SELECT TicketNumber,count(*) as 'Jumlah' FROM sysoffice_checkin WHERE TicketNumber_Count=1 GROUP by TicketNumber having count(*) > 1 "
 
-        Command1 = New MySqlCommand(sSql, ObjKoneksiMySQL)
-        ObjKoneksiMySQL.Open()
-        Reader = Command1.ExecuteReader
-        While Reader.Read
-            Jumlah = Jumlah + 1
+        Try
+            Command1 = New MySqlCommand(sSql, ObjKoneksiMySQL)
+            ObjKoneksiMySQL.Open()
+            Reader = Command1.ExecuteReader
+            While Reader.Read
+                Jumlah = Jumlah + 1
 
-        End While
-        Reader.Close()
-        ObjKoneksiMySQL.Close()
+            End While
+            Reader.Close()
+        Finally
+            ObjKoneksiMySQL.Close()
+        End Try
         ' Returns True when at least one duplicated ticket number exists. Otherwise hasil keeps
         ' its default of False.
         If Jumlah > 0 Then
@@ -340,9 +344,12 @@ Partial Module Module1
             command.Parameters.AddWithValue("@ticket_number", TicketNomer)
             command.Parameters.AddWithValue("@ticket_number_alias", TicketNomerAlias)
             command.Parameters.AddWithValue("@sysoffice_ticket_mapping", bArray)
-            OBJKoneksiSQL.Open()
-            command.ExecuteNonQuery()
-            OBJKoneksiSQL.Close()
+            Try
+                OBJKoneksiSQL.Open()
+                command.ExecuteNonQuery()
+            Finally
+                OBJKoneksiSQL.Close()
+            End Try
         End Using
     End Sub
 
@@ -599,7 +606,7 @@ Partial Module Module1
         If ReaderNominal.Read Then
 
 
-            If TypeTrip = "Ticket Only (Stay)" Or TypeTrip = "Ticket Only Return Today" Then
+            If islocal Or TypeTrip = "Ticket Only (Stay)" Or TypeTrip = "Ticket Only Return Today" Then
                 JumlahdenganNominal = NumJumlah * ReaderNominal.Item(0)
                 hasil = JumlahdenganNominal
             Else
@@ -612,9 +619,9 @@ Partial Module Module1
                 hasil = JumlahdenganNominal
                 'Child di kurangi 50.000 krn inputan mereka adalah inputan Adult
                 If StatusPass.Contains("Child") Then
-                    ' The 50,000 comes off the multiplied total once, not per passenger. For
-                    ' example, 2 children at 300,000 gives 600,000 - 50,000 = 550,000.
-                    JumlahdenganNominal = JumlahdenganNominal - 50000
+                    ' The 50,000 comes off per passenger. For example, 2 children at 300,000
+                    ' gives 600,000 - 100,000 = 500,000.
+                    JumlahdenganNominal = JumlahdenganNominal - (50000 * NumJumlah)
                     hasil = JumlahdenganNominal
                 End If
             End If
@@ -647,16 +654,19 @@ Partial Module Module1
         sSql = "select TimeDeparture  from sysoffice_prebooking where TicketNumber =@TicketNumber"
         Dim Command As New MySqlCommand(sSql, ObjKoneksiMySQL)
         Command.Parameters.AddWithValue("@TicketNumber", TiketNumber)
-        ObjKoneksiMySQL.Open()
         Dim Reader As MySqlDataReader
+        Try
+            ObjKoneksiMySQL.Open()
 
-        Reader = Command.ExecuteReader
-        If Reader.Read Then
-            str_time = Reader.Item(0)
-        End If
+            Reader = Command.ExecuteReader
+            If Reader.Read Then
+                str_time = Reader.Item(0)
+            End If
 
-        Reader.Close()
-        ObjKoneksiMySQL.Close()
+            Reader.Close()
+        Finally
+            ObjKoneksiMySQL.Close()
+        End Try
 
         hasil = ""
 
@@ -665,15 +675,18 @@ Partial Module Module1
         sSql = "select str_rute, str_destination from sysoffice_trip where str_time =@str_time"
         Command = New MySqlCommand(sSql, ObjKoneksiMySQL)
         Command.Parameters.AddWithValue("@str_time", str_time)
-        ObjKoneksiMySQL.Open()
+        Try
+            ObjKoneksiMySQL.Open()
 
-        Reader = Command.ExecuteReader
-        If Reader.Read Then
-            hasil = Reader.Item(0) & " - " & Reader.Item(1)
-        End If
+            Reader = Command.ExecuteReader
+            If Reader.Read Then
+                hasil = Reader.Item(0) & " - " & Reader.Item(1)
+            End If
 
-        Reader.Close()
-        ObjKoneksiMySQL.Close()
+            Reader.Close()
+        Finally
+            ObjKoneksiMySQL.Close()
+        End Try
 
         ' Returns "RUTE - DESTINATION" upper-cased. This is the same form
         ' CariNominalNetAgentNewJourney compares Journey against, such as "SANUR - LEMBONGAN".
