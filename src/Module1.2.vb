@@ -87,9 +87,10 @@ Partial Module Module1
                     Return1 = "One Way"
                 End If
 
-                ' Drops the trailing comma. If every count is zero, TypePax is empty and
-                ' Substring(0, -1) throws, so no rows are inserted.
-                TypePax = TypePax.Substring(0, (TypePax.Length) - 1)
+                ' Drops the trailing comma. If every count is zero, TypePax stays empty.
+                If TypePax.Length > 0 Then
+                    TypePax = TypePax.Substring(0, (TypePax.Length) - 1)
+                End If
 
                 ' The values must follow the table's column order because the insert names no
                 ' columns. Column 0 is skipped, column 20 is replaced by Return1, and three values
