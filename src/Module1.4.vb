@@ -67,14 +67,17 @@ Partial Module Module1
         Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
         cmd.Parameters.AddWithValue("@payment_extra", PaymentExtra)
         cmd.Parameters.AddWithValue("@ticket_number", TicketNumber)
-        ObjKoneksiMySQL.Open()
-        Dim DR As MySqlDataReader
-        DR = cmd.ExecuteReader()
-        If DR.Read Then
-            CariCashCreditExtra = DR(0)
-        End If
-        DR.Close()
-        ObjKoneksiMySQL.Close()
+        Try
+            ObjKoneksiMySQL.Open()
+            Dim DR As MySqlDataReader
+            DR = cmd.ExecuteReader()
+            If DR.Read Then
+                CariCashCreditExtra = DR(0)
+            End If
+            DR.Close()
+        Finally
+            ObjKoneksiMySQL.Close()
+        End Try
     End Function
     Public Function CariCashCreditAdditionalCharges(ByVal PaymentExtra As String, TicketNumber As String) As Decimal
         CariCashCreditAdditionalCharges = 0
@@ -82,14 +85,17 @@ Partial Module Module1
         Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
         cmd.Parameters.AddWithValue("@payment_extra", PaymentExtra)
         cmd.Parameters.AddWithValue("@ticket_number", TicketNumber)
-        ObjKoneksiMySQL.Open()
-        Dim DR As MySqlDataReader
-        DR = cmd.ExecuteReader()
-        If DR.Read Then
-            CariCashCreditAdditionalCharges = DR(0)
-        End If
-        DR.Close()
-        ObjKoneksiMySQL.Close()
+        Try
+            ObjKoneksiMySQL.Open()
+            Dim DR As MySqlDataReader
+            DR = cmd.ExecuteReader()
+            If DR.Read Then
+                CariCashCreditAdditionalCharges = DR(0)
+            End If
+            DR.Close()
+        Finally
+            ObjKoneksiMySQL.Close()
+        End Try
     End Function
 
     Public Function CekBoleAccount(NamaAgent As String) As Boolean
