@@ -138,6 +138,11 @@ Partial Module Module1
                     Else
                         xNominalSaldo = xSaldoAgent
                     End If
+
+                    If xNominalSaldo > 0 Then
+                        xAdaPotongSaldo = True
+                        xPotongSaldoAgent = xNominalSaldo
+                    End If
                 End If
 
                 'JIKA BAYAR DOWN PAYMENT
@@ -182,7 +187,7 @@ Partial Module Module1
                     xLebihBayar = 0
                     TanggungAgent = GrandTotal - xTotalSemua
 
-                    xSisaSaldoAgent = GetSisaSaldoAgent(Agent)
+                    xSisaSaldoAgent = GetSisaSaldoAgent(Agent) - xNominalSaldo
                     Dim PakaiSaldoAgent As Decimal = 0
 
                     If xSisaSaldoAgent >= TanggungAgent Then
@@ -193,14 +198,14 @@ Partial Module Module1
                         TanggungAgent = TanggungAgent - xSisaSaldoAgent
                     End If
 
-                    xNominalSaldo = PakaiSaldoAgent
+                    xNominalSaldo = xNominalSaldo + PakaiSaldoAgent
 
                     Dim xNominalSaldoAgent As Decimal = 0
 
                     If xNominalSaldo > 0 Then
 
-                        If CDbl(GetSisaSaldoAgent(Agent)) >= CDbl(GrandTotal) Then
-                            xNominalSaldoAgent = CDbl(GrandTotal)
+                        If CDbl(GetSisaSaldoAgent(Agent)) >= CDbl(xNominalSaldo) Then
+                            xNominalSaldoAgent = CDbl(xNominalSaldo)
                         Else
                             xNominalSaldoAgent = GetSisaSaldoAgent(Agent)
                         End If
@@ -222,6 +227,7 @@ Partial Module Module1
 
             Else
                 Peringatan("Ticket Number tidak ditemukan")
+                Exit Sub
 
             End If
 
@@ -229,6 +235,7 @@ Partial Module Module1
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
 
             ObjKoneksiMySQL2.Close()
