@@ -287,17 +287,20 @@ Partial Module Module1
         BoatDwsa = 0
         BoatAnak = 0
         sSql = "select wna_rt_adult_include, wna_rt_child_include from sysoffice_agent where nama_agent=@NamaAgent"
-        Dim MysqlCommand As MySqlCommand = New MySqlCommand(sSql, ObjKoneksiMySQL2)
-        MysqlCommand.Parameters.AddWithValue("@NamaAgent", NamaAgent)
-        ObjKoneksiMySQL2.Open()
-        Dim MysqlDataReader As MySqlDataReader = MysqlCommand.ExecuteReader
+        Try
+            Dim MysqlCommand As MySqlCommand = New MySqlCommand(sSql, ObjKoneksiMySQL2)
+            MysqlCommand.Parameters.AddWithValue("@NamaAgent", NamaAgent)
+            ObjKoneksiMySQL2.Open()
+            Dim MysqlDataReader As MySqlDataReader = MysqlCommand.ExecuteReader
 
-        If MysqlDataReader.Read = True Then
-            BoatDwsa = MysqlDataReader(0) * JumlahDewasa
-            BoatAnak = MysqlDataReader(1) * JumlahAnak
-        End If
-        MysqlDataReader.Close()
-        ObjKoneksiMySQL2.Close()
+            If MysqlDataReader.Read = True Then
+                BoatDwsa = MysqlDataReader(0) * JumlahDewasa
+                BoatAnak = MysqlDataReader(1) * JumlahAnak
+            End If
+            MysqlDataReader.Close()
+        Finally
+            ObjKoneksiMySQL2.Close()
+        End Try
 
         GetSplitBoat = BoatDwsa + BoatAnak
 
@@ -308,16 +311,19 @@ Partial Module Module1
         GetSplitHotel = 0
         HotelAgent = 0
         sSql = "select hotels from sysoffice_agent where nama_agent=@NamaAgent"
-        Dim MysqlCommand As MySqlCommand = New MySqlCommand(sSql, ObjKoneksiMySQL2)
-        MysqlCommand.Parameters.AddWithValue("@NamaAgent", NamaAgent)
-        ObjKoneksiMySQL2.Open()
-        Dim MysqlDataReader As MySqlDataReader = MysqlCommand.ExecuteReader
+        Try
+            Dim MysqlCommand As MySqlCommand = New MySqlCommand(sSql, ObjKoneksiMySQL2)
+            MysqlCommand.Parameters.AddWithValue("@NamaAgent", NamaAgent)
+            ObjKoneksiMySQL2.Open()
+            Dim MysqlDataReader As MySqlDataReader = MysqlCommand.ExecuteReader
 
-        If MysqlDataReader.Read = True Then
-            HotelAgent = MysqlDataReader(0) * (JumlahDewasa + JumlahAnak)
-        End If
-        MysqlDataReader.Close()
-        ObjKoneksiMySQL2.Close()
+            If MysqlDataReader.Read = True Then
+                HotelAgent = MysqlDataReader(0) * (JumlahDewasa + JumlahAnak)
+            End If
+            MysqlDataReader.Close()
+        Finally
+            ObjKoneksiMySQL2.Close()
+        End Try
 
         GetSplitHotel = HotelAgent
 
@@ -434,10 +440,12 @@ Partial Module Module1
                 DBYBRI = MysqlDataReader("nominal_DP_BRI")
             Else
                 Peringatan("Ticket Number tidak ditemukan")
+                Exit Sub
             End If
             MysqlDataReader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ObjKoneksiMySQL2.Close()
         End Try
@@ -477,16 +485,19 @@ Partial Module Module1
         If Mid(srcServer, 1, 1) = "A" Then
             TipeTrip = TipeTrip + " (Act Only)"
         End If
+        Dim TransPendapatan As MySqlTransaction = Nothing
         sSql = "delete from sysoffice_pendapatan where ticket_number=@TicketNumber"
         Try
             Dim MysqlCommandHapus As MySqlCommand = New MySqlCommand(sSql, ObjKoneksiMySQL2)
             MysqlCommandHapus.Parameters.AddWithValue("@TicketNumber", TicketNumber)
             ObjKoneksiMySQL2.Open()
+            TransPendapatan = ObjKoneksiMySQL2.BeginTransaction()
+            MysqlCommandHapus.Transaction = TransPendapatan
             MysqlCommandHapus.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
-        Finally
             ObjKoneksiMySQL2.Close()
+            TransPendapatan = Nothing
         End Try
 
         If Len(TicketNumber) > 9 Then
@@ -544,8 +555,10 @@ Partial Module Module1
             MysqlCommandSimpan.Parameters.AddWithValue("@BoatUsd", BoatUsd)
             MysqlCommandSimpan.Parameters.AddWithValue("@ServerID", ServerID)
             MysqlCommandSimpan.Parameters.AddWithValue("@BookedBy", BookedBy)
-            ObjKoneksiMySQL2.Open()
+            If TransPendapatan Is Nothing Then ObjKoneksiMySQL2.Open()
+            MysqlCommandSimpan.Transaction = TransPendapatan
             MysqlCommandSimpan.ExecuteNonQuery()
+            If TransPendapatan IsNot Nothing Then TransPendapatan.Commit()
         Catch ex As Exception
             MsgBox(ex.Message)
         Finally
