@@ -136,10 +136,13 @@ Partial Module Module1
                 MiscFee = 0
             Else
                 Call Peringatan("Ticket Number tidak ditemukan")
+                rd.Close()
+                Return
             End If
             rd.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return
         Finally
             ObjKoneksiMySQL2.Close()
         End Try
@@ -214,7 +217,7 @@ Partial Module Module1
 
 
     ''' <summary>
-    ''' There is no Try block here, so database errors reach the caller. If the agent is not found,
+    ''' Database errors reach the caller, after the connection is closed. If the agent is not found,
     ''' the result is 0. For example, with rates of 100000 per adult and 75000 per child, 2 adults
     ''' and 1 child give 275000.
     ''' </summary>
@@ -228,15 +231,18 @@ Partial Module Module1
         sSql = "select wna_ow_adult_include, wna_ow_child_include from sysoffice_agent where nama_agent=@NamaAgent"
         Split = New MySqlCommand(sSql, ObjKoneksiMySQL2)
         Split.Parameters.AddWithValue("@NamaAgent", NamaAgent)
-        ObjKoneksiMySQL2.Open()
-        rd = Split.ExecuteReader()
         Dim Dewasa, Anak As Decimal
-        If rd.Read Then
-            Dewasa = rd(0) * JumlahDewasa
-            Anak = rd(1) * JumlahAnak
-        End If
-        rd.Close()
-        ObjKoneksiMySQL2.Close()
+        Try
+            ObjKoneksiMySQL2.Open()
+            rd = Split.ExecuteReader()
+            If rd.Read Then
+                Dewasa = rd(0) * JumlahDewasa
+                Anak = rd(1) * JumlahAnak
+            End If
+            rd.Close()
+        Finally
+            ObjKoneksiMySQL2.Close()
+        End Try
         TotalSplit = Dewasa + Anak
         Return TotalSplit
     End Function
@@ -258,14 +264,17 @@ Partial Module Module1
         End If
         cmd = New MySqlCommand(sSql, ObjKoneksiMySQL2)
         cmd.Parameters.AddWithValue("@NamaPaket", NamaPaket)
-        ObjKoneksiMySQL2.Open()
-        rd = cmd.ExecuteReader()
-        If rd.Read Then
-            HargaDewasa = rd(0)
-            HargaAnak = rd(0) - 50000
-        End If
-        rd.Close()
-        ObjKoneksiMySQL2.Close()
+        Try
+            ObjKoneksiMySQL2.Open()
+            rd = cmd.ExecuteReader()
+            If rd.Read Then
+                HargaDewasa = rd(0)
+                HargaAnak = rd(0) - 50000
+            End If
+            rd.Close()
+        Finally
+            ObjKoneksiMySQL2.Close()
+        End Try
         TotalAktiviti = (HargaDewasa * JumlahDewasa) + (HargaAnak * JumlahAnak)
         Return TotalAktiviti
     End Function
@@ -482,10 +491,13 @@ Partial Module Module1
                 Cash_Nominal = 0
             Else
                 Call Peringatan("Ticket Number tidak ditemukan")
+                rd.Close()
+                Return
             End If
             rd.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Return
         Finally
             ObjKoneksiMySQL2.Close()
         End Try
