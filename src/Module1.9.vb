@@ -192,7 +192,7 @@ Module Module1
             CountComplete = hitung + "00" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 4 Then
             CountComplete = hitung + "0" + NoUrutAkhir
-        ElseIf Len(NoUrutAkhir) = 5 Then
+        ElseIf Len(NoUrutAkhir) >= 5 Then
             CountComplete = hitung + NoUrutAkhir
         End If
         Return CountComplete
@@ -221,7 +221,7 @@ Module Module1
     End Function
 
     Public Function GetTiketTerkecil(ByVal BerangkatDari, ByVal TanggalBerangkat) As String
-        GetTiketTerkecil = "'"
+        GetTiketTerkecil = "0"
         Try
             sSql = "SELECT RIGHT(MIN(TicketNumber),5) as 'TiketNumber' FROM sysoffice_cargoonly WHERE DateDeparture=@TanggalBerangkat and Departure=@BerangkatDari  "
             Dim CmdTiketTerkecil As New MySqlCommand(sSql, ObjKoneksiMySQL)
@@ -230,7 +230,7 @@ Module Module1
             ObjKoneksiMySQL.Open()
             Dim drTiketTerkecil As MySqlDataReader
             drTiketTerkecil = CmdTiketTerkecil.ExecuteReader
-            If drTiketTerkecil.Read Then
+            If drTiketTerkecil.Read AndAlso Not drTiketTerkecil.IsDBNull(0) Then
                 GetTiketTerkecil = drTiketTerkecil(0)
             End If
             drTiketTerkecil.Close()
@@ -524,7 +524,7 @@ Module Module1
             "  " & _
             " case " & _
             "     when downpayment =0 then TotalHargaTIket " & _
-            "     when TotalHargaTIket =0 then (GrandTotal - TotalHargaTIket) " & _
+            "     when TotalHargaTIket =0 then (GrandTotal - downpayment) " & _
             "     end as 'SisaBayar', " & _
             " remark," & _
             " ServerID, " & _
