@@ -452,14 +452,14 @@ Partial Module Module1
         ObjKoneksiMySQLAgent.Open()
         drCNA = CommandCNA.ExecuteReader
         If drCNA.Read Then
-            If TypeTrip = "Ticket Only (Stay)" Or TypeTrip = "Ticket Only Return Today" Then
+            If GlobalDiskon = False Or TypeTrip = "Ticket Only (Stay)" Or TypeTrip = "Ticket Only Return Today" Then
                 NominalNet = NumJumlah * drCNA.Item(0)
                 NominalDiskon = NominalNet
             Else
                 NominalNet = NumJumlah * drCNA.Item(2)
                 NominalDiskon = NominalNet
                 If StatusPass.Contains("Child") Then
-                    NominalNet = NominalNet - 50000
+                    NominalNet = NominalNet - (50000 * NumJumlah)
                 End If
             End If
         End If
