@@ -142,6 +142,7 @@ Public Class fixAgent
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
+            ObjKoneksiMySQLSub.Close()
         End Try
 
     End Sub
