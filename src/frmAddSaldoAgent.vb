@@ -152,16 +152,23 @@ Public Class frmAddSaldoAgent
        
         ' The discount row is replaced here, before the nominal check. A refused top-up still
         ' leaves the new discount percent stored.
+        If Not IsNumeric(txtPersentaseDiskon.Text) Then
+            Peringatan("Silahkan periksa kolom persentase diskon")
+            Exit Sub
+        End If
         sSql = "delete from sysoffice_diskon_saldo where nama_agent='" & MySqlHelper.EscapeString(txtAgent.Text) & "'"
         EksekusiQuery(sSql)
         sSql = "insert into sysoffice_diskon_saldo values ('','" & MySqlHelper.EscapeString(txtAgent.Text) & "','" & CDbl(txtPersentaseDiskon.Text) & "')"
         EksekusiQuery(sSql)
         Dim Bca, Cash, Bri, SaldoTotal As Decimal
         Dim id As String
-        ' CDbl raises an exception on empty or non-numeric text. A nominal of exactly zero is the
-        ' only value turned back with a warning.
-        If CDbl(txtNominal.Text) = 0 Then
+        ' Empty or non-numeric text and a nominal of exactly zero are turned back with a warning.
+        If Not IsNumeric(txtNominal.Text) OrElse CDbl(txtNominal.Text) = 0 Then
             Peringatan("Silahkan periksa kolom nominal")
+            Exit Sub
+        End If
+        If cmbTypeBayar.Text <> "Cash" AndAlso cmbTypeBayar.Text <> "BANK BCA" AndAlso cmbTypeBayar.Text <> "BANK BRI" Then
+            Peringatan("Silahkan pilih type bayar")
             Exit Sub
         End If
         sSql = "update sysoffice_agent set saldo = saldo + '" & CDbl(txtNominal.Text) & "' where nama_agent='" & MySqlHelper.EscapeString(txtAgent.Text) & "'"
@@ -169,8 +176,8 @@ Public Class frmAddSaldoAgent
       
         
         ' Only the chosen channel gets the amount; the other two stay 0. For example, 500000 by
-        ' BANK BRI is logged as Cash 0, Bca 0, Bri 500000. If no channel is picked, all three keep
-        ' their default of 0.
+        ' BANK BRI is logged as Cash 0, Bca 0, Bri 500000. A save with no channel picked is
+        ' turned back above.
         If cmbTypeBayar.Text = "Cash" Then
             Cash = CDbl(txtNominal.Text)
             Bca = 0
