@@ -105,6 +105,10 @@ Public Class frmArea
             Peringatan("Kolom harga masih kosong")
             txtharga.Text = ""
             Exit Sub
+        ElseIf IsNumeric(txtharga.Text) = False Then
+            Peringatan("Kolom harga harus berupa angka")
+            txtharga.Focus()
+            Exit Sub
         ElseIf txtID.Text = "OTOMATIS" Then
             ' The values have no column list, so they must follow the table's column order; the
             ' leading '' leaves the id for the database to fill.
