@@ -108,6 +108,9 @@ Public Class frmAreaDinamis
     Private Sub GridData_DoubleClick(sender As Object, e As System.EventArgs) Handles GridData.DoubleClick
         ' Any row of an area carries the same area columns, so whichever joined row is focused
         ' loads the same area. A real ID here turns the next save into an update.
+        If GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
+            Exit Sub
+        End If
         txtID.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0))
         txtLokasi.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
         txtharga.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))

@@ -327,6 +327,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return rowHandle >= 0 AndAlso rowHandle < RowCount
         End Function
 
+        Public Function IsGroupRow(rowHandle As Integer) As Boolean
+            Return rowHandle < 0 AndAlso rowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle
+        End Function
+
         ''' <summary>The data object (a DataRowView for tables) shown at the row handle.</summary>
         Public Function GetRow(rowHandle As Integer) As Object
             If Not IsValidRowHandle(rowHandle) Then Return Nothing
