@@ -66,6 +66,7 @@ Public Class frmBalanceAccFee
     Private Sub GridData_DoubleClick(sender As Object, e As System.EventArgs) Handles GridData.DoubleClick
         ' The agent name is stored before the modal dialog opens, so it holds the chosen row while
         ' that dialog is shown.
+        If Not GridView1.IsDataRow(GridView1.FocusedRowHandle) Then Exit Sub
         AgentBalanceFeePiutang = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0))
         frmDetailAccFee.ShowDialog()
     End Sub

@@ -327,6 +327,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return rowHandle >= 0 AndAlso rowHandle < RowCount
         End Function
 
+        ''' <summary>Whether the handle is a row of the data (the stand-in groups no rows).</summary>
+        Public Function IsDataRow(rowHandle As Integer) As Boolean
+            Return IsValidRowHandle(rowHandle)
+        End Function
+
         Public Function IsGroupRow(rowHandle As Integer) As Boolean
             Return rowHandle < 0 AndAlso rowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle
         End Function
