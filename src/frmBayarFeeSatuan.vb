@@ -64,7 +64,7 @@ Public Class frmBayarFeeSatuan
         PesanProses("D'Camel Reservation Information System" & vbCrLf & vbCrLf & _
                     "Cetak Invoice Fee" & vbCrLf & "Print By      : " & _
                     lblPrintBy.Text & vbCrLf & "Print Date   : " & lblPrintDate.Text)
-        sSql = "update sysoffice_pendapatan set InvoicePrintDate='" & lblPrintDate.Text & "', InvoicePrintBy='" & lblPrintBy.Text & "' where ticket_number='" & TiketNumberBayarFee & "'"
+        sSql = "update sysoffice_pendapatan set InvoicePrintDate='" & TeksLiteral(lblPrintDate.Text) & "', InvoicePrintBy='" & TeksLiteral(lblPrintBy.Text) & "' where ticket_number='" & TeksLiteral(TiketNumberBayarFee) & "'"
         EksekusiQuery(sSql)
 
         sSql = "delete from sysoffice_fee"
@@ -212,6 +212,7 @@ Public Class frmBayarFeeSatuan
             objRd1.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ObjKoneksiMySQL.Close()
         End Try
@@ -235,6 +236,10 @@ Public Class frmBayarFeeSatuan
             "Jumlah Pembayaran : " & txtJumlahdiBayarkan.Text & vbCrLf
 
         If KonfirmasiBayar(Pesan) Then
+            If Not IsNumeric(txtJumlahdiBayarkan.Text) Then
+                Peringatan("Silahkan input jumlah pembayaran")
+                Exit Sub
+            End If
             If CType(txtJumlahdiBayarkan.Text, Double) > CType(txtJumlahFee.Text, Double) Then
                 Peringatan("Jumlah yang dibayarkan melebihi jumlah FEE")
                 Exit Sub
@@ -274,8 +279,8 @@ Public Class frmBayarFeeSatuan
             sSql = "Insert into sysoffice_bayar_acc_fee " & _
                 "value ('','" & TiketNumberBayarFee & "','" & lblPrintDate.Text & _
                 "','" & CType(txtJumlahdiBayarkan.Text, Double) & _
-                "','" & cmbJenisPembayaran.Text & "','" & lblPrintBy.Text & _
-                "','FEE','" & cmbJenisPembayaran.Text & "')"
+                "','" & TeksLiteral(cmbJenisPembayaran.Text) & "','" & TeksLiteral(lblPrintBy.Text) & _
+                "','FEE','" & TeksLiteral(cmbJenisPembayaran.Text) & "')"
             EksekusiQuery(sSql)
 
             If Mid(TiketNumberBayarFee, 1, 1) = "P" Then
@@ -293,7 +298,7 @@ Public Class frmBayarFeeSatuan
 
             End If
 
-            sSql = "insert into sysoffice_paidbyfee values ('',now(),'" & TiketNumberBayarFee & "','" & lblPrintBy.Text & "')"
+            sSql = "insert into sysoffice_paidbyfee values ('',now(),'" & TiketNumberBayarFee & "','" & TeksLiteral(lblPrintBy.Text) & "')"
             EksekusiQuery(sSql)
 
             SaveLog(lblPrintBy.Text, "Simpan transaksi pengeluaran fee, Nominal Rp. " & txtJumlahdiBayarkan.Text & ", Tiket number : " & TiketNumberBayarFee)
