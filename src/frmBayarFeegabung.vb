@@ -32,22 +32,26 @@ Public Class frmBayarFeegabung
 
         Call IsiGrid()
         Call GetNamaAgent()
-        Call HitungKewajiban()
+        Try
+            Call HitungKewajiban()
 
-        ' A fee sum of zero means every ticket in the range has nominal_fee cleared by a payment.
-        If GetSisaFee() = 0 Then
-            Call PesanProses("Transaksi dengan No. Invoice " & txtNomerInvoice.Text & ", sudah lunas.")
-        End If
+            ' A fee sum of zero means every ticket in the range has nominal_fee cleared by a payment.
+            If GetSisaFee() = 0 Then
+                Call PesanProses("Transaksi dengan No. Invoice " & txtNomerInvoice.Text & ", sudah lunas.")
+            End If
 
-        ' Account payments below are always recorded as Cash. While any account amount is
-        ' outstanding, the fee payment type is locked to Cash as well.
-        If GetSisaAccount() > 0 Then
-            cmbJenisPembayaran.Text = "Cash"
-            cmbJenisPembayaran.Enabled = False
-        Else
-            cmbJenisPembayaran.Text = "Cash"
-            cmbJenisPembayaran.Enabled = True
-        End If
+            ' Account payments below are always recorded as Cash. While any account amount is
+            ' outstanding, the fee payment type is locked to Cash as well.
+            If GetSisaAccount() > 0 Then
+                cmbJenisPembayaran.Text = "Cash"
+                cmbJenisPembayaran.Enabled = False
+            Else
+                cmbJenisPembayaran.Text = "Cash"
+                cmbJenisPembayaran.Enabled = True
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
     End Sub
 
     Public Sub HitungKewajiban()
@@ -58,7 +62,7 @@ Public Class frmBayarFeegabung
 
     Function GetSisaAccount() As Decimal
 
-        On Error Resume Next
+        On Error GoTo GagalBacaAcc
 
         Dim dtread As MySqlDataReader
         Dim cmd As MySqlCommand
@@ -69,7 +73,7 @@ Public Class frmBayarFeegabung
         If ckbyAgent.Checked = False Then
             sSql = "select ticket_number, nominal_account from sysoffice_pendapatan where  InvoiceNo=@inv and depart_date between @tgl1 and @tgl2 order by depart_date "
         Else
-            sSql = "select ticket_number, nominal_account from sysoffice_pendapatan where  agent=@agent and depart_date between @tgl1 and @tgl2 order by depart_date "
+            sSql = "select ticket_number, nominal_account from sysoffice_pendapatan where  agent=@agent and InvoiceNo <> '' and depart_date between @tgl1 and @tgl2 order by depart_date "
         End If
 
 
@@ -87,8 +91,10 @@ Public Class frmBayarFeegabung
         While (dtread.Read = True)
 
             xSisa = xSisa + CDec(dtread(1))
-            TicketAcc(CounterAcc) = dtread(0)
-            xNominalAcc(CounterAcc) = dtread(1)
+            If CounterAcc <= UBound(TicketAcc) Then
+                TicketAcc(CounterAcc) = dtread(0)
+                xNominalAcc(CounterAcc) = dtread(1)
+            End If
             CounterAcc = CounterAcc + 1
 
         End While
@@ -96,11 +102,17 @@ Public Class frmBayarFeegabung
         ObjKoneksiMySQL.Close()
 
         GetSisaAccount = xSisa
+        Exit Function
+
+GagalBacaAcc:
+        Dim xErrAcc As Exception = Err.GetException()
+        ObjKoneksiMySQL.Close()
+        Throw xErrAcc
 
     End Function
 
     Function GetSisaFee() As Decimal
-        On Error Resume Next
+        On Error GoTo GagalBacaFee
 
         Dim dtread As MySqlDataReader
         Dim cmd As MySqlCommand
@@ -110,7 +122,7 @@ Public Class frmBayarFeegabung
         If ckbyAgent.Checked = False Then
             sSql = "select ticket_number, nominal_fee from sysoffice_pendapatan where  InvoiceNo=@inv and depart_date between @tgl1 and @tgl2 order by depart_date"
         Else
-            sSql = "select ticket_number, nominal_fee from sysoffice_pendapatan where  agent=@agent and depart_date between @tgl1 and @tgl2 order by depart_date"
+            sSql = "select ticket_number, nominal_fee from sysoffice_pendapatan where  agent=@agent and InvoiceNo <> '' and depart_date between @tgl1 and @tgl2 order by depart_date"
         End If
 
         cmd = New MySqlCommand(sSql, ObjKoneksiMySQL)
@@ -125,8 +137,10 @@ Public Class frmBayarFeegabung
         While (dtread.Read = True)
 
             xSisa = xSisa + CDec(dtread(1))
-            TicketFee(CounterFee) = dtread(0)
-            xNominalFee(CounterFee) = dtread(1)
+            If CounterFee <= UBound(TicketFee) Then
+                TicketFee(CounterFee) = dtread(0)
+                xNominalFee(CounterFee) = dtread(1)
+            End If
             CounterFee = CounterFee + 1
         End While
 
@@ -134,6 +148,12 @@ Public Class frmBayarFeegabung
         ObjKoneksiMySQL.Close()
 
         GetSisaFee = xSisa
+        Exit Function
+
+GagalBacaFee:
+        Dim xErrFee As Exception = Err.GetException()
+        ObjKoneksiMySQL.Close()
+        Throw xErrFee
 
     End Function
 
@@ -175,8 +195,8 @@ Public Class frmBayarFeegabung
         ObjKoneksiMySQL.Close()
 
         If ckbyAgent.Checked = False Then
-            ' This query drops rows with an empty InvoiceNo, but the sums and the payment loop do
-            ' not. The totals and the payments can therefore cover tickets the grid does not list.
+            ' This query drops rows with an empty InvoiceNo, and so do the sums and the payment
+            ' loop, so the totals and the payments cover the tickets the grid lists.
             sSql = "select ticket_number, depart_date,depart_time, guest_name, nominal_account, nominal_fee from sysoffice_pendapatan where InvoiceNo=@inv and InvoiceNo <> '' and depart_date between @tgl1 and @tgl2 order by depart_date"
         Else
             sSql = "select ticket_number, depart_date,depart_time, guest_name, nominal_account, nominal_fee from sysoffice_pendapatan where agent =@agent and InvoiceNo <> '' and depart_date between @tgl1 and @tgl2 order by depart_date"
@@ -272,9 +292,18 @@ Public Class frmBayarFeegabung
 
     Private Sub btnBayarFee_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBayarFee.Click
 
+        If Not IsNumeric(txtJumlahBayar.Text) Then
+            Peringatan("Jumlah Bayar tidak valid")
+            Exit Sub
+        End If
+
         ' Both texts carry group separators, so CDbl must parse them under the current culture.
         If CDbl(txtJumlahBayar.Text) > CDbl(txtTotalKewajiban.Text) Then
             Peringatan("Jumlah Bayar melebihi jumlah Fee")
+            Exit Sub
+        End If
+        If CDbl(txtJumlahBayar.Text) < CDbl(txtTotalKewajiban.Text) Then
+            Peringatan("Jumlah Bayar kurang dari jumlah Fee")
             Exit Sub
         End If
 
@@ -299,7 +328,7 @@ Public Class frmBayarFeegabung
             ' id_laporan order. The amount typed is only checked against the total above.
             sSql = "select id_laporan, nominal_fee as 'sisa', ticket_number , nominal_account from  sysoffice_pendapatan where InvoiceNo =@inv and depart_date between @tgl1 and @tgl2  order by id_laporan asc "
         Else
-            sSql = "select id_laporan, nominal_fee as 'sisa', ticket_number , nominal_account from  sysoffice_pendapatan where agent  =@agent and depart_date between @tgl1 and @tgl2  order by id_laporan asc "
+            sSql = "select id_laporan, nominal_fee as 'sisa', ticket_number , nominal_account from  sysoffice_pendapatan where agent  =@agent and InvoiceNo <> '' and depart_date between @tgl1 and @tgl2  order by id_laporan asc "
 
         End If
 
@@ -319,6 +348,7 @@ Public Class frmBayarFeegabung
         xSisaFeeGab = CDbl(txtJumlahBayar.Text)
         xBayarFeeGab = xSisaFeeGab
 
+        Try
         While (dtread.Read = True)
 
             NoInvoice = dtread(0)
@@ -377,6 +407,10 @@ Public Class frmBayarFeegabung
             End If
 
         End While
+        Finally
+            dtread.Close()
+            ObjKoneksiMySQL2.Close()
+        End Try
 
         Call PesanProses("Proses pengeluaran Fee Gabung sukses")
 
