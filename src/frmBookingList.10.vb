@@ -238,8 +238,9 @@ Partial Public Class frmBookingList
             .Columns(27).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains
             .Columns(27).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
             .Columns(27).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.True
-            ' Best fit runs before auto width is turned off. The MinWidth and MaxWidth limits set
+            ' Best fit runs after auto width is turned off. The MinWidth and MaxWidth limits set
             ' above bound the fitted widths.
+            .OptionsView.ColumnAutoWidth = False
             .BestFitColumns()
             ' The footer must be shown, or the Sum summaries set on the count and money columns
             ' are not displayed.
@@ -268,13 +269,13 @@ Partial Public Class frmBookingList
     End Sub
 
     Private Sub GridTransaksiOpen_DoubleClick(sender As Object, e As System.EventArgs) Handles GridTransaksiOpen.DoubleClick
-        ' With On Error Resume Next, a failing line is skipped and the next one runs. The dialog
-        ' still opens only when xTicketNumber ends up non-empty.
-        On Error Resume Next
+        ' A failing line jumps to the error handler, which reports the error, and the dialog is
+        ' not opened. The dialog opens only when xTicketNumber ends up non-empty.
+        On Error GoTo ErrHandler
         ' Column 5 is the ticket number and column 27 the payment status, matching the positions
-        ' set in SetGrid.
+        ' set in SetGrid. A row whose status is NULL reads it as an empty string.
         xTicketNumber = GridView8.GetRowCellValue(Me.GridView8.FocusedRowHandle, Me.GridView8.Columns(5))
-        StatusPayment = GridView8.GetRowCellValue(Me.GridView8.FocusedRowHandle, Me.GridView8.Columns(27))
+        StatusPayment = Convert.ToString(GridView8.GetRowCellValue(Me.GridView8.FocusedRowHandle, Me.GridView8.Columns(27)))
         ' The rule is on length alone: a 10-character ticket number sets CheckinReturn True, and a
         ' 9-character one sets it False.
         If Len(xTicketNumber) > 9 Then
@@ -290,5 +291,8 @@ Partial Public Class frmBookingList
             Call CopyTabletoTable(xTicketNumber)
             frmKonfirm.ShowDialog()
         End If
+        Exit Sub
+ErrHandler:
+        MsgBox(Err.Description)
     End Sub
 End Class
