@@ -33,7 +33,7 @@ Partial Public Class frmBookingList
             " DropOffDep, TotalHargaExtra,downpayment,  " &
             " case     " &
             " when downpayment =0 then TotalHargaTIket" &
-            "      when TotalHargaTIket =0 then (GrandTotal - TotalHargaTIket)" &
+            "      when TotalHargaTIket =0 then (GrandTotal - downpayment)" &
             "      end as 'SisaBayar', " &
             " remark, ServerID,      " &
             " case     " &
@@ -70,7 +70,7 @@ Partial Public Class frmBookingList
             "DropOffDep, TotalHargaExtra, downpayment, " &
             " case " &
             "when downpayment =0 then TotalHargaTIket" &
-            " when TotalHargaTIket =0 then (GrandTotal - TotalHargaTIket)" &
+            " when TotalHargaTIket =0 then (GrandTotal - downpayment)" &
             " end as 'SisaBayar', " &
             "remark, ServerID, " &
             " case " &
@@ -88,6 +88,11 @@ Partial Public Class frmBookingList
             " or PassangerName like concat('%', @Kode, '%') " &
             " or Departure like concat('%', @Kode, '%')) and TimeDeparture<>''" &
             " and TicketNumber not in (select srcServer from sysoffice_checkin)"
+        End If
+
+        If CKAll.Checked = True And KodePencarian = "" Then
+            GridData.DataSource = Nothing
+            Exit Sub
         End If
 
         ' All three parameters are always added, whichever query text was chosen above.
