@@ -118,6 +118,7 @@ Partial Public Class frmBookingList
             If Mid(xTicketNumber, 1, 1) = "A" And Len(xTicketNumber) > 9 Then
 
                 If KonfirmasiHapus() Then
+                    Err.Clear()
                     ' Opening an already open MySqlConnection throws, so the shared connection is
                     ' closed first.
                     ObjKoneksiMySQL.Close()
@@ -127,9 +128,16 @@ Partial Public Class frmBookingList
                         cmdHapus.ExecuteNonQuery()
                     End Using
                     ObjKoneksiMySQL.Close()
+                    If Err.Number <> 0 Then
+                        Peringatan("Proses hapus gagal")
+                        Exit Sub
+                    End If
                     PesanProses("Proses hapus sukses")
 
                     IsiGrid2021()
+                    ' A deleted ticket opens no dialog. When the delete is declined, the steps
+                    ' below still run.
+                    Exit Sub
                 End If
             Else
                 ' A 9-character ticket is refused when MasihAdaTiketBerangkat is true. Exit Sub
@@ -248,6 +256,11 @@ Partial Public Class frmBookingList
             objDataAdapter = New MySqlDataAdapter(sSql, ObjKoneksiMySQL)
             ' Any % or _ typed in the keyword also acts as a LIKE wildcard.
             objDataAdapter.SelectCommand.Parameters.AddWithValue("@KodeCari", "%" & KodePencarianChechin & "%")
+        End If
+
+        If CKAll.Checked = True And KodePencarianChechin = "" Then
+            GridDataCheckin.DataSource = Nothing
+            Exit Sub
         End If
 
         ' The connection is closed here, so Fill opens it and closes it again by itself.
