@@ -21,9 +21,9 @@ Partial Public Class frmBookingList
                 ' Account payments, or Cash below GrandTotal. Any other row gets NULL. SisaBayar
                 ' is NULL when downpayment and TotalHargaTIket are both non-zero.
                 sSql = "select id_prebooking, BookingDate, Departure, DateDeparture, TimeDeparture,TicketNumber, PassangerName, " & _
-                "  numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy, " & _
+                "  numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=view_prebooking.TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy, " & _
                 " handphone, PinPointPickupDep, DropOffDep, TotalHargaExtra, downpayment, " & _
-                " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - TotalHargaTIket) end as 'SisaBayar', remark, ServerID, " & _
+                " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - downpayment) end as 'SisaBayar', remark, ServerID, " & _
                 " case when downpayment = GrandTotal and TotalHargaTIket=0 then 'Lunas' when TotalHargaTIket = GrandTotal and downpayment=0 then 'Lunas' " & _
                 "when downpayment > GrandTotal and TotalHargaTIket=0 then 'Fee' when TotalHargaTIket > GrandTotal and downpayment=0 then 'Fee' " & _
                 "when PaymentType='Account' Then 'Piutang' when (PaymentType='Cash' and downpayment < GrandTotal) then 'Piutang' " & _
@@ -35,9 +35,9 @@ Partial Public Class frmBookingList
                 objDataAdapter = New MySqlDataAdapter(sSql, ObjKoneksiMySQL)
             Else
                 sSql = "select id_prebooking, BookingDate, Departure, DateDeparture, TimeDeparture,TicketNumber, PassangerName, " & _
-                "  numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy, " & _
+                "  numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=view_prebooking.TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy, " & _
                 " handphone, PinPointPickupDep, DropOffDep, TotalHargaExtra,downpayment, " & _
-                " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - TotalHargaTIket) end as 'SisaBayar', remark, ServerID, " & _
+                " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - downpayment) end as 'SisaBayar', remark, ServerID, " & _
                 " case when downpayment = GrandTotal and TotalHargaTIket=0 then 'Lunas' when TotalHargaTIket = GrandTotal and downpayment=0 then 'Lunas' " & _
                 "when downpayment > GrandTotal and TotalHargaTIket=0 then 'Fee' when TotalHargaTIket > GrandTotal and downpayment=0 then 'Fee' " & _
                 "when PaymentType='Account' Then 'Piutang' when (PaymentType='Cash' and downpayment < GrandTotal) then 'Piutang' " & _
@@ -58,9 +58,9 @@ Partial Public Class frmBookingList
                 ' select alias in WHERE. Both copies must change together. Rows whose CASE gives
                 ' NULL never equal @StatusPayment, so they never appear under any status filter.
                 sSql = "select id_prebooking, BookingDate, Departure, DateDeparture, TimeDeparture,TicketNumber, PassangerName, " & _
-                 "  numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy, " & _
+                 "  numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=view_prebooking.TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy, " & _
                  " handphone, PinPointPickupDep, DropOffDep, TotalHargaExtra, downpayment, " & _
-                " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - TotalHargaTIket) end as 'SisaBayar', remark, ServerID, " & _
+                " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - downpayment) end as 'SisaBayar', remark, ServerID, " & _
                 " case when downpayment = GrandTotal and TotalHargaTIket=0 then 'Lunas' when TotalHargaTIket = GrandTotal and downpayment=0 then 'Lunas' " & _
                 "when downpayment > GrandTotal and TotalHargaTIket=0 then 'Fee' when TotalHargaTIket > GrandTotal and downpayment=0 then 'Fee' " & _
                 "when PaymentType='Account' Then 'Piutang' when (PaymentType='Cash' and downpayment < GrandTotal) then 'Piutang' " & _
@@ -76,9 +76,9 @@ Partial Public Class frmBookingList
                 objDataAdapter.SelectCommand.Parameters.AddWithValue("@StatusPayment", cmbPaymentTypeCollect.Text)
             Else
                 sSql = "select id_prebooking, BookingDate, Departure, DateDeparture, TimeDeparture,TicketNumber, PassangerName, " & _
-                "  numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy, " & _
+                "  numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=view_prebooking.TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy, " & _
                 " handphone, PinPointPickupDep, DropOffDep, TotalHargaExtra,downpayment, " & _
-                " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - TotalHargaTIket) end as 'SisaBayar', remark, ServerID, " & _
+                " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - downpayment) end as 'SisaBayar', remark, ServerID, " & _
                 " case when downpayment = GrandTotal and TotalHargaTIket=0 then 'Lunas' when TotalHargaTIket = GrandTotal and downpayment=0 then 'Lunas' " & _
                 "when downpayment > GrandTotal and TotalHargaTIket=0 then 'Fee' when TotalHargaTIket > GrandTotal and downpayment=0 then 'Fee' " & _
                 "when PaymentType='Account' Then 'Piutang' when (PaymentType='Cash' and downpayment < GrandTotal) then 'Piutang' " & _
@@ -214,6 +214,7 @@ Partial Public Class frmBookingList
         ' The reader needs an explicitly opened connection, and it stays open until rsTiket is
         ' closed after the loop.
         ObjKoneksiMySQL.Open()
+        Try
         rsTiket = CmdTiket.ExecuteReader
         Do While rsTiket.Read
             TicketNumber = rsTiket.Item(0)
@@ -260,7 +261,10 @@ Partial Public Class frmBookingList
             ObjKoneksiMySQLSub.Close()
         Loop
         rsTiket.Close()
-        ObjKoneksiMySQL.Close()
+        Finally
+            ObjKoneksiMySQLSub.Close()
+            ObjKoneksiMySQL.Close()
+        End Try
 
         '########Modul Cetak Tiket Sticker########
 
@@ -376,6 +380,7 @@ Partial Public Class frmBookingList
             .Columns(4).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.False
 
 
+            .OptionsView.ColumnAutoWidth = False
             .BestFitColumns()
             .OptionsView.ShowFooter = True
 
