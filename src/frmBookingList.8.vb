@@ -445,6 +445,7 @@ Partial Public Class frmBookingList
             ' Best fit runs after all captions, formats and width limits are set, because it
             ' measures the formatted cell text and the header captions. Running it earlier would
             ' size columns to unformatted values and default captions.
+            .OptionsView.ColumnAutoWidth = False
             .BestFitColumns()
 
             ' The footer must be on for any of the SummaryItem sums above to be displayed. Without
