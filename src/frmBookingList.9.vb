@@ -161,16 +161,16 @@ Partial Public Class frmBookingList
         objDataSet = New DataSet
         ' Closing first means Fill opens the connection itself and closes it again when done.
         ObjKoneksiMySQL.Close()
-        ' SisaBayar is TotalHargaTIket when downpayment is 0, GrandTotal when TotalHargaTIket is
-        ' 0, and NULL when both are non-zero. StatusPayment branches are tried in order and the
-        ' first match wins, so a fully paid Account booking reads Lunas, not Piutang. With
-        ' GrandTotal 500000, TotalHargaTIket 500000 and downpayment 0 gives Lunas, and 600000
-        ' gives Fee. A Cash downpayment of 200000 with TotalHargaTIket 0 gives Piutang. Rows
-        ' matching no branch get NULL.
+        ' SisaBayar is TotalHargaTIket when downpayment is 0, GrandTotal minus downpayment when
+        ' TotalHargaTIket is 0, and NULL when both are non-zero. StatusPayment branches are tried
+        ' in order and the first match wins, so a fully paid Account booking reads Lunas, not
+        ' Piutang. With GrandTotal 500000, TotalHargaTIket 500000 and downpayment 0 gives Lunas,
+        ' and 600000 gives Fee. A Cash downpayment of 200000 with TotalHargaTIket 0 gives Piutang.
+        ' Rows matching no branch get NULL.
         sSql = "select id_prebooking, BookingDate, Departure, DateDeparture, TimeDeparture,TicketNumber, PassangerName,  " _
-        & " numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=TicketNumber) as 'cargo'," _
+        & " numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=view_prebooking.TicketNumber) as 'cargo'," _
         & " Nationality, TipeTrip,Agent,BookedBy,  handphone, PinPointPickupDep, DropOffDep, TotalHargaExtra,downpayment, " _
-        & " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - TotalHargaTIket) end as 'SisaBayar', remark, ServerID, " _
+        & " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - downpayment) end as 'SisaBayar', remark, ServerID, " _
         & " case when downpayment = GrandTotal and TotalHargaTIket=0 then 'Lunas' when TotalHargaTIket = GrandTotal and downpayment=0 then 'Lunas'" _
         & " when downpayment > GrandTotal and TotalHargaTIket=0 then 'Fee' when TotalHargaTIket > GrandTotal and downpayment=0 then 'Fee' when PaymentType='Account' Then 'Piutang'" _
         & " when (PaymentType='Cash' and downpayment < GrandTotal) then 'Piutang' when (PaymentType='Cash' and TotalHargaTIket < GrandTotal) then 'Piutang' end as 'StatusPayment'" _
@@ -185,8 +185,8 @@ Partial Public Class frmBookingList
             ' Keep this column list and both CASE expressions identical to the query above. Only
             ' the keyword filter differs.
             sSql = "select id_prebooking, BookingDate, Departure, DateDeparture, TimeDeparture,TicketNumber, PassangerName,  " _
-                   & " numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy,  handphone, PinPointPickupDep, DropOffDep, TotalHargaExtra, downpayment, " _
-                   & " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - TotalHargaTIket) end as 'SisaBayar', remark, ServerID, " _
+                   & " numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, (select ifnull(sum(qtyCargo),0) as 'cargo' from sysoffice_cargoonly_detail aa where aa.TicketNumber=view_prebooking.TicketNumber) as 'cargo', Nationality, TipeTrip,Agent,BookedBy,  handphone, PinPointPickupDep, DropOffDep, TotalHargaExtra, downpayment, " _
+                   & " case when downpayment =0 then TotalHargaTIket when TotalHargaTIket =0 then (GrandTotal - downpayment) end as 'SisaBayar', remark, ServerID, " _
                    & " case when downpayment = GrandTotal and TotalHargaTIket=0 then 'Lunas' when TotalHargaTIket = GrandTotal and downpayment=0 then 'Lunas'" _
                    & " when downpayment > GrandTotal and TotalHargaTIket=0 then 'Fee' when TotalHargaTIket > GrandTotal and downpayment=0 then 'Fee' when PaymentType='Account' Then 'Piutang'" _
                    & " when (PaymentType='Cash' and downpayment < GrandTotal) then 'Piutang' when (PaymentType='Cash' and TotalHargaTIket < GrandTotal) then 'Piutang' end as 'StatusPayment' " _
