@@ -153,7 +153,7 @@ Public Class frmCancel
     End Sub
 
     Private Sub btnSimpanCancel_Click(sender As Object, e As EventArgs) Handles btnSimpanCancel.Click
-        If txtNominal.Text > Convert.ToDouble(GetJumlahSaldo(txtAgent.Text)) Then
+        If cmbPaymentType.Text = "Saldo" AndAlso txtNominal.Text > Convert.ToDouble(GetJumlahSaldo(txtAgent.Text)) Then
             If isAccount(txtAgent.Text) = -1 Then
                 Peringatan("Saldo tidak mencukupi, sisanya akan masuk ke account.")
             Else
@@ -178,16 +178,18 @@ Public Class frmCancel
             dr.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ObjKoneksiMySQL.Close()
         End Try
+        Try
         If Len(txtNomerTiket.Text) = 9 Then
             If TempDownPayment > txtNominalExtra Then
                 PendapatanDP = TempDownPayment
 
             End If
 
-            If txtNominal.Text < TempTotalCancel Then
+            If Not IsNumeric(txtNominal.Text) OrElse CDec(txtNominal.Text) < TempTotalCancel Then
                 Peringatan("Nominal cancel minimum adalah Rp. " & TempTotalCancel)
                 Return
             End If
@@ -313,6 +315,9 @@ Public Class frmCancel
             Me.Dispose()
 
         End If
+        Catch ex As Exception
+            Return
+        End Try
 
     End Sub
     Private Sub JalankanPerintah(ByVal CMD As MySql.Data.MySqlClient.MySqlCommand)
@@ -321,6 +326,7 @@ Public Class frmCancel
             CMD.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         Finally
             ObjKoneksiMySQL.Close()
         End Try
