@@ -246,9 +246,9 @@ Public Class frmCancelPasCheckin
             PendapatanDP = TempDownPayment
         End If
 
-        ' txtNominal.Text holds the "##,##0" formatted text and is converted implicitly for the
-        ' numeric comparison.
-        If txtNominal.Text < TempTotalCancel Then
+        ' txtNominal.Text holds the "##,##0" formatted text and is converted with CDec for the
+        ' numeric comparison. Empty or non-numeric text is treated as below the minimum.
+        If Not IsNumeric(txtNominal.Text) OrElse CDec(txtNominal.Text) < TempTotalCancel Then
             Peringatan("Nominal cancel minimum adalah Rp. " & TempTotalCancel)
         Else
 
