@@ -41,6 +41,7 @@ Public Class frmCancellationCheckin
     Private txtHPBooked As String
     Private txtRemark As String
     Private PassName As String
+    Private GagalEksekusi As Boolean
 
     ''' <summary>
     ''' Fills the read-only fields from the checked-in ticket named by xTicketNumber. Setting the
@@ -210,10 +211,11 @@ Public Class frmCancellationCheckin
     End Sub
 
     ''' <summary>
-    ''' Runs three separate commands with no shared transaction. A failed step only shows a message,
-    ''' the later steps still run, and the success message always appears.
+    ''' Runs three separate commands with no shared transaction. A failed step shows a message,
+    ''' the later steps are skipped, and the success message appears only when every step succeeds.
     ''' </summary>
     Private Sub btnSimpanCancel_Click(sender As System.Object, e As System.EventArgs) Handles btnSimpanCancel.Click
+        GagalEksekusi = False
 
 
         ' The refund amount is computed and stored before the next update sets TotalHargaTiket and
@@ -251,18 +253,21 @@ Public Class frmCancellationCheckin
             EksekusiPerintah(oCommandPendapatan)
 
         End If
-        PesanProses("Proses Refund sukses.")
+        If Not GagalEksekusi Then PesanProses("Proses Refund sukses.")
 
     End Sub
 
     ''' <summary>
-    ''' Opens and closes the command's own connection for each call. Errors are shown, not rethrown.
+    ''' Opens and closes the command's own connection for each call. Errors are shown, not rethrown,
+    ''' and mark the save as failed, so the later calls of the same save do nothing.
     ''' </summary>
     Private Sub EksekusiPerintah(ByVal oCommand As MySqlCommand)
+        If GagalEksekusi Then Return
         Try
             oCommand.Connection.Open()
             oCommand.ExecuteNonQuery()
         Catch ex As Exception
+            GagalEksekusi = True
             MsgBox(ex.Message)
         Finally
             oCommand.Connection.Close()
