@@ -93,6 +93,7 @@ Partial Public Class frmCargoOnly
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ObjKoneksiMySQL.Close()
         End Try
@@ -119,20 +120,20 @@ Partial Public Class frmCargoOnly
             JumlahPenumpang = JumlahPenumpang + txtQtyCargo5.Text
         End If
 
-        EksekusiQuery("delete from sysoffice_cargoonly where TicketNumber='" & txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text & "'")
-        EksekusiQuery("delete from sysoffice_cargoonly_detail where TicketNumber='" & txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text & "'")
-        EksekusiQuery("delete from sysoffice_pendapatan where ticket_number='" & txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text & "'")
+        EksekusiQuery("delete from sysoffice_cargoonly where TicketNumber='" & MySqlHelper.EscapeString(txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text) & "'")
+        EksekusiQuery("delete from sysoffice_cargoonly_detail where TicketNumber='" & MySqlHelper.EscapeString(txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text) & "'")
+        EksekusiQuery("delete from sysoffice_pendapatan where ticket_number='" & MySqlHelper.EscapeString(txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text) & "'")
 
         Dim noTiket As String = txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text
 
-        sSql = "insert into sysoffice_cargoonly values ('','" & dtBookingDate.Text & "','" & txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & JumlahPenumpang & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "')"
+        sSql = "insert into sysoffice_cargoonly values ('','" & dtBookingDate.Text & "','" & MySqlHelper.EscapeString(txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text) & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & MySqlHelper.EscapeString(txtBookedBy.Text) & "','" & MySqlHelper.EscapeString(txtHPBooked.Text) & "','" & MySqlHelper.EscapeString(txtPengirim.Text) & "','" & MySqlHelper.EscapeString(txtPenerima.Text) & "','" & JumlahPenumpang & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & MySqlHelper.EscapeString(txtRemark.Text) & "','" & sServer & "',now(),'" & GlobalServerUse & "')"
 
         EksekusiQuery(sSql)
         EksekusiQuerySQL("delete from sysoffice_cargo_receipt")
 
         If txtItemCargo1.Text <> "" Then
 
-            sSql = "insert into sysoffice_cargoonly_detail values ('','" & noTiket & "','" & txtItemCargo1.Text & "','" & txtQtyCargo1.Text & "','" & CDbl(txtHargaCargo1.Text) & "')"
+            sSql = "insert into sysoffice_cargoonly_detail values ('','" & MySqlHelper.EscapeString(noTiket) & "','" & txtItemCargo1.Text & "','" & txtQtyCargo1.Text & "','" & CDbl(txtHargaCargo1.Text) & "')"
             EksekusiQuery(sSql)
 
 
@@ -144,7 +145,7 @@ Partial Public Class frmCargoOnly
         End If
 
         If txtItemCargo2.Text <> "" Then
-            sSql = "insert into sysoffice_cargoonly_detail values ('','" & noTiket & "','" & txtItemCargo2.Text & "','" & txtQtyCargo2.Text & "','" & CDbl(txtHargaCargo2.Text) & "')"
+            sSql = "insert into sysoffice_cargoonly_detail values ('','" & MySqlHelper.EscapeString(noTiket) & "','" & txtItemCargo2.Text & "','" & txtQtyCargo2.Text & "','" & CDbl(txtHargaCargo2.Text) & "')"
             EksekusiQuery(sSql)
             Dim loop2 As Integer
             For loop2 = 1 To txtQtyCargo2.Text
@@ -154,7 +155,7 @@ Partial Public Class frmCargoOnly
         End If
 
         If txtItemCargo3.Text <> "" Then
-            sSql = "insert into sysoffice_cargoonly_detail values ('','" & noTiket & "','" & txtItemCargo3.Text & "','" & txtQtyCargo3.Text & "','" & CDbl(txtHargaCargo3.Text) & "')"
+            sSql = "insert into sysoffice_cargoonly_detail values ('','" & MySqlHelper.EscapeString(noTiket) & "','" & txtItemCargo3.Text & "','" & txtQtyCargo3.Text & "','" & CDbl(txtHargaCargo3.Text) & "')"
             EksekusiQuery(sSql)
             Dim loop3 As Integer
             For loop3 = 1 To txtQtyCargo3.Text
@@ -163,7 +164,7 @@ Partial Public Class frmCargoOnly
             Next
         End If
         If txtItemCargo4.Text <> "" Then
-            sSql = "insert into sysoffice_cargoonly_detail values ('','" & noTiket & "','" & txtItemCargo4.Text & "','" & txtQtyCargo4.Text & "','" & CDbl(txtHargaCargo4.Text) & "')"
+            sSql = "insert into sysoffice_cargoonly_detail values ('','" & MySqlHelper.EscapeString(noTiket) & "','" & txtItemCargo4.Text & "','" & txtQtyCargo4.Text & "','" & CDbl(txtHargaCargo4.Text) & "')"
             EksekusiQuery(sSql)
             Dim loop4 As Integer
             For loop4 = 1 To txtQtyCargo4.Text
@@ -174,7 +175,7 @@ Partial Public Class frmCargoOnly
 
         If txtItemCargo5.Text <> "" Then
 
-            sSql = "insert into sysoffice_cargoonly_detail values ('','" & noTiket & "','" & txtItemCargo5.Text & "','" & txtQtyCargo5.Text & "','" & CDbl(txtHargaCargo5.Text) & "')"
+            sSql = "insert into sysoffice_cargoonly_detail values ('','" & MySqlHelper.EscapeString(noTiket) & "','" & txtItemCargo5.Text & "','" & txtQtyCargo5.Text & "','" & CDbl(txtHargaCargo5.Text) & "')"
             EksekusiQuery(sSql)
 
             Dim loop5 As Integer
@@ -242,13 +243,14 @@ Partial Public Class frmCargoOnly
 
     Private Sub txtQtyCargo1_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtQtyCargo1.EditValueChanged
         On Error Resume Next
+        txtSubTotal1.Text = "0"
         txtSubTotal1.Text = CDbl(txtQtyCargo1.Text) * CDbl(txtHargaCargo1.Text)
         HitungTotal()
     End Sub
 
     Private Sub txtHargaCargo1_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHargaCargo1.EditValueChanged
         On Error Resume Next
-        If txtHargaCargo1.Text = "" Or Not IsNumeric(txtHargaCargo1.Text) Then Return
+        If txtHargaCargo1.Text = "" Or Not IsNumeric(txtHargaCargo1.Text) Then txtSubTotal1.Text = "0" : HitungTotal() : Return
         Dim myAngka As Long = CLng(txtHargaCargo1.Text)
 
         txtHargaCargo1.Text = Format(myAngka, "##,##0")
@@ -260,7 +262,7 @@ Partial Public Class frmCargoOnly
 
     Private Sub txtHargaCargo2_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHargaCargo2.EditValueChanged
         On Error Resume Next
-        If txtHargaCargo2.Text = "" Or Not IsNumeric(txtHargaCargo2.Text) Then Return
+        If txtHargaCargo2.Text = "" Or Not IsNumeric(txtHargaCargo2.Text) Then txtSubTotal2.Text = "0" : HitungTotal() : Return
         Dim myAngka As Long = CLng(txtHargaCargo2.Text)
 
         txtHargaCargo2.Text = Format(myAngka, "##,##0")
