@@ -5,9 +5,11 @@ Partial Public Class frmCargoOnly
 
     Private Sub txtHargaCargo3_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHargaCargo3.EditValueChanged
         On Error Resume Next
-        ' Empty or non-numeric text leaves without recalculating, so the subtotal and total keep
-        ' their previous values until the text is numeric again.
+        ' Empty or non-numeric text sets the subtotal to zero and runs HitungTotal before leaving;
+        ' HitungTotal cannot convert this price either, so the total shows 0 until it is numeric.
         If (txtHargaCargo3.Text = "") Or (IsNumeric(txtHargaCargo3.Text) = False) Then
+            txtSubTotal3.Text = "0"
+            HitungTotal()
             Exit Sub
         Else
             Dim angka As Long
@@ -33,6 +35,8 @@ Partial Public Class frmCargoOnly
     Private Sub txtHargaCargo4_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHargaCargo4.EditValueChanged
         On Error Resume Next
         If (txtHargaCargo4.Text = "") Or (IsNumeric(txtHargaCargo4.Text) = False) Then
+            txtSubTotal4.Text = "0"
+            HitungTotal()
             Exit Sub
         Else
             Dim angka As Long
@@ -48,6 +52,8 @@ Partial Public Class frmCargoOnly
     Private Sub txtHargaCargo5_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHargaCargo5.EditValueChanged
         On Error Resume Next
         If (txtHargaCargo5.Text = "") Or (IsNumeric(txtHargaCargo5.Text) = False) Then
+            txtSubTotal5.Text = "0"
+            HitungTotal()
             Exit Sub
         Else
             Dim angka As Long
@@ -63,6 +69,8 @@ Partial Public Class frmCargoOnly
     Private Sub txtHargaCargo6_EditValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtHargaCargo6.EditValueChanged
         On Error Resume Next
         If (txtHargaCargo6.Text = "") Or (IsNumeric(txtHargaCargo6.Text) = False) Then
+            txtSubTotal6.Text = "0"
+            HitungTotal()
             Exit Sub
         Else
             Dim angka As Long
@@ -124,31 +132,36 @@ Partial Public Class frmCargoOnly
     Private Sub txtQtyCargo2_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQtyCargo2.EditValueChanged
         On Error Resume Next
         ' Quantity is not checked before multiplying. Empty or non-numeric quantity makes the
-        ' multiply fail, the subtotal stays unchanged, and HitungTotal still runs.
+        ' multiply fail, the subtotal stays at zero, and HitungTotal still runs.
+        txtSubTotal2.Text = "0"
         txtSubTotal2.Text = ((txtQtyCargo2.Text) * txtHargaCargo2.Text)
         HitungTotal()
     End Sub
 
     Private Sub txtQtyCargo3_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQtyCargo3.EditValueChanged
         On Error Resume Next
+        txtSubTotal3.Text = "0"
         txtSubTotal3.Text = ((txtQtyCargo3.Text) * txtHargaCargo3.Text)
         HitungTotal()
     End Sub
 
     Private Sub txtQtyCargo4_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQtyCargo4.EditValueChanged
         On Error Resume Next
+        txtSubTotal4.Text = "0"
         txtSubTotal4.Text = ((txtQtyCargo4.Text) * txtHargaCargo4.Text)
         HitungTotal()
     End Sub
 
     Private Sub txtQtyCargo5_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQtyCargo5.EditValueChanged
         On Error Resume Next
+        txtSubTotal5.Text = "0"
         txtSubTotal5.Text = ((txtQtyCargo5.Text) * txtHargaCargo5.Text)
         HitungTotal()
     End Sub
 
     Private Sub txtQtyCargo6_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtQtyCargo6.EditValueChanged
         On Error Resume Next
+        txtSubTotal6.Text = "0"
         txtSubTotal6.Text = ((txtQtyCargo6.Text) * txtHargaCargo6.Text)
         HitungTotal()
     End Sub
