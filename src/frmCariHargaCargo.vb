@@ -124,35 +124,35 @@ Public Class frmCariHargaCargo
                     .txtItemCargo2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo2.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo2.Focus()
                 End With
             ElseIf SelectedCargo = 3 Then
                 With frmDirectCheckin
                     .txtItemCargo3.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo3.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo3.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo3.Focus()
                 End With
             ElseIf SelectedCargo = 4 Then
                 With frmDirectCheckin
                     .txtItemCargo4.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo4.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo4.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo4.Focus()
                 End With
             ElseIf SelectedCargo = 5 Then
                 With frmDirectCheckin
                     .txtItemCargo5.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo5.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo5.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo5.Focus()
                 End With
             ElseIf SelectedCargo = 6 Then
                 With frmDirectCheckin
                     .txtItemCargo6.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo6.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo6.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo6.Focus()
                 End With
             End If
         ElseIf Me.Text = "Checkin" Then
@@ -168,35 +168,35 @@ Public Class frmCariHargaCargo
                     .txtItemCargo2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo2.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo2.Focus()
                 End With
             ElseIf SelectedCargo = 3 Then
                 With frmCheckIn
                     .txtItemCargo3.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo3.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo3.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo3.Focus()
                 End With
             ElseIf SelectedCargo = 4 Then
                 With frmCheckIn
                     .txtItemCargo4.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo4.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo4.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo4.Focus()
                 End With
             ElseIf SelectedCargo = 5 Then
                 With frmCheckIn
                     .txtItemCargo5.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo5.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo5.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo5.Focus()
                 End With
             ElseIf SelectedCargo = 6 Then
                 With frmCheckIn
                     .txtItemCargo6.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo6.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo6.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo6.Focus()
                 End With
             End If
         ElseIf Me.Text = "Edit Checkin" Then
@@ -212,35 +212,35 @@ Public Class frmCariHargaCargo
                     .txtItemCargo2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo2.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo2.Focus()
                 End With
             ElseIf SelectedCargo = 3 Then
                 With frmEditBooking
                     .txtItemCargo3.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo3.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo3.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo3.Focus()
                 End With
             ElseIf SelectedCargo = 4 Then
                 With frmEditBooking
                     .txtItemCargo4.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo4.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo4.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo4.Focus()
                 End With
             ElseIf SelectedCargo = 5 Then
                 With frmEditBooking
                     .txtItemCargo5.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo5.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo5.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo5.Focus()
                 End With
             ElseIf SelectedCargo = 6 Then
                 With frmEditBooking
                     .txtItemCargo6.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo6.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo6.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo6.Focus()
                 End With
             End If
         ElseIf Me.Text = "Member Checkin" Then
@@ -388,35 +388,35 @@ Public Class frmCariHargaCargo
                     .txtItemCargo2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo2.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo2.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo2.Focus()
                 End With
             ElseIf SelectedCargo = 3 Then
                 With frmCargoOnly
                     .txtItemCargo3.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo3.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo3.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo3.Focus()
                 End With
             ElseIf SelectedCargo = 4 Then
                 With frmCargoOnly
                     .txtItemCargo4.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo4.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo4.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo4.Focus()
                 End With
             ElseIf SelectedCargo = 5 Then
                 With frmCargoOnly
                     .txtItemCargo5.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo5.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo5.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo5.Focus()
                 End With
             ElseIf SelectedCargo = 6 Then
                 With frmCargoOnly
                     .txtItemCargo6.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1))
                     .txtHargaCargo6.Text = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2))
                     .txtQtyCargo6.Text = 1
-                    .txtQtyCargo1.Focus()
+                    .txtQtyCargo6.Focus()
                 End With
             End If
         End If
