@@ -24,8 +24,10 @@ Public Class frmCetakBoarding
         SavePDF(ReportViewer1, "E:\boarding.pdf")
         Dim path As String = "E:\boarding.pdf"
         WebBrowser1.Navigate(path)
+    End Sub
 
-        ' Loading prints straight away; the Cetak button prints the same page again.
+    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+        ' Loading prints once the page has loaded; the Cetak button prints the same page again.
         SimpleButton3_Click(sender, e)
     End Sub
 
