@@ -92,7 +92,7 @@ Public Class frmCetakDataAgent
             .Columns(38).Caption = "isSaldo" : .Columns(38).OptionsColumn.AllowEdit = False : .Columns(38).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains : .Columns(38).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center : .Columns(38).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.True
             .Columns(39).Caption = "Tanggal berakhir Kontak" : .Columns(39).OptionsColumn.AllowEdit = False : .Columns(39).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains : .Columns(39).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center : .Columns(39).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.True
             .Columns(40).Caption = "Username" : .Columns(40).OptionsColumn.AllowEdit = False : .Columns(40).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains : .Columns(40).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center : .Columns(40).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.True
-            .Columns(41).Caption = "Password" : .Columns(41).OptionsColumn.AllowEdit = False : .Columns(41).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains : .Columns(41).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center : .Columns(41).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.True
+            .Columns(41).Caption = "Password" : .Columns(41).OptionsColumn.AllowEdit = False : .Columns(41).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains : .Columns(41).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center : .Columns(41).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.True : .Columns(41).Visible = False : .Columns(41).OptionsColumn.ShowInCustomizationForm = False
             .Columns(42).Caption = "Status Agent Khusus" : .Columns(42).OptionsColumn.AllowEdit = False : .Columns(42).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains : .Columns(42).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center : .Columns(42).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.True
             ' Column 43 is the active status that GridView1_RowStyle reads. If it moves, the red
             ' highlighting reads the wrong column.
@@ -128,11 +128,11 @@ Public Class frmCetakDataAgent
         save.RestoreDirectory = True
         If save.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Picks the export format by the last character of the chosen name: ".xlsx" ends in
-            ' "x" and ".xls" ends in "s". The test is case-sensitive. Any other ending writes no
+            ' "x" and ".xls" ends in "s". The test ignores case. Any other ending writes no
             ' file and shows no message.
-            If save.FileName.Substring(save.FileName.Length - 1, 1) = "x" Then
+            If save.FileName.Substring(save.FileName.Length - 1, 1).ToLowerInvariant() = "x" Then
                 GridData.ExportToXlsx(save.FileName)
-            ElseIf save.FileName.Substring(save.FileName.Length - 1, 1) = "s" Then
+            ElseIf save.FileName.Substring(save.FileName.Length - 1, 1).ToLowerInvariant() = "s" Then
                 GridData.ExportToXls(save.FileName)
             End If
         End If

@@ -255,6 +255,8 @@ Namespace DevExpress.XtraGrid.Columns
         Public Property AllowMerge As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
         Public Property AllowSort As DevExpress.Utils.DefaultBoolean = DevExpress.Utils.DefaultBoolean.Default
         Public Property AllowFocus As Boolean = True
+        ''' <summary>Whether the column is listed for the user to show again (the stand-in has no such list).</summary>
+        Public Property ShowInCustomizationForm As Boolean = True
     End Class
 
     Public Class OptionsColumnFilter
