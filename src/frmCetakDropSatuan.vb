@@ -23,7 +23,10 @@ Public Class frmCetakDropSatuan
         Dim pdfPath As String
         pdfPath = "E:\boarding.pdf"
         Me.WebBrowser1.Navigate(pdfPath)
-        ' Printing starts on load, as if Cetak were pressed.
+    End Sub
+
+    Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+        ' Printing starts once the loaded ticket is shown, as if Cetak were pressed.
         SimpleButton3_Click(sender, e)
     End Sub
 
