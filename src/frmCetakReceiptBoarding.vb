@@ -29,8 +29,11 @@ Public Class frmCetakReceiptBoarding
         Me.WebBrowser1.Navigate(pdf)
 
 
-        ' Prints right after loading, the same as pressing Cetak.
-        SimpleButton3_Click(sender, e)
+    End Sub
+
+    ' Prints once the PDF has finished loading, the same as pressing Cetak.
+    Private Sub WebBrowser1_DocumentCompleted(ByVal sender As Object, ByVal e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+        SimpleButton3_Click(sender, EventArgs.Empty)
     End Sub
 
     Private Sub SimpleButton3_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SimpleButton3.Click
