@@ -41,6 +41,7 @@ Public Class frmCheckDownload
         Dim sisipLokasi As String = ""
         Dim sisipHotel As String = ""
         Dim sisipDriver As String = ""
+        Dim gagalSync As Boolean = False
         If ckHargaAgent.Checked = True Then
             lblProgress.Text = "Waiting Sync Data Agent....."
             pgBar.Minimum = 0
@@ -49,9 +50,6 @@ Public Class frmCheckDownload
             sqlAgent = ""
             sisipAgent = ""
             Try
-                ' The local table is emptied before the rows are read, so each download replaces
-                ' the table rather than adding to it.
-                EksekusiQuerySync("truncate table sysoffice_agent")
                 Dim cmd As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand("select * from sysoffice_agent", ObjKoneksiMySQL9)
                 ObjKoneksiMySQL9.Open()
                 Dim dr As MySql.Data.MySqlClient.MySqlDataReader = cmd.ExecuteReader
@@ -63,16 +61,21 @@ Public Class frmCheckDownload
                     ' Column 0 is read but never copied. Rows pile up in one string, and each row
                     ' ends with a comma.
                     sisipAgent = sisipAgent & " ('','" & SqlText(dr.Item(1)) & "','" & SqlText(dr.Item(2)) & "','" & SqlText(dr.Item(3)) & "','" & SqlText(dr.Item(4)) & "','" & SqlText(dr.Item(5)) & "','" & SqlText(dr.Item(6)) & "','" & SqlText(dr.Item(7)) & "','" & SqlText(dr.Item(8)) & "','" & SqlText(dr.Item(9)) & "','" & SqlText(dr.Item(10)) & "','" & SqlText(dr.Item(11)) & "','" & SqlText(dr.Item(12)) & "','" & SqlText(dr.Item(13)) & "','" & SqlText(dr.Item(14)) & "','" & SqlText(dr.Item(15)) & "','" & SqlText(dr.Item(16)) & "','" & SqlText(dr.Item(17)) & "','" & SqlText(dr.Item(18)) & "','" & SqlText(dr.Item(19)) & "','" & SqlText(dr.Item(20)) & "','" & SqlText(dr.Item(21)) & "','" & SqlText(dr.Item(22)) & "','" & SqlText(dr.Item(23)) & "','" & SqlText(dr.Item(24)) & "','" & SqlText(dr.Item(25)) & "','" & SqlText(dr.Item(26)) & "','" & SqlText(dr.Item(27)) & "','" & SqlText(dr.Item(28)) & "','" & SqlText(dr.Item(29)) & "','" & SqlText(dr.Item(30)) & "','" & SqlText(dr.Item(31)) & "','" & SqlText(dr.Item(32)) & "','" & SqlText(dr.Item(33)) & "','" & SqlText(dr.Item(34)) & "','" & SqlText(dr.Item(35)) & "','" & SqlText(dr.Item(36)) & "','" & SqlText(dr.Item(37)) & "','" & SqlText(dr.Item(38)) & "','" & SqlText(dr.Item(39)) & "','" & SqlText(dr.Item(40)) & "','" & SqlText(dr.Item(41)) & "'),"
-                    ' Value may not pass Maximum, so the count taken above must cover every row
-                    ' the reader returns.
-                    pgBar.Value = pgBar.Value + 1
+                    ' Value may not pass Maximum, so it stops at the count taken above.
+                    If pgBar.Value < pgBar.Maximum Then pgBar.Value = pgBar.Value + 1
                 End While
-                ' Drops the comma after the last row, e.g. " ('a'),('b')," becomes " ('a'),('b')".
-                sisipAgent = sisipAgent.Substring(0, sisipAgent.Length - 1)
-                sqlAgent = sqlAgent & sisipAgent
-                EksekusiQuerySync(sqlAgent)
                 dr.Close()
+                ' The local table is emptied only after the rows are read, so each download replaces
+                ' the table rather than adding to it.
+                EksekusiQuerySync("truncate table sysoffice_agent")
+                If sisipAgent <> "" Then
+                    ' Drops the comma after the last row, e.g. " ('a'),('b')," becomes " ('a'),('b')".
+                    sisipAgent = sisipAgent.Substring(0, sisipAgent.Length - 1)
+                    sqlAgent = sqlAgent & sisipAgent
+                    EksekusiQuerySync(sqlAgent)
+                End If
             Catch ex As Exception
+                gagalSync = True
                 MsgBox(ex.Message)
             Finally
                 ' Closing here on both success and failure matters, because each later block opens
@@ -89,7 +92,6 @@ Public Class frmCheckDownload
             pgBar.Minimum = 0
             pgBar.Value = 0
             Try
-                EksekusiQuerySync("truncate table sysoffice_extra")
                 Dim cmd As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand("select * from sysoffice_extra", ObjKoneksiMySQL9)
                 ObjKoneksiMySQL9.Open()
                 Dim dr As MySql.Data.MySqlClient.MySqlDataReader = cmd.ExecuteReader
@@ -97,13 +99,17 @@ Public Class frmCheckDownload
                 sqlLokasi = "insert into sysoffice_extra values "
                 While dr.Read
                     sisipLokasi = sisipLokasi & " ('','" & SqlText(dr.Item(1)) & "','" & SqlText(dr.Item(2)) & "','" & SqlText(dr.Item(3)) & "','" & SqlText(dr.Item(4)) & "','" & SqlText(dr.Item(5)) & "','" & SqlText(dr.Item(6)) & "','" & SqlText(dr.Item(7)) & "'),"
-                    pgBar.Value = pgBar.Value + 1
+                    If pgBar.Value < pgBar.Maximum Then pgBar.Value = pgBar.Value + 1
                 End While
                 dr.Close()
-                sisipLokasi = sisipLokasi.Substring(0, sisipLokasi.Length - 1)
-                sqlLokasi = sqlLokasi & sisipLokasi
-                EksekusiQuerySync(sqlLokasi)
+                EksekusiQuerySync("truncate table sysoffice_extra")
+                If sisipLokasi <> "" Then
+                    sisipLokasi = sisipLokasi.Substring(0, sisipLokasi.Length - 1)
+                    sqlLokasi = sqlLokasi & sisipLokasi
+                    EksekusiQuerySync(sqlLokasi)
+                End If
             Catch ex As Exception
+                gagalSync = True
                 MsgBox(ex.Message)
             Finally
                 ObjKoneksiMySQL9.Close()
@@ -118,7 +124,6 @@ Public Class frmCheckDownload
             pgBar.Value = 0
             pgBar.Maximum = HitungJumlahPG("select count(*) as 'Jum' from sysoffice_hotels")
             Try
-                EksekusiQuerySync("truncate table sysoffice_hotels")
                 Dim cmd As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand("select * from sysoffice_hotels", ObjKoneksiMySQL9)
                 ObjKoneksiMySQL9.Open()
                 Dim dr As MySql.Data.MySqlClient.MySqlDataReader = cmd.ExecuteReader
@@ -126,13 +131,17 @@ Public Class frmCheckDownload
                 sqlHotel = "insert into sysoffice_hotels values "
                 While dr.Read
                     sisipHotel = sisipHotel & "('','" & SqlText(dr.Item(1)) & "','" & SqlText(dr.Item(2)) & "','" & SqlText(dr.Item(3)) & "','" & SqlText(dr.Item(4)) & "'),"
-                    pgBar.Value = pgBar.Value + 1
+                    If pgBar.Value < pgBar.Maximum Then pgBar.Value = pgBar.Value + 1
                 End While
                 dr.Close()
-                sisipHotel = sisipHotel.Substring(0, sisipHotel.Length - 1)
-                sqlHotel = sqlHotel & sisipHotel
-                EksekusiQuerySync(sqlHotel)
+                EksekusiQuerySync("truncate table sysoffice_hotels")
+                If sisipHotel <> "" Then
+                    sisipHotel = sisipHotel.Substring(0, sisipHotel.Length - 1)
+                    sqlHotel = sqlHotel & sisipHotel
+                    EksekusiQuerySync(sqlHotel)
+                End If
             Catch ex As Exception
+                gagalSync = True
                 MsgBox(ex.Message)
             Finally
                 ObjKoneksiMySQL9.Close()
@@ -147,7 +156,6 @@ Public Class frmCheckDownload
             pgBar.Value = 0
             pgBar.Maximum = HitungJumlahPG("select count(*) as 'Jum' from sysoffice_driver")
             Try
-                EksekusiQuerySync("truncate table sysoffice_driver")
                 Dim cmd As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand("select * from sysoffice_driver", ObjKoneksiMySQL9)
                 ObjKoneksiMySQL9.Open()
                 Dim dr As MySql.Data.MySqlClient.MySqlDataReader = cmd.ExecuteReader
@@ -155,19 +163,23 @@ Public Class frmCheckDownload
                 sqlDriver = "insert into sysoffice_driver values "
                 While dr.Read
                     sisipDriver = sisipDriver & "('','" & SqlText(dr.Item(1)) & "','" & SqlText(dr.Item(2)) & "','" & SqlText(dr.Item(3)) & "','" & SqlText(dr.Item(4)) & "','" & SqlText(dr.Item(5)) & "','" & SqlText(dr.Item(6)) & "'),"
-                    pgBar.Value = pgBar.Value + 1
+                    If pgBar.Value < pgBar.Maximum Then pgBar.Value = pgBar.Value + 1
                 End While
                 dr.Close()
-                sisipDriver = sisipDriver.Substring(0, sisipDriver.Length - 1)
-                sqlDriver = sqlDriver & sisipDriver
-                EksekusiQuerySync(sqlDriver)
+                EksekusiQuerySync("truncate table sysoffice_driver")
+                If sisipDriver <> "" Then
+                    sisipDriver = sisipDriver.Substring(0, sisipDriver.Length - 1)
+                    sqlDriver = sqlDriver & sisipDriver
+                    EksekusiQuerySync(sqlDriver)
+                End If
             Catch ex As Exception
+                gagalSync = True
                 MsgBox(ex.Message)
             Finally
                 ObjKoneksiMySQL9.Close()
             End Try
         End If
-        PesanProses("Sync Data ke Local sukses !")
+        If Not gagalSync Then PesanProses("Sync Data ke Local sukses !")
     End Sub
 
     Private Sub frmCheckDownload_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
