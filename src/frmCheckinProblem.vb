@@ -27,7 +27,9 @@ Public Class frmCheckinProblem
         xc.Parameters.AddWithValue("@dateDepart", dtDateDepartFilter.Text)
         xc.Parameters.AddWithValue("@timeDepart", cmbTimeDepartFilter.Text)
         ObjKoneksiMySQL2.Open()
-        Dim mRead As MySqlDataReader = xc.ExecuteReader
+        Dim mRead As MySqlDataReader = Nothing
+        Try
+        mRead = xc.ExecuteReader
         While mRead.Read = True
             ' No column list is given, so the selected columns must stay in the exact order of the
             ' sysoffice_checkin_view columns. Only the TicketNumber_Count=1 row is copied, giving
@@ -43,8 +45,10 @@ Public Class frmCheckinProblem
             " and TicketNumber='" & MySqlHelper.EscapeString(mRead.Item(0).ToString) & "'"
             EksekusiQuery(sSql)
         End While
-        mRead.Close()
-        ObjKoneksiMySQL2.Close()
+        Finally
+            If mRead IsNot Nothing Then mRead.Close()
+            ObjKoneksiMySQL2.Close()
+        End Try
         ' This message is shown even when no missing tickets were found.
         PesanProses("Proses sukses.")
     End Sub
