@@ -32,7 +32,7 @@ Public Class frmEditDataPassengerName
             .Columns(0).Visible = False
 
             .Columns(1).Caption = "No."
-            .Columns(1).OptionsColumn.AllowEdit = True
+            .Columns(1).OptionsColumn.AllowEdit = False
             .Columns(1).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains
             .Columns(1).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
             .Columns(1).MaxWidth = 75
@@ -100,8 +100,8 @@ Public Class frmEditDataPassengerName
         ' not written.
         For i = 0 To GridView1.RowCount - 1
             xCount = GridView1.GetRowCellValue(i, GridView1.Columns(1))
-            xNama = GridView1.GetRowCellValue(i, GridView1.Columns(2))
-            xNation = GridView1.GetRowCellValue(i, GridView1.Columns(3))
+            xNama = Convert.ToString(GridView1.GetRowCellValue(i, GridView1.Columns(2)))
+            xNation = Convert.ToString(GridView1.GetRowCellValue(i, GridView1.Columns(3)))
             ' Each row is matched on its displayed No., so that value must still equal the stored
             ' TicketNumber_Count for the update to hit the row.
             EksekusiQuery("update sysoffice_checkin set PassangerName='" & EscapeSql(xNama) & "', Nationality='" & EscapeSql(xNation) & "' where TicketNumber='" & EscapeSql(txtTicketNumber.Text) & "' and TicketNumber_Count='" & EscapeSql(xCount) & "'")
