@@ -79,7 +79,13 @@ Public Class frmEditpembayaranAccount
 
     Private Sub btnBayar_Click(sender As Object, e As EventArgs) Handles btnBayar.Click
 
-        ' Reads the date from the field, so the delete and insert use the date shown on screen.
+        If (cmbJenisPembayaranEdit.Text = "Cash" Or cmbJenisPembayaranEdit.Text = "Bank BCA" Or cmbJenisPembayaranEdit.Text = "Bank BRI") AndAlso Not IsNumeric(txtNominalPembayaranBaru.Text) Then
+            MsgBox("Nominal pembayaran baru harus diisi.")
+            Exit Sub
+        End If
+
+        ' The delete uses the stored date, as yyyy-MM-dd; the insert uses the date shown on screen.
+        Dim TanggalAsli As String = Format(CDate(TanggalEditPembayaran), "yyyy-MM-dd")
         TanggalEditPembayaran = txtTanggalBayarAsli.Text
 
         sSql = "update sysoffice_pendapatan set nominal_account = nominal_account + " & CDbl(txtNominalBayar.Text) & " where ticket_number='" & MySqlHelper.EscapeString(txtTicketNumber.Text) & "'"
@@ -104,7 +110,7 @@ Public Class frmEditpembayaranAccount
 
         End If
         'edit3, delete 1
-        sSql = "delete from sysoffice_bayar_acc_fee where ticket_nomer='" & MySqlHelper.EscapeString(txtTicketNumber.Text) & "' and nominal = '" & CDbl(txtNominalBayar.Text) & "' and tangal_bayar ='" & MySqlHelper.EscapeString(TanggalEditPembayaran) & "'"
+        sSql = "delete from sysoffice_bayar_acc_fee where ticket_nomer='" & MySqlHelper.EscapeString(txtTicketNumber.Text) & "' and nominal = '" & CDbl(txtNominalBayar.Text) & "' and tangal_bayar ='" & MySqlHelper.EscapeString(TanggalAsli) & "'"
         EksekusiQuery(sSql)
 
         ' If no new method is selected, nothing is booked or recalculated, so the balance keeps
