@@ -247,6 +247,7 @@ Public Class frmEstimasiPickupDrop
             ' Widths are fitted after captions and visibility are set. With ColumnAutoWidth off,
             ' those widths are kept instead of being stretched to the grid, so the grid can scroll
             ' sideways.
+            .OptionsView.ColumnAutoWidth = False
             .BestFitColumns()
             ' With merging on, adjacent rows that share a value merge only in columns whose
             ' AllowMerge is True, such as the area. The driver column keeps one cell per booking.
