@@ -16,10 +16,10 @@ Partial Public Class frmGenerateLaporanPiutang
     ''' </summary>
     Public Sub HitungResume()
 
-        ' The year filter uses <=, not =. With @bulan = 3 and @tahun = Y, the sum covers March of
-        ' Y and March of every earlier year in the table. The same applies to every parameterised
+        ' The year filter uses =. With @bulan = 3 and @tahun = Y, the sum covers March of
+        ' Y only. The same applies to every parameterised
         ' query below.
-        sSql = "select ifnull(sum(InvoicePayment_BCA),0) as 'BCALalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(InvoicePayment_BCA),0) as 'BCALalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd9 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd9.Parameters.AddWithValue("@bulan", bulanlalu)
         myCmd9.Parameters.AddWithValue("@tahun", tahunlalu)
@@ -41,7 +41,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL9.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(InvoicePayment_BCA),0) as 'BCALalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(InvoicePayment_BCA),0) as 'BCALalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd10 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd10.Parameters.AddWithValue("@bulan", bulansebelum)
         myCmd10.Parameters.AddWithValue("@tahun", tahunsebelum)
@@ -57,8 +57,8 @@ Partial Public Class frmGenerateLaporanPiutang
 
         ' The current-month column uses the MySQL server's now(), not the client clock. Near a
         ' month boundary it can name a different month than the client does. The year filter is
-        ' again <=, so it covers this month in every year up to the current one.
-        sSql = "select ifnull(sum(InvoicePayment_BCA),0) as 'BCALalu' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) <= year(now()) "
+        ' again =, so it covers this month of the current year only.
+        sSql = "select ifnull(sum(InvoicePayment_BCA),0) as 'BCALalu' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) = year(now()) "
         Dim myCmd11 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         ObjKoneksiMySQL.Open()
         Dim dtFromMySQL11 = myCmd11.ExecuteReader
@@ -76,7 +76,7 @@ Partial Public Class frmGenerateLaporanPiutang
         txtBCATotal.Text = CDbl(txtBCALalu.Text) + CDbl(txtBCASebelum.Text) + CDbl(txtBCABerjalan.Text)
 
 
-        sSql = "select ifnull(sum(InvoicePayment_BRI),0) as 'BRILalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(InvoicePayment_BRI),0) as 'BRILalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd12 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd12.Parameters.AddWithValue("@bulan", bulanlalu)
         myCmd12.Parameters.AddWithValue("@tahun", tahunlalu)
@@ -90,7 +90,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL12.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(InvoicePayment_BRI),0) as 'BRILalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(InvoicePayment_BRI),0) as 'BRILalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd13 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd13.Parameters.AddWithValue("@bulan", bulansebelum)
         myCmd13.Parameters.AddWithValue("@tahun", tahunsebelum)
@@ -104,7 +104,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL13.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(InvoicePayment_BRI),0) as 'BRILalu' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) <= year(now()) "
+        sSql = "select ifnull(sum(InvoicePayment_BRI),0) as 'BRILalu' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) = year(now()) "
         Dim myCmd14 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         ObjKoneksiMySQL.Open()
         Dim dtFromMySQL14 = myCmd14.ExecuteReader
@@ -118,7 +118,7 @@ Partial Public Class frmGenerateLaporanPiutang
         txtBRITotal.Text = CDbl(txtBriLalu.Text) + CDbl(txtBRISebelum.Text) + CDbl(txtBRIBerjalan.Text)
 
 
-        sSql = "select ifnull(sum(InvoicePayment_Cash),0) as 'CashLalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(InvoicePayment_Cash),0) as 'CashLalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd15 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd15.Parameters.AddWithValue("@bulan", bulanlalu)
         myCmd15.Parameters.AddWithValue("@tahun", tahunlalu)
@@ -132,7 +132,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL15.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(InvoicePayment_Cash),0) as 'CashLalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(InvoicePayment_Cash),0) as 'CashLalu' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd16 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd16.Parameters.AddWithValue("@bulan", bulansebelum)
         myCmd16.Parameters.AddWithValue("@tahun", tahunsebelum)
@@ -146,7 +146,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL16.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(InvoicePayment_Cash),0) as 'CashLalu' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) <= year(now()) "
+        sSql = "select ifnull(sum(InvoicePayment_Cash),0) as 'CashLalu' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) = year(now()) "
         Dim myCmd17 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         ObjKoneksiMySQL.Open()
         Dim dtFromMySQL17 = myCmd17.ExecuteReader
@@ -162,7 +162,7 @@ Partial Public Class frmGenerateLaporanPiutang
 
         ' Same three-query pattern as the payment rows, summing nominal_account into the
         ' txtSisaPiutang row.
-        sSql = "select ifnull(sum(nominal_account),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(nominal_account),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd18 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd18.Parameters.AddWithValue("@bulan", bulanlalu)
         myCmd18.Parameters.AddWithValue("@tahun", tahunlalu)
@@ -176,7 +176,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL18.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(nominal_account),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(nominal_account),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd19 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd19.Parameters.AddWithValue("@bulan", bulansebelum)
         myCmd19.Parameters.AddWithValue("@tahun", tahunsebelum)
@@ -190,7 +190,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL19.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(nominal_account),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) <= year(now()) "
+        sSql = "select ifnull(sum(nominal_account),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) = year(now()) "
         Dim myCmd20 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         ObjKoneksiMySQL.Open()
         Dim dtFromMySQL20 = myCmd20.ExecuteReader
@@ -204,7 +204,7 @@ Partial Public Class frmGenerateLaporanPiutang
         txtSisaPiutanGTotal.Text = CDbl(txtSisaPiutangLalu.Text) + CDbl(txtSisaPiutangSebelum.Text) + CDbl(txtSisaPiutangBerjalan.Text)
 
         ' Same pattern, summing FeePaidRp into the txtPembayaranFee row.
-        sSql = "select ifnull(sum(FeePaidRp),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(FeePaidRp),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd21 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd21.Parameters.AddWithValue("@bulan", bulanlalu)
         myCmd21.Parameters.AddWithValue("@tahun", tahunlalu)
@@ -218,7 +218,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL21.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(FeePaidRp),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(FeePaidRp),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd22 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd22.Parameters.AddWithValue("@bulan", bulansebelum)
         myCmd22.Parameters.AddWithValue("@tahun", tahunsebelum)
@@ -232,7 +232,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL22.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(FeePaidRp),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) <= year(now()) "
+        sSql = "select ifnull(sum(FeePaidRp),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) = year(now()) "
         Dim myCmd23 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         ObjKoneksiMySQL.Open()
         Dim dtFromMySQL23 = myCmd23.ExecuteReader
@@ -246,7 +246,7 @@ Partial Public Class frmGenerateLaporanPiutang
         txtPembayaranFeeTotal.Text = CDbl(txtPembayaranFeeLalu.Text) + CDbl(txtPembayaranFeeSebelum.Text) + CDbl(txtPembayaranFeeBerjalan.Text)
 
         ' Same pattern, summing nominal_fee into the txtSisaFee row.
-        sSql = "select ifnull(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd24 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd24.Parameters.AddWithValue("@bulan", bulanlalu)
         myCmd24.Parameters.AddWithValue("@tahun", tahunlalu)
@@ -260,7 +260,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL24.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) <= @tahun "
+        sSql = "select ifnull(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = @bulan and year(depart_date) = @tahun "
         Dim myCmd25 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         myCmd25.Parameters.AddWithValue("@bulan", bulansebelum)
         myCmd25.Parameters.AddWithValue("@tahun", tahunsebelum)
@@ -274,7 +274,7 @@ Partial Public Class frmGenerateLaporanPiutang
         dtFromMySQL25.Close()
         ObjKoneksiMySQL.Close()
 
-        sSql = "select ifnull(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) <= year(now()) "
+        sSql = "select ifnull(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan where month(depart_date) = month(now()) and year(depart_date) = year(now()) "
         Dim myCmd26 = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
         ObjKoneksiMySQL.Open()
         Dim dtFromMySQL26 = myCmd26.ExecuteReader
