@@ -62,6 +62,7 @@ Partial Public Class frmGenerateLaporanPiutang
 
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = counterAgent
+        ProgressBar1.Value = 0
 
         ' Escaped once and reused in every statement; the period is compared as text against
         ' periode_bulan and periode_tahun.
@@ -81,7 +82,7 @@ Partial Public Class frmGenerateLaporanPiutang
         ' The limit keeps the number of rows read at or below counterAgent, so the progress bar
         ' value never goes past its maximum. When the count is 0, no rows come back and only the
         ' delete and the grid refresh take effect.
-        sSql = "select nama_agent, nama_sales from sysoffice_agent order by 1 asc limit " & counterAgent
+        sSql = "select nama_agent, nama_sales from sysoffice_agent where nama_agent is not null order by 1 asc limit " & counterAgent
         cmd = New MySqlCommand(sSql, ObjKoneksiMySQL)
         ObjKoneksiMySQL.Close()
         ObjKoneksiMySQL.Open()
@@ -107,7 +108,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 '-------TAMPILKAN SALDO BULAN SEBELUMNYA JUMLAH piutang_bulan_sebelum &  komisi_bulan_sebelum --------------------
                 '-------------------- proses query untuk menghitung saldo bulan sebelumnya piutang_bulan_sebelum --------------------
 
-                sSql2 = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) < " & bulanlalu & " and year(depart_date) <= " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and (year(depart_date) < " & tahunlalu & " or (year(depart_date) = " & tahunlalu & " and month(depart_date) < " & bulanlalu & ")) and (nominal_account > 0 or nominal_fee > 0) "
                 ' Each sum filters agent with LIKE '%name%', so an agent whose name is contained
                 ' in another agent's name also counts that agent's rows. Only rows with a positive
                 ' nominal_account or nominal_fee are summed. ifnull turns an empty result into 0,
@@ -125,15 +126,15 @@ Partial Public Class frmGenerateLaporanPiutang
                 Rd2.Close()
                 ObjKoneksiMySQL2.Close()
 
-                ' The Decimal is turned into text with the current culture. This relies on '.'
-                ' being the decimal separator: under a comma culture, 1234.5 becomes '1234,5'.
-                sSqlUpdate = "update calvator_piutang set piutang_bulan_sebelum='" & TotPiutangSebelum & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                ' The Decimal is turned into text with the invariant culture, so the decimal
+                ' separator is always '.'.
+                sSqlUpdate = "update calvator_piutang set piutang_bulan_sebelum='" & TotPiutangSebelum.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
 
                 '------------------------------------------Piutang   2 bulan lalu---------------------------------------------------
 
-                sSql2 = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulanlalu & " and year(depart_date) <= " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulanlalu & " and year(depart_date) = " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -145,7 +146,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 Rd2.Close()
                 ObjKoneksiMySQL2.Close()
 
-                sSqlUpdate = "update calvator_piutang set piutang_bulan2='" & TotPiutangSebelum & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set piutang_bulan2='" & TotPiutangSebelum.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
 
@@ -158,7 +159,7 @@ Partial Public Class frmGenerateLaporanPiutang
 
                 '------------------------------------------Komisi   sebelum 2 bulan lalu---------------------------------------------------
 
-                sSql2 = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) < " & bulanlalu & " and year(depart_date) <= " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and (year(depart_date) < " & tahunlalu & " or (year(depart_date) = " & tahunlalu & " and month(depart_date) < " & bulanlalu & ")) and (nominal_account > 0 or nominal_fee > 0) "
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -169,12 +170,12 @@ Partial Public Class frmGenerateLaporanPiutang
                 Rd2.Close()
                 ObjKoneksiMySQL2.Close()
 
-                sSqlUpdate = "update calvator_piutang set komisi_bulan_sebelum='" & TotKomisiSebelum & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set komisi_bulan_sebelum='" & TotKomisiSebelum.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 '------------------------------------------Komisi   2 bulan lalu---------------------------------------------------
 
-                sSql2 = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulanlalu & " and year(depart_date) <= " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulanlalu & " and year(depart_date) = " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -186,7 +187,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set komisi_bulan2='" & TotKomisiSebelum & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set komisi_bulan2='" & TotKomisiSebelum.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 sSqlUpdate = "update calvator_piutang set total_komisi_bulan2 = (komisi_bulan2  + komisi_bulan_sebelum) where nama_agent='" & agentSql & "'  and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
@@ -196,10 +197,10 @@ Partial Public Class frmGenerateLaporanPiutang
 
                 '------------------------------------------PEMBAYARAN   2 bulan lalu : BCA BRI CASH---------------------------------------------------
 
-                sSql2 = "select ifnull(sum(InvoicePayment_BCA),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) <= " & bulanlalu & " and year(depart_date) <= " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
-                ' The BCA, BRI and Cash sums use month <= bulanlalu, so they cover both the
-                ' earlier months and the bulanlalu month itself, the same span as
-                ' total_piutang_bulan2.
+                sSql2 = "select ifnull(sum(InvoicePayment_BCA),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and (year(depart_date) < " & tahunlalu & " or (year(depart_date) = " & tahunlalu & " and month(depart_date) <= " & bulanlalu & ")) and (nominal_account > 0 or nominal_fee > 0) "
+                ' The BCA, BRI and Cash sums run up to and including the bulanlalu month of
+                ' tahunlalu, so they cover both the earlier months and the bulanlalu month itself,
+                ' the same span as total_piutang_bulan2.
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -211,11 +212,11 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set bca_bulan2='" & TotBCA & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set bca_bulan2='" & TotBCA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 '------------------------------------------BRI    2 bulan lalu------------------------------------------------------
-                sSql2 = "select ifnull(sum(InvoicePayment_BRI),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) <= " & bulanlalu & " and year(depart_date) <= " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(InvoicePayment_BRI),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and (year(depart_date) < " & tahunlalu & " or (year(depart_date) = " & tahunlalu & " and month(depart_date) <= " & bulanlalu & ")) and (nominal_account > 0 or nominal_fee > 0) "
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -227,10 +228,10 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set bri_bulan2='" & TotBRI & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set bri_bulan2='" & TotBRI.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
                 '------------------------------------------CASH    2 bulan lalu---------------------------------------------------
-                sSql2 = "select ifnull(sum(InvoicePayment_Cash),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) <= " & bulanlalu & " and year(depart_date) <= " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(InvoicePayment_Cash),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and (year(depart_date) < " & tahunlalu & " or (year(depart_date) = " & tahunlalu & " and month(depart_date) <= " & bulanlalu & ")) and (nominal_account > 0 or nominal_fee > 0) "
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -242,7 +243,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set cash_bulan2 ='" & TotCash & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set cash_bulan2 ='" & TotCash.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 ' Commission is not deducted here, unlike in bulan1 and bulan0; it is tracked
@@ -253,7 +254,7 @@ Partial Public Class frmGenerateLaporanPiutang
 
                 '------------------------------------------Payment   2 bulan lalu---------------------------------------------------
 
-                sSql2 = "select ifnull(sum(FeePaidRp),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulanlalu & " and year(depart_date) <= " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(FeePaidRp),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulanlalu & " and year(depart_date) = " & tahunlalu & " and (nominal_account > 0 or nominal_fee > 0) "
                 ' Sums only rows whose month equals bulanlalu.
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
@@ -267,7 +268,7 @@ Partial Public Class frmGenerateLaporanPiutang
 
 
                 'pembayaran komisi 2 bulan sebelumnya
-                sSqlUpdate = "update calvator_piutang set pembayaran_komisi_bulan2 ='" & TotPayKomisi & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set pembayaran_komisi_bulan2 ='" & TotPayKomisi.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 'sisa pembayaran komisi 2 bulan sebelumnya
@@ -281,7 +282,7 @@ Partial Public Class frmGenerateLaporanPiutang
 
 
                 '--------------------1 BULAN LALU PIUTANG
-                sSql2 = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) <= " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) = " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
                 ' The one-month-back figures use the bulansebelum/tahunsebelum pair instead of
                 ' bulanlalu/tahunlalu.
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
@@ -295,13 +296,13 @@ Partial Public Class frmGenerateLaporanPiutang
                 Rd2.Close()
                 ObjKoneksiMySQL2.Close()
 
-                sSqlUpdate = "update calvator_piutang set piutang_bulan1='" & TotPiutangSebelum & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set piutang_bulan1='" & TotPiutangSebelum.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
 
                 '------------------------------------------Komisi   1 bulan lalu---------------------------------------------------
 
-                sSql2 = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) <= " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) = " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
                 ' From here TotPiutangSebelum holds commission and TotBCA holds BRI and cash
                 ' amounts; the variables serve as scratch storage, whatever their names say.
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
@@ -314,11 +315,11 @@ Partial Public Class frmGenerateLaporanPiutang
                 Rd2.Close()
                 ObjKoneksiMySQL2.Close()
 
-                sSqlUpdate = "update calvator_piutang set komisi_bulan1='" & TotPiutangSebelum & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set komisi_bulan1='" & TotPiutangSebelum.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
                 '------------------------------------------PEMBAYARAN    BULAN LALU : BCA BRI CASH---------------------------------------------------
 
-                sSql2 = "select ifnull(sum(InvoicePayment_BCA),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) <= " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(InvoicePayment_BCA),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) = " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -330,11 +331,11 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set bca_bulan1='" & TotBCA & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set bca_bulan1='" & TotBCA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 '------------------------------------------BRI    BULAN LALU------------------------------------------------------
-                sSql2 = "select ifnull(sum(InvoicePayment_BRI),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) <= " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(InvoicePayment_BRI),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) = " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -346,10 +347,10 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set bri_bulan1='" & TotBCA & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set bri_bulan1='" & TotBCA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
                 '------------------------------------------CASH    BULAN LALU---------------------------------------------------
-                sSql2 = "select ifnull(sum(InvoicePayment_Cash),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) <= " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
+                sSql2 = "select ifnull(sum(InvoicePayment_Cash),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = " & bulansebelum & " and year(depart_date) = " & tahunsebelum & " and (nominal_account > 0 or nominal_fee > 0) "
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -361,7 +362,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set cash_bulan1='" & TotBCA & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set cash_bulan1='" & TotBCA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 'sisa piutang bulan lalu harus sertakan Piutang EDC
@@ -389,7 +390,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 ' The current month is taken from the database server clock, month(now()) and
                 ' year(now()), not from cmbBulan/cmbTahun, so regenerating an older period still
                 ' fills bulan0 with the server's current month. The year must match exactly here,
-                ' while the earlier periods use <=.
+                ' as in the one-month figures of the earlier periods.
                 cmd2 = New MySqlCommand(sSql2, ObjKoneksiMySQL2)
                 ObjKoneksiMySQL2.Close()
                 ObjKoneksiMySQL2.Open()
@@ -401,7 +402,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 Rd2.Close()
                 ObjKoneksiMySQL2.Close()
 
-                sSqlUpdate = "update calvator_piutang set piutang_bulan0='" & TotPiutangSebelum & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set piutang_bulan0='" & TotPiutangSebelum.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 '------------------------------------------Komisi   bulan ini---------------------------------------------------
@@ -417,7 +418,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 Rd2.Close()
                 ObjKoneksiMySQL2.Close()
 
-                sSqlUpdate = "update calvator_piutang set komisi_bulan0='" & TotPiutangSebelum & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set komisi_bulan0='" & TotPiutangSebelum.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 '------------------------------------------PEMBAYARAN    BULATN INI : BCA BRI CASH---------------------------------------------------
@@ -434,7 +435,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set bca_bulan0='" & TotBCA & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set bca_bulan0='" & TotBCA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 '------------------------------------------BRI    BULATN INI------------------------------------------------------
@@ -450,7 +451,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set bri_bulan0='" & TotBCA & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set bri_bulan0='" & TotBCA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
                 '------------------------------------------CASH    BULATN INI---------------------------------------------------
                 sSql2 = "select ifnull(sum(InvoicePayment_Cash),0) as 'TotalFee' from sysoffice_pendapatan where agent like '%" & agentSql & "%' and month(depart_date) = month(now()) and year(depart_date) = year(now()) and (nominal_account > 0 or nominal_fee > 0) "
@@ -465,7 +466,7 @@ Partial Public Class frmGenerateLaporanPiutang
                 ObjKoneksiMySQL2.Close()
 
 
-                sSqlUpdate = "update calvator_piutang set cash_bulan0='" & TotBCA & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
+                sSqlUpdate = "update calvator_piutang set cash_bulan0='" & TotBCA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & agentSql & "' and periode_bulan='" & bulanSql & "' and periode_tahun='" & tahunSql & "'"
                 EksekusiQuery(sSqlUpdate)
 
                 'sisa piutang bulan ini harus sertakan Piutang EDC
