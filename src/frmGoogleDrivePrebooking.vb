@@ -227,7 +227,8 @@ Public Class frmGoogleDrivePrebooking
             sSql = "select BookingDate, TicketNumber, PassangerName, numWNA_Adult, numWNI_Adult, (numWNI_Child + numWNA_Child) as 'Chd',numFOC,numGuide, NumBaby, TipeTrip, Nationality, PinPointPickupDep, DriverPinPointDep,  DropOffDep,DriverDropOffDep, Agent, BookedBy, GrandTotal, TotalHargaTIket, nominal_DP_BCA, 'ket vcr' as 'ket', TotalHargaExtra, ServerID, remark from sysoffice_checkin where DateDeparture=@tanggal and TicketNumber_Count=1 and TimeDeparture=@jam"
             Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
             ' The date is built as year-month-day text, for example cmbTahun "2024", StringBulan
-            ' "03" and Hari "07" give "2024-03-07". StringBulan is set only in the Load handler.
+            ' "03" and Hari "07" give "2024-03-07". StringBulan follows the month selected in cmbBulan.
+            StringBulan = (cmbBulan.SelectedIndex + 1).ToString("00")
             cmd.Parameters.AddWithValue("@tanggal", cmbTahun.Text & "-" & StringBulan & "-" & Hari)
             cmd.Parameters.AddWithValue("@jam", Jam)
             ObjKoneksiMySQL.Open()
@@ -442,6 +443,7 @@ Public Class frmGoogleDrivePrebooking
                     excelSheets1 = Nothing
                     excelworkBook1.Close()
                     excelworkBook1 = Nothing
+                    myWorkbook.Close(False)
                     excel.Quit()
                     excel = Nothing
                     Console.WriteLine("error")
@@ -454,10 +456,10 @@ Public Class frmGoogleDrivePrebooking
             Next
             excelSheets1 = Nothing
 
-            Dim tglSimpan As DateTime = CDate(Format(Now(), "yyyy-MM-dd"))
+            Dim tglSimpan As DateTime = CDate(cmbTahun.Text & "-" & StringBulan & "-01")
             ' The colon is stripped because Windows file names cannot contain it, so "08:30"
-            ' becomes "E:\0830 <month> - <year>.xlsx". Month and year come from today's date, not
-            ' from cmbBulan or cmbTahun, so running again in the same month overwrites the same
+            ' becomes "E:\0830 <month> - <year>.xlsx". Month and year come from cmbBulan and
+            ' cmbTahun, so running again for the same month overwrites the same
             ' name.
             excelworkBook1.SaveAs("E:\" & Replace(JamLooping, ":", "") & " " & tglSimpan.ToString("MMMM") & " - " & tglSimpan.ToString("yyyy") & ".xlsx")
             excelworkBook1.Close()
@@ -465,6 +467,7 @@ Public Class frmGoogleDrivePrebooking
             excelworkBook1 = Nothing
         Next
 
+        myWorkbook.Close(False)
         excel.Quit()
         excel = Nothing
 

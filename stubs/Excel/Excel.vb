@@ -54,7 +54,8 @@ Namespace Microsoft.Office.Interop.Excel
             File.WriteAllText(CStr(Filename), sb.ToString(), Encoding.UTF8)
         End Sub
 
-        Public Sub Close()
+        ''' <summary>Closes the workbook; SaveChanges is not needed, as it is closed without saving.</summary>
+        Public Sub Close(Optional SaveChanges As Object = Nothing)
             _pemilik.Terbuka.Remove(Me)
         End Sub
     End Class
