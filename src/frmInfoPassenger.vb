@@ -84,6 +84,7 @@ Public Class frmInfoPassenger
                 reader.Close()
             Catch ex As Exception
                 MsgBox(ex.Message)
+                Exit Sub
             Finally
                 ' The connection is shared, so it must be closed here before the return query
                 ' opens it again.
@@ -101,8 +102,10 @@ Public Class frmInfoPassenger
                 ' The return row's key is xTicketNumber with "0" appended, for example "123456789"
                 ' becomes "1234567890".
                 cmd1.Parameters.AddWithValue("@TicketNumber", xTicketNumber & "0")
+                Dim read1 As MySqlDataReader = Nothing
                 ObjKoneksiMySQL.Open()
-                Dim read1 As MySqlDataReader = cmd1.ExecuteReader
+                Try
+                read1 = cmd1.ExecuteReader
                 If read1.Read Then
                     ret_departure = read1("Departure") : ret_date = read1("DateDeparture") : ret_time = read1("TimeDeparture") : ret_pickup = read1("PinPointPickupDep") : ret_drop = read1("DropOffDep")
                 Else
@@ -118,8 +121,10 @@ Public Class frmInfoPassenger
                                  "Time Departure  :  " & ret_time & vbCrLf & _
                                  "Lokasi Pickup  :  " & ret_pickup & vbCrLf & _
                                  "Lokasi Drop  :  " & ret_drop
-                read1.Close()
+                Finally
+                If read1 IsNot Nothing Then read1.Close()
                 ObjKoneksiMySQL.Close()
+                End Try
             End If
             ' For one-way tickets KeteranganDROP is empty, so only the departure block shows.
             txtmemo.Text = KeteranganDetail & vbCrLf & vbCrLf & KeteranganDROP
