@@ -64,12 +64,12 @@ Public Class frmInfoPaxOwner
         Dim JumlahKitasChild As Integer = 0
 
 
-        jumlahKitasAdult = GetJumlahKitasAdult(Format(Now, "yyyy-MM-dd"), Me.cmbTimeDepartFilter.Text)
-        JumlahKitasChild = GetJumlahKitasChild(Format(Now, "yyyy-MM-dd"), Me.cmbTimeDepartFilter.Text)
+        jumlahKitasAdult = GetJumlahKitasAdult(Me.dtDateDepartFilter.Text, Me.cmbTimeDepartFilter.Text)
+        JumlahKitasChild = GetJumlahKitasChild(Me.dtDateDepartFilter.Text, Me.cmbTimeDepartFilter.Text)
 
         ' The memo shows WNA figures minus the Kitas counts, and Kitas separately. With WNA Adult
         ' 20 and Kitas Adult 3 it reads "WNA Adult 17 Pax" and "Kitas Adult: 3".
-        Me.isiText = "Info Total " & Format(Now, "yyyy-MM-dd") & " (" & Me.cmbTimeDepartFilter.Text & ")" + vbNewLine + "" + vbNewLine + "" + _
+        Me.isiText = "Info Total " & Me.dtDateDepartFilter.Text & " (" & Me.cmbTimeDepartFilter.Text & ")" + vbNewLine + "" + vbNewLine + "" + _
                  "WNA Adult " & WNA_Adult - jumlahKitasAdult & " Pax " + vbNewLine + _
                  "WNA Child " & WNA_Child - JumlahKitasChild & " Pax " + vbNewLine + _
                  "Kitas Adult: " & jumlahKitasAdult & vbNewLine + _
@@ -84,7 +84,7 @@ Public Class frmInfoPaxOwner
 
         sSql = ("select DropOffDep, count(TicketNumber) as 'Jumlah' from sysoffice_checkin where DateDeparture=@DateDeparture and TimeDeparture=@TimeDeparture and DropOffDep <> 'OT' group by DropOffDep ")
         CmdEmail = New MySqlCommand(sSql, ObjKoneksiMySQL)
-        CmdEmail.Parameters.AddWithValue("@DateDeparture", Format(Now, "yyyy-MM-dd"))
+        CmdEmail.Parameters.AddWithValue("@DateDeparture", Me.dtDateDepartFilter.Text)
         CmdEmail.Parameters.AddWithValue("@TimeDeparture", Me.cmbTimeDepartFilter.Text)
         ObjKoneksiMySQL.Open()
         CmbEmail = CmdEmail.ExecuteReader
@@ -105,7 +105,7 @@ Public Class frmInfoPaxOwner
 
         ' The HTML email uses the raw WNA sums with no Kitas lines, so its WNA figures can differ
         ' from the memo's.
-        Me.isiEmail = "<b>Info Total</b> " & Format(Now, "yyyy-MM-dd") & " (" & Me.cmbTimeDepartFilter.Text & ")" + "<br><br>" + vbNewLine + vbNewLine + _
+        Me.isiEmail = "<b>Info Total</b> " & Me.dtDateDepartFilter.Text & " (" & Me.cmbTimeDepartFilter.Text & ")" + "<br><br>" + vbNewLine + vbNewLine + _
                 "WNA Adult " & WNA_Adult & " Pax <br>" + vbNewLine + _
                 "WNA Child " & WNA_Child & " Pax <br>" + vbNewLine + _
                  "WNI Adult " & WNI_Adult & " Pax <br>" + vbNewLine + _
@@ -129,7 +129,7 @@ Public Class frmInfoPaxOwner
             sSql = " Select PassangerName  from sysoffice_checkin where DateDeparture=@DateDeparture and TimeDeparture=@TimeDeparture and status='FOC'"
             NamaFOC = ""
             Dim CmdNamaFOC = New MySqlCommand(sSql, ObjKoneksiMySQL9)
-            CmdNamaFOC.Parameters.AddWithValue("@DateDeparture", Format(Now, "yyyy-MM-dd"))
+            CmdNamaFOC.Parameters.AddWithValue("@DateDeparture", Me.dtDateDepartFilter.Text)
             CmdNamaFOC.Parameters.AddWithValue("@TimeDeparture", Me.cmbTimeDepartFilter.Text)
             ObjKoneksiMySQL9.Open()
 
