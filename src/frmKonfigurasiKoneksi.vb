@@ -41,7 +41,7 @@ Public Class frmKonfigurasiKoneksi
     ''' </summary>
     Sub CreateRegistry()
 
-        My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\TALVIVIA")
+        My.Computer.Registry.CurrentUser.CreateSubKey("SOFTWARE\TALVIVIA").Close()
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\TALVIVIA", "Server", "203.0.113.75")
 
         My.Computer.Registry.SetValue("HKEY_CURRENT_USER\SOFTWARE\TALVIVIA", "AutoSync", "3")
