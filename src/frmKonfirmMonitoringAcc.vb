@@ -8,6 +8,8 @@ Imports DevExpress.XtraEditors.Controls
 ''' </summary>
 Public Class frmKonfirmMonitoringAcc
 
+    Private PushGagal As Boolean
+
     Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
         Dim NoTIcket As String
         NoTIcket = TiketNomerPushAcc
@@ -39,6 +41,7 @@ Public Class frmKonfirmMonitoringAcc
 
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
         If XtraMessageBox.Show("Push Data ini ke Pendapatan?", "Konfirmasi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
+            PushGagal = False
             If EksekusiPilih = "Tiket" Then
                 GeneratePendapatan2022(TiketNomerPushAcc)
             Else
@@ -46,7 +49,7 @@ Public Class frmKonfirmMonitoringAcc
             End If
             frmMonitoringAcc.IsiGridCargo()
             frmMonitoringAcc.IsiGridTiket()
-            PesanProses("Proses push sukses")
+            If Not PushGagal Then PesanProses("Proses push sukses")
 
         End If
     End Sub
@@ -211,11 +214,15 @@ Public Class frmKonfirmMonitoringAcc
 
             Else
                 Peringatan("Ticket Number tidak ditemukan")
+                PushGagal = True
+                Exit Sub
             End If
 
             HRD.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            PushGagal = True
+            Exit Sub
         Finally
             ObjKoneksiMySQL2.Close()
         End Try
@@ -420,11 +427,15 @@ Public Class frmKonfirmMonitoringAcc
                 HargaHotel = 0
             Else
                 Peringatan("Ticket Number tidak ditemukan")
+                PushGagal = True
+                Exit Sub
             End If
 
             HRD.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            PushGagal = True
+            Exit Sub
         Finally
             ObjKoneksiMySQL2.Close()
         End Try
