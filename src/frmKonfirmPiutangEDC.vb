@@ -30,7 +30,17 @@ Public Class frmKonfirmPiutangEDC
         Me.Dispose()
     End Sub
 
+    ''' <summary>
+    ''' The default instance may be shown again for the next receivable, so Settlement is enabled
+    ''' again each time the form becomes visible.
+    ''' </summary>
+    Private Sub frmKonfirmPiutangEDC_VisibleChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Me.Visible Then SimpleButton1.Enabled = True
+    End Sub
+
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
+        ' Settlement runs once per opening of this form.
+        SimpleButton1.Enabled = False
         sSql = "update sysoffice_pendapatan set guest_name=REPLACE(guest_name, 'PIUTANG EDC - ', 'Settlement EDC -') where ticket_number='" & EscapeSql(TiketNumberEDC) & "'"
         EksekusiQuery(sSql)
         ' Appending " - Settlement" means later queries on the plain ticket number no longer match
