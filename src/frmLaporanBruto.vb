@@ -45,14 +45,17 @@ Public Class frmLaporanBruto
         ObjKoneksiMySQL.Close()
         ' Checked means no date condition at all; the date editors are ignored in this branch.
         If CKAll.Checked = True Then
-            sSql = " Select *, ('Coll Cash 08.30'+'Coll Cash 09.30'+'Coll Cash 12.30'+'Coll Cash 14.00'+'Coll Cash 16.00'+'Coll Cash 17.00') as 'TotalCash', " & _
-                        " ('Coll BCA 08.30'+'Coll BCA 09.30'+'Coll BCA 12.30'+'Coll BCA 14.00'+'Coll BCA 16.00'+'Coll BCA 17.00') as 'TotalCollBCA', " & _
-                        " ('Coll BRI 08.30'+'Coll BRI 09.30'+'Coll BRI 12.30'+'Coll BRI 14.00'+'Coll BRI 16.00'+'Coll BRI 17.00') as 'TotalCollBCA'" & _
+            sSql = " Select *, (coll_cash_0830+coll_cash_0930+coll_cash_1230+coll_cash_1330+coll_cash_1600+coll_cash_1700) as 'TotalCash', " & _
+                        " (coll_bca_0830+coll_bca_0930+coll_bca_1230+coll_bca_1330+coll_bca_1600+coll_bca_1700) as 'TotalCollBCA', " & _
+                        " (coll_bri_0830+coll_bri_0930+coll_bri_1230+coll_bri_1330+coll_bri_1600+coll_bri_1700) as 'TotalCollBCA'" & _
                         " from view_bruto"
         Else
             ' BETWEEN includes both ends, so choosing the same day in both editors returns that
             ' one day's rows.
-            sSql = " Select *, ('Coll Cash 08.30'+'Coll Cash 09.30'+'Coll Cash 12.30'+'Coll Cash 14.00'+'Coll Cash 16.00'+'Coll Cash 17.00') as 'TotalCash' from view_bruto where depart_date between @tglAwal and @tglAkhir"
+            sSql = " Select *, (coll_cash_0830+coll_cash_0930+coll_cash_1230+coll_cash_1330+coll_cash_1600+coll_cash_1700) as 'TotalCash', " & _
+                        " (coll_bca_0830+coll_bca_0930+coll_bca_1230+coll_bca_1330+coll_bca_1600+coll_bca_1700) as 'TotalCollBCA', " & _
+                        " (coll_bri_0830+coll_bri_0930+coll_bri_1230+coll_bri_1330+coll_bri_1600+coll_bri_1700) as 'TotalCollBCA'" & _
+                        " from view_bruto where depart_date between @tglAwal and @tglAkhir"
         End If
 
         objDataAdapter = New MySqlDataAdapter(sSql, ObjKoneksiMySQL)
