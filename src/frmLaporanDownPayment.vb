@@ -268,10 +268,10 @@ Public Class frmLaporanDownPayment
         dtDateDepartFilterAkhir.Enabled = False
         cmbTimeDepartFilter.Text = "All"
 
-        ' Both date editors are left blank and disabled after being formatted. A date range
-        ' applies only once the user unchecks All and picks the dates.
-        dtDateDepartFilter.Text = ""
-        dtDateDepartFilterAkhir.Text = ""
+        ' Both date editors keep today's date and stay disabled after being formatted. A date
+        ' range applies only once the user unchecks All.
+        dtDateDepartFilter.Text = Format(Now, "yyyy-MM-dd")
+        dtDateDepartFilterAkhir.Text = Format(Now, "yyyy-MM-dd")
 
     End Sub
 
