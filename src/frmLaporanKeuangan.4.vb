@@ -222,7 +222,7 @@ Partial Public Class frmLaporanKeuangan
             ' Only receivable payments (jenis_payment 'ACCOUNT') made in the selected month count
             ' here. Bank rows need both a matching payment_type and the bank code, so a 'Bank BCA'
             ' row with another bank value is left out.
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)=@bulan and YEAR(tangal_bayar)=@tahun and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where MONTH(depart_date)<=@bulanLalu and YEAR(depart_date)<=@tahunLalu)  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)=@bulan and YEAR(tangal_bayar)=@tahun and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where (YEAR(depart_date)<@tahunLalu or (YEAR(depart_date)=@tahunLalu and MONTH(depart_date)<=@bulanLalu)))  "
             Dim cmd2 As New MySqlCommand(sSql, ObjKoneksiMySQL)
             cmd2.Parameters.AddWithValue("@bulan", cmbBulan.SelectedIndex + 1)
             cmd2.Parameters.AddWithValue("@tahun", cmbTahun.Text)
@@ -247,7 +247,7 @@ Partial Public Class frmLaporanKeuangan
 
 
         Try
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)=@bulan and YEAR(tangal_bayar)=@tahun and payment_type  in ('Bank','Bank BRI')and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where MONTH(depart_date)<=@bulanLalu and YEAR(depart_date)<=@tahunLalu  )  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)=@bulan and YEAR(tangal_bayar)=@tahun and payment_type  in ('Bank','Bank BRI')and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where (YEAR(depart_date)<@tahunLalu or (YEAR(depart_date)=@tahunLalu and MONTH(depart_date)<=@bulanLalu))  )  "
             Dim cmd2 As New MySqlCommand(sSql, ObjKoneksiMySQL)
             cmd2.Parameters.AddWithValue("@bulan", BulanBerjalan)
             cmd2.Parameters.AddWithValue("@tahun", TahunBerjalan)
@@ -271,7 +271,7 @@ Partial Public Class frmLaporanKeuangan
         Try
             ' Cash payments have no bank filter, so any 'Cash' row with jenis_payment 'ACCOUNT'
             ' counts.
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)=@bulan and YEAR(tangal_bayar)=@tahun and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where MONTH(depart_date)<=@bulanLalu and YEAR(depart_date)<=@tahunLalu )  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)=@bulan and YEAR(tangal_bayar)=@tahun and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where (YEAR(depart_date)<@tahunLalu or (YEAR(depart_date)=@tahunLalu and MONTH(depart_date)<=@bulanLalu)) )  "
             Dim cmd2 As New MySqlCommand(sSql, ObjKoneksiMySQL)
             cmd2.Parameters.AddWithValue("@bulan", BulanBerjalan)
             cmd2.Parameters.AddWithValue("@tahun", TahunBerjalan)
