@@ -28,6 +28,7 @@ Partial Public Class frmLaporanKeuangan
             End If
             myDataReader.Close()
         Catch ex As Exception
+            txtInvoiceBCA.Text = "0"
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
@@ -49,6 +50,7 @@ Partial Public Class frmLaporanKeuangan
             End If
             myDataReader.Close()
         Catch ex As Exception
+            txtInvoiceBRI.Text = "0"
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
@@ -70,12 +72,13 @@ Partial Public Class frmLaporanKeuangan
             End If
             myDataReader.Close()
         Catch ex As Exception
+            txtInvoiceCash.Text = "0"
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
         End Try
-        ' The total adds whatever the three boxes hold after the queries, so a failed query leaves
-        ' that box's earlier text in the sum.
+        ' A failed query shows its error and sets its box to 0, as the Hitung functions of this
+        ' form return 0 on failure, so the total never adds text left from an earlier refresh.
         txtInvoiceTotal.Text = CDbl(txtInvoiceBCA.Text) + CDbl(txtInvoiceBRI.Text) + CDbl(txtInvoiceCash.Text)
     End Sub
 
