@@ -767,16 +767,16 @@ Partial Public Class frmLaporanNet
         ' After OK the file name is never empty, so the Substring calls below always have at least
         ' one character to read.
         If Browser.ShowDialog = Windows.Forms.DialogResult.OK Then
-            ' The format is chosen by the last character of the name only: "x" means xlsx
-            ' ("net.xlsx") and "s" means xls ("net.xls"). A name ending in anything else, such as
-            ' "net.csv", matches neither branch, and nothing is written.
-            If Browser.FileName.Substring(Browser.FileName.Length - 1, 1) = "x" Then
+            ' The format is chosen by the last character of the name only, in either case: "x"
+            ' means xlsx ("net.xlsx", "NET.XLSX") and "s" means xls ("net.xls"). A name ending in
+            ' anything else, such as "net.csv", matches neither branch, and nothing is written.
+            If Browser.FileName.Substring(Browser.FileName.Length - 1, 1).ToLower() = "x" Then
                 ' Exports through the grid control, so the file follows the main view's columns
                 ' and display formats.
                 GridData.ExportToXlsx(Browser.FileName)
-            ElseIf Browser.FileName.Substring(Browser.FileName.Length - 1, 1) = "s" Then
+            ElseIf Browser.FileName.Substring(Browser.FileName.Length - 1, 1).ToLower() = "s" Then
                 ' Uses the older binary Excel format, which is reached only when the name ends in
-                ' "s".
+                ' "s" or "S".
                 GridData.ExportToXls(Browser.FileName)
             End If
 
