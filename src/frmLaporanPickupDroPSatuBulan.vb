@@ -165,7 +165,7 @@ Public Class frmLaporanPickupDroPSatuBulan
                     "  end as 'PickTime', " & _
                     " aa.PassangerName,handphone, bb.str_lokasi ,aa.PinPointPickupDep, " & _
                     "      (SELECT CONCAT(numWNA_Adult,' Adult + ', numWNI_Adult + numWNI_Child,' Local + ',numWNA_Child,' Chd + ', NumBaby, ' Inf = ', numWNI_Adult + numWNI_Child + numWNA_Adult + numWNA_Child + NumBaby) AS 'Pax' " & _
-                    "FROM sysoffice_prebooking cc where cc.TicketNumber_Count=1 and aa.TicketNumber = cc.TicketNumber) as jumlah, " & _
+                    "FROM sysoffice_prebooking cc where cc.TicketNumber_Count=1 and aa.TicketNumber = cc.TicketNumber limit 1) as jumlah, " & _
                     "      DriverPinPointDep, str_link_lokasi, (select ff.harga from sysoffice_extra ff where ff.lokasi = bb.str_lokasi ) as 'Extra', " & _
                     "aa.Agent, aa.TicketNumber, aa.TipeTrip, " & _
                     "(select ifnull(remark,'-') from sysoffice_remark_driver xy where xy.TicketNumber = aa.TicketNumber) as 'Remark'" & _
@@ -173,10 +173,9 @@ Public Class frmLaporanPickupDroPSatuBulan
                     "  and PinPointPickupDep !='OT' and aa.PinPointPickupDep = bb.str_nama_hotel and aa.TicketNumber_Count =1 " & _
                     "and aa.TimeDeparture in ('08:30','12:30','16:00')"
         Else
-            ' Unlike the All query above, this Pax text leaves the numWNI counts out of both the
-            ' parts and the total: 2, 1 and 0 give "2 Adult + 1 Chd + 0 Inf = 3". There is no
-            ' LIMIT 1, so two rows with TicketNumber_Count = 1 for one ticket make MySQL reject
-            ' the query.
+            ' Like the All query above, this Pax text includes the numWNI counts as Local in both
+            ' the parts and the total. LIMIT 1 keeps the subquery scalar when a ticket has
+            ' several rows with TicketNumber_Count = 1.
             sSql = "select aa.Agent, aa.TicketNumber, aa.DateDeparture, aa.TimeDeparture, " & _
                     "CASE " & _
                     "     when aa.TimeDeparture='08:30' then (select pagi from sysoffice_extra ee where ee.lokasi = bb.str_lokasi) " & _
@@ -184,8 +183,8 @@ Public Class frmLaporanPickupDroPSatuBulan
                     "     when aa.TimeDeparture='16:00' then (select sore from sysoffice_extra ee where ee.lokasi = bb.str_lokasi) " & _
                     "  end as 'PickTime', " & _
                     " aa.PassangerName,handphone, bb.str_lokasi ,aa.PinPointPickupDep, " & _
-                    "      (SELECT CONCAT(numWNA_Adult,' Adult + ',numWNA_Child,' Chd + ', NumBaby, ' Inf = ', numWNA_Adult + numWNA_Child + NumBaby) AS 'Pax' " & _
-                    "FROM sysoffice_prebooking cc where cc.TicketNumber_Count=1 and aa.TicketNumber = cc.TicketNumber) as jumlah, " & _
+                    "      (SELECT CONCAT(numWNA_Adult,' Adult + ', numWNI_Adult + numWNI_Child,' Local + ',numWNA_Child,' Chd + ', NumBaby, ' Inf = ', numWNI_Adult + numWNI_Child + numWNA_Adult + numWNA_Child + NumBaby) AS 'Pax' " & _
+                    "FROM sysoffice_prebooking cc where cc.TicketNumber_Count=1 and aa.TicketNumber = cc.TicketNumber limit 1) as jumlah, " & _
                     "      DriverPinPointDep , str_link_lokasi, (select ff.harga from sysoffice_extra ff where ff.lokasi = bb.str_lokasi ) as 'Extra', " & _
                     "aa.Agent, aa.TicketNumber, aa.TipeTrip, " & _
                     "(select ifnull(remark,'-') from sysoffice_remark_driver xy where xy.TicketNumber = aa.TicketNumber) as 'Remark'" & _
@@ -364,7 +363,7 @@ Public Class frmLaporanPickupDroPSatuBulan
             ' for one ticket make MySQL reject the query.
             sSql = "SELECT aa.Agent, aa.TicketNumber, aa.DateDeparture, aa.TimeDeparture, aa.PassangerName, handphone, bb.str_lokasi, aa.DropOffDep, ( " & _
                    "SELECT      COUNT(*) " & _
-                   "FROM  sysoffice_prebooking cc " & _
+                   "FROM  sysoffice_checkin cc " & _
                    " WHERE  aa.TicketNumber = cc.TicketNumber " & _
                    " ) AS jumlah, aa.DriverDropOffDep, 0, Agent, TicketNumber, aa.TipeTrip, ( " & _
                    "SELECT      IFNULL(remark, '-') " & _
@@ -812,6 +811,7 @@ Public Class frmLaporanPickupDroPSatuBulan
 
             ' The file name holds only the month and year, so a second export in the same month
             ' targets the same path.
+            xApp.DisplayAlerts = False
             ExcelBook.SaveAs("E:\Pickup Drop - " & TglExcel.ToString("MMMM") & " - " & TglExcel.ToString("yyyy") & ".xlsx")
             ExcelBook.Close()
             ExcelBook = Nothing
@@ -1023,8 +1023,8 @@ Public Class frmLaporanPickupDroPSatuBulan
                         "     when aa.TimeDeparture='16:00' then (select sore from sysoffice_extra ee where ee.lokasi = bb.str_lokasi) " & _
                         "  end as 'PickTime', " & _
                         " aa.PassangerName,handphone, bb.str_lokasi as 'Area',aa.PinPointPickupDep as 'HotelVilla', " & _
-                        "      (SELECT CONCAT(numWNA_Adult,' Adult + ',numWNA_Child,' Chd + ', NumBaby, ' Inf = ', numWNA_Adult + numWNA_Child + NumBaby) AS 'TotalPax' " & _
-                        "FROM sysoffice_prebooking cc where cc.TicketNumber_Count=1 and aa.TicketNumber = cc.TicketNumber) as TotalPax, " & _
+                        "      (SELECT CONCAT(numWNA_Adult,' Adult + ', numWNI_Adult + numWNI_Child,' Local + ',numWNA_Child,' Chd + ', NumBaby, ' Inf = ', numWNI_Adult + numWNI_Child + numWNA_Adult + numWNA_Child + NumBaby) AS 'TotalPax' " & _
+                        "FROM sysoffice_prebooking cc where cc.TicketNumber_Count=1 and aa.TicketNumber = cc.TicketNumber limit 1) as TotalPax, " & _
                         "      DriverPinPointDep as 'DriverPickup', str_link_lokasi, (select ff.harga from sysoffice_extra ff where ff.lokasi = bb.str_lokasi ) as 'ExtraPrice', " & _
                         "aa.Agent, aa.TicketNumber, aa.TipeTrip as 'TipeTrip', " & _
                         "(select ifnull(remark,'-') from sysoffice_remark_driver xy where xy.TicketNumber = aa.TicketNumber) as 'Remark'" & _

@@ -11,6 +11,8 @@ Namespace Microsoft.Office.Interop.Excel
     <ProgId("Excel.Application")>
     Public Class Application
         Public ReadOnly Property Workbooks As New Workbooks()
+        ''' <summary>Whether Excel asks before it overwrites a file (this stand-in never asks).</summary>
+        Public Property DisplayAlerts As Boolean = True
 
         ''' <summary>Ends the program: every open workbook is closed without saving.</summary>
         Public Sub Quit()
