@@ -142,7 +142,7 @@ Partial Public Class frmLaporanPickupDrop
 "and aa.PinPointPickupDep = bb.str_nama_hotel " &
 "and aa.TicketNumber_Count =1 " &
 "and aa.DateDeparture=@DateDepart " &
-"and aa.TimeDeparture in (" & String.Join(",", timeParams) & ") " &
+"and aa.TimeDeparture in (" & If(timeParams.Length = 0, "NULL", String.Join(",", timeParams)) & ") " &
 " order by bb.str_lokasi"
 
         Dim adapterPickupAll As New MySql.Data.MySqlClient.MySqlDataAdapter(sSql, ObjKoneksiMySQL)
