@@ -49,7 +49,7 @@ Partial Public Class frmLaporanPickupDrop
                 Remark = ""
             End If
 
-            DropOffDriverSanur = GridView2.GetRowCellValue(i, GridView2.Columns(9))
+            DropOffDriverSanur = Convert.ToString(GridView2.GetRowCellValue(i, GridView2.Columns(9)))
             Tickets = GridView2.GetRowCellValue(i, GridView2.Columns(1))
 
             sSql = "update sysoffice_prebooking set DriverDropOffDep='" & EscapeSqlText(DropOffDriverSanur) & "' where TicketNumber='" & EscapeSqlText(Tickets) & "'"
@@ -200,13 +200,16 @@ Partial Public Class frmLaporanPickupDrop
 
         Dim CmdcekID As New MySqlCommand(sSqlCheck, ObjKoneksiMySQL2)
         CmdcekID.Parameters.AddWithValue("@ticket", If(xTicket, ""))
-        ObjKoneksiMySQL2.Open()
-        Dim MyReaderCekNote As MySqlDataReader = CmdcekID.ExecuteReader
-        If MyReaderCekNote.Read Then
-            Hasil = MyReaderCekNote(0)
-        End If
-        MyReaderCekNote.Close()
-        ObjKoneksiMySQL2.Close()
+        Try
+            ObjKoneksiMySQL2.Open()
+            Dim MyReaderCekNote As MySqlDataReader = CmdcekID.ExecuteReader
+            If MyReaderCekNote.Read Then
+                Hasil = MyReaderCekNote(0)
+            End If
+            MyReaderCekNote.Close()
+        Finally
+            ObjKoneksiMySQL2.Close()
+        End Try
 
         Return Hasil
     End Function
@@ -222,13 +225,16 @@ Partial Public Class frmLaporanPickupDrop
 
         Dim CmdcekID As New MySqlCommand(sSqlCheck, ObjKoneksiMySQL2)
         CmdcekID.Parameters.AddWithValue("@ticket", If(xTicket, ""))
-        ObjKoneksiMySQL2.Open()
-        Dim MyReaderCekNote As MySqlDataReader = CmdcekID.ExecuteReader
-        If MyReaderCekNote.Read Then
-            Hasil = MyReaderCekNote(0)
-        End If
-        MyReaderCekNote.Close()
-        ObjKoneksiMySQL2.Close()
+        Try
+            ObjKoneksiMySQL2.Open()
+            Dim MyReaderCekNote As MySqlDataReader = CmdcekID.ExecuteReader
+            If MyReaderCekNote.Read Then
+                Hasil = MyReaderCekNote(0)
+            End If
+            MyReaderCekNote.Close()
+        Finally
+            ObjKoneksiMySQL2.Close()
+        End Try
 
         Return Hasil
     End Function
@@ -340,7 +346,7 @@ Partial Public Class frmLaporanPickupDrop
         For i = 0 To nRows - 1
             ' GridView3 positions: 10 is the driver, 14 the ticket and 16 the remark. These follow
             ' the GridView3.Columns collection, not the drop grid's layout.
-            LembonganDriverPickup = GridView3.GetRowCellValue(i, GridView3.Columns(10))
+            LembonganDriverPickup = Convert.ToString(GridView3.GetRowCellValue(i, GridView3.Columns(10)))
             Tickets = GridView3.GetRowCellValue(i, GridView3.Columns(14))
 
             Dim cekNull As Boolean
