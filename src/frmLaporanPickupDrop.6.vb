@@ -76,9 +76,10 @@ Partial Public Class frmLaporanPickupDrop
             dr.Close()
 
         Catch ex As Exception
-            ' On any failure the error is shown and the method carries on. The popup below still
-            ' opens with whatever was gathered before the failure.
+            ' On any failure the error is shown and the method returns without opening the
+            ' popup below.
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ' The connection is closed here on both the success and the failure path, so the next
             ' query can open it again.
@@ -153,14 +154,14 @@ Partial Public Class frmLaporanPickupDrop
              " WHERE " & _
              " xy.TicketNumber = aa.TicketNumber " & _
              " ) AS 'Remark', " & _
-             "( " & _
+             "IFNULL(( " & _
              "SELECT " & _
              "     IFNULL('Sudah', '-') " & _
              "FROM " & _
              " sysoffice_checkin zz " & _
              " WHERE " & _
              " zz.TicketNumber = aa.TicketNumber And zz.TicketNumber_Count = 1 " & _
-             " ) as 'Checkin' " & _
+             " ), '-') as 'Checkin' " & _
              "FROM " & _
              " sysoffice_checkin aa, sysoffice_hotels bb " & _
              " WHERE " & _
@@ -184,14 +185,14 @@ Partial Public Class frmLaporanPickupDrop
             " WHERE " & _
             " xy.TicketNumber = aa.TicketNumber " & _
             " ) AS 'Remark', " & _
-            "( " & _
+            "IFNULL(( " & _
             "SELECT " & _
             "     IFNULL('Sudah', '-') " & _
             "FROM " & _
             " sysoffice_checkin zz " & _
             " WHERE " & _
             " zz.TicketNumber = aa.TicketNumber And zz.TicketNumber_Count = 1 " & _
-            " ) as 'Checkin' " & _
+            " ), '-') as 'Checkin' " & _
             "FROM " & _
             " sysoffice_checkin aa, sysoffice_hotels bb " & _
             " WHERE " & _
