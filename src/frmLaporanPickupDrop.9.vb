@@ -34,7 +34,7 @@ Partial Public Class frmLaporanPickupDrop
         isRemark = ""
 
         For i = 0 To jumlahBaris - 1 Step 1
-            DriverPinPointDep = GridView5.GetRowCellValue(i, GridView5.Columns(11))
+            DriverPinPointDep = Convert.ToString(GridView5.GetRowCellValue(i, GridView5.Columns(11)))
             ' The column 1 value is the key for every update, remark and fee delete in this loop.
             ' The column 2 value is only written as the fee row's second field.
             isRemark = GridView5.GetRowCellValue(i, GridView5.Columns(1))
@@ -72,7 +72,7 @@ Partial Public Class frmLaporanPickupDrop
             End If
 
             ' These cells were already read at the top of the loop and have not changed since.
-            DriverPinPointDep = GridView5.GetRowCellValue(i, GridView5.Columns(11))
+            DriverPinPointDep = Convert.ToString(GridView5.GetRowCellValue(i, GridView5.Columns(11)))
             isRemark = GridView5.GetRowCellValue(i, GridView5.Columns(1))
 
             lokasi = GridView5.GetRowCellValue(i, GridView5.Columns(8))
@@ -229,7 +229,7 @@ Partial Public Class frmLaporanPickupDrop
                 remarkdriver = ""
             End If
 
-            DriverDropOffDep = GridView6.GetRowCellValue(i, GridView6.Columns(10))
+            DriverDropOffDep = Convert.ToString(GridView6.GetRowCellValue(i, GridView6.Columns(10)))
             Remark = GridView6.GetRowCellValue(i, GridView6.Columns(1))
 
             sSql = "update sysoffice_prebooking set DriverDropOffDep='" & AmanSQL(DriverDropOffDep) & "' where TicketNumber='" & AmanSQL(Remark) & "'"
@@ -248,7 +248,7 @@ Partial Public Class frmLaporanPickupDrop
                 End If
             End If
 
-            DriverDropOffDep = GridView6.GetRowCellValue(i, GridView6.Columns(10))
+            DriverDropOffDep = Convert.ToString(GridView6.GetRowCellValue(i, GridView6.Columns(10)))
             Remark = GridView6.GetRowCellValue(i, GridView6.Columns(1))
             lokasi = GridView6.GetRowCellValue(i, GridView6.Columns(7))
             DropOffDep = GridView6.GetRowCellValue(i, GridView6.Columns(8))
