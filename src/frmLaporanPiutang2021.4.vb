@@ -104,7 +104,7 @@ Partial Public Class frmLaporanPiutang2021
         txtFeeAwalBulanLalu.Text = CDbl(txtPembayaranFeeLaluCash.Text) + CDbl(txtSisaFeeLalu.Text) + CDbl(txtPembayaranFeeLaluBCA.Text) + CDbl(txtPembayaranFeeLaluBRI.Text)
         txtFeeAwalBulanSebelum.Text = CDbl(txtPembayaranFeeSebelumCash.Text) + CDbl(txtSisaFeeSebelum.Text) + CDbl(txtPembayaranFeeSebelumBCA.Text) + CDbl(txtPembayaranFeeSebelumBRI.Text)
         txtFeeAwalBulanBerjalan.Text = CDbl(txtPembayaranFeeBerjalanCash.Text) + CDbl(txtSisaFeeBerjalan.Text) + CDbl(txtPembayaranFeeBerjalanBCA.Text) + CDbl(txtPembayaranFeeBerjalanBRI.Text)
-        txtFeeAwalGrandTotal.Text = CDbl(txtPembayaranFeeTotalCash.Text) + CDbl(txtSisaFeeTotal.Text)
+        txtFeeAwalGrandTotal.Text = CDbl(txtPembayaranFeeTotalCash.Text) + CDbl(txtSisaFeeTotal.Text) + CDbl(txtPembayaranFeeLaluBCA.Text) + CDbl(txtPembayaranFeeSebelumBCA.Text) + CDbl(txtPembayaranFeeBerjalanBCA.Text) + CDbl(txtPembayaranFeeLaluBRI.Text) + CDbl(txtPembayaranFeeSebelumBRI.Text) + CDbl(txtPembayaranFeeBerjalanBRI.Text)
         IsiGrid()
         ' This runs after every total above, so only this box carries the EDC amounts. Moving it
         ' earlier would change the opening and grand totals.
@@ -128,13 +128,19 @@ Partial Public Class frmLaporanPiutang2021
         ' Closing first lets Open succeed even if the shared connection was left open, because
         ' opening an already open connection throws.
         ObjKoneksiMySQL.Close()
-        ObjKoneksiMySQL.Open()
-        rd = cmd.ExecuteReader
-        While rd.Read
-            Jumlah = rd.Item(0)
-        End While
-        rd.Close()
-        ObjKoneksiMySQL.Close()
+        Try
+            ObjKoneksiMySQL.Open()
+            rd = cmd.ExecuteReader
+            Try
+                While rd.Read
+                    Jumlah = rd.Item(0)
+                End While
+            Finally
+                rd.Close()
+            End Try
+        Finally
+            ObjKoneksiMySQL.Close()
+        End Try
         ' The period is stored as the combo texts, not as BulanBerjalan. The open amount starts
         ' equal to the full sum.
         sSql = "insert into calvator_piutang_2021 (id_piutang,nama_agent,piutang_edc_sekarang,sisa_piutang_sekarang, periode_bulan,periode_tahun) values ('','PIUTANG EDC','" & Jumlah & "','" & Jumlah & "','" & MySqlHelper.EscapeString(cmbBulan.Text) & "','" & MySqlHelper.EscapeString(cmbTahun.Text) & "')"
@@ -148,10 +154,11 @@ Partial Public Class frmLaporanPiutang2021
         Try
             Dim cmd As MySqlCommand
             Dim rd As MySqlDataReader
+            BCAEDC = Nothing
             sSql = " SELECT ifnull(sum(nominal),0) as 'EDC' FROM sysoffice_piutang_edc WHERE MONTH(tanggal)= '" & BulanBerjalan & "' and YEAR(tanggal)= '" & TahunBerjalan & "' and bank='BCA' "
             cmd = New MySqlCommand(sSql, ObjKoneksiMySQL)
             ' There is no Close before this Open. If the connection is still open, the error is
-            ' shown and BCAEDC keeps its earlier value.
+            ' shown and BCAEDC stays 0.
             ObjKoneksiMySQL.Open()
             rd = cmd.ExecuteReader
             If rd.Read Then
@@ -165,13 +172,13 @@ Partial Public Class frmLaporanPiutang2021
         Finally
             ObjKoneksiMySQL.Close()
         End Try
-        ' This runs even after a failed query, adding the BCAEDC value kept from an earlier
-        ' refresh, or 0 on first use.
+        ' This runs even after a failed query, which then adds 0.
         txtBCASebelum.Text = CDbl(txtBCASebelum.Text) + Convert.ToDouble(BCAEDC)
 
         Try
             Dim cmd1 As MySqlCommand
             Dim rd1 As MySqlDataReader
+            BRIEDC = Nothing
             sSql = " SELECT ifnull(sum(nominal),0) as 'Jum' FROM sysoffice_piutang_edc WHERE MONTH(tanggal)= '" & BulanBerjalan & "' and YEAR(tanggal)= '" & TahunBerjalan & "' and bank='BRI' "
             cmd1 = New MySqlCommand(sSql, ObjKoneksiMySQL)
             ObjKoneksiMySQL.Open()
@@ -187,8 +194,7 @@ Partial Public Class frmLaporanPiutang2021
         Finally
             ObjKoneksiMySQL.Close()
         End Try
-        ' BRIEDC follows the same rule as BCAEDC: on failure, the value from an earlier refresh is
-        ' added.
+        ' BRIEDC follows the same rule as BCAEDC: on failure, 0 is added.
         txtBRISebelum.Text = CDbl(txtBRISebelum.Text) + Convert.ToDouble(BRIEDC)
     End Sub
 
