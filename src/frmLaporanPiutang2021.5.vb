@@ -197,11 +197,9 @@ Partial Public Class frmLaporanPiutang2021
         End Try
 
         Try
-            ' Month and year are compared separately with <=, not as one date. With BulanLalu = 3,
-            ' a ticket departing in month 2 of an earlier year matches, but one departing in month
-            ' 11 of an earlier year does not. The BCA and BRI Lalu blocks above match BulanLalu
-            ' and TahunLalu exactly.
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where MONTH(depart_date)<='" & BulanLalu & "' and YEAR(depart_date)<='" & TahunLalu & "' )  "
+            ' Like the BCA and BRI Lalu blocks above, this matches BulanLalu and TahunLalu
+            ' exactly.
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where MONTH(depart_date)='" & BulanLalu & "' and YEAR(depart_date)='" & TahunLalu & "' )  "
 
             Dim cmd2 As MySqlCommand
             Dim drc2 As MySqlDataReader
@@ -319,9 +317,8 @@ Partial Public Class frmLaporanPiutang2021
         txtSisaPiutangBerjalan.Text = sisa1 + BCAEDC + BRIEDC - sisa2
 
         Try
-            ' The cutoff is day 01 of BulanLalu, while the account balance above uses day 31. The
-            ' account and fee Lalu balances are therefore not cut at the same day.
-            sSql = "select ifnull(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan WHERE depart_date <= '" & TahunLalu & "-" & BulanLalu & "-01' "
+            ' The cutoff is day 31 of BulanLalu, the same day the account balance above uses.
+            sSql = "select ifnull(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan WHERE depart_date <= '" & TahunLalu & "-" & BulanLalu & "-31' "
 
             Dim cmd2 As MySqlCommand
             Dim drc2 As MySqlDataReader
@@ -507,9 +504,9 @@ Partial Public Class frmLaporanPiutang2021
         End Try
 
         Try
-            ' The cutoff joins the year TahunLalu with the month BulanSebelum at day 01. The same
+            ' The cutoff joins the year TahunSebelum with the month BulanSebelum at day 01. The same
             ' literal appears in the BCA and BRI blocks below, so change all three together.
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Cash') and jenis_payment='FEE' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where depart_date <='" & TahunLalu & "-" & BulanSebelum & "-01'  " & tambahan & ")  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Cash') and jenis_payment='FEE' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where depart_date <='" & TahunSebelum & "-" & BulanSebelum & "-01'  " & tambahan & ")  "
 
             Dim cmd2 As MySqlCommand
             Dim drc2 As MySqlDataReader
@@ -529,7 +526,7 @@ Partial Public Class frmLaporanPiutang2021
         End Try
 
         Try
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank BCA') and jenis_payment='FEE' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where depart_date <='" & TahunLalu & "-" & BulanSebelum & "-01'  " & tambahan & ")  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank BCA') and jenis_payment='FEE' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where depart_date <='" & TahunSebelum & "-" & BulanSebelum & "-01'  " & tambahan & ")  "
 
             Dim cmd2 As MySqlCommand
             Dim drc2 As MySqlDataReader
@@ -549,7 +546,7 @@ Partial Public Class frmLaporanPiutang2021
         End Try
 
         Try
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank BRI') and jenis_payment='FEE' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where depart_date <='" & TahunLalu & "-" & BulanSebelum & "-01'  " & tambahan & ")  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank BRI') and jenis_payment='FEE' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where depart_date <='" & TahunSebelum & "-" & BulanSebelum & "-01'  " & tambahan & ")  "
 
             Dim cmd2 As MySqlCommand
             Dim drc2 As MySqlDataReader
