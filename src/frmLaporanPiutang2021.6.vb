@@ -70,7 +70,7 @@ Partial Public Class frmLaporanPiutang2021
         txtFeeAwalBulanLalu.Text = CDbl(txtPembayaranFeeLaluCash.Text) + CDbl(txtSisaFeeLalu.Text) + CDbl(txtPembayaranFeeLaluBCA.Text) + CDbl(txtPembayaranFeeLaluBRI.Text)
         txtFeeAwalBulanSebelum.Text = CDbl(txtPembayaranFeeSebelumCash.Text) + CDbl(txtSisaFeeSebelum.Text) + CDbl(txtPembayaranFeeSebelumBCA.Text) + CDbl(txtPembayaranFeeSebelumBRI.Text)
         txtFeeAwalBulanBerjalan.Text = CDbl(txtPembayaranFeeBerjalanCash.Text) + CDbl(txtSisaFeeBerjalan.Text) + CDbl(txtPembayaranFeeBerjalanBCA.Text) + CDbl(txtPembayaranFeeBerjalanBRI.Text)
-        txtFeeAwalGrandTotal.Text = CDbl(txtPembayaranFeeTotalCash.Text) + CDbl(txtSisaFeeTotal.Text)
+        txtFeeAwalGrandTotal.Text = CDbl(txtPembayaranFeeTotalCash.Text) + CDbl(txtSisaFeeTotal.Text) + CDbl(txtPembayaranFeeLaluBCA.Text) + CDbl(txtPembayaranFeeSebelumBCA.Text) + CDbl(txtPembayaranFeeBerjalanBCA.Text) + CDbl(txtPembayaranFeeLaluBRI.Text) + CDbl(txtPembayaranFeeSebelumBRI.Text) + CDbl(txtPembayaranFeeBerjalanBRI.Text)
         ' This replaces the current-month value computed just above with the fee sum read from the
         ' database.
         txtFeeAwalBulanBerjalan.Text = FeeAwalBerjalan()
@@ -96,7 +96,7 @@ Partial Public Class frmLaporanPiutang2021
         ObjKoneksiMySQL.Close()
         ObjKoneksiMySQL.Open()
         dr = CMD.ExecuteReader
-        If dr.Read = True Then
+        If dr.Read = True AndAlso Not IsDBNull(dr(0)) Then
             hasil = dr(0)
         End If
         dr.Close()
