@@ -200,10 +200,8 @@ Partial Public Class frmLaporanPiutang2021
          End If
 
          ' Counts account payments made through BCA in month BulanBerjalan of TahunBerjalan for
-         ' this agent's tickets. Month and year are compared separately here, so a ticket
-         ' qualifies only when its month number is at most BulanLalu and its year is at most
-         ' TahunLalu.
-         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and MONTH(depart_date)<='" & BulanLalu & "' and YEAR(depart_date)<='" & TahunLalu & "')  "
+         ' this agent's tickets departing up to the end of month BulanLalu of TahunLalu.
+         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and (YEAR(depart_date)<'" & TahunLalu & "' or (YEAR(depart_date)='" & TahunLalu & "' and MONTH(depart_date)<='" & BulanLalu & "')))  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -222,7 +220,7 @@ Partial Public Class frmLaporanPiutang2021
             EksekusiQuery(SQLCmd)
          End If
 
-         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank','Bank BRI') and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and MONTH(depart_date)<='" & BulanLalu & "' and YEAR(depart_date)<='" & TahunLalu & "')  "
+         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank','Bank BRI') and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and (YEAR(depart_date)<'" & TahunLalu & "' or (YEAR(depart_date)='" & TahunLalu & "' and MONTH(depart_date)<='" & BulanLalu & "')))  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -237,10 +235,8 @@ Partial Public Class frmLaporanPiutang2021
             EksekusiQuery(SQLCmd)
          End If
 
-         ' The BCA and BRI queries match the agent exactly, but LIKE with a trailing % also takes
-         ' tickets of every agent whose name starts with this agent's name. A % or _ inside the
-         ' name acts as a wildcard.
-         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and MONTH(depart_date)<='" & BulanLalu & "' and YEAR(depart_date)<='" & TahunLalu & "')  "
+         ' Like the BCA and BRI queries, this one matches the agent exactly.
+         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and (YEAR(depart_date)<'" & TahunLalu & "' or (YEAR(depart_date)='" & TahunLalu & "' and MONTH(depart_date)<='" & BulanLalu & "')))  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -267,7 +263,7 @@ Partial Public Class frmLaporanPiutang2021
          ' for tickets departing before the same first-of-month bound used for the older invoice
          ' total.
          SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' " & _
-                             " and jenis_payment='Fee' and payment_type='Cash' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and depart_date < '" & TahunLalu & "-" & BulanLalu & "-01')  "
+                             " and jenis_payment='Fee' and payment_type='Cash' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and depart_date < '" & TahunLalu & "-" & BulanLalu & "-01')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -283,7 +279,7 @@ Partial Public Class frmLaporanPiutang2021
          End If
 
          SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' " & _
-                             " and jenis_payment='Fee' and payment_type='Bank BCA' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and depart_date < '" & TahunLalu & "-" & BulanLalu & "-01')  "
+                             " and jenis_payment='Fee' and payment_type='Bank BCA' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and depart_date < '" & TahunLalu & "-" & BulanLalu & "-01')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -299,7 +295,7 @@ Partial Public Class frmLaporanPiutang2021
          End If
 
          SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' " & _
-                             " and jenis_payment='Fee' and payment_type='Bank BRI' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and depart_date < '" & TahunLalu & "-" & BulanLalu & "-01')  "
+                             " and jenis_payment='Fee' and payment_type='Bank BRI' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and depart_date < '" & TahunLalu & "-" & BulanLalu & "-01')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -426,7 +422,7 @@ Partial Public Class frmLaporanPiutang2021
          EksekusiQuery(SQLCmd)
 
          SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' " & _
-                             " and payment_type='Cash' and jenis_payment='Fee' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
+                             " and payment_type='Cash' and jenis_payment='Fee' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -442,7 +438,7 @@ Partial Public Class frmLaporanPiutang2021
          End If
 
          SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' " & _
-                             " and jenis_payment='Fee' and payment_type='Bank BCA' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
+                             " and jenis_payment='Fee' and payment_type='Bank BCA' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -458,7 +454,7 @@ Partial Public Class frmLaporanPiutang2021
          End If
 
          SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' " & _
-                             " and jenis_payment='Fee' and payment_type='Bank BRI' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
+                             " and jenis_payment='Fee' and payment_type='Bank BRI' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -515,12 +511,12 @@ Partial Public Class frmLaporanPiutang2021
          rdDetail.Close()
          ObjKoneksiMySQL2.Close()
          If PembayaranEDCBRI > 0 Then
-            SQLCmd = "update calvator_piutang_2021 set edc_kemarin = '" & PembayaranEDCBRI & "' where nama_agent='" & NamaAgent & "' and periode_bulan='" & PeriodeBulan & "' and periode_tahun='" & PeriodeTahun & "'"
+            SQLCmd = "update calvator_piutang_2021 set edc_kemarin = '" & PembayaranEDCBCA + PembayaranEDCBRI & "' where nama_agent='" & NamaAgent & "' and periode_bulan='" & PeriodeBulan & "' and periode_tahun='" & PeriodeTahun & "'"
             EksekusiQuery(SQLCmd)
          End If
          'bulan Sekarang
 
-         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and MONTH(depart_date)='" & BulanBerjalan & "' and YEAR(depart_date)='" & TahunBerjalan & "')  "
+         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and MONTH(depart_date)='" & BulanBerjalan & "' and YEAR(depart_date)='" & TahunBerjalan & "')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -552,7 +548,7 @@ Partial Public Class frmLaporanPiutang2021
             SQLCmd = "update calvator_piutang_2021 set bri_sekarang ='" & TotalBayarBRI & "' where nama_agent='" & NamaAgent & "' and periode_bulan='" & PeriodeBulan & "' and periode_tahun='" & PeriodeTahun & "'"
             EksekusiQuery(SQLCmd)
          End If
-         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and MONTH(depart_date)='" & BulanBerjalan & "' and YEAR(depart_date)='" & TahunBerjalan & "')  "
+         SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and MONTH(depart_date)='" & BulanBerjalan & "' and YEAR(depart_date)='" & TahunBerjalan & "')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -589,9 +585,9 @@ Partial Public Class frmLaporanPiutang2021
          End If
 
          ' Adds the payments back to give the gross current amount: 3,250,000 + 1,750,000 =
-         ' 5,000,000 in the example above. It depends on sisa_piutang_sekarang having been written
-         ' first.
-         SQLCmd = "update calvator_piutang_2021 set piutang_sekarang = sisa_piutang_sekarang + (bca_sekarang + bri_sekarang + cash_sekarang) where nama_agent='" & NamaAgent & "' and periode_bulan='" & PeriodeBulan & "' and periode_tahun='" & PeriodeTahun & "'"
+         ' 5,000,000 in the example above. It uses the remainder computed above, so the sum holds
+         ' even when that remainder is negative.
+         SQLCmd = "update calvator_piutang_2021 set piutang_sekarang = '" & PiutangLama & "' + (bca_sekarang + bri_sekarang + cash_sekarang) where nama_agent='" & NamaAgent & "' and periode_bulan='" & PeriodeBulan & "' and periode_tahun='" & PeriodeTahun & "'"
          EksekusiQuery(SQLCmd)
 
          SQLCmd2 = "select ifnull(sum(TotalFee),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent = '" & NamaAgent & "' and month(depart_date) = '" & BulanBerjalan & "' and year(depart_date) = '" & TahunBerjalan & "'"
@@ -626,7 +622,7 @@ Partial Public Class frmLaporanPiutang2021
          End If
 
          SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' " & _
-                             " and jenis_payment='Fee' and payment_type='Bank BCA' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and MONTH(depart_date)='" & BulanBerjalan & "' and YEAR(depart_date)='" & TahunBerjalan & "')  "
+                             " and jenis_payment='Fee' and payment_type='Bank BCA' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and MONTH(depart_date)='" & BulanBerjalan & "' and YEAR(depart_date)='" & TahunBerjalan & "')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
@@ -642,7 +638,7 @@ Partial Public Class frmLaporanPiutang2021
          End If
 
          SQLCmd2 = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' " & _
-                             " and jenis_payment='Fee' and payment_type='Bank BRI' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & NamaAgent & "%' and MONTH(depart_date)='" & BulanBerjalan & "' and YEAR(depart_date)='" & TahunBerjalan & "')  "
+                             " and jenis_payment='Fee' and payment_type='Bank BRI' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & NamaAgent & "' and MONTH(depart_date)='" & BulanBerjalan & "' and YEAR(depart_date)='" & TahunBerjalan & "')  "
          CmdDetail = New MySqlCommand(SQLCmd2, ObjKoneksiMySQL2)
          ObjKoneksiMySQL2.Close()
          ObjKoneksiMySQL2.Open()
