@@ -36,6 +36,7 @@ Partial Public Class frmLaporanPiutang2021
         Module1.ObjKoneksiMySQL.Close()
         Me.ProgressBar1.Minimum = 0
         Me.ProgressBar1.Maximum = JumAgent
+        Me.ProgressBar1.Value = 0
         ' The month and year are escaped once and reused in every statement below as quoted text.
         Dim BulanAman As String = MySqlHelper.EscapeString(Me.cmbBulan.Text)
         Dim TahunAman As String = MySqlHelper.EscapeString(Me.cmbTahun.Text)
@@ -81,7 +82,7 @@ Partial Public Class frmLaporanPiutang2021
                 ' is overwritten on every pass.
                 Dim Nomnom As Decimal
                 '============PIUTANG Bulan SEBELUM BERJALAN ========================================================
-                sqlnyas = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and depart_date <= '" & TahunDahulu & "-" & BulanDahulu & "-30'"
+                sqlnyas = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and depart_date <= last_day('" & TahunDahulu & "-" & BulanDahulu & "-01')"
                 cmdPiutang = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -94,9 +95,9 @@ Partial Public Class frmLaporanPiutang2021
 
                 ' A zero or negative total leaves piutang_bulan_sebelum at its default.
                 If Nomnom > 0 Then
-                    ' The Decimal is turned into text using the current culture, so a fractional
-                    ' amount is written with that culture's decimal separator.
-                    Sqlnya = "update calvator_piutang set piutang_bulan_sebelum='" & Nomnom & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    ' The Decimal is turned into text using the invariant culture, so a fractional
+                    ' amount is written with a period as the decimal separator.
+                    Sqlnya = "update calvator_piutang set piutang_bulan_sebelum='" & Nomnom.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
 
@@ -115,7 +116,7 @@ Partial Public Class frmLaporanPiutang2021
                 Module1.ObjKoneksiMySQL2.Close()
 
                 If Nomnom > 0 Then
-                    Sqlnya = "update calvator_piutang set piutang_bulan2='" & Nomnom & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set piutang_bulan2='" & Nomnom.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
 
@@ -129,7 +130,7 @@ Partial Public Class frmLaporanPiutang2021
                 Dim NomKomisi As Decimal
 
                 'KOMISI SEBELUM BULAN 2
-                sqlnyas = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and depart_date <='" & TahunLalu & "-" & BulanLalu & "-31' "
+                sqlnyas = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and depart_date <'" & TahunLalu & "-" & BulanLalu & "-01' "
                 cmdKomisi = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -140,7 +141,7 @@ Partial Public Class frmLaporanPiutang2021
                 ReadKomisi.Close()
                 Module1.ObjKoneksiMySQL2.Close()
                 If NomKomisi > 0 Then
-                    Sqlnya = "update calvator_piutang set komisi_bulan_sebelum='" & NomKomisi & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set komisi_bulan_sebelum='" & NomKomisi.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
 
@@ -156,7 +157,7 @@ Partial Public Class frmLaporanPiutang2021
                 ReadKomisi.Close()
                 Module1.ObjKoneksiMySQL2.Close()
                 If NomKomisi > 0 Then
-                    Sqlnya = "update calvator_piutang set total_komisi_bulan2='" & NomKomisi & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set total_komisi_bulan2='" & NomKomisi.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
                 ' This must follow the writes of komisi_bulan_sebelum and total_komisi_bulan2.
@@ -183,7 +184,7 @@ Partial Public Class frmLaporanPiutang2021
                 ReadNom.Close()
                 Module1.ObjKoneksiMySQL2.Close()
                 If NomBCA > 0 Then
-                    Sqlnya = "update calvator_piutang set bca_bulan2='" & NomBCA & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set bca_bulan2='" & NomBCA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
 
@@ -200,7 +201,7 @@ Partial Public Class frmLaporanPiutang2021
                 ReadNom.Close()
                 Module1.ObjKoneksiMySQL2.Close()
                 If NomBRI > 0 Then
-                    Sqlnya = "update calvator_piutang set bri_bulan2='" & NomBRI & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set bri_bulan2='" & NomBRI.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
 
@@ -216,7 +217,7 @@ Partial Public Class frmLaporanPiutang2021
                 ReadNom.Close()
                 Module1.ObjKoneksiMySQL2.Close()
                 If NomCash > 0 Then
-                    Sqlnya = "update calvator_piutang set cash_bulan2 ='" & NomCash & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set cash_bulan2 ='" & NomCash.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
                 ' This runs after total_piutang_bulan2 and all three payment columns are set.
@@ -281,7 +282,7 @@ Partial Public Class frmLaporanPiutang2021
                 Module1.ObjKoneksiMySQL2.Close()
                 If Nomnom > 0 Then
 
-                    Sqlnya = "update calvator_piutang set komisi_bulan1='" & Nomnom & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set komisi_bulan1='" & Nomnom.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
 
@@ -299,7 +300,7 @@ Partial Public Class frmLaporanPiutang2021
                 ReadNom.Close()
                 Module1.ObjKoneksiMySQL2.Close()
                 If NomnomA > 0 Then
-                    Sqlnya = "update calvator_piutang set bca_bulan1='" & NomnomA & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set bca_bulan1='" & NomnomA.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
 
@@ -316,7 +317,7 @@ Partial Public Class frmLaporanPiutang2021
                 ReadNom.Close()
                 Module1.ObjKoneksiMySQL2.Close()
                 If NomnomB > 0 Then
-                    Sqlnya = "update calvator_piutang set bri_bulan1='" & NomnomB & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set bri_bulan1='" & NomnomB.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
 
@@ -333,13 +334,13 @@ Partial Public Class frmLaporanPiutang2021
                 ReadNom.Close()
                 Module1.ObjKoneksiMySQL2.Close()
                 If NomnomC > 0 Then
-                    Sqlnya = "update calvator_piutang set cash_bulan1 ='" & NomnomC & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                    Sqlnya = "update calvator_piutang set cash_bulan1 ='" & NomnomC.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
 
                 ' This is computed in code from the locals and written even when it is zero.
                 ' Example: 8,000,000 + 2,000,000 + 0 + 1,000,000 = 11,000,000.
-                Sqlnya = "update calvator_piutang set piutang_bulan1='" & (NomnomX + NomnomA + NomnomB + NomnomC) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
+                Sqlnya = "update calvator_piutang set piutang_bulan1='" & (NomnomX + NomnomA + NomnomB + NomnomC).ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                 Module1.EksekusiQuery(Sqlnya)
 
                 'update sisa
