@@ -200,14 +200,14 @@ Partial Public Class frmLaporanPiutang2021
             ' The export format comes from the last character of the chosen file name, not from
             ' the filter the user picked. A name ending in "x" goes to ExportToXlsx and one ending
             ' in "s" goes to ExportToXls. Any other ending writes no file and shows no message.
-            ' The check is case-sensitive, so "REPORT.XLSX" matches neither branch.
-            Dim isConfirmXlsx As Boolean = (sfd.FileName.Substring(sfd.FileName.Length - 1, 1) = "x")
+            ' The check ignores case, so "REPORT.XLSX" goes to ExportToXlsx.
+            Dim isConfirmXlsx As Boolean = (sfd.FileName.Substring(sfd.FileName.Length - 1, 1).ToLowerInvariant() = "x")
             If (isConfirmXlsx) Then
                 GridData.ExportToXlsx(sfd.FileName)
             Else
                 ' Only reached when the name does not end in "x". Both "report.xls" and any other
                 ' name ending in "s" take this branch.
-                Dim isConfirmXls As Boolean = (sfd.FileName.Substring(sfd.FileName.Length - 1, 1) = "s")
+                Dim isConfirmXls As Boolean = (sfd.FileName.Substring(sfd.FileName.Length - 1, 1).ToLowerInvariant() = "s")
                 If (isConfirmXls) Then
                     GridData.ExportToXls(sfd.FileName)
                 End If
