@@ -132,6 +132,7 @@ Public Class frmLaporanPiutangEDC
 
     Private Sub GridData_DoubleClick(sender As Object, e As System.EventArgs) Handles GridData.DoubleClick
         ' These values are set before the dialog opens.
+        If Not GridView1.IsDataRow(GridView1.FocusedRowHandle) Then Exit Sub
         TiketNumberEDC = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns.Item(2))
         BankEDC = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns.Item(3))
         NominalEDC = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns.Item(4))
