@@ -221,7 +221,7 @@ Public Class frmLaporanSaldo
         ' The note is read from column 8 by position, not by name.
         note = View.GetRowCellDisplayText(e.RowHandle, View.Columns(8))
 
-        If e.Column.FieldName = "Note" Then
+        If String.Equals(e.Column.FieldName, "Note", StringComparison.OrdinalIgnoreCase) Then
             ' Only the exact upper-case texts get a colour.
             If note = "SALDO AWAL" Then
                 e.Appearance.BackColor = Color.Green
