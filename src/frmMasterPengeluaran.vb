@@ -89,6 +89,7 @@ Public Class frmMasterPengeluaran
     Private Sub GridData_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridData.DoubleClick
         ' Values come from the focused row, so the row the double-click focused is the one loaded
         ' for editing.
+        If Not GridView1.IsDataRow(GridView1.FocusedRowHandle) Then Exit Sub
         txtKode.Text = CStr(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
         txtKategori.Text = CStr(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(1)))
         cmbTIpe.Text = CStr(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(2)))
