@@ -97,13 +97,13 @@ Public Class frmMember
             ' Values are positional, so they must follow the column order of sysoffice_member. New
             ' members start with status_validasi 'Belum' and a check-in count of '0'. That count
             ' is grid column 12.
-            sSql = "insert into sysoffice_member values ('" & AmanMySql(txtKodeMember.Text) & "','" & AmanMySql(cmbAgent.Text) & "','" & AmanMySql(txtNamaMember.Text) & "','" & AmanMySql(txtCompany.Text) & "','" & AmanMySql(cmbNationality.Text) & "','" & AmanMySql(txtPhoneWA.Text) & "','" & AmanMySql(cmbStatus.Text) & "','" & AmanMySql(txtKTPKitas.Text) & "','" & AmanMySql(cmbJenisKelamin.Text) & "','" & AmanMySql(dtExpire.Text) & "','" & CDbl(txtDiskonMember.Text) & "','Belum','0','" & AmanMySql(txtJumlahFreeCheckin.Text) & "','" & AmanMySql(dtTanggalLahir.Text) & "')"
+            sSql = "insert into sysoffice_member values ('" & AmanMySql(txtKodeMember.Text) & "','" & AmanMySql(cmbAgent.Text) & "','" & AmanMySql(txtNamaMember.Text) & "','" & AmanMySql(txtCompany.Text) & "','" & AmanMySql(cmbNationality.Text) & "','" & AmanMySql(txtPhoneWA.Text) & "','" & AmanMySql(cmbStatus.Text) & "','" & AmanMySql(txtKTPKitas.Text) & "','" & AmanMySql(cmbJenisKelamin.Text) & "','" & AmanMySql(dtExpire.Text) & "','" & CDbl(IIf(txtDiskonMember.Text = "", 0, txtDiskonMember.Text)) & "','Belum','0','" & AmanMySql(txtJumlahFreeCheckin.Text) & "','" & AmanMySql(dtTanggalLahir.Text) & "')"
             EksekusiQuery(sSql)
         Else
             ' Every save sets status_validasi back to 'Belum', so saving a member marked 'Tidak
             ' Aktif' makes it unvalidated again. The check-in count column is left alone, so edits
             ' keep recorded check-ins.
-            sSql = "update sysoffice_member set agent='" & AmanMySql(cmbAgent.Text) & "', nama_member='" & AmanMySql(txtNamaMember.Text) & "', company='" & AmanMySql(txtCompany.Text) & "', nationality='" & AmanMySql(cmbNationality.Text) & "', phone='" & AmanMySql(txtPhoneWA.Text) & "', tanggal_lahir='" & AmanMySql(dtTanggalLahir.Text) & "', status_='" & AmanMySql(cmbStatus.Text) & "', kitas_ktp='" & AmanMySql(txtKTPKitas.Text) & "', jenis_kelamin='" & AmanMySql(cmbJenisKelamin.Text) & "', tgl_expire='" & AmanMySql(dtExpire.Text) & "', diskon='" & CDbl(txtDiskonMember.Text) & "', status_validasi='Belum', mininum_checkin_free = '" & AmanMySql(txtJumlahFreeCheckin.Text) & "' where nomer_member='" & AmanMySql(txtKodeMember.Text) & "'"
+            sSql = "update sysoffice_member set agent='" & AmanMySql(cmbAgent.Text) & "', nama_member='" & AmanMySql(txtNamaMember.Text) & "', company='" & AmanMySql(txtCompany.Text) & "', nationality='" & AmanMySql(cmbNationality.Text) & "', phone='" & AmanMySql(txtPhoneWA.Text) & "', tanggal_lahir='" & AmanMySql(dtTanggalLahir.Text) & "', status_='" & AmanMySql(cmbStatus.Text) & "', kitas_ktp='" & AmanMySql(txtKTPKitas.Text) & "', jenis_kelamin='" & AmanMySql(cmbJenisKelamin.Text) & "', tgl_expire='" & AmanMySql(dtExpire.Text) & "', diskon='" & CDbl(IIf(txtDiskonMember.Text = "", 0, txtDiskonMember.Text)) & "', status_validasi='Belum', mininum_checkin_free = '" & AmanMySql(txtJumlahFreeCheckin.Text) & "' where nomer_member='" & AmanMySql(txtKodeMember.Text) & "'"
             EksekusiQuery(sSql)
         End If
 
@@ -338,6 +338,7 @@ Public Class frmMember
             Next ctr
         End If
         bitmap.Save("E:\BC" + txtKodeMember.Text + ".jpeg")
+        bitmap.Dispose()
         PesanProses("Download sukses, Path file : E:\BC" + txtKodeMember.Text + ".jpeg")
     End Sub
 
@@ -377,6 +378,7 @@ Public Class frmMember
             Next ctr
         End If
         bitmap.Save("E:\BC" + txtKodeMember.Text + ".jpeg")
+        bitmap.Dispose()
 
         ' The member table holds only the card being printed: it is emptied, then filled with
         ' exactly one row.
