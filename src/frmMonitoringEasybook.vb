@@ -12,6 +12,8 @@ Public Class frmMonitoringEasybook
     Private TotalInfant As Integer
 
     Private TOtalPenumpang As Integer
+
+    Private GagalHitungTotal As Boolean
     ''' <summary>
     ''' Suffix letters A to Z, indexed by a row's position within its main ticket.
     ''' </summary>
@@ -127,6 +129,7 @@ Public Class frmMonitoringEasybook
         ' Totals are computed before the loop because every inserted row carries the same four
         ' totals.
         HitungTotalan()
+        If GagalHitungTotal Then Exit Sub
         NoUrutTiket = 1
         Dim NoUrutAkhiranTiket As Integer = 0
 
@@ -140,6 +143,7 @@ Public Class frmMonitoringEasybook
         sqlcmd.Parameters.AddWithValue("@TimeDeparture", cmbTimeDepart.Text)
         Dim LihatData As MySql.Data.MySqlClient.MySqlDataReader
         ObjKoneksiMySQL.Open()
+        Try
 
         LihatData = sqlcmd.ExecuteReader
 
@@ -187,12 +191,16 @@ Public Class frmMonitoringEasybook
             'akhir
         Loop
         LihatData.Close()
-        ObjKoneksiMySQL.Close()
+        Finally
+            ObjKoneksiMySQLSub.Close()
+            ObjKoneksiMySQL.Close()
+        End Try
         frmPrintPassengerEasyBook.ShowDialog()
     End Sub
 
     Sub HitungTotalan()
         Try
+            GagalHitungTotal = False
             ' Counts only TicketNumber_Count=1 rows, one per main ticket, summing that ticket's
             ' passenger counts. Local is WNI adults and children plus FOC and guides; foreign is
             ' WNA adults and children. ifnull returns 0 when no rows match.
@@ -212,6 +220,7 @@ Public Class frmMonitoringEasybook
             LihatData.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            GagalHitungTotal = True
         Finally
             ObjKoneksiMySQL.Close()
         End Try
@@ -250,6 +259,7 @@ Public Class frmMonitoringEasybook
         TanggalBerangkat = Mid(dtDateDepart.Text, 9, 2) & "-" & Mid(dtDateDepart.Text, 6, 2) & "-" & Mid(dtDateDepart.Text, 1, 4)
         TanggaldanJamBerangkat = TanggalBerangkat & " " & JamBerangkat & ":00"
         HitungTotalanPreebooking()
+        If GagalHitungTotal Then Exit Sub
         NoUrutTiket = 1
         Dim NoUrutAkhiranTiket As Integer = 0
 
@@ -263,6 +273,7 @@ Public Class frmMonitoringEasybook
         sqlcmd.Parameters.AddWithValue("@TimeDeparture", cmbTimeDepart.Text)
         Dim LihatData As MySql.Data.MySqlClient.MySqlDataReader
         ObjKoneksiMySQL.Open()
+        Try
 
         LihatData = sqlcmd.ExecuteReader
 
@@ -301,12 +312,16 @@ Public Class frmMonitoringEasybook
             'akhir
         Loop
         LihatData.Close()
-        ObjKoneksiMySQL.Close()
+        Finally
+            ObjKoneksiMySQLSub.Close()
+            ObjKoneksiMySQL.Close()
+        End Try
         frmPrintPassengerEasyBook.ShowDialog()
     End Sub
 
     Sub HitungTotalanPreebooking()
         Try
+            GagalHitungTotal = False
             sSql = "select ifnull(sum(numWNI_Adult+numWNI_Child+numFOC+numGuide),0) as 'Local', ifnull(sum(numWNA_Adult+numWNA_Child),0) as 'Asing', ifnull(sum(NumBaby),0) as 'Infant' from sysoffice_prebooking WHERE DateDeparture=@DateDeparture and TimeDeparture=@TimeDeparture and TicketNumber_Count=1; "
             Dim sqlcmd = New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
             sqlcmd.Parameters.AddWithValue("@DateDeparture", dtDateDepart.Text)
@@ -323,6 +338,7 @@ Public Class frmMonitoringEasybook
             LihatData.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            GagalHitungTotal = True
         Finally
             ObjKoneksiMySQL.Close()
         End Try
