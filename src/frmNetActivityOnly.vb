@@ -117,7 +117,7 @@ Public Class frmNetActivityOnly
         End If
         ' CDbl parses the thousands-formatted text back to a number, for example "1,500,000"
         ' becomes 1500000.
-        If txtharga.Text = "" OrElse CDbl(txtharga.Text) = 0 Then
+        If txtharga.Text = "" OrElse Not IsNumeric(txtharga.Text) OrElse CDbl(txtharga.Text) = 0 Then
             Peringatan("Periksa kolom harga")
             Exit Sub
         Else
@@ -235,7 +235,7 @@ Public Class frmNetActivityOnly
             txtNamaActivityDirect.Focus()
             Exit Sub
         End If
-        If txtHargaDirect.Text = "" OrElse CDbl(txtHargaDirect.Text) = 0 Then
+        If txtHargaDirect.Text = "" OrElse Not IsNumeric(txtHargaDirect.Text) OrElse CDbl(txtHargaDirect.Text) = 0 Then
             Peringatan("Periksa kolom harga")
             txtHargaDirect.Focus()
             Exit Sub
