@@ -86,14 +86,14 @@ Public Class frmPembayaranDriverAcc
         IsiGrid()
         'sum nominal
         Try
-            sSql = "select sum(nominal) as 'Nominal' from sysoffice_driver_nominal where nama_driver=@nama"
+            sSql = "select sum(nominal) as 'Nominal' from sysoffice_driver_nominal where nama_driver=@nama  and baselokasi='' "
             Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
             cmd.Parameters.AddWithValue("@nama", NamaDriverbayar)
             ObjKoneksiMySQL.Open()
             Dim reader As MySqlDataReader
             reader = cmd.ExecuteReader()
             If reader.Read Then
-                txtNominalPembayaran.Text = CStr(reader.Item(0))
+                txtNominalPembayaran.Text = If(IsDBNull(reader.Item(0)), "0", CStr(reader.Item(0)))
             End If
             reader.Close()
         Catch ex As Exception
@@ -115,7 +115,7 @@ Public Class frmPembayaranDriverAcc
         'bayar ke bx_penerimaan_pengeluaran
         Dim ket As String
         If txtKodeTransaksiHidden.Text = "OTOMATIS" Then
-            sSql = "insert into accounting_transaksi_pengeluaran values ('','" & dtTanggalTransaksi.Text & "','" & "Pengeluaran" & "','" & cmbKategoriPengeluaran.Text & "','" & NamaygLogin & "','-','Pengeluaran Transport untuk FL','" & "1" & "','" & CDbl(txtNominalPembayaran.Text) & "','" & CDbl(txtNominalPembayaran.Text) & "','" & cmbPayment.Text & "','-',now())"
+            sSql = "insert into accounting_transaksi_pengeluaran values ('','" & dtTanggalTransaksi.Text & "','" & "Pengeluaran" & "','" & MySqlHelper.EscapeString(cmbKategoriPengeluaran.Text) & "','" & NamaygLogin & "','-','Pengeluaran Transport untuk FL','" & "1" & "','" & CDbl(txtNominalPembayaran.Text) & "','" & CDbl(txtNominalPembayaran.Text) & "','" & MySqlHelper.EscapeString(cmbPayment.Text) & "','-',now())"
             ket = "SIMPAN"
         End If
         PesanProses("Transaksi Pengeluaran / Penerimaan sukses " & ket & "")
@@ -135,10 +135,10 @@ Public Class frmPembayaranDriverAcc
             Dim stats As String = GridView1.GetRowCellValue(gg, GridView1.Columns.Item(5))
             Dim nominal As Decimal = GridView1.GetRowCellValue(gg, GridView1.Columns.Item(4))
             tiketnum = GridView1.GetRowCellValue(gg, GridView1.Columns.Item(6))
-            sSql = "insert into tb_invoice_driver values ('" & depart_date & "','" & depart_time & "','" & nama_driver & "','" & hotelnya & "','" & Convert.ToDouble(nominal) & "','" & stats & "','" & usernya & "')"
+            sSql = "insert into tb_invoice_driver values ('" & depart_date & "','" & depart_time & "','" & Replace(nama_driver, "'", "''") & "','" & Replace(hotelnya, "'", "''") & "','" & Convert.ToDouble(nominal) & "','" & Replace(stats, "'", "''") & "','" & usernya & "')"
             EksekusiSQLLocal(sSql)
 
-            sSql = "update sysoffice_driver_nominal set status_paid='" & "PAID" & "' where tiket_nomer='" & tiketnum & "'"
+            sSql = "update sysoffice_driver_nominal set status_paid='" & "PAID" & "' where tiket_nomer='" & MySqlHelper.EscapeString(tiketnum) & "'"
             EksekusiQuery(sSql)
         Next
         frmCetakInvoiceDriver.ShowDialog()
@@ -158,7 +158,7 @@ Public Class frmPembayaranDriverAcc
             Dim stats As String = GridView1.GetRowCellValue(gg, GridView1.Columns.Item(5))
             Dim nominal As Decimal = GridView1.GetRowCellValue(gg, GridView1.Columns.Item(4))
 
-            sSql = "insert into tb_invoice_driver values ('" & depart_date & "','" & depart_time & "','" & nama_driver & "','" & hotelnya & "','" & Convert.ToDouble(nominal) & "','" & stats & "','" & usernya & "')"
+            sSql = "insert into tb_invoice_driver values ('" & depart_date & "','" & depart_time & "','" & Replace(nama_driver, "'", "''") & "','" & Replace(hotelnya, "'", "''") & "','" & Convert.ToDouble(nominal) & "','" & Replace(stats, "'", "''") & "','" & usernya & "')"
             EksekusiSQLLocal(sSql)
         Next
         frmCetakInvoiceDriver.ShowDialog()
