@@ -74,9 +74,10 @@ Public Class frmPembayaranFeeAccount
                                 sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaAcc) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','')"
                                 EksekusiQuery(sSql)
                                 ' Recomputes nominal_account from the total price minus every
-                                ' deposit, collect and invoice payment column. It is keyed on
-                                ' ticket_number, so every row carrying this ticket is recomputed.
-                                sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where ticket_number='" & SqlTeks(xTiket) & "'"
+                                ' deposit, collect, invoice payment and saldo payment column. It
+                                ' is keyed on ticket_number, so every row carrying this ticket is
+                                ' recomputed.
+                                sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
                                 EksekusiQuery(sSql)
                                 cSisaDeposit = cSisaDeposit - cSisaAcc
                             Else
@@ -90,7 +91,7 @@ Public Class frmPembayaranFeeAccount
                                     sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaDeposit) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','')"
                                     EksekusiQuery(sSql)
 
-                                    sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where ticket_number='" & SqlTeks(xTiket) & "'"
+                                    sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
                                     EksekusiQuery(sSql)
                                     cSisaDeposit = 0
                                 End If
@@ -109,7 +110,7 @@ Public Class frmPembayaranFeeAccount
                                         sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaAcc) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','BCA')"
                                         EksekusiQuery(sSql)
 
-                                        sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where ticket_number='" & SqlTeks(xTiket) & "'"
+                                        sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
                                         EksekusiQuery(sSql)
                                         cSisaDeposit = cSisaDeposit - cSisaAcc
                                     Else
@@ -120,7 +121,7 @@ Public Class frmPembayaranFeeAccount
                                             sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaDeposit) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','BCA')"
                                             EksekusiQuery(sSql)
 
-                                            sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where ticket_number='" & SqlTeks(xTiket) & "'"
+                                            sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
                                             EksekusiQuery(sSql)
                                             cSisaDeposit = 0
                                         End If
@@ -136,7 +137,7 @@ Public Class frmPembayaranFeeAccount
                                         sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaAcc) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','BRI')"
                                         EksekusiQuery(sSql)
 
-                                        sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where ticket_number='" & SqlTeks(xTiket) & "'"
+                                        sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
                                         EksekusiQuery(sSql)
                                         cSisaDeposit = cSisaDeposit - cSisaAcc
                                     Else
@@ -145,7 +146,7 @@ Public Class frmPembayaranFeeAccount
                                             EksekusiQuery(sSql)
                                             sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaDeposit) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','BRI')"
                                             EksekusiQuery(sSql)
-                                            sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where ticket_number='" & SqlTeks(xTiket) & "'"
+                                            sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
                                             EksekusiQuery(sSql)
                                             cSisaDeposit = 0
                                         End If
@@ -176,7 +177,7 @@ Public Class frmPembayaranFeeAccount
                                 sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaAcc) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','')"
                                 EksekusiQuery(sSql)
 
-                                sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where ticket_number='" & SqlTeks(xTiket) & "'"
+                                sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
                                 EksekusiQuery(sSql)
 
                                 cSisaDeposit = cSisaDeposit - cSisaAcc
@@ -194,7 +195,7 @@ Public Class frmPembayaranFeeAccount
                                     sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaDeposit) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','')"
                                     EksekusiQuery(sSql)
 
-                                    sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where ticket_number='" & SqlTeks(xTiket) & "'"
+                                    sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
                                     EksekusiQuery(sSql)
                                     cSisaDeposit = 0
                                 End If
@@ -207,7 +208,7 @@ Public Class frmPembayaranFeeAccount
                     If CDbl(Me.txtTotalKewajiban.Text) = CDbl(Me.txtJumlahBayar.Text) Then
                         ' When the amount equals the whole obligation, every row read is
                         ' recomputed. This includes rows that got no payment in this pass.
-                        sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where ticket_number='" & SqlTeks(xTiket) & "'"
+                        sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
                         EksekusiQuery(sSql)
                     End If
                 End While
