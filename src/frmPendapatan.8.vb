@@ -347,13 +347,13 @@ Partial Public Class frmPendapatan
     End Sub
 
     Private Sub TextEdit5_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPaidbySaldo.EditValueChanged
-        If txtInvoiceTotal.Text = "" Or Not IsNumeric(txtInvoiceTotal.Text) Then
+        If txtPaidbySaldo.Text = "" Or Not IsNumeric(txtPaidbySaldo.Text) Then
             Exit Sub
         End If
         Dim currency As Long
-        currency = CLng(txtInvoiceTotal.Text)
-        txtInvoiceTotal.Text = Format(currency, "##,##0")
-        txtInvoiceTotal.SelectionStart = Len(txtInvoiceTotal.Text)
+        currency = CLng(txtPaidbySaldo.Text)
+        txtPaidbySaldo.Text = Format(currency, "##,##0")
+        txtPaidbySaldo.SelectionStart = Len(txtPaidbySaldo.Text)
     End Sub
 
     ''' <summary>
