@@ -73,7 +73,7 @@ Partial Public Class frmPendapatanKolektor
             ' includes both ends.
             sSql = "select * from sysoffice_pendapatan where depart_date <>'' and ticket_number in (SELECT ticket_nomer FROM sysoffice_bayar_acc_fee WHERE tangal_bayar BETWEEN @tglAwal and @tglAkhir) "
         End If
-        If cmbFilterAgent.Text <> "" Or cmbFilterAgent.Text <> "-" Then
+        If cmbFilterAgent.Text <> "" And cmbFilterAgent.Text <> "-" Then
             sSql = sSql & " and agent like @agent"
         End If
         If cmbFilterStatusPayment.Text <> "" Or cmbFilterStatusPayment.Text <> "-" Then
@@ -90,8 +90,8 @@ Partial Public Class frmPendapatanKolektor
         objDataAdapter = New MySqlDataAdapter(sSql, ObjKoneksiMySQL)
         objDataAdapter.SelectCommand.Parameters.AddWithValue("@tglAwal", dtDateDepartFilter.Text)
         objDataAdapter.SelectCommand.Parameters.AddWithValue("@tglAkhir", dtDateDepartFilterAkhir.Text)
-        ' The trailing % makes this a prefix match. An empty agent box gives "%", which matches
-        ' any non-null agent.
+        ' The trailing % makes this a prefix match. An empty or "-" agent box adds no agent
+        ' condition.
         objDataAdapter.SelectCommand.Parameters.AddWithValue("@agent", cmbFilterAgent.Text & "%")
         objDataAdapter.Fill(objDataSet, "Data")
 
