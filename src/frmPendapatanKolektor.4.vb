@@ -81,6 +81,7 @@ Partial Public Class frmPendapatanKolektor
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ObjKoneksiMySQL.Close()
         End Try
@@ -124,6 +125,7 @@ Partial Public Class frmPendapatanKolektor
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ObjKoneksiMySQL.Close()
         End Try
