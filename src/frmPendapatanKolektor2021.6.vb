@@ -185,7 +185,7 @@ Partial Public Class frmPendapatanKolektor2021
         'Lalu
 
         Try
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where MONTH(depart_date)<='" & BulanLalu & "' and YEAR(depart_date)<='" & TahunLalu & "'  " & sWhere & ")  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where (YEAR(depart_date)*12+MONTH(depart_date))<=('" & TahunLalu & "'*12+'" & BulanLalu & "')  " & sWhere & ")  "
 
             Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
             TambahParameterFilter(cmd)
@@ -206,7 +206,7 @@ Partial Public Class frmPendapatanKolektor2021
         End Try
 
         Try
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type  in ('Bank','Bank BRI')and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where MONTH(depart_date)<='" & BulanLalu & "' and YEAR(depart_date)<='" & TahunLalu & "'  " & sWhere & ")  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type  in ('Bank','Bank BRI')and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where (YEAR(depart_date)*12+MONTH(depart_date))<=('" & TahunLalu & "'*12+'" & BulanLalu & "')  " & sWhere & ")  "
 
             Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
             TambahParameterFilter(cmd)
@@ -227,7 +227,7 @@ Partial Public Class frmPendapatanKolektor2021
         End Try
 
         Try
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where MONTH(depart_date)<='" & BulanLalu & "' and YEAR(depart_date)<='" & TahunLalu & "'  " & sWhere & ")  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where (YEAR(depart_date)*12+MONTH(depart_date))<=('" & TahunLalu & "'*12+'" & BulanLalu & "')  " & sWhere & ")  "
 
             Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
             TambahParameterFilter(cmd)
@@ -251,7 +251,7 @@ Partial Public Class frmPendapatanKolektor2021
         Try
             ' Receivables come only from nominal_account on the ticket table, with no reference to
             ' the payment table. Here sWhere is appended to the outer WHERE.
-            sSql = "select IFNULL(sum(nominal_account),0) as 'Jum' from sysoffice_pendapatan WHERE  depart_date <= '" & TahunLalu & "-" & BulanLalu & "-30'  " & sWhere & ""
+            sSql = "select IFNULL(sum(nominal_account),0) as 'Jum' from sysoffice_pendapatan WHERE  (YEAR(depart_date)*12+MONTH(depart_date))<=('" & TahunLalu & "'*12+'" & BulanLalu & "')  " & sWhere & ""
 
             Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
             TambahParameterFilter(cmd)
@@ -320,7 +320,7 @@ Partial Public Class frmPendapatanKolektor2021
 
         Try
             ' Outstanding fees mirror the receivable queries, but sum nominal_fee instead.
-            sSql = "select IFNULL(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan WHERE depart_date <= '" & TahunLalu & "-" & BulanLalu & "-30'  " & sWhere & ""
+            sSql = "select IFNULL(sum(nominal_fee),0) as 'Jum' from sysoffice_pendapatan WHERE (YEAR(depart_date)*12+MONTH(depart_date))<=('" & TahunLalu & "'*12+'" & BulanLalu & "')  " & sWhere & ""
 
             Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
             TambahParameterFilter(cmd)
@@ -434,7 +434,7 @@ Partial Public Class frmPendapatanKolektor2021
         'Lalu
 
         Try
-            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Cash') and jenis_payment='FEE' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where depart_date <='" & TahunLalu & "-" & BulanSebelum & "-01'  " & sWhere & ")  "
+            sSql = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type in ('Cash') and jenis_payment='FEE' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where (YEAR(depart_date)*12+MONTH(depart_date))<=('" & TahunLalu & "'*12+'" & BulanLalu & "')  " & sWhere & ")  "
 
             Dim cmd As New MySqlCommand(sSql, ObjKoneksiMySQL)
             TambahParameterFilter(cmd)
