@@ -327,7 +327,7 @@ Partial Public Class frmPendapatanKolektor2021
               "where ticket_number in (" & _
               "SELECT SUBSTRING_INDEX(ticketnumber, ' - ', 1) " & _
               "FROM sysoffice_piutang_edc " & _
-              "WHERE MONTH(tanggal)= " & BulanSebelum & _
+              "WHERE MONTH(tanggal)= " & BulanSebelum & " AND YEAR(tanggal)= " & TahunSebelum & _
               ") and ticket_number not in (select ticket_number from sysoffice_pendapatan_piutang) "
         EksekusiQuery(sSql)
 
