@@ -30,7 +30,7 @@ Public Class frmPengaturan
         txtAutoDownload.Text = GetDownload
         txtAutoSync.Text = GetSync
 
-        If GetServer = "Online Server" Then
+        If cmbServer.Text = "Online Server" Then
             GlobalServerUse = GlobalServerOnline
         Else
             GlobalServerUse = GlobalServerLocal
