@@ -156,7 +156,7 @@ Public Class frmPopUpCargoDetails
             .Columns(14).OptionsColumn.AllowEdit = False
             .Columns(14).OptionsFilter.AutoFilterCondition = DevExpress.XtraGrid.Columns.AutoFilterCondition.Contains
             .Columns(14).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
-            .Columns(13).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.False
+            .Columns(14).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.False
         End With
 
         GridView1.BestFitColumns()
