@@ -62,6 +62,7 @@ Public Class frmPopupAgentGroup
     End Sub
 
     Private Sub GridData_DoubleClick(sender As Object, e As EventArgs) Handles GridData.DoubleClick
+        If Not GridView1.IsDataRow(GridView1.FocusedRowHandle) Then Exit Sub
         If XtraMessageBox.Show("Input data Agent ini ke Group promo?", "Konfirmasi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Dim KodeAgentGroup As String = ""
             Dim NamaAgent As String = ""
