@@ -138,7 +138,7 @@ Public Class frmPopupLokasiSanurLembongan
             frmEditMember.cmbPinPoinPickupDepart.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
         ElseIf Me.Text = "Edit Member Checkin | Cari Lokasi Drop" Then
             frmEditMember.cmbDropOffDepart.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
-        ElseIf Me.Text = "Edit Member Checkin | Cari Lokasi Pickup Drop" Then
+        ElseIf Me.Text = "Edit Member Checkin | Cari Lokasi Pickup Return" Then
             frmEditMember.cmbPinPoinPickupReturn.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
         ElseIf Me.Text = "Edit Member Checkin | Cari Lokasi Pickup Drop" Then
             frmEditMember.cmbDropOffReturn.Text = Trim(GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)))
