@@ -19,7 +19,7 @@ Public Class frmPopupUserBelanja
     End Sub
     Sub SetGrid()
         With GridView1
-            .Columns(0).Caption = "Kategori Pengeluaran"
+            .Columns(0).Caption = "Nama User"
             .Columns(0).OptionsColumn.AllowEdit = False
             .Columns(0).OptionsFilter.AutoFilterCondition = AutoFilterCondition.Contains
             .Columns(0).AppearanceHeader.TextOptions.HAlignment = DevExpress.Utils.HorzAlignment.Center
