@@ -2,6 +2,8 @@ Imports System.IO
 
 Public Class frmPrintRptQRCheckin
 
+    Private printOnLoad As Boolean = False
+
     Private Sub frmPrintRptQRCheckin_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' xTicketNumber must be set before this form loads; it picks the ticket's rows.
         Me.print_checkinReadyTableAdapter.Fill(Me.calvator_databaseDataSet2.print_checkinReady, xTicketNumber)
@@ -28,10 +30,17 @@ Public Class frmPrintRptQRCheckin
 
         Dim bilang As String
         bilang = "E:\boarding.pdf"
-        WebBrowser1.Navigate(bilang)
 
-        ' Print right after loading; the Cetak button prints again.
-        SimpleButton3_Click(sender, e)
+        ' Print once the document has loaded; the Cetak button prints again.
+        printOnLoad = True
+        WebBrowser1.Navigate(bilang)
+    End Sub
+
+    Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
+        If printOnLoad Then
+            printOnLoad = False
+            SimpleButton3_Click(sender, EventArgs.Empty)
+        End If
     End Sub
 
     Private Sub SimpleButton3_Click(sender As System.Object, e As System.EventArgs) Handles SimpleButton3.Click
