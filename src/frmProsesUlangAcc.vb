@@ -590,18 +590,22 @@ Public Class frmProsesUlangAcc
     ''' </summary>
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
 
-        ' Any error from here on continues at the next statement, so a failed query, delete or
-        ' generate call does not stop the run. The success message at the end is shown whether or
-        ' not anything failed.
-        On Error Resume Next
+        ' Any error from here on stops the run and jumps to ProsesGagal, which closes the
+        ' connection and shows the error. The success message is shown only when nothing failed.
+        On Error GoTo ProsesGagal
 
         pgLoading.Minimum = 0
         pgLoading.Value = 0
-        ' Maximum is taken from the rows currently in the grid, not from the number of tickets
-        ' about to be processed. Both loops add one per ticket, and a Value above Maximum raises
-        ' an exception that On Error Resume Next steps past, so the bar can sit at full while work
-        ' continues.
-        pgLoading.Maximum = GridView1.RowCount
+        ' Maximum is the number of tickets both passes are about to process, since both loops add
+        ' one per ticket.
+        Dim objCmdJumlah As New MySql.Data.MySqlClient.MySqlCommand("select (select count(distinct TicketNumber) from sysoffice_checkin where DateDeparture between @tglAwal and @tglAkhir) + " & _
+        "(select count(distinct TicketNumber) from sysoffice_cargoonly where DateDeparture between @tglAwal and @tglAkhir)", ObjKoneksiMySQLSub)
+        objCmdJumlah.Parameters.AddWithValue("@tglAwal", dtDateDepartFilter.Text)
+        objCmdJumlah.Parameters.AddWithValue("@tglAkhir", dtDateDepartFilterAkhir.Text)
+        ObjKoneksiMySQLSub.Close()
+        ObjKoneksiMySQLSub.Open()
+        pgLoading.Maximum = Convert.ToInt32(objCmdJumlah.ExecuteScalar())
+        ObjKoneksiMySQLSub.Close()
 
         ' DISTINCT makes a ticket with several check-in rows in the range get rebuilt only once.
         sSql = "select distinct TicketNumber from sysoffice_checkin where  " & _
@@ -670,6 +674,10 @@ Public Class frmProsesUlangAcc
         ' and the success message come only after both passes have finished.
         IsiGrid()
         PesanProses("Proses update data pendapatan sukses")
+        Exit Sub
+ProsesGagal:
+        ObjKoneksiMySQLSub.Close()
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
     End Sub
 
 
