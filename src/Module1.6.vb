@@ -364,9 +364,10 @@ Partial Module Module1
                 End If
                 ' Trims the trailing comma. With 2 WNA adults and 1 infant, " WNA Adult : 2,
                 ' Infant : 1," becomes " WNA Adult : 2, Infant : 1". If every count is zero,
-                ' PaxInfo is empty and Substring(0, -1) throws, which the empty Catch takes, so
-                ' the copy stops without any message.
-                PaxInfo = PaxInfo.Substring(0, PaxInfo.Length - 1)
+                ' PaxInfo stays empty.
+                If PaxInfo.Length > 0 Then
+                    PaxInfo = PaxInfo.Substring(0, PaxInfo.Length - 1)
+                End If
 
                 ' Values are positional with no column list, so their order must match the column
                 ' order of sysoffice_prebooking. Text is escaped and inlined into the statement,
