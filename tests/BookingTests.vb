@@ -63,7 +63,7 @@ Public Class BookingTests
     End Property
 
     ''' <summary>Fills the entry form's header and one passenger, then saves with the server code.</summary>
-    Private Sub Isi(f As frmDirectBooking, bookedBy As String, Optional kode As String = Pw, Optional pax As Boolean = True, Optional trip As String = "Ticket Only (Stay)")
+    Private Sub Isi(f As frmDirectBooking, bookedBy As String, Optional kode As String = Pw, Optional pax As Boolean = True, Optional trip As String = "Ticket Only (Stay)", Optional nation As String = "Germany", Optional status As String = "WNA Adult")
         If pax Then f.cmbAgent.Text = Agent
         f.txtBookedBy.Text = bookedBy
         f.cmbTrip.Text = trip
@@ -73,8 +73,8 @@ Public Class BookingTests
         f.cmbPaymentType.Text = "Cash"
         If pax Then
             f.txtNamaPass.Text = bookedBy & " pax"
-            f.cmbStatusPass.Text = "WNA Adult"
-            f.cmbNationality.Text = "Germany"
+            f.cmbStatusPass.Text = status
+            f.cmbNationality.Text = nation
             Handler(f, "btnTambahPax_Click")
         End If
         f.txtKodeServer.Text = kode
@@ -92,6 +92,21 @@ Public Class BookingTests
         Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
         Assert.Single(Rows(b.GridData).Select("TicketNumber='" & tiket & "'"))
         Assert.Equal(150000.0, CDbl(Scalar("SELECT GrandTotal FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))
+    End Sub
+
+    ' Issue 28: a local (Bali) passenger on a package trip gets the local fare; its price query has
+    ' one column, and the package price of column 2 threw on save.
+    <Fact>
+    Public Sub LocalPassengerOnAPackageTripGetsTheLocalFare()
+        Sql("INSERT INTO sysoffice_local (flag_trip, domestik_ow_adult) VALUES ('h28', 120000)")
+        Try
+            Dim b = Board()
+            Dim said = Dialogs(Sub() Handler(b, "SimpleButton1_Click"), onForm:=Sub(f) Isi(CType(f, frmDirectBooking), "h28 local", trip:="Snorkeling Trip", nation:="Bali", status:="WNI Adult"))
+            Assert.Contains(said, Function(m) m.Contains("Simpan Prebooking sukses"))
+            Assert.Equal(CDbl(Scalar("SELECT domestik_ow_adult FROM sysoffice_local")), CDbl(Scalar("SELECT GrandTotal FROM sysoffice_prebooking WHERE BookedBy='h28 local'")))
+        Finally
+            Sql("DELETE FROM sysoffice_local WHERE flag_trip='h28'")
+        End Try
     End Sub
 
     ''' <summary>A prebooking made through frmDirectBooking on the board; returns its ticket.</summary>
