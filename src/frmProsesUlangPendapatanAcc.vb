@@ -627,17 +627,11 @@ Public Class frmProsesUlangPendapatanAcc
     ''' it shows the updated rows.
     ''' </summary>
     Private Sub SimpleButton4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton4.Click
-        ' Any runtime error continues at the next statement. A ticket whose recalculation raises
-        ' an error is passed over, the loop carries on, and the success message at the end is
-        ' shown either way.
-        On Error Resume Next
+        ' Any error from here on stops the run and jumps to ProsesGagal, which closes the
+        ' connection and shows the error. The success message is shown only when nothing failed.
+        On Error GoTo ProsesGagal
         pgLoading.Minimum = 0
         pgLoading.Value = 0
-        ' Maximum is the number of rows currently in the grid, which is 0 if it has not been
-        ' filled yet. The bar, however, is advanced once per distinct checked-in ticket, and the
-        ' two counts can differ. Setting Value above Maximum raises an error; the handler above
-        ' skips it, and the bar stays full.
-        pgLoading.Maximum = GridView1.RowCount
 
         'Pendapatan Cargo
         sSql = "select distinct TicketNumber from sysoffice_cargoonly where  DateDeparture between @dateFrom and @dateTo and TicketNumber not in (select TicketNumber from sysoffice_checkin) "
@@ -666,8 +660,8 @@ Public Class frmProsesUlangPendapatanAcc
 
         While RSTicketnumber.Read
             ' The cargo query does not exclude NULL ticket numbers, and CStr on a NULL raises an
-            ' error, which makes On Error Resume Next skip that row. This pass does not advance
-            ' the progress bar.
+            ' error, which stops the run at ProsesGagal. This pass does not advance the progress
+            ' bar.
             Call GeneratePendapatanCargo(CStr(RSTicketnumber(0)))
         End While
         RSTicketnumber.Close()
@@ -694,6 +688,12 @@ Public Class frmProsesUlangPendapatanAcc
         sqlcmd.Parameters.AddWithValue("@timeDepart", cmbTimeDepartFilter.Text)
         ObjKoneksiMySQLSub.Open()
 
+        ' Maximum is the number of tickets this pass is about to process, since the bar advances
+        ' once per checked-in ticket.
+        sqlcmd.CommandText = "select count(*) from (" & sSql & ") as jumlah"
+        pgLoading.Maximum = Convert.ToInt32(sqlcmd.ExecuteScalar())
+        sqlcmd.CommandText = sSql
+
         Dim DR As MySql.Data.MySqlClient.MySqlDataReader
         DR = sqlcmd.ExecuteReader
 
@@ -712,6 +712,10 @@ Public Class frmProsesUlangPendapatanAcc
         ' controls as the passes above.
         Call IsiGrid()
         Call PesanProses("Proses update data pendapatan sukses")
+        Exit Sub
+ProsesGagal:
+        ObjKoneksiMySQLSub.Close()
+        MsgBox(Err.Description, MsgBoxStyle.Critical)
     End Sub
 
     ''' <summary>
