@@ -152,6 +152,11 @@ Public Class OperationsTests
               End Sub)
         Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_cargoonly WHERE TicketNumber='SC90003'")))
         Assert.Equal(1, rep.GridView1.RowCount)
+
+        ' A day with no cargo at all has no ticket missing.
+        Sql("DELETE FROM sysoffice_cargoonly WHERE DateDeparture='2031-03-10'")
+        rep.dtDateDepartFilter.Text = "2031-03-10"
+        Assert.Equal({"Semua tiket sudah terurut dengan benar."}, Dialogs(Sub() Handler(rep, "SimpleButton1_Click")))
     End Sub
 
     <Fact>
