@@ -250,6 +250,7 @@ Partial Public Class frmBookingList
             .Columns(28).AppearanceHeader.TextOptions.HAlignment = HorzAlignment.Center
             .Columns(28).OptionsColumn.AllowMerge = DevExpress.Utils.DefaultBoolean.True
             ' ----------------------------
+            .OptionsView.ColumnAutoWidth = False
             .BestFitColumns()
             ' The Sum summaries above are only visible in this footer. Hiding it leaves the
             ' passenger and payment totals off screen.
