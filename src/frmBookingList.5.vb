@@ -348,6 +348,7 @@ Partial Public Class frmBookingList
             ' BestFitColumns sizes columns to their current contents, so it must run after the
             ' data is loaded to be meaningful. The MaxWidth values set above cap the result: 75
             ' for the WNA/WNI counts and 50 for FOC, Guide, Infant and Cargo.
+            .OptionsView.ColumnAutoWidth = False
             .BestFitColumns()
             ' Summary items on the count and payment columns are only displayed in the footer, so
             ' the footer must stay visible for those totals to appear.
