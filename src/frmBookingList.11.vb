@@ -230,6 +230,7 @@ Partial Public Class frmBookingList
     End Sub
     Sub SetGridTransaksiPrebooking()
         With GridView9
+            .OptionsView.ColumnAutoWidth = False
             .BestFitColumns()
             .OptionsView.ShowFooter = True
             .OptionsView.ShowAutoFilterRow = True
