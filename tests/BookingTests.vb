@@ -238,6 +238,23 @@ Public Class BookingTests
         Assert.Contains("h10a board pax", IO.File.ReadAllText(file))
     End Sub
 
+    ' Issue 28, job 11: a booking paid in full by its down payment has nothing left to pay, and
+    ' "All" with no keyword refreshes the board.
+    <Fact>
+    Public Sub BoardShowsWhatIsLeftToPayAndRefreshesAll()
+        Dim b = Board()
+        Sql("INSERT INTO sysoffice_prebooking (TicketNumber, Agent, DateDeparture, TimeDeparture, PaymentType, GrandTotal, TotalHargaTIket, downpayment, remark) VALUES ('PH28B01', @p0, @p1, @p2, 'Cash', 150000, 0, 150000, '')", Agent, Hari, Jam)
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Assert.Equal(0.0, CDbl(Rows(b.GridData).Select("TicketNumber='PH28B01'")(0)("SisaBayar")))
+        b.CKAll.Checked = True
+        Dialogs(Sub() Handler(b, "SimpleButton3_Click"))
+        Assert.Single(Rows(b.GridPrebooking).Select("TicketNumber='PH28B01'"))
+        ' No other list's query is left to fill the booking or check-in grid.
+        Dim booking = TryCast(b.GridData.DataSource, DataTable), checkin = TryCast(b.GridDataCheckin.DataSource, DataTable)
+        Assert.True(booking Is Nothing OrElse booking.Columns.Contains("StatusPayment"), "booking grid filled by another query")
+        Assert.True(checkin Is Nothing OrElse checkin.Select("TicketNumber='PH28B01'").Length = 0, "check-in grid lists the prebooking")
+    End Sub
+
     ' Job 14: a check-in opened from the check-in grid (frmKonfirmCheckin) gets its pickup driver
     ' in frmEditDriver and its passenger name in frmEditDataPassengerName; the board shows both.
     <Fact>

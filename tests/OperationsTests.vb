@@ -494,6 +494,12 @@ Public Class OperationsTests
         m.GridView1.FocusedRowHandle = RowOf(m.GridView1, 0, kode)
         Handler(m, "GridData_DoubleClick")
         Assert.Equal("h11b Member", m.txtNamaMember.Text)
+        ' Issue 28: an emptied discount is saved as 0.
+        m.txtDiskonMember.Text = ""
+        Dialogs(Sub() Handler(m, "btnSimpan_Click"))
+        Assert.Equal(0.0, CDbl(Scalar("SELECT diskon FROM sysoffice_member WHERE nomer_member=@p0", kode)))
+        m.GridView1.FocusedRowHandle = RowOf(m.GridView1, 0, kode)
+        Handler(m, "GridData_DoubleClick")
         Dialogs(Sub() Handler(m, "btnHapus_Click"))
         Assert.Equal("Tidak Aktif", CStr(Scalar("SELECT status_validasi FROM sysoffice_member WHERE nomer_member=@p0", kode)))
 

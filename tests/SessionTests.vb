@@ -210,17 +210,24 @@ Public Class SessionTests
         Sql("INSERT INTO sysoffice_trip (str_rute, str_destination, str_time) VALUES ('h9', 'h9', '09:30')")
         AddCheckin("H9PAX01", hariIni, "09:30", "h9 Pax A", 2, "h9 Drop Pax")
         AddCheckin("H9PAX02", hariIni, "09:30", "h9 Pax B", 1, "h9 Drop Pax")
+        AddCheckin("H9PAX03", Tanggal, "09:30", "h9 Pax C", 4, "h9 Drop Lain")
         Try
-            Dim memo As String = Nothing
+            Dim memo As String = Nothing, lain As String = Nothing
             Dialogs(Sub() Handler(Utama, "BarButtonItem5_ItemClick"), onForm:=
                 Sub(f)
                     CType(Member(f, "cmbTimeDepartFilter"), DevExpress.XtraEditors.ComboBoxEdit).Text = "09:30"
                     memo = CType(Member(f, "txtmemo"), Control).Text
+                    ' Issue 28: another departure date shows that date's drops.
+                    CType(Member(f, "dtDateDepartFilter"), DevExpress.XtraEditors.DateEdit).Text = Tanggal
+                    Handler(f, "cmbTimeDepartFilter_SelectedIndexChanged")
+                    lain = CType(Member(f, "txtmemo"), Control).Text
                 End Sub)
             Assert.Contains("Info Total " & hariIni & " (09:30)", memo)
             Assert.Contains("2 Pax h9 Drop Pax", memo)
+            Assert.Contains("Info Total " & Tanggal & " (09:30)", lain)
+            Assert.Contains("1 Pax h9 Drop Lain", lain)
         Finally
-            Sql("DELETE FROM sysoffice_checkin WHERE TicketNumber IN ('H9PAX01','H9PAX02')")
+            Sql("DELETE FROM sysoffice_checkin WHERE TicketNumber IN ('H9PAX01','H9PAX02','H9PAX03')")
             Sql("DELETE FROM sysoffice_trip WHERE str_rute='h9'")
         End Try
     End Sub
