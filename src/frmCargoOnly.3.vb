@@ -164,6 +164,7 @@ Partial Public Class frmCargoOnly
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ObjKoneksiMySQL.Close()
         End Try
