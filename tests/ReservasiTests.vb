@@ -409,6 +409,15 @@ Public Class ReservasiTests
         Assert.Contains("h10b Pagi", pagi)
         Assert.DoesNotContain("h10b Sore", pagi)
         Assert.Contains("h10b Sore", IO.File.ReadAllText("E:\1600 " & bulan))
+        ' Another month and year picked in the boxes give that month's rows and file name (the
+        ' row reuses ticket SH10B2202, so the cleanup below removes it).
+        Sql("INSERT INTO sysoffice_prebooking (TicketNumber, PassangerName, DateDeparture, TimeDeparture, TicketNumber_Count, numWNA_Adult, numWNA_Child, numWNI_Adult, numWNI_Child, numFOC, numGuide, NumBaby, remark) VALUES ('SH10B2202', 'h10b Feb', '2031-02-28', '08:30', 1, 1, 0, 0, 0, 0, 0, 0, '')")
+        Dim feb = "E:\0830 " & New Date(2031, 2, 1).ToString("MMMM") & " - 2031.xlsx"
+        IO.File.Delete(feb.Replace("\", "/"))
+        gd.cmbBulan.SelectedIndex = 1
+        gd.cmbTahun.Text = "2031"
+        Dialogs(Sub() Handler(gd, "SimpleButton1_Click"))
+        Assert.Contains("h10b Feb", IO.File.ReadAllText(feb))
         Sql("DELETE FROM sysoffice_prebooking WHERE TicketNumber IN ('SH10B2201', 'SH10B2202')")
         Sql("DELETE FROM sysoffice_checkin WHERE TicketNumber='SH10B2203'")
     End Sub
