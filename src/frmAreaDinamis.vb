@@ -134,6 +134,10 @@ Public Class frmAreaDinamis
             Peringatan("Kolom harga masih kosong")
             txtharga.Text = ""
             Exit Sub
+        ElseIf IsNumeric(txtharga.Text) = False Then
+            Peringatan("Kolom harga harus berupa angka")
+            txtharga.Focus()
+            Exit Sub
         ElseIf txtID.Text = "OTOMATIS" Then
             sSql = "insert into sysoffice_area values ('','" & MySqlHelper.EscapeString(txtLokasi.Text) & "','" & CDbl(txtharga.Text) & "','" & MySqlHelper.EscapeString(cmbKeteranganBase.Text) & "')"
             EksekusiQuery(sSql)
