@@ -381,15 +381,19 @@ Public Class frmPembayaranFeeAccount
                 ' tarik tiket 
                 IsiGrid()
                 GetNamaAgent()
-                HitungKewajiban()
+                Try
+                    HitungKewajiban()
 
-                Me.txtJumlahSaldo.Text = GetJumlahSaldo(Me.txtNamaAgent.Text)
+                    Me.txtJumlahSaldo.Text = GetJumlahSaldo(Me.txtNamaAgent.Text)
 
-                ' Both sums are read again here, after HitungKewajiban. Each call adds more
-                ' entries to the ticket arrays.
-                If GetSisaAccount() = 0 And GetSisaFee() = 0 Then
-                    PesanProses("Transaksi dengan No. Invoice " & Me.txtNomerInvoice.Text & ", sudah lunas.")
-                End If
+                    ' Both sums are read again here, after HitungKewajiban. Each call adds more
+                    ' entries to the ticket arrays.
+                    If GetSisaAccount() = 0 And GetSisaFee() = 0 Then
+                        PesanProses("Transaksi dengan No. Invoice " & Me.txtNomerInvoice.Text & ", sudah lunas.")
+                    End If
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
 
             End If
         End If
@@ -438,9 +442,9 @@ Public Class frmPembayaranFeeAccount
     End Sub
 
     Function GetSisaAccount() As Decimal ' get sisa account ga di bayar 
-        ' Any error, including a failed Open or read, skips to the next statement. The function
-        ' then returns whatever was summed so far, or 0 if nothing was read.
-        On Error Resume Next
+        ' Any error, including a failed Open or read, closes the connection and is thrown to the
+        ' caller, so no partial sum is returned.
+        On Error GoTo GagalBacaAcc
         Dim hitungs As Decimal = 0
         sSql = "select ticket_number, nominal_account from sysoffice_pendapatan where " & _
           " InvoiceNo = @InvoiceNo " & _
@@ -456,20 +460,28 @@ Public Class frmPembayaranFeeAccount
         dr = CmdAcc.ExecuteReader
         Do While dr.Read
             hitungs = hitungs + dr(1)
-            TicketAcc(CounterAcc) = dr(0)
-            xNominalAcc(CounterAcc) = dr(1)
+            If CounterAcc <= UBound(TicketAcc) Then
+                TicketAcc(CounterAcc) = dr(0)
+                xNominalAcc(CounterAcc) = dr(1)
+            End If
             CounterAcc = CounterAcc + 1
         Loop
         dr.Close()
         ObjKoneksiMySQL.Close()
         GetSisaAccount = hitungs
+        Exit Function
+
+GagalBacaAcc:
+        Dim xErrAcc As Exception = Err.GetException()
+        ObjKoneksiMySQL.Close()
+        Throw xErrAcc
 
 
     End Function
 
 
     Function GetSisaFee() As Decimal ' get sisa fee ga di bayar 
-        On Error Resume Next
+        On Error GoTo GagalBacaFee
         Dim hitungs As Decimal = 0
         sSql = "select ticket_number, nominal_fee from sysoffice_pendapatan where " & _
           " InvoiceNo = @InvoiceNo " & _
@@ -483,13 +495,21 @@ Public Class frmPembayaranFeeAccount
         dr = CmdAcc.ExecuteReader
         Do While dr.Read
             hitungs = hitungs + dr(1)
-            TicketFee(CounterFee) = dr(0)
-            xNominalFee(CounterFee) = dr(1)
+            If CounterFee <= UBound(TicketFee) Then
+                TicketFee(CounterFee) = dr(0)
+                xNominalFee(CounterFee) = dr(1)
+            End If
             CounterFee = CounterFee + 1
         Loop
         dr.Close()
         ObjKoneksiMySQL.Close()
         GetSisaFee = hitungs
+        Exit Function
+
+GagalBacaFee:
+        Dim xErrFee As Exception = Err.GetException()
+        ObjKoneksiMySQL.Close()
+        Throw xErrFee
     End Function
 
     Sub HitungKewajiban()
