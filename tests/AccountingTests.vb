@@ -235,6 +235,24 @@ Public Class AccountingTests
         Assert.Equal("Bank BRI", CStr(Scalar("SELECT GROUP_CONCAT(payment_type) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39C'")))
     End Sub
 
+    ' A payment moved to another date replaces the old payment row, not adds one beside it.
+    <Fact>
+    Public Sub J39_EditAPaymentToAnotherDate()
+        LoginAs("Owner")
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39E'")
+        AddPendapatan("H12A-S39E", 80000, 0)
+        Sql("INSERT INTO sysoffice_bayar_acc_fee VALUES ('', 'H12A-S39E', @p0, 20000, 'Cash', 'h12a', 'ACCOUNT', '')", Tgl)
+        Konfirm("H12A-S39E", Sub(k) Modal(Of frmBayarPiutangsatuan)(Sub() Handler(k, "SimpleButton2_Click"),
+                                                                    Sub(b) Modal(Of frmEditpembayaranAccount)(Sub() Handler(b, "GridData_DoubleClick"),
+                                                                                                              Sub(ed)
+                                                                                                                  ed.txtTanggalBayarAsli.Text = "2031-03-16"
+                                                                                                                  ed.cmbJenisPembayaranEdit.Text = "Cash"
+                                                                                                                  ed.txtNominalPembayaranBaru.Text = "20000"
+                                                                                                                  Click(ed, "btnBayar_Click")
+                                                                                                              End Sub)))
+        Assert.Equal("2031-03-16", CStr(Scalar("SELECT GROUP_CONCAT(tangal_bayar) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39E'")))
+    End Sub
+
     <Fact>
     Public Sub J39_PayOneFeeButNotAsCollector()
         LoginAs("Akunting")
@@ -288,6 +306,7 @@ Public Class AccountingTests
         Assert.Equal(200000, CDbl(kewajiban))
         Assert.Equal(300000, Num("SELECT saldo FROM sysoffice_agent WHERE nama_agent=@p0", Agent))
         Assert.Equal(150000, Num("SELECT AccountPaidBySaldo FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40A'"))
+        Assert.Equal(0, Num("SELECT SUM(nominal_account) FROM sysoffice_pendapatan WHERE ticket_number IN ('H12A-S40A','H12A-S40B')"))
         Assert.Equal(200000, Num("SELECT SUM(SaldoOut) FROM sysoffice_history_topup WHERE nama_agent=@p0", Agent))
         Assert.Equal(2, Num("SELECT COUNT(*) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer IN ('H12A-S40A','H12A-S40B') AND payment_type='Saldo'"))
         ' The receipt is staged in MS Access (sysoffice_pendapatan_lunas), which this machine lacks.
@@ -310,6 +329,10 @@ Public Class AccountingTests
                                         g.dtDateDepartFilterAkhir.Text = Tgl
                                         Click(g, "btnRefresh_Click")
                                         g.cmbJenisPembayaran.Text = "Bank BCA"
+                                        ' Less than the whole fee is refused: the pay loop settles every ticket in full.
+                                        g.txtJumlahBayar.Text = "20000"
+                                        Click(g, "btnBayarFee_Click")
+                                        Assert.Equal(35000, Num("SELECT SUM(nominal_fee) FROM sysoffice_pendapatan WHERE InvoiceNo=@p0", Inv))
                                         g.txtJumlahBayar.Text = "35000"
                                         Click(g, "btnBayarFee_Click")
                                     End Sub)

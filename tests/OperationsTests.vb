@@ -353,6 +353,9 @@ Public Class OperationsTests
         Pickup("H11B2901", "2031-04-02", "h11b Hotel29", "h11b Payee")
         Sql("INSERT INTO sysoffice_driver_nominal (depart_date, depart_time, nama_driver, tiket_nomer, hotel, nominal, statusnya) VALUES ('2031-04-02', '09:30', 'h11b Payee', 'H11B2901', 'h11b Hotel29', 40011, 'PICKUP')")
         Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='Pengeluaran Transport untuk FL' AND sub_total=40011")
+        ' A fee of another base is not in the payment grid, so it is not in the amount paid either.
+        Sql("DELETE FROM sysoffice_driver_nominal WHERE tiket_nomer='H11B2903'")
+        Sql("INSERT INTO sysoffice_driver_nominal (nama_driver, tiket_nomer, baselokasi, nominal) VALUES ('h11b Payee', 'H11B2903', 'Lembongan', 5000)")
         ' A 09:30 drop-off lands on the Lembongan tab, with the fee the drop grid stores as 'DROP'.
         Sql("DELETE FROM sysoffice_checkin WHERE TicketNumber='H11B2902'")
         Sql("DELETE FROM sysoffice_driver_nominal WHERE tiket_nomer='H11B2902'")
