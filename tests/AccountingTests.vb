@@ -407,6 +407,16 @@ Public Class AccountingTests
     End Sub
 
     <Fact>
+    Public Sub J41_BalanceRecapsTheMonthBeforeLast()
+        LoginAs("Akunting")
+        AddPendapatan("H12A-S41C", 70000, 0)
+        Sql("UPDATE sysoffice_pendapatan SET depart_date=@p0 WHERE ticket_number='H12A-S41C'", Format(Now.AddMonths(-2), "yyyy-MM-01"))
+        Dim f = OpenPendapatan()
+        Dialogs(Sub() Handler(f, "SimpleButton5_Click"))
+        Assert.Equal(70000, Num("SELECT piutang_lalu FROM calvator_piutang_2021 WHERE nama_agent=@p0 ORDER BY id_piutang DESC LIMIT 1", Agent))
+    End Sub
+
+    <Fact>
     Public Sub J41_AccountingPasswordIsTakenFromOwnerAkuntingAndCollectorOnly()
         For Each r In {"Owner", "Akunting", "Collector", "Reservasi"}
             Dim kode = AddUser(r)
@@ -553,7 +563,11 @@ Public Class AccountingTests
         MakeEdc("H12A-S44A")
         Assert.Equal(80000, Num("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12A-S44A'"))
         Assert.Equal(1, Num("SELECT COUNT(*) FROM sysoffice_piutang_edc WHERE ticketnumber='H12A-S44A' AND bank='BCA'"))
-        OnEdcRow("H12A-S44A", Sub(k) Click(k, "SimpleButton1_Click"))
+        ' A second press on the still open dialog (where the button lets it) settles nothing again.
+        OnEdcRow("H12A-S44A", Sub(k)
+                                  Click(k, "SimpleButton1_Click")
+                                  If k.SimpleButton1.Enabled Then Click(k, "SimpleButton1_Click")
+                              End Sub)
         Assert.Contains("Proses sukses", Said)
         Assert.Equal(0, Num("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12A-S44A'"))
         Assert.Equal(80000, Num("SELECT InvoicePayment_BCA FROM sysoffice_pendapatan WHERE ticket_number='H12A-S44A'"))
