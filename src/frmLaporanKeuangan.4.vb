@@ -231,7 +231,7 @@ Partial Public Class frmLaporanKeuangan
             ObjKoneksiMySQL.Open()
             Dim drw2 As MySqlDataReader = cmd2.ExecuteReader
             ' The aggregate always yields a row, so the "0" branch is only a guard. If the query
-            ' throws, the box keeps its previous text and the total below uses it.
+            ' throws, the error is shown and the box is set to 0 for the total below.
             If drw2.Read Then
                 txt3BulanSebelumBCA.Text = drw2.Item("Jum")
             Else
@@ -240,6 +240,7 @@ Partial Public Class frmLaporanKeuangan
             End If
             drw2.Close()
         Catch ex As Exception
+            txt3BulanSebelumBCA.Text = "0"
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
@@ -263,6 +264,7 @@ Partial Public Class frmLaporanKeuangan
             End If
             drw2.Close()
         Catch ex As Exception
+            txt3BulanSebelumBRI.Text = "0"
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
@@ -287,6 +289,7 @@ Partial Public Class frmLaporanKeuangan
             End If
             drw2.Close()
         Catch ex As Exception
+            txt3BulanSebelumCash.Text = "0"
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
@@ -318,6 +321,7 @@ Partial Public Class frmLaporanKeuangan
             End If
             drw2.Close()
         Catch ex As Exception
+            txtBulanSebelumnyaBCA.Text = "0"
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
@@ -341,6 +345,7 @@ Partial Public Class frmLaporanKeuangan
             End If
             drw2.Close()
         Catch ex As Exception
+            txtBulanSebelumnyaBRI.Text = "0"
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
@@ -362,6 +367,7 @@ Partial Public Class frmLaporanKeuangan
             End If
             drw2.Close()
         Catch ex As Exception
+            txtBulanSebelumnyaCash.Text = "0"
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
