@@ -175,13 +175,14 @@ Partial Public Class frmLaporanPickupDrop
 
             MyReader3.Close()
         Catch myerror As Exception
+            ' On any failure the error is shown and the method returns without opening the
+            ' popup below.
             MsgBox(myerror.Message())
+            Exit Sub
         Finally
             ObjKoneksiMySQL.Close()
         End Try
 
-        ' Runs even after an exception, so the popup shows whatever rows were built before the
-        ' error.
         With frmPopUpMsg
             .txtmemo.Text = "D'Camel Pickup Schedule" & vbCrLf & vbCrLf & xMsg
             .ShowDialog()
