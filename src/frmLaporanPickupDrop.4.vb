@@ -299,7 +299,7 @@ Partial Public Class frmLaporanPickupDrop
         ' RowCount and row handles follow the view, so rows hidden by the auto-filter row are not
         ' saved.
         For i As Integer = 0 To GridView1.RowCount - 1
-            TotalHarga = GridView1.GetRowCellValue(i, GridView1.Columns(10))
+            TotalHarga = Convert.ToString(GridView1.GetRowCellValue(i, GridView1.Columns(10)))
             TicketNumber = GridView1.GetRowCellValue(i, GridView1.Columns(1))
             ' Column 16 holds the remark. A database null and the literal text "Nothing" are both
             ' treated as no remark.
