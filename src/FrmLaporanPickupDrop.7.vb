@@ -27,7 +27,7 @@ Partial Public Class frmLaporanPickupDrop
             ' The literal text "Nothing" in the cell counts as no remark.
             If remarkDriverDrop = "Nothing" Then remarkDriverDrop = ""
 
-            Driver = GridView4.GetRowCellValue(intRow, GridView4.Columns(9))
+            Driver = Convert.ToString(GridView4.GetRowCellValue(intRow, GridView4.Columns(9)))
             NoTicket = GridView4.GetRowCellValue(intRow, GridView4.Columns(1))
 
 
