@@ -23,7 +23,7 @@ Partial Public Class frmLaporanPickupDrop
             " (SELECT CONCAT(numWNA_Adult,' Adult + ', numWNI_Adult + numWNI_Child,' Local + ',numWNA_Child,' Chd + ', NumBaby, ' Inf = ', numWNI_Adult + numWNI_Child + numWNA_Adult + numWNA_Child + NumBaby) AS 'Pax' FROM sysoffice_checkin cc where cc.TicketNumber_Count=1 and aa.TicketNumber = cc.TicketNumber) as jumlah, aa.DriverDropOffDep, HargaPickupDepart, Agent, TicketNumber, aa.TipeTrip,  (select ifnull(remark,'-') from sysoffice_remark_driver_drop xy where xy.TicketNumber = aa.TicketNumber) as 'Remark',  (SELECT IFNULL('Sudah', '-') " & _
         " FROM sysoffice_checkin zz  WHERE  zz.TicketNumber = aa.TicketNumber And zz.TicketNumber_Count = 1 ) as 'Checkin' , (select nominal from sysoffice_driver_nominal xx where xx.tiket_nomer = aa.TicketNumber and xx.statusnya='DROP') as 'Nominal' from sysoffice_checkin aa, sysoffice_hotels bb where DropOffDep !=''" & _
             " and aa.DropOffDep !='OT' " & _
-            " and aa.DropOffDep = bb.str_nama_hotel and aa.TicketNumber_Count =1 and aa.TimeDeparture in (" & ResultTimeDrop & ") and  aa.DateDeparture =@DateDepart and aa.DropOffDep not in ('Include','OT') order by bb.str_lokasi"
+            " and aa.DropOffDep = bb.str_nama_hotel and aa.TicketNumber_Count =1 and aa.TimeDeparture in (" & If(ResultTimeDrop = "", "NULL", ResultTimeDrop) & ") and  aa.DateDeparture =@DateDepart and aa.DropOffDep not in ('Include','OT') order by bb.str_lokasi"
 
         If ckPrebooking.Checked = True Then
             sSql = ""
@@ -33,7 +33,7 @@ Partial Public Class frmLaporanPickupDrop
             " (SELECT CONCAT(numWNA_Adult,' Adult + ', numWNI_Adult + numWNI_Child,' Local + ',numWNA_Child,' Chd + ', NumBaby, ' Inf = ', numWNI_Adult + numWNI_Child + numWNA_Adult + numWNA_Child + NumBaby) AS 'Pax' FROM sysoffice_checkin cc where cc.TicketNumber_Count=1 and aa.TicketNumber = cc.TicketNumber) as jumlah, aa.DriverDropOffDep, HargaPickupDepart, Agent, TicketNumber, aa.TipeTrip,  (select ifnull(remark,'-') from sysoffice_remark_driver_drop xy where xy.TicketNumber = aa.TicketNumber) as 'Remark',  (SELECT IFNULL('Sudah', '-') " & _
         " FROM sysoffice_checkin zz  WHERE  zz.TicketNumber = aa.TicketNumber And zz.TicketNumber_Count = 1 ) as 'Checkin' , (select nominal from sysoffice_driver_nominal xx where xx.tiket_nomer = aa.TicketNumber and xx.statusnya='DROP') as 'Nominal' from sysoffice_checkin aa, sysoffice_hotels bb where DropOffDep !=''" & _
             " and aa.DropOffDep !='OT' " & _
-            " and aa.DropOffDep = bb.str_nama_hotel and aa.TicketNumber_Count =1 and aa.TimeDeparture in (" & ResultTimeDrop & ") and  aa.DateDeparture =@DateDepart and aa.DropOffDep not in ('Include','OT') "
+            " and aa.DropOffDep = bb.str_nama_hotel and aa.TicketNumber_Count =1 and aa.TimeDeparture in (" & If(ResultTimeDrop = "", "NULL", ResultTimeDrop) & ") and  aa.DateDeparture =@DateDepart and aa.DropOffDep not in ('Include','OT') "
 
             ' UNION ALL takes its column names from the first select, so the 'status' alias here
             ' is ignored and the text 'BELUM CHECK-IN' lands in the Checkin column. The literal 0
@@ -46,7 +46,7 @@ Partial Public Class frmLaporanPickupDrop
             "0, Agent ,  " & _
             "TicketNumber, aa.TipeTrip,  (select ifnull(remark,'-') from sysoffice_remark_driver_drop xy where xy.TicketNumber = aa.TicketNumber) as 'Remark','BELUM CHECK-IN' as 'status', (select nominal from sysoffice_driver_nominal xx where xx.tiket_nomer = aa.TicketNumber and xx.statusnya='DROP') as 'Nominal' " & _
             "from sysoffice_prebooking aa, sysoffice_hotels bb where DropOffDep !='' " & _
-            "  and DropOffDep !='OT' and aa.DropOffDep = bb.str_nama_hotel and aa.TicketNumber_Count =1 and aa.DateDeparture=@DateDepart and aa.TimeDeparture in (" & ResultTimeDrop & ")" & _
+            "  and DropOffDep !='OT' and aa.DropOffDep = bb.str_nama_hotel and aa.TicketNumber_Count =1 and aa.DateDeparture=@DateDepart and aa.TimeDeparture in (" & If(ResultTimeDrop = "", "NULL", ResultTimeDrop) & ")" & _
             "  order by str_lokasi"
         End If
         objDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter(sSql, ObjKoneksiMySQL)
