@@ -77,6 +77,9 @@ Public Class LedgerSalesTests
         Sql("INSERT INTO sysoffice_pendapatan (ticket_number, depart_date, agent, nominal_total_price) VALUES ('H12B-K0', '2037-06-10', 'H12B Keuangan', 400000)")
         Sql("INSERT INTO sysoffice_history_topup (nama_agent, tanggal, topup_bca) VALUES ('H12B Keuangan', '2037-07-11', 500000)")
         Sql("INSERT INTO sysoffice_bayar_acc_fee (ticket_nomer, tangal_bayar, nominal, payment_type, jenis_payment, bank) VALUES ('H12B-K0', '2037-07-12', 400000, 'Cash', 'ACCOUNT', '')")
+        ' A ticket of November of the year before, paid in July, counts among the older months.
+        Sql("INSERT INTO sysoffice_pendapatan (ticket_number, depart_date, agent) VALUES ('H12B-K2', '2036-11-10', 'H12B Keuangan')")
+        Sql("INSERT INTO sysoffice_bayar_acc_fee (ticket_nomer, tangal_bayar, nominal, payment_type, jenis_payment, bank) VALUES ('H12B-K2', '2037-07-13', 300000, 'Cash', 'ACCOUNT', '')")
         Handler(Utama, "NavBarItem46_LinkClicked")
         Dim f = Global.ZenneRix.My.MyProject.Forms.frmLaporanKeuangan
         f.cmbBulan.SelectedIndex = 6
@@ -89,6 +92,7 @@ Public Class LedgerSalesTests
         Assert.Equal("500,000", f.txtSaldoBCA.Text)
         Assert.Equal("200,000", f.txtCollectBCA.Text)
         Assert.Equal("400,000", f.txtBulanSebelumnyaCash.Text)
+        Assert.Equal("300,000", f.txt3BulanSebelumCash.Text)
         Assert.Equal("1,100,000", f.txtTotal.Text)
     End Sub
 
@@ -116,6 +120,7 @@ Public Class LedgerSalesTests
         Dim shown = Rows(Member(bruto, "GridData"))
         Assert.Equal(1, shown.Rows.Count)
         Assert.Equal(450000.0, CDbl(shown.Rows(0)(1)))
+        Assert.Equal(450000.0, CDbl(shown.Rows(0)("TotalCash")))
     End Sub
 
     Private Sub Pilih(f As Form, kolom As String, nilai As String)

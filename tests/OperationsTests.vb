@@ -282,6 +282,9 @@ Public Class OperationsTests
         Hotel("h11b Hotel", "h11b Area")
         Pickup("H11B2801", "2031-04-01", "h11b Hotel")
         Sql("INSERT INTO sysoffice_checkin (TicketNumber, TicketNumber_Count, Departure, DateDeparture, TimeDeparture, PassangerName, PinPointPickupDep) VALUES ('H11B2801', 1, 'Sanur', '2031-04-01', '09:30', 'h11b guest', 'h11b Hotel')")
+        ' A second pickup whose driver is still NULL is saved along with it.
+        Pickup("H11B2803", "2031-04-01", "h11b Hotel")
+        Sql("UPDATE sysoffice_prebooking SET DriverPinPointDep=NULL WHERE TicketNumber='H11B2803'")
         Sql("DELETE FROM sysoffice_remark_driver WHERE TicketNumber='H11B2801'")
         Nav("NavBarItem5_LinkClicked")
         Dim rep = Global.ZenneRix.My.MyProject.Forms.frmLaporanPickupDrop
@@ -299,6 +302,7 @@ Public Class OperationsTests
         Dialogs(Sub() Handler(rep, "btnSimpanDriverPickup_Click"))
         Assert.Equal("h11b Driver", CStr(Scalar("SELECT DriverPinPointDep FROM sysoffice_prebooking WHERE TicketNumber='H11B2801'")))
         Assert.Equal("h11b Driver", CStr(Scalar("SELECT DriverPinPointDep FROM sysoffice_checkin WHERE TicketNumber='H11B2801'")))
+        Assert.Equal("", CStr(Scalar("SELECT DriverPinPointDep FROM sysoffice_prebooking WHERE TicketNumber='H11B2803'")))
         Assert.Equal("h11b lobby", CStr(Scalar("SELECT remark FROM sysoffice_remark_driver WHERE TicketNumber='H11B2801'")))
         Assert.Equal("Sanur 50000", CStr(Scalar("SELECT concat(baselokasi, ' ', nominal) FROM sysoffice_driver_nominal WHERE tiket_nomer='H11B2801' AND statusnya='PICKUP'")))
 
