@@ -341,7 +341,10 @@ Public Class frmPopUpCargoDetails
 
     Private Sub GridData_DoubleClick(sender As Object, e As EventArgs) Handles GridData.DoubleClick
         ' The ID column is hidden but its value can still be read. Both shared values are set
-        ' before the dialog opens.
+        ' before the dialog opens. A ticket's group row holds no item, so it opens nothing.
+        If GridView1.IsGroupRow(GridView1.FocusedRowHandle) Then
+            Exit Sub
+        End If
         xKodeCargo = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0)) 'ID
         xTicketNumber = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(11)) 'Ticket Number
 
