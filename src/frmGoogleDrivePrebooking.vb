@@ -415,6 +415,8 @@ Public Class frmGoogleDrivePrebooking
         ' Each departure time gets its own Excel instance, which is quit at the end of this
         ' method.
         Dim excel = New Microsoft.Office.Interop.Excel.Application()
+        ' A second export of the same month saves over the same file without asking.
+        excel.DisplayAlerts = False
         myWorkbook = excel.Workbooks.Add
 
         For b = 1 To 1
