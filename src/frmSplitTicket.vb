@@ -188,12 +188,6 @@ Public Class frmSplitTicket
             EksekusiPerintah(CmdUpdate)
         Next
 
-        Dim ALPRedUnique(5) As String
-        ALPRedUnique(0) = "A"
-        ALPRedUnique(1) = "B"
-        ALPRedUnique(2) = "C"
-        ALPRedUnique(3) = "D"
-        ALPRedUnique(4) = "E"
         Dim i As Integer = 0
         Dim KodeBaru As String = ""
 
@@ -205,38 +199,41 @@ Public Class frmSplitTicket
         ' the loop goes through EksekusiPerintah on ObjKoneksiMySQL instead.
         Dim Cmd = New MySqlCommand(sSql, ObjKoneksiMySQL2)
         Cmd.Parameters.AddWithValue("@TicketNumber", KodeTicket)
-        Dim Rd As MySqlDataReader
+        Dim Rd As MySqlDataReader = Nothing
 
         ObjKoneksiMySQL2.Open()
-        Rd = Cmd.ExecuteReader()
-        Do While Rd.Read()
-            Dim CmdSplit = New MySqlCommand("update sysoffice_prebooking  " & _
-                                  "set TicketNumber=@TicketNumberBaru " & _
-                                  "where TicketNumber=@TicketNumber and " & _
-                                  "DateDeparture=@DateDeparture and " & _
-                                  "TimeDeparture =@TimeDeparture and " & _
-                                  "DropOffDep=@DropOffDep")
-            ' Groups take suffixes in reader order, starting at A. If DataTicket is "123", the
-            ' first group becomes "123A" and the second "123B".
-            CmdSplit.Parameters.AddWithValue("@TicketNumberBaru", DataTicket & ALPRedUnique(i))
-            CmdSplit.Parameters.AddWithValue("@TicketNumber", KodeTicket)
-            CmdSplit.Parameters.AddWithValue("@DateDeparture", Rd.Item("DateDeparture"))
-            CmdSplit.Parameters.AddWithValue("@TimeDeparture", Rd.Item("TimeDeparture"))
-            CmdSplit.Parameters.AddWithValue("@DropOffDep", Rd.Item("DropOffDep"))
-            EksekusiPerintah(CmdSplit)
+        Try
+            Rd = Cmd.ExecuteReader()
+            Do While Rd.Read()
+                Dim CmdSplit = New MySqlCommand("update sysoffice_prebooking  " & _
+                                      "set TicketNumber=@TicketNumberBaru " & _
+                                      "where TicketNumber=@TicketNumber and " & _
+                                      "DateDeparture=@DateDeparture and " & _
+                                      "TimeDeparture =@TimeDeparture and " & _
+                                      "DropOffDep=@DropOffDep")
+                ' Groups take suffixes in reader order, starting at A. If DataTicket is "123", the
+                ' first group becomes "123A" and the second "123B".
+                CmdSplit.Parameters.AddWithValue("@TicketNumberBaru", DataTicket & ChrW(AscW("A"c) + i))
+                CmdSplit.Parameters.AddWithValue("@TicketNumber", KodeTicket)
+                CmdSplit.Parameters.AddWithValue("@DateDeparture", Rd.Item("DateDeparture"))
+                CmdSplit.Parameters.AddWithValue("@TimeDeparture", Rd.Item("TimeDeparture"))
+                CmdSplit.Parameters.AddWithValue("@DropOffDep", Rd.Item("DropOffDep"))
+                EksekusiPerintah(CmdSplit)
 
-            KodeBaru = DataTicket & ALPRedUnique(i)
+                KodeBaru = DataTicket & ChrW(AscW("A"c) + i)
 
-            ' This must run after the split update so that it finds the rows under their new code.
-            ' UpdateTicketCount closes ObjKoneksiMySQLSub when it finishes, which lets
-            ' AturJumlahPax reopen it.
-            UpdateTicketCount(KodeBaru)
-            AturJumlahPax(KodeBaru)
-            i = i + 1
-        Loop
-        Rd.Close()
+                ' This must run after the split update so that it finds the rows under their new code.
+                ' UpdateTicketCount closes ObjKoneksiMySQLSub when it finishes, which lets
+                ' AturJumlahPax reopen it.
+                UpdateTicketCount(KodeBaru)
+                AturJumlahPax(KodeBaru)
+                i = i + 1
+            Loop
+        Finally
+            If Rd IsNot Nothing Then Rd.Close()
 
-        ObjKoneksiMySQL2.Close()
+            ObjKoneksiMySQL2.Close()
+        End Try
 
         PesanProses("Update Split Ticket Sukses")
 
@@ -247,11 +244,11 @@ Public Class frmSplitTicket
 
     ''' <summary>
     ''' Renumbers TicketNumber_Count as 1, 2, 3 and so on, in reader order, across the rows of one
-    ''' new ticket. Each row is matched by its old count value.
+    ''' new ticket. Each row is matched by its id_prebooking.
     ''' </summary>
     Sub UpdateTicketCount(KodeBaru As String)
         Try
-            sSql = "Select TicketNumber, TicketNumber_Count from sysoffice_prebooking where TicketNumber=@TicketNumber"
+            sSql = "Select TicketNumber, TicketNumber_Count, id_prebooking from sysoffice_prebooking where TicketNumber=@TicketNumber"
             Dim Cmd = New MySqlCommand(sSql, ObjKoneksiMySQLSub)
             Cmd.Parameters.AddWithValue("@TicketNumber", KodeBaru)
             Dim Rd As MySqlDataReader
@@ -261,11 +258,11 @@ Public Class frmSplitTicket
             Dim i As Integer = 1
             Do While Rd.Read()
                 sSql = "update sysoffice_prebooking set TicketNumber_Count=@TicketNumber_CountBaru " & _
-                       "where TicketNumber=@TicketNumber and TicketNumber_Count=@TicketNumber_Count"
+                       "where TicketNumber=@TicketNumber and id_prebooking=@id_prebooking"
                 Dim CmdCount = New MySqlCommand(sSql)
                 CmdCount.Parameters.AddWithValue("@TicketNumber_CountBaru", i.ToString())
                 CmdCount.Parameters.AddWithValue("@TicketNumber", KodeBaru)
-                CmdCount.Parameters.AddWithValue("@TicketNumber_Count", Rd.Item("TicketNumber_Count"))
+                CmdCount.Parameters.AddWithValue("@id_prebooking", Rd.Item("id_prebooking"))
                 EksekusiPerintah(CmdCount)
                 i = i + 1
             Loop

@@ -288,6 +288,48 @@ Public Class ReservasiTests
         Bersihkan(tiket.Substring(1))
     End Sub
 
+    ' Job 18: a split into six dates gives six tickets, suffixed A to F.
+    <Fact>
+    Public Sub SplitTicketIntoSixDates()
+        Const tiket = "SH10B1802"
+        Bersihkan(tiket.Substring(1))
+        For k = 1 To 6
+            Prebooking(tiket, "h10b Grup" & k, hitung:=k)
+        Next
+        Papan()
+        Pilih(tiket)
+        Dialogs(Sub() Handler(Global.ZenneRix.My.MyProject.Forms.frmKonfirm, "btnSplitTicket_Click"))
+        Dim split = Global.ZenneRix.My.MyProject.Forms.frmSplitTicket
+        Dim view = Member(split, "GridView1")
+        For x = 0 To view.RowCount - 1
+            view.SetRowCellValue(x, view.Columns(3), "2031-03-2" & x)
+        Next
+        Dialogs(Sub() Handler(split, "btnSimpanBooking_Click"))
+        Assert.Equal("H10B1802A,H10B1802B,H10B1802C,H10B1802D,H10B1802E,H10B1802F",
+                     Scalar("SELECT GROUP_CONCAT(DISTINCT TicketNumber ORDER BY TicketNumber) FROM sysoffice_prebooking WHERE PassangerName LIKE 'h10b Grup%'"))
+        Bersihkan(tiket.Substring(1))
+    End Sub
+
+    ' Job 18: the rows of a new ticket are counted 1, 2, ... whatever their old counts' order.
+    <Fact>
+    Public Sub SplitTicketRecountsTheRows()
+        Const tiket = "SH10B1803"
+        Bersihkan(tiket.Substring(1))
+        Prebooking(tiket, "h10b Moves", hitung:=3)
+        Prebooking(tiket, "h10b Stays", hitung:=2)
+        Prebooking(tiket, "h10b Also", hitung:=1)
+        Papan()
+        Pilih(tiket)
+        Dialogs(Sub() Handler(Global.ZenneRix.My.MyProject.Forms.frmKonfirm, "btnSplitTicket_Click"))
+        Dim split = Global.ZenneRix.My.MyProject.Forms.frmSplitTicket
+        Dim view = Member(split, "GridView1")
+        Dim baris = Enumerable.Range(0, 3).First(Function(i) CStr(view.GetRowCellValue(i, view.Columns(1))) = "h10b Moves")
+        view.SetRowCellValue(baris, view.Columns(3), "2031-03-20")
+        Dialogs(Sub() Handler(split, "btnSimpanBooking_Click"))
+        Assert.Equal("1,2", Scalar("SELECT GROUP_CONCAT(TicketNumber_Count ORDER BY TicketNumber_Count) FROM sysoffice_prebooking WHERE TicketNumber=(SELECT TicketNumber FROM sysoffice_prebooking WHERE PassangerName='h10b Stays')"))
+        Bersihkan(tiket.Substring(1))
+    End Sub
+
     ' Job 19: frmKonfirmCheckin "Re-Print" -> frmSupervisor -> rptPrintCheckinReprint shows the ticket's check-in row.
     <Fact>
     Public Sub ReprintShowsTheCheckinOnTheReport()
