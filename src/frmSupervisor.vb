@@ -61,7 +61,7 @@ Public Class frmSupervisor
                 namaagentt = GetNamadariPassword(txtPassword.Text)
                 ' The refund goes to the agent in NamaAgentHapus, not to the Agent column read
                 ' from the check-in row above.
-                sSql = "update sysoffice_agent set saldo = saldo + " & sisa & " where nama_agent='" & SqlTeks(NamaAgentHapus) & "'"
+                sSql = "update sysoffice_agent set saldo = saldo + " & sisa.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & SqlTeks(NamaAgentHapus) & "'"
                 EksekusiQuery(sSql)
                 'hapus data di web
                 WebBrowser1.Navigate("https://service.booking-portal.example/easy/delete.php?tiket=" & xTicketNumber)
@@ -74,7 +74,7 @@ Public Class frmSupervisor
                 EksekusiQuery(sSql)
                 jumlahsaldo = GetNominalDiskon(NamaAgentHapus)
                 idd = GetMaxIDHistoryTopup(NamaAgentHapus)
-                sSql = "update sysoffice_history_topup set SisaSaldo = '" & jumlahsaldo & "' where nama_agent='" & SqlTeks(NamaAgentHapus) & "' and kode_history='" & _
+                sSql = "update sysoffice_history_topup set SisaSaldo = '" & jumlahsaldo.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & SqlTeks(NamaAgentHapus) & "' and kode_history='" & _
                     SqlTeks(idd) & "'"
                 EksekusiQuery(sSql)
 
@@ -93,6 +93,7 @@ Public Class frmSupervisor
                     "Supervisor Hapus : " & namaagentt & "<br>Ticket Number : " & xTicketNumber & "<br>Type Trip : " & _
                     Tipetrip & "<br>Agent : " & NamaAgent & "<br>Depart Date : " & DepartDate & "<br>From : " & cari & _
                     "<br>Time Depart : " & DepartTime & "<br><br><br>Terimakasih"
+                KirimLogOwner(namaagentt, body, "Hapus Check-In")
                 SaveLog(namaagentt, "Proses Hapus Check-In, No. Tiket : " & xTicketNumber)
                 SaveLogHapus(xTicketNumber, "Check-In", namaagentt)
 

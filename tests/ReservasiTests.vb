@@ -225,6 +225,35 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
+    ' Job 16: on an Indonesian Windows (comma decimals) a saldo refund with cents is refunded whole, and the owner is told.
+    <Fact>
+    Public Sub DeleteCheckinRefundsCentsUnderCommaCultureAndTellsTheOwner()
+        Const tiket = "SH10B1604"
+        Bersihkan(tiket)
+        Checkin(tiket)
+        Sql("DELETE FROM sysoffice_log_owner WHERE rincian LIKE @p0", "%" & tiket & "%")
+        Sql("INSERT INTO sysoffice_history_topup (TicketNumber, nama_agent, tanggal, SaldoOut, note) VALUES (@p0, @p1, '2031-03-01', 25000.5, 'h10b')", tiket, Agent)
+        Papan()
+        Pilih(tiket)
+        Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirmCheckin
+        Assert.Contains("frmSupervisor", Dialogs(Sub() Handler(konfirm, "SimpleButton5_Click")))
+        Dim sup = Global.ZenneRix.My.MyProject.Forms.frmSupervisor
+        Member(sup, "txtPassword").Text = Spv
+        Member(sup, "txtAlasan").Text = ""
+        Dim budaya = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("id-ID")
+        Try
+            Dialogs(Sub() Handler(sup, "btnVerifikasi_Click"))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = budaya
+        End Try
+        Assert.Equal(125000.5, CDbl(Scalar("SELECT saldo FROM sysoffice_agent WHERE nama_agent=@p0", Agent)))
+        Assert.Equal(125000.5, CDbl(Scalar("SELECT SisaSaldo FROM sysoffice_history_topup WHERE TicketNumber=@p0 ORDER BY kode_history DESC LIMIT 1", tiket)))
+        Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_log_owner WHERE statusnya='Hapus Check-In' AND rincian LIKE @p0", "%" & tiket & "%")))
+        Sql("DELETE FROM sysoffice_log_owner WHERE rincian LIKE @p0", "%" & tiket & "%")
+        Bersihkan(tiket)
+    End Sub
+
     ' Job 16: a wrong supervisor password deletes nothing.
     <Fact>
     Public Sub SupervisorRefusesAWrongPassword()
