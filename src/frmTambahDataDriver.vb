@@ -116,15 +116,19 @@ Public Class frmTambahDataDriver
         If txtNamaDriver.Text = "" Then
             Call Peringatan("Nama driver masih kosong")
             txtNamaDriver.Focus()
+            Exit Sub
         ElseIf txtAlamat.Text = "" Then
             Call Peringatan("Alamat driver masih kosong")
             txtAlamat.Focus()
+            Exit Sub
         ElseIf txtUsername.Text = "" Then
             Call Peringatan("Username masih kosong")
             txtUsername.Focus()
+            Exit Sub
         ElseIf txtPassword.Text = "" Then
             Call Peringatan("Password masih kosong")
             txtPassword.Focus()
+            Exit Sub
         ElseIf txtID.Text = "OTOMATIS" Then
             sSql = "insert into sysoffice_driver values ('','" & MySqlHelper.EscapeString(txtNamaDriver.Text) & "','" & MySqlHelper.EscapeString(txtAlamat.Text) & "'," &
             "'" & MySqlHelper.EscapeString(txtPhone.Text) & "','" & MySqlHelper.EscapeString(cmbBaseLokasi.Text) & "','" & MySqlHelper.EscapeString(txtUsername.Text) & "','" & MySqlHelper.EscapeString(txtPassword.Text) & "','" & MySqlHelper.EscapeString(cmbStatusDriver.Text) & "')"

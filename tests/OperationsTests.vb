@@ -218,6 +218,23 @@ Public Class OperationsTests
     End Sub
 
     <Fact>
+    Public Sub DriverWithoutPasswordKeepsWhatWasTyped()
+        Login("h11", Pw)
+        Dim nama = ""
+        Dim said = Dialogs(Sub() Handler(Utama, "NavBarItem6_LinkClicked"),
+              onForm:=Sub(f)
+                  Dim d = DirectCast(f, frmTambahDataDriver)
+                  d.txtNamaDriver.Text = "h11 Driver Dua"
+                  d.txtAlamat.Text = "Sanur"
+                  d.txtUsername.Text = "h11drv2"
+                  Handler(d, "SimpleButton3_Click")
+                  nama = d.txtNamaDriver.Text
+              End Sub)
+        Assert.Contains("Password masih kosong", said)
+        Assert.Equal("h11 Driver Dua", nama)
+    End Sub
+
+    <Fact>
     Public Sub DefaultMaxBoatListsTheBoatMapping()
         Sql("DELETE FROM sysoffice_boat_mapping WHERE nama_boat='h11 Boat'")
         Sql("INSERT INTO sysoffice_boat_mapping (date_depart, time_depart, nama_boat, kapasitas_max) VALUES ('2031-03-14', '09:30', 'h11 Boat', 55)")
