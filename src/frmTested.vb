@@ -97,8 +97,8 @@ Public Class frmTested
         ' drawing in PrintPage.
         Dim deviceInfo As String = "<DeviceInfo>" & _
                 "<OutputFormat>EMF</OutputFormat>" & _
-                "<PageWidth>" & height / 100 & "in</PageWidth>" & _
-                "<PageHeight>" & width / 100 & "in</PageHeight>" & _
+                "<PageWidth>" & (height / 100).ToString(System.Globalization.CultureInfo.InvariantCulture) & "in</PageWidth>" & _
+                "<PageHeight>" & (width / 100).ToString(System.Globalization.CultureInfo.InvariantCulture) & "in</PageHeight>" & _
                 "<MarginTop>0.0in</MarginTop>" & _
                 "<MarginLeft>0.0in</MarginLeft>" & _
                 "<MarginRight>0.0in</MarginRight>" & _
@@ -133,6 +133,7 @@ Public Class frmTested
 
         ' Draw the report content
         ev.Graphics.DrawImage(pageImage, adjustedRect)
+        pageImage.Dispose()
 
         ' Prepare for the next page. Make sure we haven't hit the end.
         m_currentPageIndex += 1
