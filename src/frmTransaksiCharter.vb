@@ -1,5 +1,6 @@
 Imports MySql.Data.MySqlClient
 Public Class frmTransaksiCharter
+    Private GagalEksekusi As Boolean
 
     Private Sub cmbDepart_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbDepart.SelectedIndexChanged
         If cmbDepart.Text = "Sanur" Then
@@ -41,6 +42,7 @@ Public Class frmTransaksiCharter
             ObjKoneksiMySQL.Open()
             cmd.ExecuteNonQuery()
         Catch ex As Exception
+            GagalEksekusi = True
             MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
@@ -122,6 +124,8 @@ Public Class frmTransaksiCharter
 
             If drKomKode.Read Then
             Else
+                drKomKode.Close()
+                ObjKoneksiMySQL.Close()
                 Peringatan("Kode SERVER salah.")
                 txtKodeServer.Text = ""
                 txtKodeServer.Focus()
@@ -132,6 +136,8 @@ Public Class frmTransaksiCharter
             ObjKoneksiMySQL.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            ObjKoneksiMySQL.Close()
+            Exit Sub
         End Try
         ObjKoneksiMySQL.Close()
 
@@ -176,11 +182,12 @@ Public Class frmTransaksiCharter
             cmbPaymentType.Focus()
             Exit Sub
         End If
-        If txtTotalBayar.Text = "" Or txtTotalBayar.Text = "0" Then
+        If txtTotalBayar.Text = "" Or Not IsNumeric(txtTotalBayar.Text) Or txtTotalBayar.Text = "0" Then
             Peringatan("Silahkan isi Nominal Pembayaran")
             txtTotalBayar.Focus()
             Exit Sub
         End If
+        GagalEksekusi = False
         If txtTicketNumber.Text = "OTOMATIS OLEH SISTEM" Then
 
             Dim kodeCash As String
@@ -200,6 +207,7 @@ Public Class frmTransaksiCharter
             "0" & "','0','0','0','-','','','0','-','-',0,'-','-','-', now(),'-')"
             EksekusiPerintah(sSql, Format(Now, "yyyy-MM-dd"), kodeCash, txtBookedBy.Text, cmbAgent.Text, cmbDepart.Text, dtDateDepart.Text, cmbTimeDepart.Text, _
                    cmbPaymentType.Text, GetNamadariPassword(txtKodeServer.Text), CStr(CDbl(txtTotalBayar.Text)), cmbPaymentType.Text, CStr(CDbl(txtTotalBayar.Text)), txtBookedBy.Text & " (" & txtJumlahPax.Text & ") ", cmbPaymentType.Text)
+            If GagalEksekusi Then Exit Sub
             GeneratePendapatanChartered(kodeCash)
             Dim akun As String = GetKodeUserdariPassword(txtKodeServer.Text)
             SaveLog(akun, "Simpan Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & kodeCash)
@@ -221,6 +229,7 @@ Public Class frmTransaksiCharter
 
             EksekusiPerintah(sSql, Format(Now, "yyyy-MM-dd"), txtTicketNumber.Text, txtBookedBy.Text, cmbAgent.Text, cmbDepart.Text, dtDateDepart.Text, cmbTimeDepart.Text, _
                    cmbPaymentType.Text, GetNamadariPassword((txtKodeServer.Text)), CStr(CDbl(txtTotalBayar.Text)), cmbPaymentType.Text, CStr(CDbl(txtTotalBayar.Text)), txtBookedBy.Text & " (" & txtJumlahPax.Text & ") ", cmbPaymentType.Text)
+            If GagalEksekusi Then Exit Sub
             GeneratePendapatanChartered(txtTicketNumber.Text)
             Dim akun As String = GetKodeUserdariPassword((txtKodeServer.Text))
             SaveLog(akun, "UPDATE Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & txtTicketNumber.Text)

@@ -30,6 +30,9 @@ Public Class OperationsTests
         Sql("DELETE FROM sysoffice_chartered WHERE booking_by='h11 charter'")
         Nav("NavBarItem18_LinkClicked")
         Dim list = Global.ZenneRix.My.MyProject.Forms.frmInfoListCharter
+        Dim counter = CLng(Scalar("SELECT NomerCharter FROM sysoffice_tiket"))
+        Dim afterWrongCode As ConnectionState
+        Dim afterTypo As Long
         Dim said = Dialogs(Sub() Handler(list, "SimpleButton1_Click"),
                          onForm:=Sub(f)
                              Dim t = DirectCast(f, frmTransaksiCharter)
@@ -42,10 +45,21 @@ Public Class OperationsTests
                              t.txtDestination.Text = "Lembongan"
                              t.txtJumlahPax.Text = "12"
                              t.cmbPaymentType.Text = "Cash"
-                             t.txtTotalBayar.Text = "1500000"
+                             ' A wrong server code stops the save with the shared connection closed; an
+                             ' amount with a typo is refused before the charter counter moves.
+                             t.txtTotalBayar.Text = "15000o0"
+                             t.txtKodeServer.Text = "h11_wrong"
+                             Handler(t, "btnSimpanCargo_Click")
+                             afterWrongCode = Module1.ObjKoneksiMySQL.State
                              t.txtKodeServer.Text = Pw
                              Handler(t, "btnSimpanCargo_Click")
+                             afterTypo = CLng(Scalar("SELECT NomerCharter FROM sysoffice_tiket"))
+                             t.txtTotalBayar.Text = "1500000"
+                             Handler(t, "btnSimpanCargo_Click")
                          End Sub)
+        Assert.Equal(ConnectionState.Closed, afterWrongCode)
+        Assert.Equal(counter, afterTypo)
+        Assert.Contains("Silahkan isi Nominal Pembayaran", said)
         Dim ticket = CStr(Scalar("SELECT ticketnumber FROM sysoffice_chartered WHERE booking_by='h11 charter'"))
         Assert.True(ticket IsNot Nothing, String.Join(" | ", said))
         Assert.Equal(1L, CLng(Scalar("SELECT count(*) FROM sysoffice_checkin WHERE TicketNumber=@p0", ticket)))
