@@ -6,8 +6,8 @@ Public Class frmUpdateNett
         Dim DtTglAkhir As DateTime = DateTime.Parse("2022-06-11")
 
         ' DateDiff counts 10 days between these dates, but the click loop processes both ends, 11
-        ' days, so the progress bar reaches its maximum one day early.
-        IntHari = DateDiff(DateInterval.Day, DtTglAwal, DtTglAkhir)
+        ' days, so one is added to match the days processed.
+        IntHari = DateDiff(DateInterval.Day, DtTglAwal, DtTglAkhir) + 1
 
         pgLoading.Minimum = 0
         pgLoading.Maximum = IntHari
@@ -45,11 +45,6 @@ Public Class frmUpdateNett
         ElseIf jam = "17:00 Transfer" Then
             NamaTabel = "persentation_nett1700transfer"
         End If
-        ' Deleting first lets a rerun for the same date and time replace its row instead of adding
-        ' another.
-        sSql = "delete from " & NamaTabel & " where depart_date='" & tanggal & "' and depart_time='" & jam & "'"
-        Call EksekusiQuery(sSql)
-
         sSql = "SELECT  aa.depart_date AS depart_date, " &
            " aa.depart_time AS depart_time, " &
            " SUM(aa.nominal_total_price) AS nominal_total_price, " &
@@ -87,9 +82,15 @@ Public Class frmUpdateNett
             m_Reader.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             ObjKoneksiMySQL.Close()
         End Try
+
+        ' Deleting first lets a rerun for the same date and time replace its row instead of adding
+        ' another.
+        sSql = "delete from " & NamaTabel & " where depart_date='" & tanggal & "' and depart_time='" & jam & "'"
+        Call EksekusiQuery(sSql)
 
         Call EksekusiQuery(SSqlDetail)
 
@@ -115,7 +116,7 @@ Public Class frmUpdateNett
                 Call HitungNett(dtGlobalProses.ToString("yyyy-MM-dd"), IdxTime(loop1))
             Next
             dtGlobalProses = dtGlobalProses.AddDays(1)
-            ' Stops the last extra day from pushing Value past Maximum.
+            ' Stops Value from being pushed past Maximum.
             If pgLoading.Value < pgLoading.Maximum Then
                 pgLoading.Value = pgLoading.Value + 1
                 pgLoading.Refresh()
