@@ -160,6 +160,34 @@ Public Class SessionTests
     End Sub
 
     <Fact>
+    Public Sub UpdaterKeepsTheDatabaseWhenTheServerIsUnreachable()
+        ' The update server can't be reached here, so both downloads fail.
+        IO.File.WriteAllText("E:/Test.accdb", "h9 lokal")
+        Try
+            Dim said = Dialogs(Sub() Handler(Utama, "iAbout_ItemClick"), onForm:=
+                Sub(f)
+                    If f.Name <> "frmUpdateSistem" Then Return
+                    ' As it opens, "Database Engine" is ticked: the database comes first.
+                    Handler(f, "btnDownload_Click")
+                    CType(Member(f, "ckDatabaseEngine"), DevExpress.XtraEditors.CheckEdit).Checked = False
+                    Handler(f, "btnDownload_Click")
+                    Dim tombol = CType(Member(f, "btnDownload"), Control)
+                    For i = 1 To 100
+                        If tombol.Enabled Then Exit For
+                        Application.DoEvents()
+                        Threading.Thread.Sleep(100)
+                    Next
+                End Sub)
+            Assert.Equal("h9 lokal", IO.File.ReadAllText("E:/Test.accdb"))
+            Assert.Contains(said, Function(m) m.Contains("Download Database gagal"))
+            Assert.Contains(said, Function(m) m.Contains("Download File Update gagal"))
+            Assert.DoesNotContain(said, Function(m) m.Contains("sukses"))
+        Finally
+            IO.File.Delete("E:/Test.accdb")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MonitorCountsDuplicateTickets()
         Dim Buka = Function() As frmMonitoringSystem
                        Dim f = Global.ZenneRix.My.MyProject.Forms.frmMonitoringSystem
