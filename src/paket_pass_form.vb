@@ -21,29 +21,39 @@ Public Class frmKonfirmHapusPrebooking
         intSecK.Parameters.AddWithValue("@password", txtPassword.Text)
         Dim RecSecK As MySqlDataReader
         ObjKoneksiMySQL.Open()
-        RecSecK = intSecK.ExecuteReader
-        Dim passwordValid As Boolean = RecSecK.Read
-        RecSecK.Close()
-        If passwordValid = True Then
-            'hapus data-data transaksi, lewat modul prebooking
+        Try
+            RecSecK = intSecK.ExecuteReader
+            Dim passwordValid As Boolean = RecSecK.Read
+            RecSecK.Close()
+            If passwordValid = True Then
+                'hapus data-data transaksi, lewat modul prebooking
 
-            HapusPerTiket("delete from sysoffice_cargoonly_detail_prebooking where TicketNumber=@ticket", xTicketNumber)
-            HapusPerTiket("delete from sysoffice_cargoonly_prebooking where TicketNumber =@ticket", xTicketNumber)
-            HapusPerTiket("delete from sysoffice_prebooking where TicketNumber=@ticket", xTicketNumber)
-            HapusPerTiket("delete from sysoffice_prebooking where TicketNumber=@ticket", xTicketNumber & "0") 'jika ada tiket intranya
-            HapusPerTiket("delete from sysoffice_downpayment where ticket_number=@ticket", xTicketNumber)
+                Dim trx As MySqlTransaction = ObjKoneksiMySQL.BeginTransaction()
+                Try
+                    HapusPerTiket("delete from sysoffice_cargoonly_detail_prebooking where TicketNumber=@ticket", xTicketNumber)
+                    HapusPerTiket("delete from sysoffice_cargoonly_prebooking where TicketNumber =@ticket", xTicketNumber)
+                    HapusPerTiket("delete from sysoffice_prebooking where TicketNumber=@ticket", xTicketNumber)
+                    HapusPerTiket("delete from sysoffice_prebooking where TicketNumber=@ticket", xTicketNumber & "0") 'jika ada tiket intranya
+                    HapusPerTiket("delete from sysoffice_downpayment where ticket_number=@ticket", xTicketNumber)
+                    trx.Commit()
+                Catch
+                    trx.Rollback()
+                    Throw
+                End Try
 
-            PesanProses("Proses Hapus Pre-Booking, No. Tiket : " & xTicketNumber & " sukses")
-            SaveLog(GetKodeUserdariPassword(txtPassword.Text), "Proses Hapus Pre-Booking, No. Tiket : " & xTicketNumber)
-            SaveLogHapus(xTicketNumber, "Pre-Booking", GetKodeUserdariPassword(txtPassword.Text))
-            frmBookingList.IsiGrid2021()
-            Me.Dispose()
-        Else
-            Peringatan("Kode SERVER salah.")
-            txtPassword.Focus()
-        End If
-        RecSecK.Close()
-        ObjKoneksiMySQL.Close()
+                PesanProses("Proses Hapus Pre-Booking, No. Tiket : " & xTicketNumber & " sukses")
+                SaveLog(GetKodeUserdariPassword(txtPassword.Text), "Proses Hapus Pre-Booking, No. Tiket : " & xTicketNumber)
+                SaveLogHapus(xTicketNumber, "Pre-Booking", GetKodeUserdariPassword(txtPassword.Text))
+                frmBookingList.IsiGrid2021()
+                Me.Dispose()
+            Else
+                Peringatan("Kode SERVER salah.")
+                txtPassword.Focus()
+            End If
+            RecSecK.Close()
+        Finally
+            ObjKoneksiMySQL.Close()
+        End Try
     End Sub
 
     Private Sub HapusPerTiket(ByVal sql As String, ByVal ticketNumber As Object)
