@@ -634,9 +634,12 @@ Public Class frmProsesUlangPendapatanAcc
         pgLoading.Value = 0
 
         'Pendapatan Cargo
-        sSql = "select distinct TicketNumber from sysoffice_cargoonly where  DateDeparture between @dateFrom and @dateTo and TicketNumber not in (select TicketNumber from sysoffice_checkin) "
-        ' The cargo query always applies the date range, even while All is checked. NOT IN leaves
+        sSql = "select distinct TicketNumber from sysoffice_cargoonly where TicketNumber not in (select TicketNumber from sysoffice_checkin) "
+        ' Like the second pass, the date range applies only while All is unchecked. NOT IN leaves
         ' out tickets already in sysoffice_checkin so that the second pass handles them instead.
+        If CKAll.Checked = False Then
+            sSql = sSql & " and DateDeparture between @dateFrom and @dateTo"
+        End If
         ' If any TicketNumber in sysoffice_checkin is NULL, NOT IN matches nothing and this pass
         ' processes no tickets. Here the time column is Time, not TimeDeparture.
         If cmbTimeDepartFilter.Text <> "All" Then

@@ -609,5 +609,15 @@ Public Class OperationsTests
                 onForm:=Sub(f) Handler(f, "SimpleButton4_Click"))
         Sql("DELETE FROM sysoffice_cargo_double WHERE TicketNumber='H11B3602'")
         Assert.Equal("H11B3602=36000", revenue())
+
+        ' With All checked, both passes take every date; a time of its own keeps the run to these two.
+        clear()
+        Sql("UPDATE sysoffice_checkin SET TimeDeparture='05:05' WHERE TicketNumber='H11B3601'")
+        Sql("UPDATE sysoffice_cargoonly SET Time='05:05' WHERE TicketNumber='H11B3602'")
+        ulang2.CKAll.Checked = True
+        ulang2.cmbTimeDepartFilter.Text = "05:05"
+        ulang2.dtDateDepartFilterAkhir.Text = "2031-04-05"
+        Dialogs(Sub() Handler(ulang2, "SimpleButton4_Click"))
+        Assert.Equal("H11B3601=360000,H11B3602=36000", revenue())
     End Sub
 End Class
