@@ -171,7 +171,7 @@ Public Class frmAddSaldoAgent
             Peringatan("Silahkan pilih type bayar")
             Exit Sub
         End If
-        sSql = "update sysoffice_agent set saldo = saldo + '" & CDbl(txtNominal.Text) & "' where nama_agent='" & MySqlHelper.EscapeString(txtAgent.Text) & "'"
+        sSql = "update sysoffice_agent set saldo = saldo + '" & CDbl(txtNominal.Text).ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & MySqlHelper.EscapeString(txtAgent.Text) & "'"
         EksekusiQuery(sSql)
       
         
@@ -194,7 +194,7 @@ Public Class frmAddSaldoAgent
 
         ' dtTanggal.Text goes in as typed. The yyyy-MM-dd display, edit and mask formats set on
         ' load are what make it a date string in that shape.
-        sSql = "insert into sysoffice_history_topup values ('','-','" & MySqlHelper.EscapeString(txtAgent.Text) & "','" & dtTanggal.Text & "','" & Cash & "','" & Bca & "','" & bri & "','0','0','" & MySqlHelper.EscapeString(txtNote.Text) & "','" & xKodeLogin & "')"
+        sSql = "insert into sysoffice_history_topup values ('','-','" & MySqlHelper.EscapeString(txtAgent.Text) & "','" & dtTanggal.Text & "','" & Cash.ToString(System.Globalization.CultureInfo.InvariantCulture) & "','" & Bca.ToString(System.Globalization.CultureInfo.InvariantCulture) & "','" & bri.ToString(System.Globalization.CultureInfo.InvariantCulture) & "','0','0','" & MySqlHelper.EscapeString(txtNote.Text) & "','" & xKodeLogin & "')"
         EksekusiQuery(sSql)
         SaldoTotal = 0
         ' SisaSaldo is filled in only after the insert, on the row with the highest id for this
@@ -202,7 +202,7 @@ Public Class frmAddSaldoAgent
         ' overwritten.
         SaldoTotal = GetNominalDiskon(txtAgent.Text)
         id = GetMaxIDHistoryTopup(txtAgent.Text)
-        sSql = "update sysoffice_history_topup set SisaSaldo = '" & SaldoTotal & "' where nama_agent='" & MySqlHelper.EscapeString(txtAgent.Text) & "' and kode_history='" & id & "'"
+        sSql = "update sysoffice_history_topup set SisaSaldo = '" & SaldoTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & MySqlHelper.EscapeString(txtAgent.Text) & "' and kode_history='" & id & "'"
         EksekusiQuery(sSql)
        
         PesanProses("Simpan Topup Saldo Sukses.")
