@@ -107,31 +107,31 @@ Public Class frmCetakInvoice
                         ElseIf cmbJenisPembayaran.Text = "Saldo" Then
                             If nominaltotal >= nominalarray Then
                                 sSql = "update sysoffice_pendapatan set " & _
-                                    "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominalarray & "', " & _
+                                    "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominalarray.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                                     "PaidBy='" & lblPrintBy.Text & "', " & _
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
                                     "where id_laporan='" & TicketNumber & "'"
                                 EksekusiQuery(sSql)
-                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominalarray & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
+                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominalarray.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
                                 EksekusiQuery(sSql)
 
-                                sSql = "update sysoffice_agent set saldo = saldo - " & nominalarray & " where nama_agent='" & cmbAgent.Text & "'"
+                                sSql = "update sysoffice_agent set saldo = saldo - " & nominalarray.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & cmbAgent.Text & "'"
                                 EksekusiQuery(sSql)
 
                                 nominaltotal = nominaltotal - nominalarray
                             ElseIf nominaltotal > 0 Then
 
                                 sSql = "update sysoffice_pendapatan set " & _
-                                  "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominaltotal & "', " & _
+                                  "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominaltotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                                    "PaidBy='" & lblPrintBy.Text & "', " & _
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
                                   "where id_laporan='" & TicketNumber & "'"
                                 EksekusiQuery(sSql)
 
-                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominaltotal & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
+                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominaltotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
                                 EksekusiQuery(sSql)
 
-                                sSql = "update sysoffice_agent set saldo = saldo - " & nominaltotal & " where nama_agent='" & cmbAgent.Text & "'"
+                                sSql = "update sysoffice_agent set saldo = saldo - " & nominaltotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & cmbAgent.Text & "'"
                                 EksekusiQuery(sSql)
 
                                 nominaltotal = 0

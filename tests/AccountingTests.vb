@@ -367,6 +367,34 @@ Public Class AccountingTests
         Assert.Equal(1, Num("SELECT COUNT(*) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE '%H12A-S40E%' AND payment_type='Saldo'"))
     End Sub
 
+    ' On the office's id-ID machines a saldo with cents (left by a refund) pays a receivable with cents.
+    <Fact>
+    Public Sub J40_CetakInvoicePaysCentsFromSaldoUnderCommaCulture()
+        LoginAs("Akunting")
+        Sql("DELETE FROM sysoffice_history_topup WHERE nama_agent=@p0", Agent)
+        Sql("UPDATE sysoffice_agent SET saldo=100000.5 WHERE nama_agent=@p0", Agent)
+        Sql("UPDATE sysoffice_pendapatan SET nominal_account=0 WHERE agent=@p0", Agent)
+        AddPendapatan("H12A-S40F", 60000.5, 0)
+        TanggalCetakMulai = Tgl
+        TanggalCetakSelesai = Tgl
+        NamaAgentCetak = Agent
+        Dim budaya = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("id-ID")
+        Try
+            Modal(Of frmCetakInvoice)(Sub() Handler(Utama, "NavBarItem9_LinkClicked"),
+                                      Sub(c)
+                                          c.cmbJenisPembayaran.Text = "Saldo"
+                                          c.txtSisaPembayaran.Text = "60000"
+                                          Click(c, "SimpleButton1_Click")
+                                      End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = budaya
+        End Try
+        Assert.Equal(60000.5, Num("SELECT AccountPaidBySaldo FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40F'"))
+        Assert.Equal(60000.5, Num("SELECT SUM(SaldoOut) FROM sysoffice_history_topup WHERE nama_agent=@p0", Agent))
+        Assert.Equal(40000, Num("SELECT saldo FROM sysoffice_agent WHERE nama_agent=@p0", Agent))
+    End Sub
+
     ' ---- 41 print, balance and reprint invoices ----
 
     <Fact>
