@@ -162,19 +162,19 @@ Public Class frmPembayaranFeeAccount
                         ' balance and the payment log.
                         If Me.cmbJenisPembayaran.Text = "Saldo" Then
                             If cSisaDeposit >= cSisaAcc Then
-                                sSql = "update sysoffice_pendapatan set AccountPaidBySaldo =  AccountPaidBySaldo + '" & cSisaAcc & "', PaidBy='" & SqlTeks(NamaygLogin) & "', PaidDate ='" & Format(Now, "yyyy-MM-dd") & "' where id_laporan='" & SqlTeks(cID_Laporan) & "'"
+                                sSql = "update sysoffice_pendapatan set AccountPaidBySaldo =  AccountPaidBySaldo + '" & cSisaAcc.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', PaidBy='" & SqlTeks(NamaygLogin) & "', PaidDate ='" & Format(Now, "yyyy-MM-dd") & "' where id_laporan='" & SqlTeks(cID_Laporan) & "'"
                                 EksekusiQuery(sSql)
 
                                 ' The history records the draw as SaldoOut of this ticket.
-                                sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(xTiket) & "','" & SqlTeks(Me.txtNamaAgent.Text) & "',now(),0,0,0,'" & cSisaAcc & "',0,'Untuk bayar Account Invoice : " & SqlTeks(NomerInvoice) & "','" & SqlTeks(GetNama(xKodeLogin)) & "')"
+                                sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(xTiket) & "','" & SqlTeks(Me.txtNamaAgent.Text) & "',now(),0,0,0,'" & cSisaAcc.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & SqlTeks(NomerInvoice) & "','" & SqlTeks(GetNama(xKodeLogin)) & "')"
                                 EksekusiQuery(sSql)
 
                                 ' The balance is matched by agent name, so it changes on every
                                 ' sysoffice_agent row with that exact nama_agent.
-                                sSql = "update sysoffice_agent set saldo = saldo - " & cSisaAcc & " where nama_agent='" & SqlTeks(Me.txtNamaAgent.Text) & "'"
+                                sSql = "update sysoffice_agent set saldo = saldo - " & cSisaAcc.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & SqlTeks(Me.txtNamaAgent.Text) & "'"
                                 EksekusiQuery(sSql)
 
-                                sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaAcc) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','')"
+                                sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaAcc).ToString(System.Globalization.CultureInfo.InvariantCulture) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','')"
                                 EksekusiQuery(sSql)
 
                                 sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
@@ -183,16 +183,16 @@ Public Class frmPembayaranFeeAccount
                                 cSisaDeposit = cSisaDeposit - cSisaAcc
                             Else
                                 If cSisaDeposit > 0 Then
-                                    sSql = "update sysoffice_pendapatan set AccountPaidBySaldo =  AccountPaidBySaldo + '" & cSisaDeposit & "', PaidBy='" & SqlTeks(NamaygLogin) & "', PaidDate ='" & Format(Now, "yyyy-MM-dd") & "' where id_laporan='" & SqlTeks(cID_Laporan) & "'"
+                                    sSql = "update sysoffice_pendapatan set AccountPaidBySaldo =  AccountPaidBySaldo + '" & cSisaDeposit.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', PaidBy='" & SqlTeks(NamaygLogin) & "', PaidDate ='" & Format(Now, "yyyy-MM-dd") & "' where id_laporan='" & SqlTeks(cID_Laporan) & "'"
                                     EksekusiQuery(sSql)
 
-                                    sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(xTiket) & "','" & SqlTeks(Me.txtNamaAgent.Text) & "',now(),0,0,0,'" & cSisaDeposit & "',0,'Untuk bayar Account Invoice : " & SqlTeks(NomerInvoice) & "','" & SqlTeks(GetNama(xKodeLogin)) & "')"
+                                    sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(xTiket) & "','" & SqlTeks(Me.txtNamaAgent.Text) & "',now(),0,0,0,'" & cSisaDeposit.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & SqlTeks(NomerInvoice) & "','" & SqlTeks(GetNama(xKodeLogin)) & "')"
                                     EksekusiQuery(sSql)
 
-                                    sSql = "update sysoffice_agent set saldo = saldo - " & cSisaDeposit & " where nama_agent='" & SqlTeks(Me.txtNamaAgent.Text) & "'"
+                                    sSql = "update sysoffice_agent set saldo = saldo - " & cSisaDeposit.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & SqlTeks(Me.txtNamaAgent.Text) & "'"
                                     EksekusiQuery(sSql)
 
-                                    sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaDeposit) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','')"
+                                    sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & SqlTeks(xTiket) & "','" & Format(Now, "yyyy-MM-dd") & "','" & Convert.ToDouble(cSisaDeposit).ToString(System.Globalization.CultureInfo.InvariantCulture) & "','" & SqlTeks(Me.cmbJenisPembayaran.Text) & "','" & SqlTeks(NamaygLogin) & "','ACCOUNT','')"
                                     EksekusiQuery(sSql)
 
                                     sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where ticket_number='" & SqlTeks(xTiket) & "'"
