@@ -1,4 +1,0 @@
-Partial Class frmDataAgent
-    Inherits DevExpress.XtraEditors.XtraForm
-
-End Class
