@@ -23,7 +23,7 @@ SET NAMES utf8mb4;
 -- Start-up settings and version
 -- ---------------------------------------------------------------------------------------
 
--- LoadPengaturan (frmUtama.3.vb) reads the first row: rs(0) ping time, rs(1) ping server, and
+-- LoadPengaturan (frmUtama.LoginAndNavigation.vb) reads the first row: rs(0) ping time, rs(1) ping server, and
 -- isLogin, ruleJamCheckin, ruleTanggalCheckin by name.
 CREATE TABLE IF NOT EXISTS sysoffice_settings (
   ping_time INT NOT NULL DEFAULT 0,
@@ -33,7 +33,7 @@ CREATE TABLE IF NOT EXISTS sysoffice_settings (
   ruleTanggalCheckin INT NOT NULL DEFAULT 1
 ) DEFAULT CHARSET=utf8mb4;
 
--- GetVersiServer (Module1.8.vb) compares versi with ServerTerbaru in frmUtama.2.vb.
+-- GetVersiServer (Module1.CargoAndCharterIncome.vb) compares versi with ServerTerbaru in frmUtama.SkinsAndLoad.vb.
 CREATE TABLE IF NOT EXISTS calvator_version (
   versi VARCHAR(50) NOT NULL DEFAULT '',
   deskripsi TEXT,
@@ -118,7 +118,7 @@ CREATE TABLE IF NOT EXISTS persentation_log (
 -- Counters (one row each; read with no WHERE and raised with update ... + 1)
 -- ---------------------------------------------------------------------------------------
 
--- GenerateKode* (Module1.7.vb, Module1.8.vb, Module1.9.vb), frmBalanceAcc.
+-- GenerateKode* (Module1.NewIncomeAndCodes.vb, Module1.CargoAndCharterIncome.vb, Module1.ServerCargoAndSaldo.vb), frmBalanceAcc.
 CREATE TABLE IF NOT EXISTS sysoffice_tiket (
   NomerPrebooking INT NOT NULL DEFAULT 1,
   nomerSanur INT NOT NULL DEFAULT 1,
@@ -129,7 +129,7 @@ CREATE TABLE IF NOT EXISTS sysoffice_tiket (
   NomerInvoiceBalance INT NOT NULL DEFAULT 1
 ) DEFAULT CHARSET=utf8mb4;
 
--- Cargo ticket numbers (Module1.9.vb, frmCargoOnly.3.vb).
+-- Cargo ticket numbers (Module1.ServerCargoAndSaldo.vb, frmCargoOnly.SaveAndPrint.vb).
 CREATE TABLE IF NOT EXISTS sysoffice_tiket_cargo (
   cargo_sanur INT NOT NULL DEFAULT 1,
   cargo_lembongan INT NOT NULL DEFAULT 1
@@ -608,7 +608,7 @@ CREATE TABLE IF NOT EXISTS sysoffice_pass_temp (
 -- Bookings and check-ins
 -- ---------------------------------------------------------------------------------------
 
--- Pre-bookings. Readers use "select *" positions 0..40 (Module1.2.vb: column 20 is
+-- Pre-bookings. Readers use "select *" positions 0..40 (Module1.CopyTabletoTable.vb: column 20 is
 -- status_return; 24, 27, 29, 30, 35, 36, 37 are amounts) and the names below.
 -- Dates are kept as the 'yyyy-MM-dd' text the program writes and reads back.
 CREATE TABLE IF NOT EXISTS sysoffice_prebooking (
@@ -736,7 +736,7 @@ CREATE TABLE IF NOT EXISTS sysoffice_checkin (
 ) DEFAULT CHARSET=utf8mb4;
 
 -- Check-in list of one departure as frmBookingList shows it (38 columns by position); filled
--- by "insert into sysoffice_checkin_view select ..." (Module1.9.vb SimpanViewCheckin,
+-- by "insert into sysoffice_checkin_view select ..." (Module1.ServerCargoAndSaldo.vb SimpanViewCheckin,
 -- frmCheckinProblem) and read together with cargo rows in a UNION.
 CREATE TABLE IF NOT EXISTS sysoffice_checkin_view (
   id_prebooking INT DEFAULT 0,
@@ -782,7 +782,7 @@ CREATE TABLE IF NOT EXISTS sysoffice_checkin_view (
 ) DEFAULT CHARSET=utf8mb4;
 
 -- Pre-booking list of one departure (29 columns, frmBookingList GridView1), filled by
--- Module1.9.vb SimpanViewPrebooking.
+-- Module1.ServerCargoAndSaldo.vb SimpanViewPrebooking.
 CREATE TABLE IF NOT EXISTS sysoffice_prebooking_view (
   id_prebooking INT DEFAULT 0,
   BookingDate VARCHAR(20) DEFAULT '',
@@ -833,7 +833,7 @@ CREATE TABLE IF NOT EXISTS sysoffice_remark_driver_drop (
   KEY (TicketNumber)
 ) DEFAULT CHARSET=utf8mb4;
 
--- Driver fee per ticket (frmLaporanPickupDrop.9): values ('', depart_date, depart_time,
+-- Driver fee per ticket (frmLaporanPickupDrop.DriverAssignment.vb): values ('', depart_date, depart_time,
 -- driver, now(), ticket, base, area, drop-off, passenger, hotel, nominal, PICKUP|DROP, BELUM).
 CREATE TABLE IF NOT EXISTS sysoffice_driver_nominal (
   id_driver_nominal INT NOT NULL AUTO_INCREMENT,
@@ -926,7 +926,7 @@ CREATE TABLE IF NOT EXISTS sysoffice_chartered (
 -- ---------------------------------------------------------------------------------------
 
 -- Cargo-only shipments (frmCargoOnly): 18 values ('' id, ..., now() lastUpdate, srcServer).
--- frmCargoOnly.2 reads DateDeparture with Format(..., "yyyy-MM-dd").
+-- frmCargoOnly.LoadAndClear.vb reads DateDeparture with Format(..., "yyyy-MM-dd").
 CREATE TABLE IF NOT EXISTS sysoffice_cargoonly (
   id_cargo INT NOT NULL AUTO_INCREMENT,
   BookingDate DATE NULL,
@@ -1050,7 +1050,7 @@ CREATE TABLE IF NOT EXISTS sysoffice_pendapatan (
 
 -- Copies of income rows with the same 54 columns ("insert into X select * from
 -- sysoffice_pendapatan ..."). They carry no key, so a row may be copied again.
--- rows of the receivables report (frmLaporanPiutang2021, Module1.11.vb)
+-- rows of the receivables report (frmLaporanPiutang2021, Module1.UpdateRekapanAkunting.vb)
 CREATE TABLE IF NOT EXISTS sysoffice_pendapatan_piutang AS SELECT * FROM sysoffice_pendapatan WHERE 1 = 0;
 -- rows of a printed invoice (frmBalanceAcc, frmReprintInvoice)
 CREATE TABLE IF NOT EXISTS sysoffice_pendapatan_invoice AS SELECT * FROM sysoffice_pendapatan WHERE 1 = 0;
@@ -1462,7 +1462,7 @@ INSERT INTO sysoffice_settings (ping_time, server_ping, isLogin, ruleJamCheckin,
   SELECT 5000, 'http://127.0.0.1/', 1, 1, 1 FROM DUAL
   WHERE NOT EXISTS (SELECT 1 FROM sysoffice_settings);
 
--- GetVersiServer: the version this build expects (ServerTerbaru in frmUtama.2.vb).
+-- GetVersiServer: the version this build expects (ServerTerbaru in frmUtama.SkinsAndLoad.vb).
 INSERT INTO calvator_version (versi, deskripsi, tanggalupdate)
   SELECT 'V.22.4', 'V.22.4', NOW() FROM DUAL
   WHERE NOT EXISTS (SELECT 1 FROM calvator_version);

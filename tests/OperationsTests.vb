@@ -337,7 +337,7 @@ Public Class OperationsTests
         Assert.Equal("h11b lobby", CStr(Scalar("SELECT remark FROM sysoffice_remark_driver WHERE TicketNumber='H11B2801'")))
         Assert.Equal("Sanur 50000", CStr(Scalar("SELECT concat(baselokasi, ' ', nominal) FROM sysoffice_driver_nominal WHERE tiket_nomer='H11B2801' AND statusnya='PICKUP'")))
 
-        ' "Simpan Nominal" replaces the ticket's fee (frmLaporanPickupDrop.10.vb), and the fee list shows it.
+        ' "Simpan Nominal" replaces the ticket's fee (frmLaporanPickupDrop.DriverNominal.vb), and the fee list shows it.
         r = RowOf(v, 1, "H11B2801")
         Assert.Equal("h11b Driver", CStr(v.GetRowCellValue(r, v.Columns(11))))
         v.SetRowCellValue(r, v.Columns(18), 65000D)

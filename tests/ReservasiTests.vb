@@ -58,7 +58,7 @@ Public Class ReservasiTests
 
     ''' <summary>
     ''' What the board's double-click on the ticket's row sets before it opens frmKonfirm or
-    ''' frmKonfirmCheckin (frmBookingList.4.vb:88, .6.vb:131); the board itself is job 11's.
+    ''' frmKonfirmCheckin (GridData_DoubleClick and GridDataCheckin_DoubleClick of frmBookingList).
     ''' </summary>
     Private Sub Pilih(tiket As String, Optional nama As String = "h10b Pax")
         xTicketNumber = tiket
