@@ -2,7 +2,7 @@ Imports ZenneRix
 Imports DevExpress.XtraGrid
 Imports DevExpress.XtraGrid.Views.Grid
 
-''' <summary>Accounting and Kolektor jobs (38-44), run from frmUtama as a user runs them.</summary>
+''' <summary>Accounting and Kolektor jobs, run from frmUtama as a user runs them.</summary>
 Public Class AccountingTests
     Private ReadOnly Utama As frmUtama
     Private Const Agent As String = "H12A Agent"

@@ -1,7 +1,7 @@
 Imports ZenneRix
 
 ''' <summary>
-''' Reservasi jobs 11-14 (booking board, new booking / check-in entry forms, check-in of a
+''' Reservasi work (booking board, new booking / check-in entry forms, check-in of a
 ''' prebooking, edits), run from frmUtama's "Reservation" item as a user runs them.
 ''' </summary>
 Public Class BookingTests
@@ -81,7 +81,7 @@ Public Class BookingTests
         Handler(f, "btnSimpan_Click")
     End Sub
 
-    ' Issue 8 / job 12: a new prebooking from "Add Booking" shows on the booking board.
+    ' A new prebooking from "Add Booking" shows on the booking board.
     <Fact>
     Public Sub NewPrebookingShowsOnTheBoard()
         Dim b = Board()
@@ -94,7 +94,7 @@ Public Class BookingTests
         Assert.Equal(150000.0, CDbl(Scalar("SELECT GrandTotal FROM sysoffice_prebooking WHERE TicketNumber=@p0", tiket)))
     End Sub
 
-    ' Issue 28: a local (Bali) passenger on a package trip gets the local fare; its price query has
+    ' A local (Bali) passenger on a package trip gets the local fare; its price query has
     ' one column, and the package price of column 2 threw on save.
     <Fact>
     Public Sub LocalPassengerOnAPackageTripGetsTheLocalFare()
@@ -123,7 +123,7 @@ Public Class BookingTests
         Return CStr(Scalar("SELECT TicketNumber FROM sysoffice_checkin WHERE BookedBy=@p0", bookedBy))
     End Function
 
-    ' Issue 8 / job 13: double-click on the booking, frmKonfirm "CheckIn", frmCheckIn saves it;
+    ' Double-click on the booking, frmKonfirm "CheckIn", frmCheckIn saves it;
     ' it leaves the booking grid, shows in the check-in grid and is in the revenue.
     <Fact>
     Public Sub CheckinOfAPrebookingMovesItToCheckinAndRevenue()
@@ -147,7 +147,7 @@ Public Class BookingTests
         Assert.Single(Rows(b.GridDataCheckin).Select("TicketNumber='" & tiket & "'"))
         Assert.Equal(1L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_pendapatan WHERE ticket_number=@p0", tiket)))
     End Sub
-    ' Issue 8 / job 12: a walk-in from "Direct Checkin" and a member from "Member" each show in
+    ' A walk-in from "Direct Checkin" and a member from "Member" each show in
     ' the check-in grid of the board.
     <Fact>
     Public Sub DirectAndMemberCheckinShowOnTheBoard()
@@ -173,7 +173,7 @@ Public Class BookingTests
         Assert.Equal(Agent, CStr(member(0)("Agent")))
     End Sub
 
-    ' Issue 8 / job 14: frmKonfirm "Edit Booking" opens frmEditBooking on the chosen booking; the
+    ' frmKonfirm "Edit Booking" opens frmEditBooking on the chosen booking; the
     ' change shows on the board under the same ticket.
     <Fact>
     Public Sub EditBookingShowsOnTheBoard()
@@ -201,7 +201,7 @@ Public Class BookingTests
         Assert.Equal("h10a edited", CStr(shown(0)("BookedBy")))
     End Sub
 
-    ' Issue 8: a save with a required field left empty is refused with the program's warning,
+    ' A save with a required field left empty is refused with the program's warning,
     ' and so is a wrong server code.
     <Fact>
     Public Sub SaveWithoutBookedByOrWithWrongServerCodeIsRefused()
@@ -212,7 +212,7 @@ Public Class BookingTests
         Assert.Contains("Kode SERVER salah.", said)
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_prebooking WHERE Agent=@p0", Agent)))
     End Sub
-    ' Job 11: the board counts the slot's passengers, finds a booking by keyword, saves the boat
+    ' The board counts the slot's passengers, finds a booking by keyword, saves the boat
     ' of the slot to sysoffice_boat_mapping and downloads the booking grid to Excel.
     <Fact>
     Public Sub BoardCountsSearchesSavesTheBoatAndDownloads()
@@ -238,7 +238,7 @@ Public Class BookingTests
         Assert.Contains("h10a board pax", IO.File.ReadAllText(file))
     End Sub
 
-    ' Issue 28, job 11: a booking paid in full by its down payment has nothing left to pay, and
+    ' A booking paid in full by its down payment has nothing left to pay, and
     ' "All" with no keyword refreshes the board.
     <Fact>
     Public Sub BoardShowsWhatIsLeftToPayAndRefreshesAll()
@@ -255,7 +255,7 @@ Public Class BookingTests
         Assert.True(checkin Is Nothing OrElse checkin.Select("TicketNumber='PH28B01'").Length = 0, "check-in grid lists the prebooking")
     End Sub
 
-    ' Job 14: a check-in opened from the check-in grid (frmKonfirmCheckin) gets its pickup driver
+    ' A check-in opened from the check-in grid (frmKonfirmCheckin) gets its pickup driver
     ' in frmEditDriver and its passenger name in frmEditDataPassengerName; the board shows both.
     <Fact>
     Public Sub EditDriverAndPassengerNameOfACheckinShowOnTheBoard()
@@ -297,7 +297,7 @@ Public Class BookingTests
         Return CStr(Scalar("SELECT password FROM sysoffice_user WHERE server_kode=''"))
     End Function
 
-    ' Job 14: frmKonfirmCheckin "Edit Data" is refused to a non-owner for another day's check-in;
+    ' frmKonfirmCheckin "Edit Data" is refused to a non-owner for another day's check-in;
     ' on the day itself the supervisor opens frmCheckIn on it and the edit shows on the board.
     <Fact>
     Public Sub EditDataOfACheckinNeedsTheSameDayAndTheSupervisor()
@@ -335,7 +335,7 @@ Public Class BookingTests
         Assert.Equal("h10c edited", CStr(shown(0)("BookedBy")))
     End Sub
 
-    ' Job 14: frmKonfirmCheckin "Edit Drop" -> frmEditInfoDrop; the hotel picked in
+    ' frmKonfirmCheckin "Edit Drop" -> frmEditInfoDrop; the hotel picked in
     ' frmInfoLokasi_Edit becomes the check-in's drop-off.
     <Fact>
     Public Sub EditDropOfACheckinTakesTheHotelPicked()
@@ -370,7 +370,7 @@ Public Class BookingTests
         Assert.Equal(dipilih, CStr(Scalar("SELECT DropOffDep FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
     End Sub
 
-    ' Job 14: a member's check-in opens frmKonfirmCheckinMember; "Edit CheckIn" -> frmEditMember
+    ' A member's check-in opens frmKonfirmCheckinMember; "Edit CheckIn" -> frmEditMember
     ' saves the change under the same ticket at the member price and the board shows it.
     <Fact>
     Public Sub EditMemberCheckinShowsOnTheBoard()
@@ -400,7 +400,7 @@ Public Class BookingTests
                                                ' The loaded member cannot be added a second time.
                                                e.txtKodeMember.Text = "DC91002"
                                                e.btnAdd_Click(e, EventArgs.Empty)
-                                               ' Issue 25: a member picked in the list comes to this form; one removed can come back.
+                                               ' A member picked in the list comes to this form; one removed can come back.
                                                e.txtKodeMember.Text = ""
                                                e.btnAdd_Click(e, EventArgs.Empty)
                                                Fokus(e.GridView1, "nama_pass", "h25 Member (MEMBER)")
@@ -428,7 +428,7 @@ Public Class BookingTests
         Assert.Equal(270000.0, CDbl(Scalar("SELECT GrandTotal FROM sysoffice_checkin WHERE TicketNumber=@p0", tiket)))
     End Sub
 
-    ' Issue 8, 18: board "AccOnly" (F4 of its hidden menu) -> frmActivityOnly books an activity of
+    ' Board "AccOnly" (F4 of its hidden menu) -> frmActivityOnly books an activity of
     ' sysoffice_activity_only without a boat trip: an "A" ticket at the activity's price, shown in
     ' the check-in grid.
     <Fact>
@@ -451,7 +451,7 @@ Public Class BookingTests
         End Try
     End Sub
 
-    ' Issue 8: frmKonfirm "CheckIn*" -> frmCheckInNewJourneyBaru checks a prebooking in on the
+    ' frmKonfirm "CheckIn*" -> frmCheckInNewJourneyBaru checks a prebooking in on the
     ' Sanur - Nusa Penida route of sysoffice_trip; the check-in gets an "N" ticket on the board.
     <Fact>
     Public Sub CheckinNewJourneyGetsAnNTicketOnTheBoard()

@@ -1,6 +1,6 @@
 Imports ZenneRix
 
-''' <summary>Ledger, expense, report and Sales/Owner jobs (45-56), run from frmUtama as a user runs them.</summary>
+''' <summary>Ledger, expense, report and Sales/Owner jobs, run from frmUtama as a user runs them.</summary>
 Public Class LedgerSalesTests
     Private ReadOnly Utama As frmUtama
 
@@ -13,7 +13,7 @@ Public Class LedgerSalesTests
         Sql("INSERT INTO sysoffice_agent (nama_agent, alamat, telp, saldo) VALUES (@p0, 'Jl. Test', '0361', @p1)", nama, saldo)
     End Sub
 
-    ' Job 45: top up an agent's saldo from frmSaldoAgent, then see it in frmLaporanSaldo.
+    ' Top up an agent's saldo from frmSaldoAgent, then see it in frmLaporanSaldo.
     <Fact>
     Public Sub TopupSaldoAgentShowsInLaporanSaldo()
         LoginAs("Akunting")
@@ -66,7 +66,7 @@ Public Class LedgerSalesTests
         Assert.Equal(7.0, CDbl(Scalar("SELECT persentase_diskon FROM sysoffice_diskon_saldo WHERE nama_agent='H12B Topup Nol'")))
     End Sub
 
-    ' Job 46: the financial summary of one month adds up that month's revenue, top-ups and payments.
+    ' The financial summary of one month adds up that month's revenue, top-ups and payments.
     <Fact>
     Public Sub LaporanKeuanganSumsTheMonth()
         LoginAs("Akunting")
@@ -96,7 +96,7 @@ Public Class LedgerSalesTests
         Assert.Equal("1,100,000", f.txtTotal.Text)
     End Sub
 
-    ' Job 47 (hidden items): the net report per departure slot and the gross report per date.
+    ' Hidden items: the net report per departure slot and the gross report per date.
     <Fact>
     Public Sub LaporanNetDanBrutoShowTheDay()
         LoginAs("Owner")
@@ -128,7 +128,7 @@ Public Class LedgerSalesTests
         Handler(f, "GridData_DoubleClick")
     End Sub
 
-    ' Job 48: a new expense category, then an expense of that category bought by a chosen user.
+    ' A new expense category, then an expense of that category bought by a chosen user.
     <Fact>
     Public Sub PengeluaranWithItsCategoryAndBuyer()
         LoginAs("Akunting")
@@ -159,7 +159,7 @@ Public Class LedgerSalesTests
         Assert.Single(Rows(Member(t, "GridData")).Select("item_pengeluaran='H12B solar'"))
     End Sub
 
-    ' Job 48: "Tarik Data Fee" copies the month's paid agent fees into the expenses.
+    ' "Tarik Data Fee" copies the month's paid agent fees into the expenses.
     <Fact>
     Public Sub TarikDataFeeCopiesPaidFees()
         LoginAs("Akunting")
@@ -213,7 +213,7 @@ Public Class LedgerSalesTests
         Assert.Equal(7000.0, CDbl(Scalar("SELECT sub_total FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B edit ini'")))
     End Sub
 
-    ' Job 49: the month's journal is built from expenses and fee payments, and the recap sums it.
+    ' The month's journal is built from expenses and fee payments, and the recap sums it.
     <Fact>
     Public Sub JurnalCashBankAndItsRecap()
         LoginAs("Akunting")
@@ -244,7 +244,7 @@ Public Class LedgerSalesTests
         Assert.Equal(30000.0, CDbl(shown.Select("transaksi_kategori='Fee Bulan Lalu'")(0)("Total")))
     End Sub
 
-    ' Job 51 (hidden items): re-work one agent's account and fee, and delete a 2020 opening row.
+    ' Hidden items: re-work one agent's account and fee, and delete a 2020 opening row.
     <Fact>
     Public Sub KolektorLeftovers()
         LoginAs("Owner")
@@ -279,7 +279,7 @@ Public Class LedgerSalesTests
         Assert.Empty(Rows(Member(v, "GridData")).Select("agent='H12B Awal'"))
     End Sub
 
-    ' Job 52: a Sales user deactivates an agent, edits its net prices, adds a new agent and exports the list.
+    ' A Sales user deactivates an agent, edits its net prices, adds a new agent and exports the list.
     <Fact>
     Public Sub DataAgentStatusPricesAndExcel()
         LoginAs("Sales")
@@ -327,7 +327,7 @@ Public Class LedgerSalesTests
         Assert.Contains("H12B Agent Net", IO.File.ReadAllText(file))
     End Sub
 
-    ' Job 53: an agent joins the promo group, the group's prices are set, then it leaves the group.
+    ' An agent joins the promo group, the group's prices are set, then it leaves the group.
     <Fact>
     Public Sub GroupAgentPromoPrices()
         LoginAs("Owner")
@@ -359,7 +359,7 @@ Public Class LedgerSalesTests
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_groupagent WHERE kode_Agent=@p0", kode)))
     End Sub
 
-    ' Job 54: an agent activity's net price is changed, a direct-passenger activity is deleted.
+    ' An agent activity's net price is changed, a direct-passenger activity is deleted.
     <Fact>
     Public Sub NetActivityOnlyUpdateAndDelete()
         LoginAs("Sales")
@@ -384,7 +384,7 @@ Public Class LedgerSalesTests
         Assert.Empty(Rows(f.GridDataDirect).Select("nama_act='H12B Snorkel Direct'"))
     End Sub
 
-    ' Job 55: pax per agent and trip type of one sales person, without locals and cargo.
+    ' Pax per agent and trip type of one sales person, without locals and cargo.
     <Fact>
     Public Sub PaxSalesOfOneSalesPerson()
         LoginAs("Sales")
@@ -415,7 +415,7 @@ Public Class LedgerSalesTests
         Assert.Equal(80000.0, CDbl(shown.Rows(0)("nominal_activity")))
     End Sub
 
-    ' Job 56: the Owner renames an agent everywhere, then reads a user's log for a day.
+    ' The Owner renames an agent everywhere, then reads a user's log for a day.
     <Fact>
     Public Sub OwnerRenamesAgentAndReadsLog()
         LoginAs("Owner")
@@ -454,7 +454,7 @@ Public Class LedgerSalesTests
         Assert.Equal("H12B hari ini", shown.Rows(0)("aktivitas"))
     End Sub
 
-    ' Job 50: the recap page opens the report link kept in the accounting settings, or none.
+    ' The recap page opens the report link kept in the accounting settings, or none.
     <Fact>
     Public Sub RekapLaporanOpensTheStoredLink()
         LoginAs("Akunting")

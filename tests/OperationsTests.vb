@@ -1,6 +1,6 @@
 Imports ZenneRix
 
-''' <summary>Reservasi jobs 23-37 (charter, cargo, drivers, master data, members, revenue), run from frmUtama.</summary>
+''' <summary>Reservasi work (charter, cargo, drivers, master data, members, revenue), run from frmUtama.</summary>
 Public Class OperationsTests
     Private ReadOnly Utama As frmUtama
     Private Const Pw As String = "h11pw"
@@ -532,7 +532,7 @@ Public Class OperationsTests
         m.GridView1.FocusedRowHandle = RowOf(m.GridView1, 0, kode)
         Handler(m, "GridData_DoubleClick")
         Assert.Equal("h11b Member", m.txtNamaMember.Text)
-        ' Issue 28: an emptied discount is saved as 0.
+        ' An emptied discount is saved as 0.
         m.txtDiskonMember.Text = ""
         Dialogs(Sub() Handler(m, "btnSimpan_Click"))
         Assert.Equal(0.0, CDbl(Scalar("SELECT diskon FROM sysoffice_member WHERE nomer_member=@p0", kode)))

@@ -3,7 +3,7 @@ Imports System.Net.Sockets
 Imports ZenneRix
 
 ''' <summary>
-''' Reservasi jobs 15-22: cancel, delete, no-show, split, print, passenger info and log, push,
+''' Reservasi work: cancel, delete, no-show, split, print, passenger info and log, push,
 ''' Excel export; each run from frmUtama's board on rows made here (tickets *H10B*).
 ''' </summary>
 Public Class ReservasiTests
@@ -121,7 +121,7 @@ Public Class ReservasiTests
         Return False
     End Function
 
-    ' Job 15: frmKonfirm "Cancelation" -> frmCancel: cancel row, CANCEL remark, check-in and revenue rows, mail.
+    ' frmKonfirm "Cancelation" -> frmCancel: cancel row, CANCEL remark, check-in and revenue rows, mail.
     <Fact>
     Public Sub CancelPrebookingWritesTheCancelAndMailsIt()
         Const tiket = "SH10B1501"
@@ -148,7 +148,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 15: frmKonfirmCheckin "Cancellation" -> frmSupervisor -> frmCancelPasCheckin.
+    ' frmKonfirmCheckin "Cancellation" -> frmSupervisor -> frmCancelPasCheckin.
     <Fact>
     Public Sub CancelCheckinThroughTheSupervisor()
         Const tiket = "SH10B1502"
@@ -176,7 +176,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 16: frmKonfirm "Hapus" -> frmKonfirmHapusPrebooking; a wrong password is refused, the right one deletes and logs.
+    ' frmKonfirm "Hapus" -> frmKonfirmHapusPrebooking; a wrong password is refused, the right one deletes and logs.
     <Fact>
     Public Sub DeletePrebookingNeedsAPassword()
         Const tiket = "SH10B1601"
@@ -200,7 +200,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 16: frmKonfirmCheckin "Hapus" -> frmSupervisor: check-in gone, saldo used by it refunded, reason and logs kept.
+    ' frmKonfirmCheckin "Hapus" -> frmSupervisor: check-in gone, saldo used by it refunded, reason and logs kept.
     <Fact>
     Public Sub DeleteCheckinRefundsTheSaldo()
         Const tiket = "SH10B1602"
@@ -225,7 +225,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 16: on an Indonesian Windows (comma decimals) a saldo refund with cents is refunded whole, and the owner is told.
+    ' On an Indonesian Windows (comma decimals) a saldo refund with cents is refunded whole, and the owner is told.
     <Fact>
     Public Sub DeleteCheckinRefundsCentsUnderCommaCultureAndTellsTheOwner()
         Const tiket = "SH10B1604"
@@ -254,7 +254,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 16: a wrong supervisor password deletes nothing.
+    ' A wrong supervisor password deletes nothing.
     <Fact>
     Public Sub SupervisorRefusesAWrongPassword()
         Const tiket = "SH10B1603"
@@ -269,7 +269,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 17: frmKonfirm "Tidak Berangkat" -> frmKonfirmTidakBerangkat.
+    ' frmKonfirm "Tidak Berangkat" -> frmKonfirmTidakBerangkat.
     <Fact>
     Public Sub NoShowZeroesThePax()
         Const tiket = "SH10B1701"
@@ -291,7 +291,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 18: frmKonfirm "Split Ticket" -> frmSplitTicket: rows moved to another date become their own ticket.
+    ' frmKonfirm "Split Ticket" -> frmSplitTicket: rows moved to another date become their own ticket.
     <Fact>
     Public Sub SplitTicketByDate()
         Const tiket = "SH10B1801"
@@ -317,7 +317,7 @@ Public Class ReservasiTests
         Bersihkan(tiket.Substring(1))
     End Sub
 
-    ' Job 18: a split into six dates gives six tickets, suffixed A to F.
+    ' A split into six dates gives six tickets, suffixed A to F.
     <Fact>
     Public Sub SplitTicketIntoSixDates()
         Const tiket = "SH10B1802"
@@ -339,7 +339,7 @@ Public Class ReservasiTests
         Bersihkan(tiket.Substring(1))
     End Sub
 
-    ' Job 18: the rows of a new ticket are counted 1, 2, ... whatever their old counts' order.
+    ' The rows of a new ticket are counted 1, 2, ... whatever their old counts' order.
     <Fact>
     Public Sub SplitTicketRecountsTheRows()
         Const tiket = "SH10B1803"
@@ -359,7 +359,7 @@ Public Class ReservasiTests
         Bersihkan(tiket.Substring(1))
     End Sub
 
-    ' Job 19: frmKonfirmCheckin "Re-Print" -> frmSupervisor -> rptPrintCheckinReprint shows the ticket's check-in row.
+    ' frmKonfirmCheckin "Re-Print" -> frmSupervisor -> rptPrintCheckinReprint shows the ticket's check-in row.
     <Fact>
     Public Sub ReprintShowsTheCheckinOnTheReport()
         Const tiket = "SH10B1901"
@@ -394,7 +394,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 19: frmKonfirm "Print" (frmCetakPrebooking, MS Access staging), frmKonfirmCheckin "Print DROP"
+    ' frmKonfirm "Print" (frmCetakPrebooking, MS Access staging), frmKonfirmCheckin "Print DROP"
     ' (frmCetakDropSatuan) and the board's passenger list (frmPrintPassengerList, both SQL Server
     ' staging) load up to their host and stop there.
     <Fact>
@@ -405,7 +405,7 @@ Public Class ReservasiTests
         Assert.Throws(Of Data.SqlClient.SqlException)(Sub() Handler(New frmPrintPassengerList(), "frmPrintPassengerList_Load"))
     End Sub
 
-    ' Job 20: frmKonfirm "View Info" -> frmInfoPassenger shows the trip, return leg included.
+    ' frmKonfirm "View Info" -> frmInfoPassenger shows the trip, return leg included.
     <Fact>
     Public Sub PassengerInfoShowsBothLegs()
         Const tiket = "SH10B2001"
@@ -422,7 +422,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 20: frmKonfirmCheckin "CheckIn Log" -> frmLogCheckin lists the ticket's log; the detail page opens only for an edited ticket.
+    ' frmKonfirmCheckin "CheckIn Log" -> frmLogCheckin lists the ticket's log; the detail page opens only for an edited ticket.
     <Fact>
     Public Sub CheckinLogOpensDetailsOnlyAfterAnEdit()
         Const tiket = "SH10B2002"
@@ -449,7 +449,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 21: frmKonfirmCheckin "Re-Push Easybook" clears the ticket's easy_log row so the push sends it again.
+    ' frmKonfirmCheckin "Re-Push Easybook" clears the ticket's easy_log row so the push sends it again.
     <Fact>
     Public Sub RePushEasyBookClearsTheLog()
         Const tiket = "SH10B2101"
@@ -463,7 +463,7 @@ Public Class ReservasiTests
         Bersihkan(tiket)
     End Sub
 
-    ' Job 22: board "GDrive" -> frmGoogleDrivePrebooking writes one workbook per departure time with that time's rows.
+    ' Board "GDrive" -> frmGoogleDrivePrebooking writes one workbook per departure time with that time's rows.
     <Fact>
     Public Sub ExportWritesTheRowsPerDepartureTime()
         Dim hari = Format(Now, "yyyy-MM") & "-28"

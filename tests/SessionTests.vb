@@ -245,7 +245,7 @@ Public Class SessionTests
                 Sub(f)
                     CType(Member(f, "cmbTimeDepartFilter"), DevExpress.XtraEditors.ComboBoxEdit).Text = "09:30"
                     memo = CType(Member(f, "txtmemo"), Control).Text
-                    ' Issue 28: another departure date shows that date's drops.
+                    ' Another departure date shows that date's drops.
                     CType(Member(f, "dtDateDepartFilter"), DevExpress.XtraEditors.DateEdit).Text = Tanggal
                     Handler(f, "cmbTimeDepartFilter_SelectedIndexChanged")
                     lain = CType(Member(f, "txtmemo"), Control).Text
