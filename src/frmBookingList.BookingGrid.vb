@@ -11,8 +11,7 @@ Partial Public Class frmBookingList
 
         ' A fresh DataSet on every call keeps Fill from appending rows to the previous result, so
         ' Tables(0) below is always this query's "Data" table.
-        Dim test As New DataSet
-        objDataSet = test
+        objDataSet = New DataSet
         ' Fill opens a closed connection itself and closes it again afterwards. Closing it here
         ' first means the connection is left closed once the grid is loaded.
         ObjKoneksiMySQL.Close()
