@@ -22,8 +22,7 @@ Public Class frmCetakBoarding
         End If
 
         SavePDF(ReportViewer1, "E:\boarding.pdf")
-        Dim path As String = "E:\boarding.pdf"
-        WebBrowser1.Navigate(path)
+        WebBrowser1.Navigate("E:\boarding.pdf")
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(ByVal sender As System.Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted

@@ -20,9 +20,7 @@ Public Class frmCetakDropSatuan
             Next
         End If
         SavePDF(Me.ReportViewer1, "E:\boarding.pdf")
-        Dim pdfPath As String
-        pdfPath = "E:\boarding.pdf"
-        Me.WebBrowser1.Navigate(pdfPath)
+        Me.WebBrowser1.Navigate("E:\boarding.pdf")
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted

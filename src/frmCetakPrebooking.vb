@@ -25,8 +25,7 @@ Public Class frmCetakPrebooking
         End If
         SavePDF(Me.ReportViewer1, "E:\prebooking.pdf")
 
-        Dim str As String = "E:\prebooking.pdf"
-        Me.WebBrowser1.Navigate(str)
+        Me.WebBrowser1.Navigate("E:\prebooking.pdf")
     End Sub
 
     Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click

@@ -25,8 +25,7 @@ Public Class frmCetakReceiptBoarding
             Next
         End If
         SavePDF(ReportViewer1, "E:\boarding.pdf")
-        Dim pdf As String = "E:\boarding.pdf"
-        Me.WebBrowser1.Navigate(pdf)
+        Me.WebBrowser1.Navigate("E:\boarding.pdf")
 
 
     End Sub
