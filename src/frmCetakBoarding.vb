@@ -7,17 +7,17 @@ Public Class frmCetakBoarding
 
         ' Close any running Foxit Reader and wait for it to exit, so boarding.pdf is not held open
         ' when it is deleted below.
-        Dim Plg = Process.GetProcessesByName("FoxitReader")
-        For Each Rd In Plg
-            Rd.Kill()
-            Rd.WaitForExit()
+        Dim processes = Process.GetProcessesByName("FoxitReader")
+        For Each p In processes
+            p.Kill()
+            p.WaitForExit()
         Next
 
         'delete file jika ada
-        Dim jmlh() As String = System.IO.Directory.GetFiles("E:\", "boarding.pdf")
-        If jmlh.Length > 0 Then
-            For i As Integer = 0 To jmlh.Length - 1
-                System.IO.File.Delete(jmlh(i))
+        Dim files() As String = System.IO.Directory.GetFiles("E:\", "boarding.pdf")
+        If files.Length > 0 Then
+            For i As Integer = 0 To files.Length - 1
+                System.IO.File.Delete(files(i))
             Next i
         End If
 
