@@ -23,8 +23,7 @@ Public Class frmCheckDownload
     ''' single-quoted literals built below. Every column is therefore sent as a quoted string.
     ''' </summary>
     Private Function SqlText(ByVal value As Object) As String
-        Dim text As String = "" & value
-        Return MySqlHelper.EscapeString(text)
+        Return MySqlHelper.EscapeString("" & value)
     End Function
 
     Private Sub btnDownload_Click(sender As System.Object, e As System.EventArgs) Handles btnDownload.Click
