@@ -164,8 +164,7 @@ Public Class frmCetakDataAgent
 
         ' Compares the display text exactly and case-sensitively. Only "TIDAK AKTIF" turns the row
         ' red; any other text, or an empty value, leaves the row unchanged.
-        Dim hasil1 As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(43))
-        If hasil1 = "TIDAK AKTIF" Then
+        If View.GetRowCellDisplayText(e.RowHandle, View.Columns(43)) = "TIDAK AKTIF" Then
             e.Appearance.BackColor = Color.Red
             ' Both colours are set only for inactive rows, so other rows keep the view's own
             ' styling.
