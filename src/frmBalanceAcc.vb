@@ -345,7 +345,7 @@ Public Class frmBalanceAcc
                     tempAgent = cmbAgent.Text
                     Dim split As String() = tempAgent.Split(New Char() {"-"c})
                     Dim tempAgent2 As String = ""
-                    tempAgent2 = Trim(split(0).ToString)
+                    tempAgent2 = Trim(split(0))
                     Try
                         sSql = "SELECT * from sysoffice_agent where nama_agent = @agent"
                         Dim CommandUser As New MySqlCommand(sSql, ObjKoneksiMySQL)

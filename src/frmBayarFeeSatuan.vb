@@ -78,7 +78,7 @@ Public Class frmBayarFeeSatuan
         Dim agentc As String = cmbAgent.Text
         Dim textArr1 As String() = agentc.Split("-"c)
         KodeAgent = ""
-        KodeAgent = Trim(textArr1(0).ToString)
+        KodeAgent = Trim(textArr1(0))
 
         ''Ambil Data Agent Info ''
 

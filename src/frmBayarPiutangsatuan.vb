@@ -220,7 +220,7 @@ Public Class frmBayarPiutangsatuan
         Dim temp() As String = NamaAgent.Split("-")
         Dim Nama As String = ""
         Nama = ""
-        Nama = Trim(temp(0).ToString)
+        Nama = Trim(temp(0))
 
         Dim tlp As String
         Dim tlpCel As String

@@ -777,7 +777,7 @@ Public Class frmCetakInvoice
             Delimiter = cmbAgent.Text.Split(Delimiters)
 
             AgentDepartFEE = ""
-            AgentDepartFEE = Trim(Delimiter(0).ToString())
+            AgentDepartFEE = Trim(Delimiter(0))
 
             Try
                 sSql = "SELECT * from sysoffice_agent where nama_agent = @agent"
