@@ -341,9 +341,7 @@ Public Class frmBalanceAcc
                     EksekusiQuerySQL(sSql)
                     Dim telp1, telp2, alamat, namaAgent, telp3, remark As String
                     namaAgent = ""
-                    Dim tempAgent As String
-                    tempAgent = cmbAgent.Text
-                    Dim split As String() = tempAgent.Split(New Char() {"-"c})
+                    Dim split As String() = cmbAgent.Text.Split(New Char() {"-"c})
                     Dim tempAgent2 As String = ""
                     tempAgent2 = Trim(split(0))
                     Try

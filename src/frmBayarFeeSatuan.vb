@@ -75,8 +75,7 @@ Public Class frmBayarFeeSatuan
         Dim AlamatAgent As String = ""
         Dim TelpAgent As String = ""
         Dim FaxAgent As String = ""
-        Dim agentc As String = cmbAgent.Text
-        Dim textArr1 As String() = agentc.Split("-"c)
+        Dim textArr1 As String() = cmbAgent.Text.Split("-"c)
         KodeAgent = ""
         KodeAgent = Trim(textArr1(0))
 

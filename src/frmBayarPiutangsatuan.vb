@@ -216,8 +216,7 @@ Public Class frmBayarPiutangsatuan
         'Select data agent dari table induk
         Dim NamaAgent1 As String = ""
         NamaAgent1 = ""
-        Dim NamaAgent As String = Me.cmbAgent.Text
-        Dim temp() As String = NamaAgent.Split("-")
+        Dim temp() As String = Me.cmbAgent.Text.Split("-")
         Dim Nama As String = ""
         Nama = ""
         Nama = Trim(temp(0))
