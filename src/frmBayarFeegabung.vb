@@ -387,7 +387,7 @@ GagalBacaFee:
                 End If
                 'Insert pembayaran fee ke table account payment sebesar xInvoice
 
-                sSql = "insert into sysoffice_bayar_acc_fee values ('','" & TicketNumber & "',now(),'" & CDec(xInvoice) & "','" & cmbJenisPembayaran.Text & "','" & MySqlHelper.EscapeString(NamaygLogin) & "','FEE','" & JenisPembayaran & "')"
+                sSql = "insert into sysoffice_bayar_acc_fee values ('','" & TicketNumber & "',now(),'" & xInvoice & "','" & cmbJenisPembayaran.Text & "','" & MySqlHelper.EscapeString(NamaygLogin) & "','FEE','" & JenisPembayaran & "')"
                 EksekusiQuery(sSql)
 
                 'Update fee di laporan sesuai jenis pembayaran
