@@ -32,7 +32,7 @@ Public Class frmBayarFeeSatuan
                 cmbAgent.Text = objRd1("agent").ToString
                 cmbTrip.Text = objRd1("type_trip").ToString
                 cmbDepart.Text = objRd1("depart_from").ToString
-                dtDateDepart.Text = Format(CType(objRd1("depart_date"), Object), "yyyy-MM-dd")
+                dtDateDepart.Text = Format(objRd1("depart_date"), "yyyy-MM-dd")
                 cmbTimeDepart.Text = objRd1("depart_time").ToString
                 txtPassengerName.Text = objRd1("guest_name").ToString
                 txtTotalKewajiban.Text = CType(objRd1("nominal_total_price"), Double)
@@ -449,7 +449,7 @@ Public Class frmBayarFeeSatuan
                 cmbAgent.Text = objRd1("agent").ToString
                 cmbTrip.Text = objRd1("type_trip").ToString
                 cmbDepart.Text = objRd1("depart_from").ToString
-                dtDateDepart.Text = Format(CType(objRd1("depart_date"), Object), "yyyy-MM-dd")
+                dtDateDepart.Text = Format(objRd1("depart_date"), "yyyy-MM-dd")
                 cmbTimeDepart.Text = objRd1("depart_time").ToString
                 txtPassengerName.Text = objRd1("guest_name").ToString
                 txtTotalKewajiban.Text = CType(objRd1("nominal_total_price"), Double)
