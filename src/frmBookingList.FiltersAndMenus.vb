@@ -76,7 +76,7 @@ Partial Public Class frmBookingList
 
     End Sub
 
-    Private Sub CheckEdit1_CheckedChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkCheckinRefresh.CheckedChanged
+    Private Sub CkCheckinRefresh_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CkCheckinRefresh.CheckedChanged
         If CkCheckinRefresh.Checked = True Then
             Timer2.Enabled = True
         Else

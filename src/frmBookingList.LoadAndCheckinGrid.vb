@@ -205,7 +205,7 @@ Partial Public Class frmBookingList
         SimpleButton2_Click(sender, e)
     End Sub
 
-    Private Sub CheckEdit1_CheckedChanged(sender As Object, e As EventArgs) Handles CKAll.CheckedChanged
+    Private Sub CKAll_CheckedChanged(sender As Object, e As EventArgs) Handles CKAll.CheckedChanged
         ' With "all" checked, the date and time filters are disabled, and IsiGridCheckin2021
         ' builds no date/time query.
         If CKAll.Checked = True Then
