@@ -229,7 +229,7 @@ Partial Public Class frmCargoOnly
         frmPopupAgent.ShowDialog()
     End Sub
 
-    Private Sub ComboBoxEdit7_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbDepart.SelectedIndexChanged
+    Private Sub cmbDepart_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles cmbDepart.SelectedIndexChanged
 
         ' Any departure other than "Sanur", including an empty one, loads the Lembongan trip
         ' times.
