@@ -893,7 +893,7 @@ Public Class frmCetakInvoice
         End If
     End Sub
 
-    Private Sub TextEdit1_Validated(sender As Object, e As EventArgs) Handles txtPinReservasi.Validated
+    Private Sub txtPinReservasi_Validated(sender As Object, e As EventArgs) Handles txtPinReservasi.Validated
     End Sub
 
     Sub IsiGridFeebayar(ByVal PinReservasi As String)
