@@ -18,7 +18,7 @@ Public Class frmCetakInvoice
             nominaltotal = CDbl(txtJumlahFee.Text)
         End If
 
-        Dim TicketNumber As String = ""
+        Dim IdLaporan As String = ""
         Dim nominalarray As Decimal = 0
         Dim nominalfeearray As Decimal = 0
 
@@ -43,7 +43,7 @@ Public Class frmCetakInvoice
                     Dim reader As MySqlDataReader = command.ExecuteReader
                     Dim keterangan As String = ""
                     While reader.Read()
-                        TicketNumber = reader(0)
+                        IdLaporan = reader(0)
                         nominalarray = reader(1)
                         keterangan = keterangan & " , " & reader(2)
                         If cmbJenisPembayaran.Text = "Cash" Or cmbJenisPembayaran.Text = "Bank" Then
@@ -53,7 +53,7 @@ Public Class frmCetakInvoice
                                         "InvoicePayment_Cash =  InvoicePayment_Cash + '" & nominalarray & "', " & _
                                         "PaidBy='" & lblPrintBy.Text & "', " & _
                                         "PaidDate ='" & lblPrintDate.Text & "' " & _
-                                        "where id_laporan='" & TicketNumber & "'"
+                                        "where id_laporan='" & IdLaporan & "'"
                                     EksekusiQuery(sSql)
                                     nominaltotal = nominaltotal - nominalarray
                                 ElseIf nominaltotal > 0 Then
@@ -61,7 +61,7 @@ Public Class frmCetakInvoice
                                         "InvoicePayment_Cash=  InvoicePayment_Cash + '" & nominaltotal & "', " & _
                                         "PaidBy='" & lblPrintBy.Text & "', " & _
                                         "PaidDate ='" & lblPrintDate.Text & "' " & _
-                                        "where id_laporan='" & TicketNumber & "'"
+                                        "where id_laporan='" & IdLaporan & "'"
                                     EksekusiQuery(sSql)
                                     nominaltotal = 0
                                 End If
@@ -72,7 +72,7 @@ Public Class frmCetakInvoice
                                             "InvoicePayment_BCA =  InvoicePayment_BCA + '" & nominalarray & "', " & _
                                             "PaidBy='" & lblPrintBy.Text & "', " & _
                                             "PaidDate ='" & lblPrintDate.Text & "' " & _
-                                            "where id_laporan='" & TicketNumber & "'"
+                                            "where id_laporan='" & IdLaporan & "'"
                                         EksekusiQuery(sSql)
                                         nominaltotal = nominaltotal - nominalarray
                                     ElseIf nominaltotal > 0 Then
@@ -80,7 +80,7 @@ Public Class frmCetakInvoice
                                             "InvoicePayment_BCA =  InvoicePayment_BCA + '" & nominaltotal & "', " & _
                                             "PaidBy='" & lblPrintBy.Text & "', " & _
                                            "PaidDate ='" & lblPrintDate.Text & "' " & _
-                                            "where id_laporan='" & TicketNumber & "'"
+                                            "where id_laporan='" & IdLaporan & "'"
                                         EksekusiQuery(sSql)
                                         nominaltotal = 0
                                     End If
@@ -90,7 +90,7 @@ Public Class frmCetakInvoice
                                             "InvoicePayment_BRI =  InvoicePayment_BRI + '" & nominalarray & "', " & _
                                             "PaidBy='" & lblPrintBy.Text & "', " & _
                                             "PaidDate ='" & lblPrintDate.Text & "' " & _
-                                            "where id_laporan='" & TicketNumber & "'"
+                                            "where id_laporan='" & IdLaporan & "'"
                                         EksekusiQuery(sSql)
                                         nominaltotal = nominaltotal - nominalarray
                                     ElseIf nominaltotal > 0 Then
@@ -98,7 +98,7 @@ Public Class frmCetakInvoice
                                             "InvoicePayment_BRI =  InvoicePayment_BRI + '" & nominaltotal & "', " & _
                                             "PaidBy='" & lblPrintBy.Text & "', " & _
                                            "PaidDate ='" & lblPrintDate.Text & "' " & _
-                                            "where id_laporan='" & TicketNumber & "'"
+                                            "where id_laporan='" & IdLaporan & "'"
                                         EksekusiQuery(sSql)
                                         nominaltotal = 0
                                     End If
@@ -110,7 +110,7 @@ Public Class frmCetakInvoice
                                     "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominalarray.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                                     "PaidBy='" & lblPrintBy.Text & "', " & _
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
-                                    "where id_laporan='" & TicketNumber & "'"
+                                    "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSql)
                                 sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominalarray.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
                                 EksekusiQuery(sSql)
@@ -125,7 +125,7 @@ Public Class frmCetakInvoice
                                   "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominaltotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                                    "PaidBy='" & lblPrintBy.Text & "', " & _
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
-                                  "where id_laporan='" & TicketNumber & "'"
+                                  "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSql)
 
                                 sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominaltotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
@@ -165,7 +165,7 @@ Public Class frmCetakInvoice
                     Dim reader As MySqlDataReader = command.ExecuteReader
                     Dim keterangan As String = ""
                     While reader.Read()
-                        TicketNumber = reader(0)
+                        IdLaporan = reader(0)
                         nominalfeearray = reader(1)
                         keterangan = keterangan & " , " & reader(2)
                         If cmbJenisPembayaran.Text = "Cash" Then
@@ -173,14 +173,14 @@ Public Class frmCetakInvoice
                                 sSqlFee = "update sysoffice_pendapatan set " & _
                                     "FeePaidRp =  FeePaidRp + '" & nominalfeearray & "',  " & _
                                      "FeePaidDate ='" & lblPrintDate.Text & "' " & _
-                                    "where id_laporan='" & TicketNumber & "'"
+                                    "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSqlFee)
                                 nominaltotal = nominaltotal - nominalfeearray
                             ElseIf nominaltotal > 0 Then
                                 sSqlFee = "update sysoffice_pendapatan set " & _
                                     "FeePaidRp=  FeePaidRp + '" & nominaltotal & "', " & _
                                      "FeePaidDate ='" & lblPrintDate.Text & "' " & _
-                                    "where id_laporan='" & TicketNumber & "'"
+                                    "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSqlFee)
                                 nominaltotal = 0
                             End If
