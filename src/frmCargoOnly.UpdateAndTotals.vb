@@ -12,7 +12,7 @@ Partial Public Class frmCargoOnly
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub btnUpdate_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdate.Click
-        Dim JumlahPenumpang As Integer
+        Dim hitungQty As Integer
         Dim sServer As String = GetNamadariPassword(txtKodeServer.Text)
 
         Dim sItem As String = ""
@@ -98,26 +98,26 @@ Partial Public Class frmCargoOnly
             ObjKoneksiMySQL.Close()
         End Try
 
-        JumlahPenumpang = 0
+        hitungQty = 0
 
         If txtItemCargo1.Text <> "" Then
-            JumlahPenumpang = JumlahPenumpang + txtQtyCargo1.Text
+            hitungQty = hitungQty + txtQtyCargo1.Text
         End If
 
         If txtItemCargo2.Text <> "" Then
-            JumlahPenumpang = JumlahPenumpang + txtQtyCargo2.Text
+            hitungQty = hitungQty + txtQtyCargo2.Text
         End If
 
         If txtItemCargo3.Text <> "" Then
-            JumlahPenumpang = JumlahPenumpang + txtQtyCargo3.Text
+            hitungQty = hitungQty + txtQtyCargo3.Text
         End If
 
         If txtItemCargo4.Text <> "" Then
-            JumlahPenumpang = JumlahPenumpang + txtQtyCargo4.Text
+            hitungQty = hitungQty + txtQtyCargo4.Text
         End If
 
         If txtItemCargo5.Text <> "" Then
-            JumlahPenumpang = JumlahPenumpang + txtQtyCargo5.Text
+            hitungQty = hitungQty + txtQtyCargo5.Text
         End If
 
         EksekusiQuery("delete from sysoffice_cargoonly where TicketNumber='" & MySqlHelper.EscapeString(txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text) & "'")
@@ -126,7 +126,7 @@ Partial Public Class frmCargoOnly
 
         Dim noTiket As String = txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text
 
-        sSql = "insert into sysoffice_cargoonly values ('','" & dtBookingDate.Text & "','" & MySqlHelper.EscapeString(txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text) & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & MySqlHelper.EscapeString(txtBookedBy.Text) & "','" & MySqlHelper.EscapeString(txtHPBooked.Text) & "','" & MySqlHelper.EscapeString(txtPengirim.Text) & "','" & MySqlHelper.EscapeString(txtPenerima.Text) & "','" & JumlahPenumpang & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & MySqlHelper.EscapeString(txtRemark.Text) & "','" & sServer & "',now(),'" & GlobalServerUse & "')"
+        sSql = "insert into sysoffice_cargoonly values ('','" & dtBookingDate.Text & "','" & MySqlHelper.EscapeString(txtTicketNumber_Depan.Text & txtTicketNumber_Belakang.Text) & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & MySqlHelper.EscapeString(txtBookedBy.Text) & "','" & MySqlHelper.EscapeString(txtHPBooked.Text) & "','" & MySqlHelper.EscapeString(txtPengirim.Text) & "','" & MySqlHelper.EscapeString(txtPenerima.Text) & "','" & hitungQty & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & MySqlHelper.EscapeString(txtRemark.Text) & "','" & sServer & "',now(),'" & GlobalServerUse & "')"
 
         EksekusiQuery(sSql)
         EksekusiQuerySQL("delete from sysoffice_cargo_receipt")
@@ -139,7 +139,7 @@ Partial Public Class frmCargoOnly
 
             Dim loop1 As Integer
             For loop1 = 1 To txtQtyCargo1.Text
-                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & JumlahPenumpang & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo1.Text & "','1','" & sItem & "')"
+                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & hitungQty & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo1.Text & "','1','" & sItem & "')"
                 EksekusiQuerySQL(sSql)
             Next
         End If
@@ -149,7 +149,7 @@ Partial Public Class frmCargoOnly
             EksekusiQuery(sSql)
             Dim loop2 As Integer
             For loop2 = 1 To txtQtyCargo2.Text
-                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & JumlahPenumpang & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo2.Text & "','1','" & sItem & "')"
+                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & hitungQty & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo2.Text & "','1','" & sItem & "')"
                 EksekusiQuerySQL(sSql)
             Next
         End If
@@ -159,7 +159,7 @@ Partial Public Class frmCargoOnly
             EksekusiQuery(sSql)
             Dim loop3 As Integer
             For loop3 = 1 To txtQtyCargo3.Text
-                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & JumlahPenumpang & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo3.Text & "','1','" & sItem & "')"
+                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & hitungQty & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo3.Text & "','1','" & sItem & "')"
                 EksekusiQuerySQL(sSql)
             Next
         End If
@@ -168,7 +168,7 @@ Partial Public Class frmCargoOnly
             EksekusiQuery(sSql)
             Dim loop4 As Integer
             For loop4 = 1 To txtQtyCargo4.Text
-                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & JumlahPenumpang & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo4.Text & "','1','" & sItem & "')"
+                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & hitungQty & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo4.Text & "','1','" & sItem & "')"
                 EksekusiQuerySQL(sSql)
             Next
         End If
@@ -180,7 +180,7 @@ Partial Public Class frmCargoOnly
 
             Dim loop5 As Integer
             For loop5 = 1 To txtQtyCargo5.Text
-                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & JumlahPenumpang & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo5.Text & "','1','" & sItem & "')"
+                sSql = "insert into sysoffice_cargo_receipt values ('','" & dtBookingDate.Text & "','" & noTiket & "','" & cmbDepart.Text & "','" & dtDateDepart.Text & "','" & cmbTimeDepart.Text & "','" & cmbAgent.Text & "','" & txtBookedBy.Text & "','" & txtHPBooked.Text & "','" & txtPengirim.Text & "','" & txtPenerima.Text & "','" & hitungQty & "','" & cmbPaymentType.Text & "','" & CDbl(txtTotalHarga.Text) & "','" & txtRemark.Text & "','" & sServer & "',now(),'" & GlobalServerUse & "','" & txtItemCargo5.Text & "','1','" & sItem & "')"
                 EksekusiQuerySQL(sSql)
             Next
         End If
