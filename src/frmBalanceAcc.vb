@@ -339,7 +339,7 @@ Public Class frmBalanceAcc
 
                     sSql = "delete from sysoffice_fee"
                     EksekusiQuerySQL(sSql)
-                    Dim telp1, telp2, alamat, namaAgent, telp3, remark As String
+                    Dim telp1, telp2, alamat, namaAgent, serverID, remark As String
                     namaAgent = ""
                     Dim split As String() = cmbAgent.Text.Split(New Char() {"-"c})
                     Dim tempAgent2 As String = ""
@@ -363,7 +363,7 @@ Public Class frmBalanceAcc
                         ObjKoneksiMySQL.Close()
                     End Try
 
-                    telp3 = ""
+                    serverID = ""
                     remark = ""
                     Try
                         sSql = "SELECT ServerID, remark from sysoffice_checkin where TicketNumber =@ticket"
@@ -372,7 +372,7 @@ Public Class frmBalanceAcc
                         ObjKoneksiMySQL.Open()
                         Dim CariUser As MySqlDataReader = CommandUser.ExecuteReader
                         If CariUser.Read Then
-                            telp3 = CariUser.Item("ServerID")
+                            serverID = CariUser.Item("ServerID")
                             remark = CariUser.Item("remark")
                         End If
                         CariUser.Close()
@@ -399,30 +399,30 @@ Public Class frmBalanceAcc
                     End Try
                     Dim NomerInvoice2 As String = ""
                     Dim NomerRomawi As String = ""
-                    Dim NA As String = Format(Now, "MM")
-                    If NA = "01" Then
+                    Dim strBlnGab As String = Format(Now, "MM")
+                    If strBlnGab = "01" Then
                         NomerRomawi = "I"
-                    ElseIf NA = "02" Then
+                    ElseIf strBlnGab = "02" Then
                         NomerRomawi = "II"
-                    ElseIf NA = "03" Then
+                    ElseIf strBlnGab = "03" Then
                         NomerRomawi = "III"
-                    ElseIf NA = "04" Then
+                    ElseIf strBlnGab = "04" Then
                         NomerRomawi = "IV"
-                    ElseIf NA = "05" Then
+                    ElseIf strBlnGab = "05" Then
                         NomerRomawi = "V"
-                    ElseIf NA = "06" Then
+                    ElseIf strBlnGab = "06" Then
                         NomerRomawi = "VI"
-                    ElseIf NA = "07" Then
+                    ElseIf strBlnGab = "07" Then
                         NomerRomawi = "VII"
-                    ElseIf NA = "08" Then
+                    ElseIf strBlnGab = "08" Then
                         NomerRomawi = "VIII"
-                    ElseIf NA = "09" Then
+                    ElseIf strBlnGab = "09" Then
                         NomerRomawi = "IX"
-                    ElseIf NA = "10" Then
+                    ElseIf strBlnGab = "10" Then
                         NomerRomawi = "X"
-                    ElseIf NA = "11" Then
+                    ElseIf strBlnGab = "11" Then
                         NomerRomawi = "XI"
-                    ElseIf NA = "12" Then
+                    ElseIf strBlnGab = "12" Then
                         NomerRomawi = "XII"
                     End If
                     NomerInvoice2 = Format(Now(), "dd") & "/FEE/" & NomerRomawi & "/" & Format(Now(), "yyyy") & "-" & Nomer
@@ -438,7 +438,7 @@ Public Class frmBalanceAcc
                         Dim MySQLReader2 As MySqlDataReader
                         MySQLReader2 = MysqlCommand2.ExecuteReader()
                         Do While MySQLReader2.Read
-                            sSqlLaporan = "insert into sysoffice_fee values ('" & MySQLReader2.Item("ticket_number") & "','" & MySQLReader2.Item("depart_date") & "','" & MySQLReader2.Item("guest_name") & "','" & MySQLReader2.Item("wna_adult") + MySQLReader2.Item("wna_child") + MySQLReader2.Item("wni_adult") + MySQLReader2.Item("wni_child") + MySQLReader2.Item("foc") + MySQLReader2.Item("guide") & " + " & MySQLReader2.Item("infant") & " infant" & "','" & MySQLReader2.Item("nominal_total_price") & "','" & MySQLReader2.Item("nominal_collect_cash") + MySQLReader2.Item("nominal_collect_BCA") + MySQLReader2.Item("nominal_collect_BRI") & "','" & MySQLReader2.Item("nominal_fee") & "','" & telp3 & "','" & NamaygLogin & "','" & MySQLReader2.Item("agent") & "','" & remark & "')"
+                            sSqlLaporan = "insert into sysoffice_fee values ('" & MySQLReader2.Item("ticket_number") & "','" & MySQLReader2.Item("depart_date") & "','" & MySQLReader2.Item("guest_name") & "','" & MySQLReader2.Item("wna_adult") + MySQLReader2.Item("wna_child") + MySQLReader2.Item("wni_adult") + MySQLReader2.Item("wni_child") + MySQLReader2.Item("foc") + MySQLReader2.Item("guide") & " + " & MySQLReader2.Item("infant") & " infant" & "','" & MySQLReader2.Item("nominal_total_price") & "','" & MySQLReader2.Item("nominal_collect_cash") + MySQLReader2.Item("nominal_collect_BCA") + MySQLReader2.Item("nominal_collect_BRI") & "','" & MySQLReader2.Item("nominal_fee") & "','" & serverID & "','" & NamaygLogin & "','" & MySQLReader2.Item("agent") & "','" & remark & "')"
                             EksekusiQuerySQL(sSqlLaporan)
                         Loop
                         MySQLReader2.Close()
