@@ -135,15 +135,15 @@ Partial Public Class frmBookingList
         CkCheckinRefresh.Checked = False
         NextCheckInForm = "EDIT"
 
-        ' Cells are read by column position: 5 ticket, 6 name, 16 payment type, 17 agent, 34
+        ' Cells are read by column position: 5 ticket, 6 name, 16 trip type, 17 agent, 34
         ' status. These positions must follow the order of the checked-in query.
         xTicketNumber = GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(5))
         TiketNomerMember = xTicketNumber
         NamaMember = GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(6))
         xNamaAgentGlobal = GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(17))
-        Dim TiketStatus, TypePayment As String
+        Dim TiketStatus, TipeTrip As String
         TiketStatus = GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(34))
-        TypePayment = GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(16))
+        TipeTrip = GridView2.GetRowCellValue(GridView2.FocusedRowHandle, GridView2.Columns(16))
         ' Only ticket numbers starting with S, L, N or G can be edited here. An empty ticket
         ' number fails this check too and exits with an empty prefix in the message.
         If Mid(xTicketNumber, 1, 1) <> "S" And Mid(xTicketNumber, 1, 1) <> "L" And Mid(xTicketNumber, 1, 1) <> "N" And Mid(xTicketNumber, 1, 1) <> "G" Then
@@ -151,7 +151,7 @@ Partial Public Class frmBookingList
             Exit Sub
         End If
         ' Cargo rows are excluded here; new cargo is entered through frmCargoOnly.
-        If TypePayment = "Cargo" Then
+        If TipeTrip = "Cargo" Then
             Peringatan("Cargo tidak bisa dihapus / edit dihalaman ini.")
             Exit Sub
         End If

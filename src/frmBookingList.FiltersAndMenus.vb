@@ -10,14 +10,14 @@ Partial Public Class frmBookingList
     ''' Scrolls the view horizontally so the given column's left edge lines up with the view's left
     ''' edge.
     ''' </summary>
-    Private Sub SetLeftCoordByColumn(ByVal view As GridView, ByVal Rows As GridColumn)
+    Private Sub SetLeftCoordByColumn(ByVal view As GridView, ByVal column As GridColumn)
         '<------------- first you need view info
         Dim vi As GridViewInfo
         vi = TryCast(view.GetViewInfo(), GridViewInfo)
 
         ' Set the column's LeftCoord 
         Dim LeftCoordX As Integer
-        LeftCoordX = vi.GetColumnLeftCoord(Rows)
+        LeftCoordX = vi.GetColumnLeftCoord(column)
         view.LeftCoord = LeftCoordX
     End Sub
     ''' <summary>

@@ -159,12 +159,12 @@ Partial Public Class frmBookingList
                 CheckinReturn = False
             End If
 
-            Dim kodePrebook As String
-            kodePrebook = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(6))
+            Dim namaPenumpang As String
+            namaPenumpang = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(6))
 
             ' This reads column 6, the same cell as xNamaBerangkat. A value containing "MEMBER"
             ' goes to member confirmation with the column 5 ticket.
-            If kodePrebook.Contains("MEMBER") Then
+            If namaPenumpang.Contains("MEMBER") Then
                 KodePrebookingMember = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(5))
                 frmKonfirmPrebookingMember.ShowDialog()
             Else

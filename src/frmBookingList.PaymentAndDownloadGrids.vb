@@ -395,19 +395,19 @@ Partial Public Class frmBookingList
     End Sub
 
     Private Sub GridView1_RowCellStyle(sender As Object, e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView1.RowCellStyle
-        Dim Pub As GridView
-        Dim Pubr As String
-        Dim Pubss As String
-        Pub = sender
+        Dim View As GridView
+        Dim NomorTiket As String
+        Dim StatusBayar As String
+        View = sender
         ' Both cells are read by column position, not field name. Colouring therefore depends on
         ' the column order of GridView1 matching the query's select list.
-        Pubr = Pub.GetRowCellDisplayText(e.RowHandle, Pub.Columns(5))
-        Pubss = Pub.GetRowCellDisplayText(e.RowHandle, Pub.Columns(28))
+        NomorTiket = View.GetRowCellDisplayText(e.RowHandle, View.Columns(5))
+        StatusBayar = View.GetRowCellDisplayText(e.RowHandle, View.Columns(28))
 
         If e.Column.FieldName = "TicketNumber" Then
             ' A ticket number of 10 or more characters is highlighted yellow. Shorter ones are
             ' left unstyled.
-            If Len(Pubr) >= 10 Then
+            If Len(NomorTiket) >= 10 Then
                 e.Appearance.BackColor = Color.Yellow
                 e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
             End If
@@ -416,10 +416,10 @@ Partial Public Class frmBookingList
         If e.Column.FieldName = "StatusPayment" Then
             ' Piutang rows are red and Fee rows green. Lunas and NULL statuses keep the default
             ' colour.
-            If Pubss = "Piutang" Then
+            If StatusBayar = "Piutang" Then
                 e.Appearance.BackColor = Color.Red
                 e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
-            ElseIf Pubss = "Fee" Then
+            ElseIf StatusBayar = "Fee" Then
                 e.Appearance.BackColor = Color.Green
                 e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
             End If

@@ -95,23 +95,23 @@ Partial Public Class frmBookingList
     Private Sub GridView2_RowCellStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowCellStyleEventArgs) Handles GridView2.RowCellStyle
         Dim View As GridView = sender
 
-        Dim Desc As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(5))
+        Dim NomorTiket As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(5))
         Dim subclass As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(29))
-        Dim donate As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(36))
+        Dim TipeBayar As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(36))
 
         If e.Column.FieldName = "TicketNumber" Then
             ' Only ticket numbers of 10 or more characters are coloured, and only by their last
             ' character.
-            If Len(Desc) >= 10 Then
-                If Microsoft.VisualBasic.Right(Desc, 1) = "R" Then
+            If Len(NomorTiket) >= 10 Then
+                If Microsoft.VisualBasic.Right(NomorTiket, 1) = "R" Then
                     e.Appearance.BackColor = Color.Yellow
                     ' BackColor2 is the second gradient colour. Every branch pairs its colour with
                     ' the same light grey.
                     e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
-                ElseIf Microsoft.VisualBasic.Right(Desc, 1) = "A" Then
+                ElseIf Microsoft.VisualBasic.Right(NomorTiket, 1) = "A" Then
                     e.Appearance.BackColor = Color.FromArgb(255, 51, 255)
                     e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
-                ElseIf Microsoft.VisualBasic.Right(Desc, 1) = "9" Then
+                ElseIf Microsoft.VisualBasic.Right(NomorTiket, 1) = "9" Then
                     e.Appearance.BackColor = Color.FromArgb(51, 255, 255)
                     e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
                 End If
@@ -126,13 +126,13 @@ Partial Public Class frmBookingList
         End If
 
         If e.Column.FieldName = "PaymentType" Then
-            If donate = "Account" Then
+            If TipeBayar = "Account" Then
                 e.Appearance.BackColor = Color.Red
                 e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
-            ElseIf donate = "Cash" Then
+            ElseIf TipeBayar = "Cash" Then
                 e.Appearance.BackColor = Color.Yellow
                 e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
-            ElseIf donate = "Card (CC)" Then
+            ElseIf TipeBayar = "Card (CC)" Then
                 e.Appearance.BackColor = Color.DarkOrchid
                 e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
             End If
