@@ -16,9 +16,7 @@ Partial Public Class frmBookingList
         vi = TryCast(view.GetViewInfo(), GridViewInfo)
 
         ' Set the column's LeftCoord 
-        Dim LeftCoordX As Integer
-        LeftCoordX = vi.GetColumnLeftCoord(column)
-        view.LeftCoord = LeftCoordX
+        view.LeftCoord = vi.GetColumnLeftCoord(column)
     End Sub
     ''' <summary>
     ''' Timer1 runs only while this box is checked; the other handlers switch refresh through this
