@@ -71,7 +71,7 @@ Public Class fixAgent
 
 
         Try
-            Dim f_e, f_booker, s_query As String
+            Dim f_agent, f_booker, s_query As String
             Dim cekData As Integer
             cekData = 0
 
@@ -89,9 +89,9 @@ Public Class fixAgent
             ' the loop never runs and nothing is updated.
             While drAgent.Read
 
-                f_e = drAgent(0)
+                f_agent = drAgent(0)
 
-                Dim sb, sx As String
+                Dim sb, f_agent_booker As String
 
                 ' Picks rows whose agent starts with the chosen name and also contains a dash,
                 ' which marks agent and booker stored together.
@@ -102,7 +102,7 @@ Public Class fixAgent
                 ' This runs on a second connection because the agent reader still holds the first
                 ' one open, and a MySQL connection allows only one open reader.
                 Dim commadTiket As New MySqlCommand(sb, ObjKoneksiMySQLSub)
-                commadTiket.Parameters.AddWithValue("@agent_prefix", f_e & "%")
+                commadTiket.Parameters.AddWithValue("@agent_prefix", f_agent & "%")
                 ObjKoneksiMySQLSub.Open()
                 Dim drTiket As MySqlDataReader = commadTiket.ExecuteReader
 
@@ -112,19 +112,19 @@ Public Class fixAgent
                     
                     Dim f_tiket As String
                     f_tiket = drTiket(0)
-                    sx = drTiket(1)
+                    f_agent_booker = drTiket(1)
 
                     ' Removes every occurrence of the agent name and keeps the rest as the booker,
                     ' so "AGENT-BOOKER" with agent "AGENT" gives "-BOOKER". The separator stays in
                     ' booked_by.
-                    f_booker = sx.Replace(f_e, "")
-                    s_query = "update sysoffice_pendapatan set agent='" & MySqlHelper.EscapeString(f_e) & "', " & _
+                    f_booker = f_agent_booker.Replace(f_agent, "")
+                    s_query = "update sysoffice_pendapatan set agent='" & MySqlHelper.EscapeString(f_agent) & "', " & _
                               "booked_by='" & MySqlHelper.EscapeString(f_booker) & "' " & _
                               "where ticket_number='" & MySqlHelper.EscapeString(f_tiket) & "'"
 
                     EksekusiQuery(s_query)
 
-                    lblConter.Text = f_e & " " & cekData
+                    lblConter.Text = f_agent & " " & cekData
                     ' Forces a repaint so the running count shows while the loop holds the UI
                     ' thread.
                     lblConter.Update()
