@@ -19,8 +19,8 @@ Public Class frmCetakInvoice
         End If
 
         Dim IdLaporan As String = ""
-        Dim nominalarray As Decimal = 0
-        Dim nominalfeearray As Decimal = 0
+        Dim nominalsisa As Decimal = 0
+        Dim nominalfeesisa As Decimal = 0
 
 
         If CDbl(txtTotalKewajiban.Text) < CDbl(txtSisaPembayaran.Text) Then
@@ -44,18 +44,18 @@ Public Class frmCetakInvoice
                     Dim keterangan As String = ""
                     While reader.Read()
                         IdLaporan = reader(0)
-                        nominalarray = reader(1)
+                        nominalsisa = reader(1)
                         keterangan = keterangan & " , " & reader(2)
                         If cmbJenisPembayaran.Text = "Cash" Or cmbJenisPembayaran.Text = "Bank" Then
                             If cmbJenisPembayaran.Text = "Cash" Then
-                                If nominaltotal >= nominalarray Then
+                                If nominaltotal >= nominalsisa Then
                                     sSql = "update sysoffice_pendapatan set " & _
-                                        "InvoicePayment_Cash =  InvoicePayment_Cash + '" & nominalarray & "', " & _
+                                        "InvoicePayment_Cash =  InvoicePayment_Cash + '" & nominalsisa & "', " & _
                                         "PaidBy='" & lblPrintBy.Text & "', " & _
                                         "PaidDate ='" & lblPrintDate.Text & "' " & _
                                         "where id_laporan='" & IdLaporan & "'"
                                     EksekusiQuery(sSql)
-                                    nominaltotal = nominaltotal - nominalarray
+                                    nominaltotal = nominaltotal - nominalsisa
                                 ElseIf nominaltotal > 0 Then
                                     sSql = "update sysoffice_pendapatan set " & _
                                         "InvoicePayment_Cash=  InvoicePayment_Cash + '" & nominaltotal & "', " & _
@@ -67,14 +67,14 @@ Public Class frmCetakInvoice
                                 End If
                             ElseIf cmbJenisPembayaran.Text = "Bank" Then
                                 If cmbBank.Text = "BCA" Then
-                                    If nominaltotal >= nominalarray Then
+                                    If nominaltotal >= nominalsisa Then
                                         sSql = "update sysoffice_pendapatan set " & _
-                                            "InvoicePayment_BCA =  InvoicePayment_BCA + '" & nominalarray & "', " & _
+                                            "InvoicePayment_BCA =  InvoicePayment_BCA + '" & nominalsisa & "', " & _
                                             "PaidBy='" & lblPrintBy.Text & "', " & _
                                             "PaidDate ='" & lblPrintDate.Text & "' " & _
                                             "where id_laporan='" & IdLaporan & "'"
                                         EksekusiQuery(sSql)
-                                        nominaltotal = nominaltotal - nominalarray
+                                        nominaltotal = nominaltotal - nominalsisa
                                     ElseIf nominaltotal > 0 Then
                                         sSql = "update sysoffice_pendapatan set " & _
                                             "InvoicePayment_BCA =  InvoicePayment_BCA + '" & nominaltotal & "', " & _
@@ -85,14 +85,14 @@ Public Class frmCetakInvoice
                                         nominaltotal = 0
                                     End If
                                 Else
-                                    If nominaltotal >= nominalarray Then
+                                    If nominaltotal >= nominalsisa Then
                                         sSql = "update sysoffice_pendapatan set " & _
-                                            "InvoicePayment_BRI =  InvoicePayment_BRI + '" & nominalarray & "', " & _
+                                            "InvoicePayment_BRI =  InvoicePayment_BRI + '" & nominalsisa & "', " & _
                                             "PaidBy='" & lblPrintBy.Text & "', " & _
                                             "PaidDate ='" & lblPrintDate.Text & "' " & _
                                             "where id_laporan='" & IdLaporan & "'"
                                         EksekusiQuery(sSql)
-                                        nominaltotal = nominaltotal - nominalarray
+                                        nominaltotal = nominaltotal - nominalsisa
                                     ElseIf nominaltotal > 0 Then
                                         sSql = "update sysoffice_pendapatan set " & _
                                             "InvoicePayment_BRI =  InvoicePayment_BRI + '" & nominaltotal & "', " & _
@@ -105,20 +105,20 @@ Public Class frmCetakInvoice
                                 End If
                             End If
                         ElseIf cmbJenisPembayaran.Text = "Saldo" Then
-                            If nominaltotal >= nominalarray Then
+                            If nominaltotal >= nominalsisa Then
                                 sSql = "update sysoffice_pendapatan set " & _
-                                    "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominalarray.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', " & _
+                                    "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominalsisa.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', " & _
                                     "PaidBy='" & lblPrintBy.Text & "', " & _
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
                                     "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSql)
-                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominalarray.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
+                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominalsisa.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
                                 EksekusiQuery(sSql)
 
-                                sSql = "update sysoffice_agent set saldo = saldo - " & nominalarray.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & cmbAgent.Text & "'"
+                                sSql = "update sysoffice_agent set saldo = saldo - " & nominalsisa.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & cmbAgent.Text & "'"
                                 EksekusiQuery(sSql)
 
-                                nominaltotal = nominaltotal - nominalarray
+                                nominaltotal = nominaltotal - nominalsisa
                             ElseIf nominaltotal > 0 Then
 
                                 sSql = "update sysoffice_pendapatan set " & _
@@ -166,16 +166,16 @@ Public Class frmCetakInvoice
                     Dim keterangan As String = ""
                     While reader.Read()
                         IdLaporan = reader(0)
-                        nominalfeearray = reader(1)
+                        nominalfeesisa = reader(1)
                         keterangan = keterangan & " , " & reader(2)
                         If cmbJenisPembayaran.Text = "Cash" Then
-                            If nominaltotal >= nominalfeearray Then
+                            If nominaltotal >= nominalfeesisa Then
                                 sSqlFee = "update sysoffice_pendapatan set " & _
-                                    "FeePaidRp =  FeePaidRp + '" & nominalfeearray & "',  " & _
+                                    "FeePaidRp =  FeePaidRp + '" & nominalfeesisa & "',  " & _
                                      "FeePaidDate ='" & lblPrintDate.Text & "' " & _
                                     "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSqlFee)
-                                nominaltotal = nominaltotal - nominalfeearray
+                                nominaltotal = nominaltotal - nominalfeesisa
                             ElseIf nominaltotal > 0 Then
                                 sSqlFee = "update sysoffice_pendapatan set " & _
                                     "FeePaidRp=  FeePaidRp + '" & nominaltotal & "', " & _
