@@ -15,16 +15,16 @@ Partial Public Class frmCargoOnly
 
             sSql = "select * from sysoffice_tiket_cargo_hilang"
             Dim ccmd As New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
-            Dim printed As MySqlDataReader
+            Dim drTiketHilang As MySqlDataReader
             ObjKoneksiMySQL.Open()
-            printed = ccmd.ExecuteReader()
-            While printed.Read
+            drTiketHilang = ccmd.ExecuteReader()
+            While drTiketHilang.Read
                 ' One warning appears for each lost-ticket row, showing that row's second column.
                 ' Loading carries on after the warnings.
-                Peringatan("Tidak dapat menginputkan Cargo " & vbCrLf & "Terdapat tiket hilang --> " & printed(1))
+                Peringatan("Tidak dapat menginputkan Cargo " & vbCrLf & "Terdapat tiket hilang --> " & drTiketHilang(1))
             End While
 
-            printed.Close()
+            drTiketHilang.Close()
 
         Catch myerror As Exception
             MsgBox(myerror.Message)
