@@ -201,7 +201,7 @@ Partial Public Class frmBookingList
         Dim xQuerylist As String
 
 
-        Dim bukalistpenumpang As String = ""
+        Dim tiketPenumpang As String = ""
 
         Dim statuspenumpang As String = ""
 
@@ -234,7 +234,7 @@ Partial Public Class frmBookingList
                 ' Totalan restarts at 0 for each ticket and indexes AkhiranTiket. The Nth
                 ' passenger on a ticket gets the Nth suffix. A ticket with more passenger rows
                 ' than AkhiranTiket has elements throws IndexOutOfRangeException.
-                bukalistpenumpang = reader2.Item(0) & AkhiranTiket(Totalan)
+                tiketPenumpang = reader2.Item(0) & AkhiranTiket(Totalan)
                 PassangerName = reader2.Item(1)
                 status_nama = reader2.Item(2)
                 Nationality = reader2.Item(3)
@@ -252,7 +252,7 @@ Partial Public Class frmBookingList
                 ' tb_print_easy. The sailing totals from HitungTotalan are repeated on every row,
                 ' which is why HitungTotalan must run before this loop. The numbers are
                 ' concatenated unescaped and the strings pass through EscapeString.
-                sqlTiketList = "insert into tb_print_easy values ('" & NumUrut & "','" & MySqlHelper.EscapeString(Me.TanggaldanJamBerangkat) & "','" & MySqlHelper.EscapeString(bukalistpenumpang) & "','-','" & MySqlHelper.EscapeString(PassangerName) & "','" & statuspenumpang & "','PT. TALVIVIA','TALVIVIA','" & MySqlHelper.EscapeString(Nationality) & "','Lembongan','" & Me.TotalLocal & "','" & Me.TotalAsing & "','" & Me.TotalInfant & "','" & TOtalPenumpang & "','" & MySqlHelper.EscapeString(TanggalBerangkat) & "','" & MySqlHelper.EscapeString(JamBerangkat) & "','" & MySqlHelper.EscapeString(PelabuhanAsal) & "','" & MySqlHelper.EscapeString(PelabuhanTujuan) & "')"
+                sqlTiketList = "insert into tb_print_easy values ('" & NumUrut & "','" & MySqlHelper.EscapeString(Me.TanggaldanJamBerangkat) & "','" & MySqlHelper.EscapeString(tiketPenumpang) & "','-','" & MySqlHelper.EscapeString(PassangerName) & "','" & statuspenumpang & "','PT. TALVIVIA','TALVIVIA','" & MySqlHelper.EscapeString(Nationality) & "','Lembongan','" & Me.TotalLocal & "','" & Me.TotalAsing & "','" & Me.TotalInfant & "','" & TOtalPenumpang & "','" & MySqlHelper.EscapeString(TanggalBerangkat) & "','" & MySqlHelper.EscapeString(JamBerangkat) & "','" & MySqlHelper.EscapeString(PelabuhanAsal) & "','" & MySqlHelper.EscapeString(PelabuhanTujuan) & "')"
                 EksekusiSQLLocal(sqlTiketList)
                 NumUrut = NumUrut + 1
                 Totalan = Totalan + 1
