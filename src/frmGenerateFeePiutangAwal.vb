@@ -114,7 +114,7 @@ Public Class frmGenerateFeePiutangAwal
         End With
     End Sub
 
-    Private Sub frmGenerateFeePiutangLama_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmGenerateFeePiutangAwal_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         IsiGrid()
 
     End Sub
