@@ -12,7 +12,7 @@ Public Class frmInfoBesok
 
         Try
             Dim CommandSQL As MySqlCommand = New MySqlCommand(sSql, ObjKoneksiMySQL)
-            CommandSQL.Parameters.AddWithValue("@TanggalEsok", CStr(TanggalEsok))
+            CommandSQL.Parameters.AddWithValue("@TanggalEsok", TanggalEsok)
             ObjKoneksiMySQL.Open()
 
             Dim DataReader As MySqlDataReader
