@@ -433,8 +433,8 @@ Public Class frmGoogleDrivePrebooking
                     ' query date.
                     excelSheets1.Name = a
 
-                    SettingHeadernya(CType(excelSheets1, Microsoft.Office.Interop.Excel.Worksheet))
-                    FillIsiData(CType(excelSheets1, Microsoft.Office.Interop.Excel.Worksheet), a, (JamLooping))
+                    SettingHeadernya(excelSheets1)
+                    FillIsiData(excelSheets1, a, (JamLooping))
                     ' Only day 1's sheet is copied into myWorkbook.
                     If a = 1 Then
                         excelSheets1.Copy(, myWorkbook.Sheets(myWorkbook.Sheets.Count))
