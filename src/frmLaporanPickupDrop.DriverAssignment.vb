@@ -177,7 +177,7 @@ Partial Public Class frmLaporanPickupDrop
 
                 ' Convert.ToString turns DBNull into an empty string, so null columns are stored
                 ' as blanks.
-                query = "insert into laporan_driver values ('" & AmanSQL(latest_ticket_number) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("PassangerName"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("jumlah")) & " pax") & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("DriverPinPointDep"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("handphone"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("str_lokasi")) & " - " & Convert.ToString(MyDataReader.Item("PinPointPickupDep"))) & "','" & AmanSQL(Convert.ToString(GetNotePickup(latest_ticket_number))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("PickTime"))) & "')"
+                query = "insert into laporan_driver values ('" & AmanSQL(latest_ticket_number) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("PassangerName"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("jumlah")) & " pax") & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("DriverPinPointDep"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("handphone"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("str_lokasi")) & " - " & Convert.ToString(MyDataReader.Item("PinPointPickupDep"))) & "','" & AmanSQL(GetNotePickup(latest_ticket_number)) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("PickTime"))) & "')"
                 EksekusiSQLLocal(query)
 
             End While
@@ -352,7 +352,7 @@ Partial Public Class frmLaporanPickupDrop
                 Msg = Msg & "Driver : " & MyDataReader.Item("DriverDropOffDep") & vbCrLf & MyDataReader.Item("PassangerName") & ", " & MyDataReader.Item("jumlah") & " pax" & vbCrLf & "Handphone : " & MyDataReader.Item("handphone") & vbCrLf & "Drop di " & MyDataReader.Item("str_lokasi") & " - " & MyDataReader.Item("DropOffDep") & vbCrLf & "Note : " & GetNoteDrop(latest_ticket_number) & vbCrLf & "Link lokasi : " & MyDataReader.Item("str_link_lokasi") & vbCrLf & vbCrLf & vbCrLf
 
                 ' The drop report has no pickup time, so the last field is always '-'.
-                query = "insert into laporan_driver values ('" & AmanSQL(latest_ticket_number) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("PassangerName"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("jumlah")) & " pax") & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("DriverDropOffDep"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("handphone"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("str_lokasi")) & " - " & Convert.ToString(MyDataReader.Item("DropOffDep"))) & "','" & AmanSQL(Convert.ToString(GetNoteDrop(latest_ticket_number))) & "','-')"
+                query = "insert into laporan_driver values ('" & AmanSQL(latest_ticket_number) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("PassangerName"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("jumlah")) & " pax") & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("DriverDropOffDep"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("handphone"))) & "','" & AmanSQL(Convert.ToString(MyDataReader.Item("str_lokasi")) & " - " & Convert.ToString(MyDataReader.Item("DropOffDep"))) & "','" & AmanSQL(GetNoteDrop(latest_ticket_number)) & "','-')"
                 EksekusiSQLLocal(query)
 
             End While
@@ -377,7 +377,7 @@ Partial Public Class frmLaporanPickupDrop
 
         Dim View As DevExpress.XtraGrid.Views.Grid.GridView = CType(sender, DevExpress.XtraGrid.Views.Grid.GridView)
 
-        Dim myStatus As String = CStr(View.GetRowCellDisplayText(e.RowHandle, View.Columns.Item(10)))
+        Dim myStatus As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns.Item(10))
 
         ' The row turns red only when the display text contains exactly the zero-total string the
         ' pax formula builds. Changing that formula's wording stops the highlighting.
