@@ -101,9 +101,8 @@ Public Class frmKonfirmCheckin
     End Sub
 
     Private Sub btnEasyBook_Click(sender As Object, e As EventArgs) Handles btnEasyBook.Click
-        Dim xTicket As String = xTicketNumber
         ' The ticket number is escaped because it sits inside a quoted literal.
-        sSql = "delete from easy_log where ticket_number='" & MySqlHelper.EscapeString(xTicket) & "'"
+        sSql = "delete from easy_log where ticket_number='" & MySqlHelper.EscapeString(xTicketNumber) & "'"
         EksekusiQuery(sSql)
         WebBrowser1.Navigate("https://service.zennerix.com/easy/push.php")
         PesanProses("Re-Push ke EasyBook sukses")

@@ -20,8 +20,6 @@ Public Class frmKonfirmCheckinMember
     End Sub
 
     Private Sub btnEasyBook_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEasyBook.Click
-        Dim xTicketNumber As String
-        xTicketNumber = Module1.xTicketNumber
         ' The ticket number is escaped into a quoted literal, and Nothing becomes an empty string
         ' instead of an error.
         sSql = "delete from easy_log where ticket_number='" & MySql.Data.MySqlClient.MySqlHelper.EscapeString(If(xTicketNumber, "")) & "'"
