@@ -852,21 +852,21 @@ Public Class frmLaporanBruto
     ''' Exports the grid to an Excel file in the format that matches the chosen file name.
     ''' </summary>
     Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SimpleButton1.Click
-        Dim coba As New SaveFileDialog()
-        coba.Filter = "Excell Workbook (*.xlsx)|*.xlsx|Excell Workbook 97-2003 (*.xls)|*.xls"
-        coba.FilterIndex = 0
+        Dim saveDialog As New SaveFileDialog()
+        saveDialog.Filter = "Excell Workbook (*.xlsx)|*.xlsx|Excell Workbook 97-2003 (*.xls)|*.xls"
+        saveDialog.FilterIndex = 0
         ' RestoreDirectory puts the process's current directory back after the dialog closes, so
         ' browsing to another folder does not move relative paths used later.
-        coba.RestoreDirectory = True
-        If coba.ShowDialog() = Windows.Forms.DialogResult.OK Then
+        saveDialog.RestoreDirectory = True
+        If saveDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' The export format is picked from the last character of the chosen name: ".xlsx" ends
             ' in "x", ".xls" ends in "s". The dialog appends the selected filter's extension when
             ' the name has none. A name typed with any other ending matches neither branch and
             ' writes no file.
-            If coba.FileName.Substring(coba.FileName.Length - 1, 1) = "x" Then
-                GridData.ExportToXlsx(coba.FileName)
-            ElseIf coba.FileName.Substring(coba.FileName.Length - 1, 1) = "s" Then
-                GridData.ExportToXls(coba.FileName)
+            If saveDialog.FileName.Substring(saveDialog.FileName.Length - 1, 1) = "x" Then
+                GridData.ExportToXlsx(saveDialog.FileName)
+            ElseIf saveDialog.FileName.Substring(saveDialog.FileName.Length - 1, 1) = "s" Then
+                GridData.ExportToXls(saveDialog.FileName)
             End If
         End If
 
