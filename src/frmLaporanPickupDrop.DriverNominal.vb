@@ -51,12 +51,12 @@ Partial Public Class frmLaporanPickupDrop
         For i = 0 To jm - 1
             vdriver = GridView5.GetRowCellValue(i, GridView5.Columns(11))
             tiket_nomer = GridView5.GetRowCellValue(i, GridView5.Columns(1))
-            Dim drv As String = GridView5.GetRowCellValue(i, GridView5.Columns(8))
-            Dim plat As String = GridView5.GetRowCellValue(i, GridView5.Columns(9))
-            Dim [type] As String = GridView5.GetRowCellValue(i, GridView5.Columns(10))
-            Dim nom1 As String = GridView5.GetRowCellValue(i, GridView5.Columns(16))
-            Dim inv As String = GridView5.GetRowCellValue(i, GridView5.Columns(2))
-            Dim boat As String = GridView5.GetRowCellValue(i, GridView5.Columns(4))
+            Dim area As String = GridView5.GetRowCellValue(i, GridView5.Columns(8))
+            Dim hotel As String = GridView5.GetRowCellValue(i, GridView5.Columns(9))
+            Dim pax As String = GridView5.GetRowCellValue(i, GridView5.Columns(10))
+            Dim tipeTrip As String = GridView5.GetRowCellValue(i, GridView5.Columns(16))
+            Dim departDate As String = GridView5.GetRowCellValue(i, GridView5.Columns(2))
+            Dim departTime As String = GridView5.GetRowCellValue(i, GridView5.Columns(4))
             ' An empty fee cell comes back as DBNull and counts as 0.
             Dim chk As Boolean = IsDBNull(GridView5.GetRowCellValue(i, GridView5.Columns(18)))
             If chk = True Then
@@ -73,8 +73,8 @@ Partial Public Class frmLaporanPickupDrop
             chk = (nom > 0.0)
             If chk = True Then
                 sSql = "insert into sysoffice_driver_nominal (id_driver_nominal, depart_date, depart_time, nama_driver, tanggal_input, tiket_nomer, area, drop_off, pax, hotel, nominal, statusnya)" & _
-                        " values ('','" & SqlText(inv) & "','" & SqlText(boat) & "','" & SqlText(vdriver) & "',now(),'" & SqlText(tiket_nomer) & "','" & SqlText(drv) & _
-                        "','" & SqlText(plat) & "','" & SqlText([type]) & "','" & SqlText(nom1) & "','" & Convert.ToDouble(nom) & "','PICKUP')"
+                        " values ('','" & SqlText(departDate) & "','" & SqlText(departTime) & "','" & SqlText(vdriver) & "',now(),'" & SqlText(tiket_nomer) & "','" & SqlText(area) & _
+                        "','" & SqlText(hotel) & "','" & SqlText(pax) & "','" & SqlText(tipeTrip) & "','" & Convert.ToDouble(nom) & "','PICKUP')"
                 EksekusiQuery(sSql)
             End If
 
