@@ -19,11 +19,11 @@ Partial Public Class frmLaporanPickupDrop
         PgPickup.Maximum = GridView5.RowCount
         PgPickup.Value = 0
 
-        Dim lokasi, TicketNumber, PassangerName, DriverPinPointDep, TimeDeparture, DropOffDep, str_nama_hotel As String
+        Dim lokasi, DateDeparture, jumlahPax, DriverPinPointDep, TimeDeparture, DropOffDep, TipeTrip As String
         Dim i As Integer
         Dim latest_payment_amount_Driver_value As Decimal
         Dim lokasi_driver As String
-        Dim isRemark As String
+        Dim TicketNumber As String
 
         ' Columns are addressed by index, so reordering or inserting grid columns silently changes
         ' which value lands in which database field.
@@ -31,13 +31,13 @@ Partial Public Class frmLaporanPickupDrop
         latest_payment_amount_Driver_value = 0.0D
 
         DriverPinPointDep = ""
-        isRemark = ""
+        TicketNumber = ""
 
         For i = 0 To jumlahBaris - 1 Step 1
             DriverPinPointDep = Convert.ToString(GridView5.GetRowCellValue(i, GridView5.Columns(11)))
             ' The column 1 value is the key for every update, remark and fee delete in this loop.
             ' The column 2 value is only written as the fee row's second field.
-            isRemark = GridView5.GetRowCellValue(i, GridView5.Columns(1))
+            TicketNumber = GridView5.GetRowCellValue(i, GridView5.Columns(1))
 
             Dim remarkdriver As String
             If IsDBNull(GridView5.GetRowCellValue(i, GridView5.Columns(17))) Then
@@ -52,34 +52,34 @@ Partial Public Class frmLaporanPickupDrop
                 remarkdriver = ""
             End If
 
-            sSql = "update sysoffice_prebooking set DriverPinPointDep='" & AmanSQL(DriverPinPointDep) & "' where TicketNumber='" & AmanSQL(isRemark) & "'"
+            sSql = "update sysoffice_prebooking set DriverPinPointDep='" & AmanSQL(DriverPinPointDep) & "' where TicketNumber='" & AmanSQL(TicketNumber) & "'"
             Call EksekusiQuery(sSql)
 
-            sSql = "update sysoffice_checkin set DriverPinPointDep='" & AmanSQL(DriverPinPointDep) & "' where TicketNumber='" & AmanSQL(isRemark) & "'"
+            sSql = "update sysoffice_checkin set DriverPinPointDep='" & AmanSQL(DriverPinPointDep) & "' where TicketNumber='" & AmanSQL(TicketNumber) & "'"
             Call EksekusiQuery(sSql)
 
             ' An empty remark leaves any stored remark untouched. It never clears it.
             If Not remarkdriver = "" Then
                 ' Checking first and then inserting or updating keeps one remark row per ticket,
                 ' as long as only this path writes it.
-                If CekSudahAdaRemarkDriver(isRemark) = False Then
-                    sSql = "insert into sysoffice_remark_driver values ('','" & AmanSQL(isRemark) & "','" & AmanSQL(remarkdriver) & "')"
+                If CekSudahAdaRemarkDriver(TicketNumber) = False Then
+                    sSql = "insert into sysoffice_remark_driver values ('','" & AmanSQL(TicketNumber) & "','" & AmanSQL(remarkdriver) & "')"
                     Call EksekusiQuery(sSql)
                 Else
-                    sSql = "update sysoffice_remark_driver set remark='" & AmanSQL(remarkdriver) & "' where TicketNumber='" & AmanSQL(isRemark) & "'"
+                    sSql = "update sysoffice_remark_driver set remark='" & AmanSQL(remarkdriver) & "' where TicketNumber='" & AmanSQL(TicketNumber) & "'"
                     Call EksekusiQuery(sSql)
                 End If
             End If
 
             ' These cells were already read at the top of the loop and have not changed since.
             DriverPinPointDep = Convert.ToString(GridView5.GetRowCellValue(i, GridView5.Columns(11)))
-            isRemark = GridView5.GetRowCellValue(i, GridView5.Columns(1))
+            TicketNumber = GridView5.GetRowCellValue(i, GridView5.Columns(1))
 
             lokasi = GridView5.GetRowCellValue(i, GridView5.Columns(8))
             DropOffDep = GridView5.GetRowCellValue(i, GridView5.Columns(9))
-            PassangerName = GridView5.GetRowCellValue(i, GridView5.Columns(10))
-            str_nama_hotel = GridView5.GetRowCellValue(i, GridView5.Columns(16))
-            TicketNumber = GridView5.GetRowCellValue(i, GridView5.Columns(2))
+            jumlahPax = GridView5.GetRowCellValue(i, GridView5.Columns(10))
+            TipeTrip = GridView5.GetRowCellValue(i, GridView5.Columns(16))
+            DateDeparture = GridView5.GetRowCellValue(i, GridView5.Columns(2))
             TimeDeparture = GridView5.GetRowCellValue(i, GridView5.Columns(4))
 
             If IsDBNull(GridView5.GetRowCellValue(i, GridView5.Columns(18))) Then
@@ -91,7 +91,7 @@ Partial Public Class frmLaporanPickupDrop
             ' The delete runs before the fee check and has no PICKUP/DROP filter. Saving a row
             ' with a zero or empty fee therefore removes any fee row stored under this key,
             ' including a DROP row.
-            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & AmanSQL(isRemark) & "'"
+            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & AmanSQL(TicketNumber) & "'"
             Call EksekusiQuery(sSql)
 
             ' Only these three exact strings give Lembongan. Any other text, including another
@@ -108,8 +108,8 @@ Partial Public Class frmLaporanPickupDrop
                 ' Values are positional, so their order must match the table's column order. A new
                 ' fee row always starts as 'BELUM'.
                 sSql = "insert into sysoffice_driver_nominal " & _
-                       " values ('','" & AmanSQL(TicketNumber) & "','" & AmanSQL(TimeDeparture) & "','" & AmanSQL(DriverPinPointDep) & "',now(),'" & AmanSQL(isRemark) & "','" & _
-                       lokasi_driver & "','" & AmanSQL(lokasi) & "','" & AmanSQL(DropOffDep) & "','" & AmanSQL(PassangerName) & "','" & AmanSQL(str_nama_hotel) & "','" & _
+                       " values ('','" & AmanSQL(DateDeparture) & "','" & AmanSQL(TimeDeparture) & "','" & AmanSQL(DriverPinPointDep) & "',now(),'" & AmanSQL(TicketNumber) & "','" & _
+                       lokasi_driver & "','" & AmanSQL(lokasi) & "','" & AmanSQL(DropOffDep) & "','" & AmanSQL(jumlahPax) & "','" & AmanSQL(TipeTrip) & "','" & _
                        Convert.ToDouble(latest_payment_amount_Driver_value) & "','PICKUP','BELUM')"
                 Call EksekusiQuery(sSql)
             End If
@@ -202,17 +202,17 @@ Partial Public Class frmLaporanPickupDrop
         pgDropAll.Maximum = GridView6.RowCount
         pgDropAll.Value = 0
 
-        Dim lokasi, TicketNumber, PassangerName, DriverDropOffDep, TimeDeparture, DropOffDep, str_nama_hotel As String
+        Dim lokasi, DateDeparture, jumlahPax, DriverDropOffDep, TimeDeparture, DropOffDep, TipeTrip As String
         Dim i As Integer
         Dim latest_payment_amount_Driver_value As Decimal
         Dim lokasi_driver As String
-        Dim Remark As String
+        Dim TicketNumber As String
 
         Dim jumlahBaris As Integer = GridView6.RowCount
         latest_payment_amount_Driver_value = 0.0D
 
         DriverDropOffDep = ""
-        Remark = ""
+        TicketNumber = ""
 
         For i = 0 To jumlahBaris - 1 Step 1
 
@@ -230,31 +230,31 @@ Partial Public Class frmLaporanPickupDrop
             End If
 
             DriverDropOffDep = Convert.ToString(GridView6.GetRowCellValue(i, GridView6.Columns(10)))
-            Remark = GridView6.GetRowCellValue(i, GridView6.Columns(1))
+            TicketNumber = GridView6.GetRowCellValue(i, GridView6.Columns(1))
 
-            sSql = "update sysoffice_prebooking set DriverDropOffDep='" & AmanSQL(DriverDropOffDep) & "' where TicketNumber='" & AmanSQL(Remark) & "'"
+            sSql = "update sysoffice_prebooking set DriverDropOffDep='" & AmanSQL(DriverDropOffDep) & "' where TicketNumber='" & AmanSQL(TicketNumber) & "'"
             Call EksekusiQuery(sSql)
 
-            sSql = "update sysoffice_checkin set DriverDropOffDep='" & AmanSQL(DriverDropOffDep) & "' where TicketNumber='" & AmanSQL(Remark) & "'"
+            sSql = "update sysoffice_checkin set DriverDropOffDep='" & AmanSQL(DriverDropOffDep) & "' where TicketNumber='" & AmanSQL(TicketNumber) & "'"
             Call EksekusiQuery(sSql)
 
             If Not remarkdriver = "" Then
-                If CekSudahAdaRemarkDriverDrop(Remark) = False Then
-                    sSql = "insert into sysoffice_remark_driver_drop values ('','" & AmanSQL(Remark) & "','" & AmanSQL(remarkdriver) & "')"
+                If CekSudahAdaRemarkDriverDrop(TicketNumber) = False Then
+                    sSql = "insert into sysoffice_remark_driver_drop values ('','" & AmanSQL(TicketNumber) & "','" & AmanSQL(remarkdriver) & "')"
                     Call EksekusiQuery(sSql)
                 Else
-                    sSql = "update sysoffice_remark_driver_drop set remark='" & AmanSQL(remarkdriver) & "' where TicketNumber='" & AmanSQL(Remark) & "'"
+                    sSql = "update sysoffice_remark_driver_drop set remark='" & AmanSQL(remarkdriver) & "' where TicketNumber='" & AmanSQL(TicketNumber) & "'"
                     Call EksekusiQuery(sSql)
                 End If
             End If
 
             DriverDropOffDep = Convert.ToString(GridView6.GetRowCellValue(i, GridView6.Columns(10)))
-            Remark = GridView6.GetRowCellValue(i, GridView6.Columns(1))
+            TicketNumber = GridView6.GetRowCellValue(i, GridView6.Columns(1))
             lokasi = GridView6.GetRowCellValue(i, GridView6.Columns(7))
             DropOffDep = GridView6.GetRowCellValue(i, GridView6.Columns(8))
-            PassangerName = GridView6.GetRowCellValue(i, GridView6.Columns(9))
-            str_nama_hotel = GridView6.GetRowCellValue(i, GridView6.Columns(14))
-            TicketNumber = GridView6.GetRowCellValue(i, GridView6.Columns(2))
+            jumlahPax = GridView6.GetRowCellValue(i, GridView6.Columns(9))
+            TipeTrip = GridView6.GetRowCellValue(i, GridView6.Columns(14))
+            DateDeparture = GridView6.GetRowCellValue(i, GridView6.Columns(2))
             TimeDeparture = GridView6.GetRowCellValue(i, GridView6.Columns(4))
 
             If IsDBNull(GridView6.GetRowCellValue(i, GridView6.Columns(17))) Then
@@ -266,7 +266,7 @@ Partial Public Class frmLaporanPickupDrop
             ' The delete runs before the fee check and has no PICKUP/DROP filter. Saving a row
             ' with a zero or empty fee therefore removes any fee row stored under this key,
             ' including a PICKUP row.
-            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & AmanSQL(Remark) & "'"
+            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & AmanSQL(TicketNumber) & "'"
             Call EksekusiQuery(sSql)
 
             ' This is the reverse of the pickup mapping. Here 08:30, 12:30 and 16:00 give Sanur,
@@ -279,8 +279,8 @@ Partial Public Class frmLaporanPickupDrop
 
             If latest_payment_amount_Driver_value > 0 Then
                 sSql = "insert into sysoffice_driver_nominal " & _
-                       " values ('','" & AmanSQL(TicketNumber) & "','" & AmanSQL(TimeDeparture) & "','" & AmanSQL(DriverDropOffDep) & "',now(),'" & AmanSQL(Remark) & "','" & _
-                       lokasi_driver & "','" & AmanSQL(lokasi) & "','" & AmanSQL(DropOffDep) & "','" & AmanSQL(PassangerName) & "','" & AmanSQL(str_nama_hotel) & "','" & _
+                       " values ('','" & AmanSQL(DateDeparture) & "','" & AmanSQL(TimeDeparture) & "','" & AmanSQL(DriverDropOffDep) & "',now(),'" & AmanSQL(TicketNumber) & "','" & _
+                       lokasi_driver & "','" & AmanSQL(lokasi) & "','" & AmanSQL(DropOffDep) & "','" & AmanSQL(jumlahPax) & "','" & AmanSQL(TipeTrip) & "','" & _
                        Convert.ToDouble(latest_payment_amount_Driver_value) & "','DROP','BELUM')"
                 Call EksekusiQuery(sSql)
             End If
