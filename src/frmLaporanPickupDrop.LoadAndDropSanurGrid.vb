@@ -293,13 +293,13 @@ Partial Public Class frmLaporanPickupDrop
         PgPickupSanur.Minimum = 0
         PgPickupSanur.Maximum = GridView1.RowCount
         PgPickupSanur.Value = 0
-        Dim TotalHarga As String = ""
+        Dim SanurDriverPickup As String = ""
         Dim TicketNumber As String = ""
         Dim Remark As String
         ' RowCount and row handles follow the view, so rows hidden by the auto-filter row are not
         ' saved.
         For i As Integer = 0 To GridView1.RowCount - 1
-            TotalHarga = Convert.ToString(GridView1.GetRowCellValue(i, GridView1.Columns(10)))
+            SanurDriverPickup = Convert.ToString(GridView1.GetRowCellValue(i, GridView1.Columns(10)))
             TicketNumber = GridView1.GetRowCellValue(i, GridView1.Columns(1))
             ' Column 16 holds the remark. A database null and the literal text "Nothing" are both
             ' treated as no remark.
@@ -315,10 +315,10 @@ Partial Public Class frmLaporanPickupDrop
 
             ' The same column 10 value is written to both the prebooking and the checkin row of
             ' the ticket. If() turns a missing value into an empty string before escaping.
-            sSql = "update sysoffice_prebooking set DriverPinPointDep='" & MySqlHelper.EscapeString(If(TotalHarga, "")) & "' where TicketNumber='" & MySqlHelper.EscapeString(If(TicketNumber, "")) & "'"
+            sSql = "update sysoffice_prebooking set DriverPinPointDep='" & MySqlHelper.EscapeString(If(SanurDriverPickup, "")) & "' where TicketNumber='" & MySqlHelper.EscapeString(If(TicketNumber, "")) & "'"
             EksekusiQuery(sSql)
 
-            sSql = "update sysoffice_checkin set DriverPinPointDep='" & MySqlHelper.EscapeString(If(TotalHarga, "")) & "' where TicketNumber='" & MySqlHelper.EscapeString(If(TicketNumber, "")) & "'"
+            sSql = "update sysoffice_checkin set DriverPinPointDep='" & MySqlHelper.EscapeString(If(SanurDriverPickup, "")) & "' where TicketNumber='" & MySqlHelper.EscapeString(If(TicketNumber, "")) & "'"
             EksekusiQuery(sSql)
 
             ' An empty remark leaves any stored remark untouched. A remark is never cleared from
