@@ -98,9 +98,9 @@ Partial Public Class frmLaporanPickupDrop
     ''' This builds one driver's drop schedule from the driver in column 9 of the focused row.
     ''' </summary>
     Private Sub GridDropLembongan_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridDropLembongan.DoubleClick
-        Dim Line1, Line2, TicketLama As String
-        Line1 = ""
-        Line2 = GridView4.GetRowCellValue(GridView4.FocusedRowHandle, GridView4.Columns(9))
+        Dim xMsg, xDriver, xTicket As String
+        xMsg = ""
+        xDriver = GridView4.GetRowCellValue(GridView4.FocusedRowHandle, GridView4.Columns(9))
 
         ' The hotel join drops any drop-off whose DropOffDep has no exactly matching hotel name,
         ' and rows with an empty or 'OT' drop-off never appear. The time must be one of the three
@@ -138,7 +138,7 @@ Partial Public Class frmLaporanPickupDrop
             sqlcmdB.Parameters.AddWithValue("@DateDeparture", dtDateDepartFilter.Text)
             ' A Nothing driver cell is sent as an empty string, which lists the tickets that have
             ' no driver assigned.
-            sqlcmdB.Parameters.AddWithValue("@DriverDropOffDep", If(Line2, ""))
+            sqlcmdB.Parameters.AddWithValue("@DriverDropOffDep", If(xDriver, ""))
             Dim readerB As MySqlDataReader
             ' The shared connection is opened here and closed in Finally, so it is released even
             ' when the query fails.
@@ -146,14 +146,14 @@ Partial Public Class frmLaporanPickupDrop
             readerB = sqlcmdB.ExecuteReader()
             Do While readerB.Read
 
-                TicketLama = readerB("TicketNumber")
+                xTicket = readerB("TicketNumber")
 
                 ' Each passenger becomes one block followed by two blank lines, with " pax"
                 ' appended after the total, for example "= 5 pax".
-                Line1 = Line1 & readerB("PassangerName") & ", " & readerB("jumlah") & " pax" & vbNewLine & _
+                xMsg = xMsg & readerB("PassangerName") & ", " & readerB("jumlah") & " pax" & vbNewLine & _
               "Handphone : " & readerB("handphone") & vbNewLine & _
               "Drop di " & readerB("str_lokasi") & " - " & readerB("DropOffDep") & vbNewLine & _
-              "Note : " & GetNoteDrop(TicketLama) & vbNewLine & _
+              "Note : " & GetNoteDrop(xTicket) & vbNewLine & _
               "Link lokasi : " & readerB("str_link_lokasi") & vbNewLine & _
               vbNewLine & vbNewLine
             Loop
@@ -168,7 +168,7 @@ Partial Public Class frmLaporanPickupDrop
 
         ' The popup opens modally even when no rows matched, showing only the heading.
         With frmPopUpMsg
-            .txtmemo.Text = "D'Camel Drop Schedule" & vbNewLine & vbNewLine & Line1
+            .txtmemo.Text = "D'Camel Drop Schedule" & vbNewLine & vbNewLine & xMsg
             .ShowDialog()
         End With
     End Sub
