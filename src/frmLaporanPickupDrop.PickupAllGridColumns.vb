@@ -73,8 +73,8 @@ Partial Public Class frmLaporanPickupDrop
     Private Sub GridView4_RowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles GridView4.RowStyle
         On Error Resume Next
         Dim View As GridView = CType(sender, GridView)
-        Dim strJumlahOrang As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(15))
-        If Len(strJumlahOrang) < 5 Then
+        Dim strStatusCheckin As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(15))
+        If Len(strStatusCheckin) < 5 Then
         Else
             e.Appearance.BackColor = Color.Yellow
             e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
@@ -86,8 +86,8 @@ Partial Public Class frmLaporanPickupDrop
     Private Sub GridView2_RowStyle(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Grid.RowStyleEventArgs) Handles GridView2.RowStyle
         On Error Resume Next
         Dim View As GridView = CType(sender, GridView)
-        Dim strJumlahOrang As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(15))
-        If Len(strJumlahOrang) < 5 Then
+        Dim strStatusCheckin As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(15))
+        If Len(strStatusCheckin) < 5 Then
         Else
             e.Appearance.BackColor = Color.Yellow
             e.Appearance.BackColor2 = Color.FromArgb(230, 229, 229)
