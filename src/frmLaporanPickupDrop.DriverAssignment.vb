@@ -147,18 +147,18 @@ Partial Public Class frmLaporanPickupDrop
 
 
         Try
-            Dim CmdOpenCashLog As MySqlCommand
+            Dim CmdJadwalDriver As MySqlCommand
             Dim MyDataReader As MySqlDataReader
 
-            CmdOpenCashLog = New MySqlCommand(sSql, ObjKoneksiMySQL)
-            CmdOpenCashLog.Parameters.AddWithValue("@driver", driver)
+            CmdJadwalDriver = New MySqlCommand(sSql, ObjKoneksiMySQL)
+            CmdJadwalDriver.Parameters.AddWithValue("@driver", driver)
             ' The date is sent as the editor's display text, so its format must match how
             ' DateDeparture is stored.
-            CmdOpenCashLog.Parameters.AddWithValue("@tanggal", dtDateDepartFilter.Text)
+            CmdJadwalDriver.Parameters.AddWithValue("@tanggal", dtDateDepartFilter.Text)
 
             ObjKoneksiMySQL.Open()
 
-            MyDataReader = CmdOpenCashLog.ExecuteReader
+            MyDataReader = CmdJadwalDriver.ExecuteReader
 
 
             Dim latest_ticket_number As String
@@ -325,17 +325,17 @@ Partial Public Class frmLaporanPickupDrop
                                      " AND aa.TicketNumber_Count = 1 AND aa.TimeDeparture in (" & Result & ") and aa.DateDeparture =@tanggal and aa.DriverDropOffDep=@driver"
 
         Try
-            Dim CmdOpenCashLog As MySqlCommand
+            Dim CmdJadwalDriver As MySqlCommand
             Dim MyDataReader As MySqlDataReader
 
-            CmdOpenCashLog = New MySqlCommand(sSql, ObjKoneksiMySQL)
+            CmdJadwalDriver = New MySqlCommand(sSql, ObjKoneksiMySQL)
             ' Parameters bind by name, so their order here does not matter.
-            CmdOpenCashLog.Parameters.AddWithValue("@tanggal", dtDateDepartFilter.Text)
-            CmdOpenCashLog.Parameters.AddWithValue("@driver", driver)
+            CmdJadwalDriver.Parameters.AddWithValue("@tanggal", dtDateDepartFilter.Text)
+            CmdJadwalDriver.Parameters.AddWithValue("@driver", driver)
 
             ObjKoneksiMySQL.Open()
 
-            MyDataReader = CmdOpenCashLog.ExecuteReader
+            MyDataReader = CmdJadwalDriver.ExecuteReader
 
             Dim latest_ticket_number As String
             Dim query As String
