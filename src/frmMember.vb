@@ -15,7 +15,7 @@ Public Class frmMember
         frmPopupAgent.ShowDialog()
     End Sub
 
-    Private Sub txtHargaReturn_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiskonMember.EditValueChanged
+    Private Sub txtDiskonMember_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtDiskonMember.EditValueChanged
         ' Empty or non-numeric text is left exactly as typed.
         If txtDiskonMember.Text = "" Or Not IsNumeric(txtDiskonMember.Text) Then
         Else
