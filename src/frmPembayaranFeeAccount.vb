@@ -549,7 +549,7 @@ GagalBacaFee:
     End Sub
 
 
-    Private Sub txtSisaPembayaran_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtJumlahBayar.EditValueChanged
+    Private Sub txtJumlahBayar_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtJumlahBayar.EditValueChanged
         Dim hitung_temp As Long
 
         If Me.txtJumlahBayar.Text = "" Or IsNumeric(Me.txtJumlahBayar.Text) = False Then
