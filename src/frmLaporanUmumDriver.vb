@@ -122,13 +122,13 @@ Public Class frmLaporanUmumDriver
         objDataAdapter.Fill(objDataSet, "Data")
         GridSanur.DataSource = objDataSet.Tables(0)
         ObjKoneksiMySQL.Close()
-        SetGridDrop()
+        SetGridSanur()
     End Sub
     ''' <summary>
     ''' Formats GridView1. It must run after the DataSource is set, because the columns exist only
     ''' once the view has generated them from the bound table.
     ''' </summary>
-    Sub SetGridDrop()
+    Sub SetGridSanur()
         With GridView1
             ' Columns are addressed by position, so the SELECT list order is a contract: index 1
             ' is hidden, 9 is the driver, 10 the extra fee and 14 the driver nominal. The
@@ -291,7 +291,7 @@ Public Class frmLaporanUmumDriver
         SetGridlembongan()
     End Sub
     ''' <summary>
-    ''' Same settings as SetGridDrop, for GridView3; this must also run after binding.
+    ''' Same settings as SetGridSanur, for GridView3; this must also run after binding.
     ''' </summary>
     Sub SetGridlembongan()
         With GridView3
