@@ -66,14 +66,14 @@ Public Class frmLaporanPiutangEDC
         objDataAdapter.Fill(objDataSet, "Data")
         GridData.DataSource = objDataSet.Tables(0)
         ObjKoneksiMySQL.Close()
-        SetGridCargo()
+        SetGrid()
     End Sub
 
     ''' <summary>
     ''' Columns are set by position, so the select must keep returning ID, date, ticket number, bank
     ''' and amount in that order.
     ''' </summary>
-    Sub SetGridCargo()
+    Sub SetGrid()
         With GridView1
             .Columns(0).Caption = "ID"
             .Columns(0).OptionsColumn.AllowEdit = False
