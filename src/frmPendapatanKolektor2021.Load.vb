@@ -4,8 +4,8 @@ Partial Public Class frmPendapatanKolektor2021
     Inherits DevExpress.XtraEditors.XtraForm
 
     Private Sub frmPendapatanKolektor2021_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
-        Dim hariBulanIni As String
-        Dim convHari As Integer
+        Dim bulanIni As String
+        Dim indexBulan As Integer
         ' Collector users cannot use SimpleButton1. Every other status gets it enabled.
         If StatusUserLogin = "Collector" Then
             SimpleButton1.Enabled = False
@@ -60,34 +60,34 @@ Partial Public Class frmPendapatanKolektor2021
         ' The month number becomes a string, and each case maps it to a zero-based index, so May
         ' ("5") becomes 4. This works only if cmbBulan lists January to December in order from
         ' index 0. Month is always 1 to 12, so every value matches a case.
-        hariBulanIni = Today.Month
-        Select Case hariBulanIni
+        bulanIni = Today.Month
+        Select Case bulanIni
             Case "1"
-                convHari = 0
+                indexBulan = 0
             Case "2"
-                convHari = 1
+                indexBulan = 1
             Case "3"
-                convHari = 2
+                indexBulan = 2
             Case "4"
-                convHari = 3
+                indexBulan = 3
             Case "5"
-                convHari = 4
+                indexBulan = 4
             Case "6"
-                convHari = 5
+                indexBulan = 5
             Case "7"
-                convHari = 6
+                indexBulan = 6
             Case "8"
-                convHari = 7
+                indexBulan = 7
             Case "9"
-                convHari = 8
+                indexBulan = 8
             Case "10"
-                convHari = 9
+                indexBulan = 9
             Case "11"
-                convHari = 10
+                indexBulan = 10
             Case "12"
-                convHari = 11
+                indexBulan = 11
         End Select
-        cmbBulan.SelectedIndex = convHari
+        cmbBulan.SelectedIndex = indexBulan
         ' The year box starts at the current four-digit year, matching the month selected above.
         Me.cmbTahun.Text = Format(Now, "yyyy")
 
