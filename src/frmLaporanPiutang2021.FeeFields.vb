@@ -201,14 +201,12 @@ Partial Public Class frmLaporanPiutang2021
             ' the filter the user picked. A name ending in "x" goes to ExportToXlsx and one ending
             ' in "s" goes to ExportToXls. Any other ending writes no file and shows no message.
             ' The check ignores case, so "REPORT.XLSX" goes to ExportToXlsx.
-            Dim isConfirmXlsx As Boolean = (sfd.FileName.Substring(sfd.FileName.Length - 1, 1).ToLowerInvariant() = "x")
-            If (isConfirmXlsx) Then
+            If sfd.FileName.Substring(sfd.FileName.Length - 1, 1).ToLowerInvariant() = "x" Then
                 GridData.ExportToXlsx(sfd.FileName)
             Else
                 ' Only reached when the name does not end in "x". Both "report.xls" and any other
                 ' name ending in "s" take this branch.
-                Dim isConfirmXls As Boolean = (sfd.FileName.Substring(sfd.FileName.Length - 1, 1).ToLowerInvariant() = "s")
-                If (isConfirmXls) Then
+                If sfd.FileName.Substring(sfd.FileName.Length - 1, 1).ToLowerInvariant() = "s" Then
                     GridData.ExportToXls(sfd.FileName)
                 End If
             End If
