@@ -236,7 +236,7 @@ Public Class frmLaporanSaldo
 
     Function GetSisaSaldoAgent() As Decimal
         Dim GetData1 As MySql.Data.MySqlClient.MySqlDataReader
-        Dim SaldoMasuk As Decimal = 0
+        Dim SisaSaldo As Decimal = 0
         Try
             sSql = "select sum(saldo) as 'saldo' from sysoffice_agent"
             Dim cmd1 As New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL)
@@ -246,7 +246,7 @@ Public Class frmLaporanSaldo
             If GetData1.Read Then
                 ' SUM over an empty sysoffice_agent yields NULL. CDec then throws, the message box
                 ' shows it, and 0 is returned.
-                SaldoMasuk = CDec(GetData1.Item(0))
+                SisaSaldo = CDec(GetData1.Item(0))
             End If
 
             GetData1.Close()
@@ -255,7 +255,7 @@ Public Class frmLaporanSaldo
         Finally
             ObjKoneksiMySQL.Close()
         End Try
-        Return SaldoMasuk
+        Return SisaSaldo
     End Function
 
     Private Sub txtSisaSaldoAgent_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtSisaSaldoAgent.EditValueChanged
