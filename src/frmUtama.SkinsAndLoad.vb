@@ -41,7 +41,7 @@ Partial Public Class frmUtama
         DevExpress.XtraBars.Helpers.SkinHelper.InitSkinGallery(Me.rgbiSkins, True)
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmUtama_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         lblLastUpdate.Caption = "HAPPY NEW YEAR!  ~  Update 1 Januari 2023 [ACCOUNTING FIX SORE]"
 
         Dim IPServer As String = My.Computer.Registry.GetValue("HKEY_CURRENT_USER\Software\TALVIVIA", "Server", Nothing)

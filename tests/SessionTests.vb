@@ -140,7 +140,7 @@ Public Class SessionTests
         Dim dilihat As String = Nothing
         Try
             Sql("UPDATE calvator_version SET versi='V.99.h9'")
-            Dim said = Dialogs(Sub() Handler(Utama, "Form1_Load", EventArgs.Empty), onForm:=
+            Dim said = Dialogs(Sub() Handler(Utama, "frmUtama_Load", EventArgs.Empty), onForm:=
                 Sub(f)
                     If f.Name <> "frmNewUpdate" Then Return
                     dilihat = CType(Member(f, "lblVersi"), Control).Text
@@ -153,7 +153,7 @@ Public Class SessionTests
             ' "Abaikan" gives the main window back.
             Assert.True(Utama.Enabled)
             Sql("UPDATE calvator_version SET versi=@p0", versi)
-            Assert.Empty(Dialogs(Sub() Handler(Utama, "Form1_Load", EventArgs.Empty)))
+            Assert.Empty(Dialogs(Sub() Handler(Utama, "frmUtama_Load", EventArgs.Empty)))
         Finally
             Sql("UPDATE calvator_version SET versi=@p0", versi)
         End Try
