@@ -99,7 +99,7 @@ Partial Public Class frmUtama
         End With
     End Sub
 
-    Private Sub BarStaticItem11_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles lblHargaLembonganChild.ItemClick
+    Private Sub lblHargaLembonganChild_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles lblHargaLembonganChild.ItemClick
 
     End Sub
 
