@@ -28,12 +28,9 @@ Public Class frmPrintRptQRCheckin
 
         Call SavePDF(ReportViewer1, "E:\boarding.pdf")
 
-        Dim bilang As String
-        bilang = "E:\boarding.pdf"
-
         ' Print once the document has loaded; the Cetak button prints again.
         printOnLoad = True
-        WebBrowser1.Navigate(bilang)
+        WebBrowser1.Navigate("E:\boarding.pdf")
     End Sub
 
     Private Sub WebBrowser1_DocumentCompleted(sender As Object, e As WebBrowserDocumentCompletedEventArgs) Handles WebBrowser1.DocumentCompleted
