@@ -22,7 +22,7 @@ Public Class frmSupervisor
                 ' These fields are read before the check-in row is deleted further down, because
                 ' the email body needs them. If no row matches, they stay Nothing and join into
                 ' the body as empty text.
-                Dim Tipetrip, NamaAgent, DepartDate, DepartTime, cari As String
+                Dim Tipetrip, NamaAgent, DepartDate, DepartTime, DepartFrom As String
                 Try
 
                     ' This lookup is parameterized. The connection is closed in Finally even when
@@ -41,7 +41,7 @@ Public Class frmSupervisor
                         NamaAgent = myreader.Item("Agent")
                         DepartDate = myreader.Item("DateDeparture")
                         DepartTime = myreader.Item("TimeDeparture")
-                        cari = myreader.Item("Departure")
+                        DepartFrom = myreader.Item("Departure")
 
                     End If
                     myreader.Close()
@@ -53,12 +53,12 @@ Public Class frmSupervisor
                     ObjKoneksiMySQL.Close()
                 End Try
                 Dim sisa As Decimal = 0
-                Dim idd As String
-                Dim namaagentt As String
+                Dim KodeHistory As String
+                Dim NamaSupervisor As String
                 Dim jumlahsaldo As Decimal
                 Dim body As String
                 sisa = GetJumlahSaldoDigunakan(xTicketNumber)
-                namaagentt = GetNamadariPassword(txtPassword.Text)
+                NamaSupervisor = GetNamadariPassword(txtPassword.Text)
                 ' The refund goes to the agent in NamaAgentHapus, not to the Agent column read
                 ' from the check-in row above.
                 sSql = "update sysoffice_agent set saldo = saldo + " & sisa.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & SqlTeks(NamaAgentHapus) & "'"
@@ -70,12 +70,12 @@ Public Class frmSupervisor
                 ' kode_history for the agent is this row and the SisaSaldo update below lands on
                 ' it.
                 sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(xTicketNumber) & "','" & SqlTeks(NamaAgentHapus) & "','" & _
-                  Format(Now, "yyyy-MM-dd") & "','" & 0 & "','" & 0 & "','" & 0 & "','0','0','" & keteranganny & "','" & SqlTeks(namaagentt) & "')"
+                  Format(Now, "yyyy-MM-dd") & "','" & 0 & "','" & 0 & "','" & 0 & "','0','0','" & keteranganny & "','" & SqlTeks(NamaSupervisor) & "')"
                 EksekusiQuery(sSql)
                 jumlahsaldo = GetNominalDiskon(NamaAgentHapus)
-                idd = GetMaxIDHistoryTopup(NamaAgentHapus)
+                KodeHistory = GetMaxIDHistoryTopup(NamaAgentHapus)
                 sSql = "update sysoffice_history_topup set SisaSaldo = '" & jumlahsaldo.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & SqlTeks(NamaAgentHapus) & "' and kode_history='" & _
-                    SqlTeks(idd) & "'"
+                    SqlTeks(KodeHistory) & "'"
                 EksekusiQuery(sSql)
 
                 ' Removes the ticket from every related table. The pendapatan table keys on
@@ -90,12 +90,12 @@ Public Class frmSupervisor
                 EksekusiQuery("delete from sysoffice_checkin_view where TicketNumber='" & SqlTeks(xTicketNumber) & "'")
 
                 body = "Info Hapus Data Checkin <br><br><br>Alasan Hapus Check-In : " & txtAlasan.Text & "<br><br>" & _
-                    "Supervisor Hapus : " & namaagentt & "<br>Ticket Number : " & xTicketNumber & "<br>Type Trip : " & _
-                    Tipetrip & "<br>Agent : " & NamaAgent & "<br>Depart Date : " & DepartDate & "<br>From : " & cari & _
+                    "Supervisor Hapus : " & NamaSupervisor & "<br>Ticket Number : " & xTicketNumber & "<br>Type Trip : " & _
+                    Tipetrip & "<br>Agent : " & NamaAgent & "<br>Depart Date : " & DepartDate & "<br>From : " & DepartFrom & _
                     "<br>Time Depart : " & DepartTime & "<br><br><br>Terimakasih"
-                KirimLogOwner(namaagentt, body, "Hapus Check-In")
-                SaveLog(namaagentt, "Proses Hapus Check-In, No. Tiket : " & xTicketNumber)
-                SaveLogHapus(xTicketNumber, "Check-In", namaagentt)
+                KirimLogOwner(NamaSupervisor, body, "Hapus Check-In")
+                SaveLog(NamaSupervisor, "Proses Hapus Check-In, No. Tiket : " & xTicketNumber)
+                SaveLogHapus(xTicketNumber, "Check-In", NamaSupervisor)
 
                 Call frmBookingList.IsiGridCheckin2021()
                 Me.Dispose()
