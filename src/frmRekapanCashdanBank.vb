@@ -183,8 +183,8 @@ Public Class frmRekapanCashdanBank
         On Error Resume Next
         Dim View As GridView = DirectCast(sender, GridView)
         ' This compares display text, so the labels here must match the ones written in the query.
-        Dim ab As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(0))
-        If ab.Contains("Fee Bulan Ini") Or ab.Contains("Fee Bulan Lalu") Then
+        Dim Kategori As String = View.GetRowCellDisplayText(e.RowHandle, View.Columns(0))
+        If Kategori.Contains("Fee Bulan Ini") Or Kategori.Contains("Fee Bulan Lalu") Then
             e.Appearance.BackColor = Color.Violet
             e.Appearance.BackColor2 = Color.Violet
         End If
