@@ -190,28 +190,28 @@ Public Class frmTransaksiCharter
         GagalEksekusi = False
         If txtTicketNumber.Text = "OTOMATIS OLEH SISTEM" Then
 
-            Dim kodeCash As String
-            kodeCash = GenerateKodeCharter()
+            Dim KodeCharter As String
+            KodeCharter = GenerateKodeCharter()
 
             sSql = "update sysoffice_tiket set NomerCharter = NomerCharter + 1"
             EksekusiQuery(sSql)
 
             'simpan depart 
             sSql = "insert into sysoffice_chartered values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12)"
-            EksekusiPerintah(sSql, kodeCash, cmbBoatBrangkat.Text, cmbAgent.Text, cmbDepart.Text, dtDateDepart.Text, cmbTimeDepart.Text, txtDestination.Text, txtBookedBy.Text, txtJumlahPax.Text, _
+            EksekusiPerintah(sSql, KodeCharter, cmbBoatBrangkat.Text, cmbAgent.Text, cmbDepart.Text, dtDateDepart.Text, cmbTimeDepart.Text, txtDestination.Text, txtBookedBy.Text, txtJumlahPax.Text, _
                     cmbPaymentType.Text, CStr(CDbl(txtTotalBayar.Text)), txtRemark.Text, GetNamadariPassword(txtKodeServer.Text))
 
             'input ke table check in
             sSql = "insert into sysoffice_checkin values('',@p0,@p1, 'Chartered Boat',@p2,@p3,'0','0','0', '0','0','0','0',@p4,@p5,@p6, '-','-','-','-','" & _
                    "TIDAK" & "','TIDAK', @p7,@p8,@p9,'0','0','0', @p10,@p11,'0','Belum','1990-01-01','','Belum','0','0','1',@p12, '" & "Chartered" & "',0,@p13,'" & _
             "0" & "','0','0','0','-','','','0','-','-',0,'-','-','-', now(),'-')"
-            EksekusiPerintah(sSql, Format(Now, "yyyy-MM-dd"), kodeCash, txtBookedBy.Text, cmbAgent.Text, cmbDepart.Text, dtDateDepart.Text, cmbTimeDepart.Text, _
+            EksekusiPerintah(sSql, Format(Now, "yyyy-MM-dd"), KodeCharter, txtBookedBy.Text, cmbAgent.Text, cmbDepart.Text, dtDateDepart.Text, cmbTimeDepart.Text, _
                    cmbPaymentType.Text, GetNamadariPassword(txtKodeServer.Text), CStr(CDbl(txtTotalBayar.Text)), cmbPaymentType.Text, CStr(CDbl(txtTotalBayar.Text)), txtBookedBy.Text & " (" & txtJumlahPax.Text & ") ", cmbPaymentType.Text)
             If GagalEksekusi Then Exit Sub
-            GeneratePendapatanChartered(kodeCash)
+            GeneratePendapatanChartered(KodeCharter)
             Dim akun As String = GetKodeUserdariPassword(txtKodeServer.Text)
-            SaveLog(akun, "Simpan Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & kodeCash)
-            PesanProses("Simpan Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & kodeCash)
+            SaveLog(akun, "Simpan Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & KodeCharter)
+            PesanProses("Simpan Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & KodeCharter)
 
         Else
             EksekusiPerintah("delete from sysoffice_chartered where ticketnumber=@p0", txtTicketNumber.Text)
