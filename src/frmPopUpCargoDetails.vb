@@ -387,22 +387,22 @@ Public Class frmPopUpCargoDetails
         Dim NomerTiketKasi As String
         Dim i As Integer
         Dim JumlahData As Integer = 0
-        Dim dataCargo As String = ""
+        Dim BerangkatDari As String = ""
         Dim NomerTiketSistem As String
         Dim NomerTiketLabel As String = ""
         Dim TextTiketHilang As String
         ' Any location other than "Office Sanur" is treated as Lembongan, with the LC prefix.
         If LokasiKantor = "Office Sanur" Then
-            dataCargo = "Sanur"
+            BerangkatDari = "Sanur"
             NomerTiketLabel = "SC"
         Else
-            dataCargo = "Lembongan"
+            BerangkatDari = "Lembongan"
             NomerTiketLabel = "LC"
         End If
 
-        JumlahData = GetJumlahDataCargo(dataCargo, dtDateDepartFilter.Text)
+        JumlahData = GetJumlahDataCargo(BerangkatDari, dtDateDepartFilter.Text)
 
-        nomerTiketKecil = GetTiketTerkecil(dataCargo, dtDateDepartFilter.Text)
+        nomerTiketKecil = GetTiketTerkecil(BerangkatDari, dtDateDepartFilter.Text)
         NomerTiketUrut = nomerTiketKecil
 
         NomerTiketKasi = ""
@@ -427,7 +427,7 @@ Public Class frmPopUpCargoDetails
             sSql = "SELECT TicketNumber FROM sysoffice_cargoonly WHERE DateDeparture=@tgl and Departure=@departure and TicketNumber=@tiket order by TicketNumber"
             Dim cmdTiketSistem As New MySqlCommand(sSql, ObjKoneksiMySQL)
             cmdTiketSistem.Parameters.AddWithValue("@tgl", dtDateDepartFilter.Text)
-            cmdTiketSistem.Parameters.AddWithValue("@departure", dataCargo)
+            cmdTiketSistem.Parameters.AddWithValue("@departure", BerangkatDari)
             cmdTiketSistem.Parameters.AddWithValue("@tiket", NomerTiketKasi)
 
             ObjKoneksiMySQL.Open()
