@@ -341,9 +341,8 @@ Public Class frmTransaksiPengeluaranAccounting
             Exit Sub
         End If
 
-        Dim sTanggal As String = tg
         Dim ar() As String
-        ar = sTanggal.Split("-")
+        ar = tg.Split("-")
         ' ar(1) is the month part of "yyyy-MM-dd", e.g. "2024-03-15" gives "03". Only the month is
         ' compared with the current month's "MM".
         Dim bulanAmbil As String = ar(1)
