@@ -354,8 +354,7 @@ Public Class frmTransaksiPengeluaranAccounting
         End If
 
 
-        Dim pesan As Boolean = KonfirmasiHapusEditAcc()
-        If pesan = False Then
+        If KonfirmasiHapusEditAcc() = False Then
             Exit Sub
         End If
 
