@@ -291,7 +291,7 @@ Partial Module Module1
         ' failure in a later step leaves the earlier deletes and updates in place.
         EksekusiPerintah(cmdDelete)
 
-        Dim Journey As String
+        Dim DateDeparture As String
         Dim Departure As String
         Dim PassangerName, TimeDep As String
         Dim PaymentType As String = PaymeType
@@ -374,7 +374,7 @@ Partial Module Module1
             DR = cmd.ExecuteReader()
 
             If DR.Read Then
-                Journey = DR(0)
+                DateDeparture = DR(0)
                 Departure = DR(1)
                 TimeDep = DR(2)
                 PassangerName = DR(3)
@@ -390,7 +390,7 @@ Partial Module Module1
         ' nominal_account and debet are written in two positions.
         sSql = "insert into sysoffice_pendapatan values ('',@journey,@departure,@time_dep,@ticket_number,@passanger_name,'0','0','0','0','0','0','0','0','Cancelation','-',@agent,@nominal_fee,@commission,@insurance,@airporttax,@additional_charges,@com_children,@nominal_cancel,@nominal_topup,'0','0','0',@cash,@bankbca,@bankbri,@bad_debt,@nominal_account,@debet,'1990-01-01','None','TEMP-INV','0','0','0','By ME','1990-01-01','0',@payagent,'0','0','0','1990-01-01',@nominal_account,@debet,'',now(),@kode_login,'')"
         Dim cmdInsert As New MySqlCommand(sSql, ObjKoneksiMySQL)
-        cmdInsert.Parameters.AddWithValue("@journey", If(Journey, ""))
+        cmdInsert.Parameters.AddWithValue("@journey", If(DateDeparture, ""))
         cmdInsert.Parameters.AddWithValue("@departure", If(Departure, ""))
         cmdInsert.Parameters.AddWithValue("@time_dep", If(TimeDep, ""))
         cmdInsert.Parameters.AddWithValue("@ticket_number", If(TicketNumber, ""))
