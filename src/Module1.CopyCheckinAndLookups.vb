@@ -286,7 +286,7 @@ Partial Module Module1
         Try
             Dim cmd, cmd1, cmd2 As MySqlCommand
             Dim dr, dr1, dr2 As MySqlDataReader
-            Dim NoteDGDepart, RemarkDrop As String
+            Dim RemarkDepart, RemarkDrop As String
             Dim PaxInfo, ReturnType As String
 
 
@@ -298,7 +298,7 @@ Partial Module Module1
             If dr2.Read Then
                 ' Stays Nothing when the ticket has no departure remark. String concatenation in
                 ' the insert then turns it into an empty string.
-                NoteDGDepart = MySqlHelper.EscapeString(dr2(0))
+                RemarkDepart = MySqlHelper.EscapeString(dr2(0))
             End If
             dr2.Close()
             ' ObjKoneksiMySQL is shared, so it is closed before the next query opens it again;
@@ -414,7 +414,7 @@ Partial Module Module1
                                    " '" & MySqlHelper.EscapeString(dr.Item("handphone").ToString()) & "','" & _
                                    MySqlHelper.EscapeString(dr.Item("remark").ToString()) & "','" & _
                                    PaxInfo & "','" & _
-                                   NoteDGDepart & "','" & _
+                                   RemarkDepart & "','" & _
                                    RemarkDrop & "')"
 
                 EksekusiQuerySQL(sSql)
