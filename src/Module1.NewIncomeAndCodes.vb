@@ -121,9 +121,9 @@ Partial Module Module1
 
 
     Public Function GenerateKodePreboking(ByVal BerangkatDari As String) As String
-        Dim KodeAgent, NomerPrebooking, KodeNomerPrebooking As String
+        Dim Awalan, NomerPrebooking, KodeNomerPrebooking As String
         KodeNomerPrebooking = ""
-        KodeAgent = ""
+        Awalan = ""
         NomerPrebooking = ""
 
         Try
@@ -150,36 +150,36 @@ Partial Module Module1
         End Try
 
         If BerangkatDari = "Sanur" Then
-            KodeAgent = "P"
+            Awalan = "P"
         Else
-            KodeAgent = "P"
+            Awalan = "P"
         End If
 
         If Len(NomerPrebooking) = 1 Then
-            KodeNomerPrebooking = KodeAgent & "0000000" & NomerPrebooking
+            KodeNomerPrebooking = Awalan & "0000000" & NomerPrebooking
         ElseIf Len(NomerPrebooking) = 2 Then
-            KodeNomerPrebooking = KodeAgent & "000000" & NomerPrebooking
+            KodeNomerPrebooking = Awalan & "000000" & NomerPrebooking
         ElseIf Len(NomerPrebooking) = 3 Then
-            KodeNomerPrebooking = KodeAgent & "00000" & NomerPrebooking
+            KodeNomerPrebooking = Awalan & "00000" & NomerPrebooking
         ElseIf Len(NomerPrebooking) = 4 Then
-            KodeNomerPrebooking = KodeAgent & "0000" & NomerPrebooking
+            KodeNomerPrebooking = Awalan & "0000" & NomerPrebooking
         ElseIf Len(NomerPrebooking) = 5 Then
-            KodeNomerPrebooking = KodeAgent & "000" & NomerPrebooking
+            KodeNomerPrebooking = Awalan & "000" & NomerPrebooking
         ElseIf Len(NomerPrebooking) = 6 Then
-            KodeNomerPrebooking = KodeAgent & "00" & NomerPrebooking
+            KodeNomerPrebooking = Awalan & "00" & NomerPrebooking
         ElseIf Len(NomerPrebooking) = 7 Then
-            KodeNomerPrebooking = KodeAgent & "0" & NomerPrebooking
+            KodeNomerPrebooking = Awalan & "0" & NomerPrebooking
         ElseIf Len(NomerPrebooking) = 8 Then
-            KodeNomerPrebooking = KodeAgent & NomerPrebooking
+            KodeNomerPrebooking = Awalan & NomerPrebooking
         End If
 
         Return KodeNomerPrebooking
     End Function
 
     Public Function GenerateKodeCheckin(ByVal BerangkatDari As String) As String
-        Dim KodeAgent, NomerCheckin, KodeNomerCheckin As String
+        Dim Awalan, NomerCheckin, KodeNomerCheckin As String
         KodeNomerCheckin = ""
-        KodeAgent = ""
+        Awalan = ""
         NomerCheckin = ""
 
         Try
@@ -206,36 +206,36 @@ Partial Module Module1
         End Try
 
         If BerangkatDari = "Sanur" Then
-            KodeAgent = "S"
+            Awalan = "S"
         Else
-            KodeAgent = "L"
+            Awalan = "L"
         End If
 
         If Len(Nomercheckin) = 1 Then
-            KodeNomerCheckin = KodeAgent & "0000000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "0000000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 2 Then
-            KodeNomerCheckin = KodeAgent & "000000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "000000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 3 Then
-            KodeNomerCheckin = KodeAgent & "00000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "00000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 4 Then
-            KodeNomerCheckin = KodeAgent & "0000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "0000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 5 Then
-            KodeNomerCheckin = KodeAgent & "000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 6 Then
-            KodeNomerCheckin = KodeAgent & "00" & Nomercheckin
+            KodeNomerCheckin = Awalan & "00" & Nomercheckin
         ElseIf Len(Nomercheckin) = 7 Then
-            KodeNomerCheckin = KodeAgent & "0" & Nomercheckin
+            KodeNomerCheckin = Awalan & "0" & Nomercheckin
         ElseIf Len(Nomercheckin) = 8 Then
-            KodeNomerCheckin = KodeAgent & Nomercheckin
+            KodeNomerCheckin = Awalan & Nomercheckin
         End If
 
         Return KodeNomerCheckin
     End Function
 
     Public Function GenerateKodeActivity() As String
-        Dim KodeAgent, NomerCheckin, KodeNomerCheckin As String
+        Dim Awalan, NomerCheckin, KodeNomerCheckin As String
         KodeNomerCheckin = ""
-        KodeAgent = ""
+        Awalan = ""
         NomerCheckin = ""
 
         Try
@@ -257,24 +257,24 @@ Partial Module Module1
             ObjKoneksiMySQL.Close()
         End Try
 
-        KodeAgent = "A"
+        Awalan = "A"
 
         If Len(Nomercheckin) = 1 Then
-            KodeNomerCheckin = KodeAgent & "0000000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "0000000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 2 Then
-            KodeNomerCheckin = KodeAgent & "000000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "000000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 3 Then
-            KodeNomerCheckin = KodeAgent & "00000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "00000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 4 Then
-            KodeNomerCheckin = KodeAgent & "0000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "0000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 5 Then
-            KodeNomerCheckin = KodeAgent & "000" & Nomercheckin
+            KodeNomerCheckin = Awalan & "000" & Nomercheckin
         ElseIf Len(Nomercheckin) = 6 Then
-            KodeNomerCheckin = KodeAgent & "00" & Nomercheckin
+            KodeNomerCheckin = Awalan & "00" & Nomercheckin
         ElseIf Len(Nomercheckin) = 7 Then
-            KodeNomerCheckin = KodeAgent & "0" & Nomercheckin
+            KodeNomerCheckin = Awalan & "0" & Nomercheckin
         ElseIf Len(Nomercheckin) = 8 Then
-            KodeNomerCheckin = KodeAgent & Nomercheckin
+            KodeNomerCheckin = Awalan & Nomercheckin
         End If
 
         Return KodeNomerCheckin
