@@ -310,9 +310,9 @@ Partial Module Module1
     ''' example, "42" becomes "C00000042". A value of length 0 or more than 8 gives an empty result.
     ''' </summary>
     Public Function GenerateKodeCharter() As String
-        Dim NomerTerakhir, HasilNomer, NomerBaru As String
+        Dim NomerTerakhir, Awalan, NomerBaru As String
         NomerBaru = ""
-        HasilNomer = ""
+        Awalan = ""
         NomerTerakhir = ""
         Try
             sSql = "Select NomerCharter from sysoffice_tiket"
@@ -329,23 +329,23 @@ Partial Module Module1
         Finally
             ObjKoneksiMySQL.Close()
         End Try
-        HasilNomer = "C"
+        Awalan = "C"
         If Len(NomerTerakhir) = 1 Then
-            NomerBaru = HasilNomer & "0000000" & NomerTerakhir
+            NomerBaru = Awalan & "0000000" & NomerTerakhir
         ElseIf Len(NomerTerakhir) = 2 Then
-            NomerBaru = HasilNomer & "000000" & NomerTerakhir
+            NomerBaru = Awalan & "000000" & NomerTerakhir
         ElseIf Len(NomerTerakhir) = 3 Then
-            NomerBaru = HasilNomer & "00000" & NomerTerakhir
+            NomerBaru = Awalan & "00000" & NomerTerakhir
         ElseIf Len(NomerTerakhir) = 4 Then
-            NomerBaru = HasilNomer & "0000" & NomerTerakhir
+            NomerBaru = Awalan & "0000" & NomerTerakhir
         ElseIf Len(NomerTerakhir) = 5 Then
-            NomerBaru = HasilNomer & "000" & NomerTerakhir
+            NomerBaru = Awalan & "000" & NomerTerakhir
         ElseIf Len(NomerTerakhir) = 6 Then
-            NomerBaru = HasilNomer & "00" & NomerTerakhir
+            NomerBaru = Awalan & "00" & NomerTerakhir
         ElseIf Len(NomerTerakhir) = 7 Then
-            NomerBaru = HasilNomer & "0" & NomerTerakhir
+            NomerBaru = Awalan & "0" & NomerTerakhir
         ElseIf Len(NomerTerakhir) = 8 Then
-            NomerBaru = HasilNomer & NomerTerakhir
+            NomerBaru = Awalan & NomerTerakhir
         End If
         Return NomerBaru
     End Function
