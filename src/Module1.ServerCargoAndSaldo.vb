@@ -154,9 +154,9 @@ Module Module1
     End Function
 
     Public Function GenerateKodeCargo(ByVal BerangkatDari As String) As String
-        Dim hitung, CountComplete As String
+        Dim Awalan, CountComplete As String
         CountComplete = ""
-        hitung = ""
+        Awalan = ""
         Dim NoUrutAkhir = ""
         Try
             If BerangkatDari = "Sanur" Then
@@ -179,21 +179,21 @@ Module Module1
         End Try
 
         If BerangkatDari = "Sanur" Then
-            hitung = "SC"
+            Awalan = "SC"
         Else
-            hitung = "LC"
+            Awalan = "LC"
         End If
 
         If Len(NoUrutAkhir) = 1 Then
-            CountComplete = hitung + "0000" + NoUrutAkhir
+            CountComplete = Awalan + "0000" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 2 Then
-            CountComplete = hitung + "000" + NoUrutAkhir
+            CountComplete = Awalan + "000" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 3 Then
-            CountComplete = hitung + "00" + NoUrutAkhir
+            CountComplete = Awalan + "00" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 4 Then
-            CountComplete = hitung + "0" + NoUrutAkhir
+            CountComplete = Awalan + "0" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) >= 5 Then
-            CountComplete = hitung + NoUrutAkhir
+            CountComplete = Awalan + NoUrutAkhir
         End If
         Return CountComplete
     End Function
@@ -567,9 +567,9 @@ Module Module1
     End Function
 
     Public Function GenerateKodeBalance() As String
-        Dim hitung, CountComplete As String
+        Dim Awalan, CountComplete As String
         CountComplete = ""
-        hitung = ""
+        Awalan = ""
         Dim NoUrutAkhir = ""
         Try
             sSql = "Select TiketBalance from sysoffice_tiket"
@@ -587,24 +587,24 @@ Module Module1
         Finally
             ObjKoneksiMySQL.Close()
         End Try
-        hitung = "B"
+        Awalan = "B"
 
         If Len(NoUrutAkhir) = 1 Then
-            CountComplete = hitung + "0000000" + NoUrutAkhir
+            CountComplete = Awalan + "0000000" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 2 Then
-            CountComplete = hitung + "000000" + NoUrutAkhir
+            CountComplete = Awalan + "000000" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 3 Then
-            CountComplete = hitung + "00000" + NoUrutAkhir
+            CountComplete = Awalan + "00000" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 4 Then
-            CountComplete = hitung + "0000" + NoUrutAkhir
+            CountComplete = Awalan + "0000" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 5 Then
-            CountComplete = hitung + "000" + NoUrutAkhir
+            CountComplete = Awalan + "000" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 6 Then
-            CountComplete = hitung + "00" + NoUrutAkhir
+            CountComplete = Awalan + "00" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 7 Then
-            CountComplete = hitung + "0" + NoUrutAkhir
+            CountComplete = Awalan + "0" + NoUrutAkhir
         ElseIf Len(NoUrutAkhir) = 8 Then
-            CountComplete = hitung + NoUrutAkhir
+            CountComplete = Awalan + NoUrutAkhir
         End If
         Return CountComplete
     End Function
