@@ -419,7 +419,7 @@ Partial Module Module1
 
     Function GetMaxBoat(ByVal NamaBoat As String) As String
         Dim dr As MySqlDataReader
-        Dim xKode As String = ""
+        Dim xKapasitas As String = ""
         Try
             Dim NB() As String = NamaBoat.Split(","c)
             Dim sCollect As String = ""
@@ -440,7 +440,7 @@ Partial Module Module1
             dr = mycommand.ExecuteReader
 
             While dr.Read
-                xKode = dr(0).ToString
+                xKapasitas = dr(0).ToString
             End While
 
             dr.Close()
@@ -450,7 +450,7 @@ Partial Module Module1
             ObjKoneksiMySQL9.Close()
         End Try
 
-        Return xKode
+        Return xKapasitas
 
     End Function
 
