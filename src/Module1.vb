@@ -195,13 +195,13 @@ Partial Module Module1
     End Function
 
     Public Function KonfirmasiBayar(Pesan As String) As Boolean
-        Dim hapus As Boolean = False
+        Dim Setuju As Boolean = False
         If XtraMessageBox.Show(Pesan, "Konfirmasi Pembayaran",
             MessageBoxButtons.YesNo,
             MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            hapus = True
+            Setuju = True
         End If
-        Return hapus
+        Return Setuju
     End Function
 
     Public Function KonfirmasiHapusPax() As Boolean
@@ -225,13 +225,13 @@ Partial Module Module1
     End Function
 
     Public Function KonfirmPush() As Boolean
-        Dim hapus As Boolean = False
+        Dim Setuju As Boolean = False
         If XtraMessageBox.Show("Re-Push Data ini?", "Konfirmasi",
            MessageBoxButtons.YesNo,
            MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            hapus = True
+            Setuju = True
         End If
-        Return hapus
+        Return Setuju
     End Function
 
     Public Function KonfirmasiHapusEditAcc() As Boolean
