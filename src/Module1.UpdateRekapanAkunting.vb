@@ -651,15 +651,15 @@ Partial Module Module1
 
             'pembayaran komisi bulan ini
             Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "'  and jenis_payment='Fee' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and MONTH(depart_date)='" & Bulan & "' and YEAR(depart_date)='" & Tahun2 & "')  "
-            Dim perintahTotalTerbayarFeeKemarin As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
+            Dim perintahTotalTerbayarFeeSekarang As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()
-            Dim RTotalTerbayarFeeKemarin As MySqlDataReader = perintahTotalTerbayarFeeKemarin.ExecuteReader
+            Dim RTotalTerbayarFeeSekarang As MySqlDataReader = perintahTotalTerbayarFeeSekarang.ExecuteReader
 
-            If RTotalTerbayarFeeKemarin.Read Then
-                CariTotalFee = RTotalTerbayarFeeKemarin.Item(0)
+            If RTotalTerbayarFeeSekarang.Read Then
+                CariTotalFee = RTotalTerbayarFeeSekarang.Item(0)
             End If
-            RTotalTerbayarFeeKemarin.Close()
+            RTotalTerbayarFeeSekarang.Close()
             ObjKoneksiMySQL2.Close()
             If CariTotalFee > 0 Then
 
