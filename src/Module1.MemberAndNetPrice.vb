@@ -455,7 +455,7 @@ Partial Module Module1
         Dim hotel_paket As String = ""
         Dim paket As String = ""
         Dim islocal As Boolean = False
-        Dim JumlahDiskonMember As Decimal = 0.0
+        Dim PersenDiskon As Decimal = 0.0
         Dim TambahanLeb As String = ""
         ' Only the agent name is escaped. The column parts and KondisiCari come from fixed
         ' literals chosen below.
@@ -633,11 +633,11 @@ Partial Module Module1
         If TypePembayaran = "Saldo" Then
             If islocal = False Then
 
-                JumlahDiskonMember = GetDiskonSaldo(NamaAgent)
+                PersenDiskon = GetDiskonSaldo(NamaAgent)
                 ' The saldo discount is a percentage. For example, 1,000,000 at 5 gives 1,000,000
                 ' - 50,000 = 950,000. The global is written only on this non-local saldo path, so
                 ' elsewhere it keeps the last value set.
-                NominalSetelahDiskonSaldo = JumlahdenganNominal - (JumlahdenganNominal * JumlahDiskonMember / 100)
+                NominalSetelahDiskonSaldo = JumlahdenganNominal - (JumlahdenganNominal * PersenDiskon / 100)
                 JumlahdenganNominal = NominalSetelahDiskonSaldo
                 hasil = JumlahdenganNominal
 
