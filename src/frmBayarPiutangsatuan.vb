@@ -103,7 +103,7 @@ Public Class frmBayarPiutangsatuan
     End Sub
 
 
-    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBayar.Click
+    Private Sub btnBayar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBayar.Click
         Dim sPesan As String = ""
         sPesan = "Simpan data ini??" & vbCrLf & vbCrLf & _
                     "Nama Agent : " & Me.cmbAgent.Text & vbCrLf & _
@@ -196,7 +196,7 @@ Public Class frmBayarPiutangsatuan
         
     End Sub
 
-    Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCetakInvoice.Click
+    Private Sub btnCetakInvoice_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCetakInvoice.Click
         If Me.lblPrintDate.Text = "" Then
             Peringatan("Tanggal harus dipilih")
             Exit Sub

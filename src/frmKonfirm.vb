@@ -23,11 +23,7 @@ Public Class frmKonfirm
         Me.Hide()
     End Sub
 
-    ''' <summary>
-    ''' Despite its name, this handler is wired to btnPrint, not SimpleButton3. The Hapus button
-    ''' uses SimpleButton3_Click_1.
-    ''' </summary>
-    Private Sub SimpleButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
+    Private Sub btnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPrint.Click
         frmCetakPrebooking.ShowDialog()
     End Sub
 
@@ -50,7 +46,7 @@ Public Class frmKonfirm
         Me.Dispose()
     End Sub
 
-    Private Sub SimpleButton3_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
+    Private Sub SimpleButton3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SimpleButton3.Click
         ' Any down payment above zero blocks deletion outright. Only a zero or negative amount
         ' reaches the confirmation prompt.
         If GlobalNominalDP > 0 Then

@@ -94,7 +94,7 @@ Partial Public Class frmLaporanPickupDrop
     ''' <summary>
     ''' Does the same as SimpleButton10.
     ''' </summary>
-    Private Sub SimpleButton1_Click_1(sender As Object, e As EventArgs) Handles SimpleButton1.Click
+    Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         DateNominalDriver = dtDateDepartFilter.Text
         frmInfoNominalDriver.ShowDialog()
     End Sub

@@ -244,7 +244,7 @@ Partial Public Class frmLaporanPickupDrop
         End If
     End Sub
 
-    Private Sub SimpleButton11_Click(sender As Object, e As EventArgs) Handles btnExcelDrop.Click
+    Private Sub btnExcelDrop_Click(sender As Object, e As EventArgs) Handles btnExcelDrop.Click
         Dim Save As New SaveFileDialog
 
         'Filter berdasarkan ekstensi

@@ -95,7 +95,7 @@ Partial Public Class frmLaporanPickupDrop
     ''' checked, it lists that driver's pickups for every date and time. Otherwise it lists only the
     ''' filtered date and time.
     ''' </summary>
-    Private Sub DridDataPickup_DoubleClick(sender As System.Object, e As System.EventArgs) Handles DridDataPickupSanur.DoubleClick
+    Private Sub DridDataPickupSanur_DoubleClick(sender As System.Object, e As System.EventArgs) Handles DridDataPickupSanur.DoubleClick
         Dim xMsg As String = ""
         Dim xDriver As String = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(10))
         If ckPrebooking.Checked = True Then

@@ -78,7 +78,7 @@ Partial Public Class frmLaporanPickupDrop
     ''' <summary>
     ''' Handles btnInfoNominalDriver and exports the drop grid.
     ''' </summary>
-    Private Sub SimpleButton1_Click(sender As System.Object, e As System.EventArgs) Handles btnInfoNominalDriver.Click
+    Private Sub btnInfoNominalDriver_Click(sender As System.Object, e As System.EventArgs) Handles btnInfoNominalDriver.Click
         Dim sFile1 As New SaveFileDialog()
 
         With sFile1

@@ -71,11 +71,7 @@ Partial Public Class frmLaporanPiutang2021
         txtSisaFeeTotal.SelectionStart = Len(txtSisaFeeTotal.Text)
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause binds this method to txtPembayaranFeeLaluCash, not to a box matching the
-    ''' method name. Renaming either one does not move the binding.
-    ''' </summary>
-    Private Sub txtPembayaranFeeLalu_EditValueChanged(sender As Object, e As EventArgs) Handles txtPembayaranFeeLaluCash.EditValueChanged
+    Private Sub txtPembayaranFeeLaluCash_EditValueChanged(sender As Object, e As EventArgs) Handles txtPembayaranFeeLaluCash.EditValueChanged
         If txtPembayaranFeeLaluCash.Text = "" Or Not IsNumeric(txtPembayaranFeeLaluCash.Text) = True Then
             Exit Sub
         End If
@@ -87,10 +83,7 @@ Partial Public Class frmLaporanPiutang2021
         txtPembayaranFeeLaluCash.SelectionStart = Len(txtPembayaranFeeLaluCash.Text)
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause binds this method to txtPembayaranFeeSebelumCash.
-    ''' </summary>
-    Private Sub txtPembayaranFeeSebelum_EditValueChanged(sender As Object, e As EventArgs) Handles txtPembayaranFeeSebelumCash.EditValueChanged
+    Private Sub txtPembayaranFeeSebelumCash_EditValueChanged(sender As Object, e As EventArgs) Handles txtPembayaranFeeSebelumCash.EditValueChanged
         If txtPembayaranFeeSebelumCash.Text = "" Or Not IsNumeric(txtPembayaranFeeSebelumCash.Text) = True Then
             Exit Sub
         End If
@@ -102,10 +95,7 @@ Partial Public Class frmLaporanPiutang2021
         txtPembayaranFeeSebelumCash.SelectionStart = Len(txtPembayaranFeeSebelumCash.Text)
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause binds this method to txtPembayaranFeeBerjalanCash.
-    ''' </summary>
-    Private Sub txtPembayaranFeeBerjalan_EditValueChanged(sender As Object, e As EventArgs) Handles txtPembayaranFeeBerjalanCash.EditValueChanged
+    Private Sub txtPembayaranFeeBerjalanCash_EditValueChanged(sender As Object, e As EventArgs) Handles txtPembayaranFeeBerjalanCash.EditValueChanged
         If txtPembayaranFeeBerjalanCash.Text = "" Or Not IsNumeric(txtPembayaranFeeBerjalanCash.Text) = True Then
             Exit Sub
         End If
@@ -117,10 +107,7 @@ Partial Public Class frmLaporanPiutang2021
         txtPembayaranFeeBerjalanCash.SelectionStart = Len(txtPembayaranFeeBerjalanCash.Text)
     End Sub
 
-    ''' <summary>
-    ''' The Handles clause binds this method to txtPembayaranFeeTotalCash.
-    ''' </summary>
-    Private Sub txtPembayaranFeeTotal_EditValueChanged(sender As Object, e As EventArgs) Handles txtPembayaranFeeTotalCash.EditValueChanged
+    Private Sub txtPembayaranFeeTotalCash_EditValueChanged(sender As Object, e As EventArgs) Handles txtPembayaranFeeTotalCash.EditValueChanged
         If txtPembayaranFeeTotalCash.Text = "" Or Not IsNumeric(txtPembayaranFeeTotalCash.Text) = True Then
             Exit Sub
         End If

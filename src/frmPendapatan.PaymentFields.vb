@@ -198,10 +198,7 @@ Partial Public Class frmPendapatan
         frmReprintInvoice.ShowDialog()
     End Sub
 
-    ''' <summary>
-    ''' The handler name does not match its control. The Handles clause ties it to txtBruto2.
-    ''' </summary>
-    Private Sub TextEdit9_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBruto2.EditValueChanged
+    Private Sub txtBruto2_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtBruto2.EditValueChanged
         If txtBruto2.Text = "" Or Not IsNumeric(txtBruto2.Text) Then
             Exit Sub
         End If
@@ -346,7 +343,7 @@ Partial Public Class frmPendapatan
         txtInvoiceTotal.SelectionStart = Len(txtInvoiceTotal.Text)
     End Sub
 
-    Private Sub TextEdit5_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPaidbySaldo.EditValueChanged
+    Private Sub txtPaidbySaldo_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPaidbySaldo.EditValueChanged
         If txtPaidbySaldo.Text = "" Or Not IsNumeric(txtPaidbySaldo.Text) Then
             Exit Sub
         End If

@@ -174,7 +174,7 @@ Public Class AccountingTests
                                                                         b.cmbJenisPembayaran.Text = "Bank BCA"
                                                                         b.cmbBank.Text = "BCA"
                                                                         b.txtJumlahdiBayarkan.Text = "100000"
-                                                                        Click(b, "SimpleButton1_Click")
+                                                                        Click(b, "btnBayar_Click")
                                                                     End Sub))
         Assert.Contains(Said, Function(m) m.StartsWith("Proses Sukses"))
         Assert.Equal(100000, Num("SELECT InvoicePayment_BCA FROM sysoffice_pendapatan WHERE ticket_number='H12A-S39A'"))
@@ -193,7 +193,7 @@ Public Class AccountingTests
                                      Sub(k) Modal(Of frmBayarPiutangsatuan)(Sub() Handler(k, "SimpleButton2_Click"),
                                                                             Sub(b)
                                                                                 b.cmbJenisPembayaran.Text = "Cash"
-                                                                                Click(b, "SimpleButton1_Click")
+                                                                                Click(b, "btnBayar_Click")
                                                                             End Sub))
         Assert.Contains(Said, Function(m) m.StartsWith("Proses Sukses"))
         Assert.Equal(40000, Num("SELECT InvoicePayment_Cash FROM sysoffice_pendapatan WHERE ticket_number='H12A-S39F'"))
@@ -208,7 +208,7 @@ Public Class AccountingTests
                                                                     Sub(b)
                                                                         b.cmbJenisPembayaran.Text = "Cash"
                                                                         b.txtJumlahdiBayarkan.Text = "60000"
-                                                                        Click(b, "SimpleButton1_Click")
+                                                                        Click(b, "btnBayar_Click")
                                                                     End Sub))
         Assert.Contains(Said, Function(m) m.Contains("tidak boleh lebih besar"))
         Assert.Equal(50000, Num("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12A-S39B'"))

@@ -186,7 +186,7 @@ Public Class ReservasiTests
         Papan()
         Pilih(tiket)
         Dim konfirm = Global.ZenneRix.My.MyProject.Forms.frmKonfirm
-        Assert.Contains("frmKonfirmHapusPrebooking", Dialogs(Sub() Handler(konfirm, "SimpleButton3_Click_1")))
+        Assert.Contains("frmKonfirmHapusPrebooking", Dialogs(Sub() Handler(konfirm, "SimpleButton3_Click")))
         Dim hapus = Global.ZenneRix.My.MyProject.Forms.frmKonfirmHapusPrebooking
         Member(hapus, "txtPassword").Text = "h10b_wrong"
         Assert.Contains(Dialogs(Sub() Handler(hapus, "btnVerifikasi_Click")), Function(m) m.Contains("salah"))
