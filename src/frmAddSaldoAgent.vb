@@ -200,7 +200,7 @@ Public Class frmAddSaldoAgent
         ' SisaSaldo is filled in only after the insert, on the row with the highest id for this
         ' agent. The history insert must therefore come first, or an older row would be
         ' overwritten.
-        SaldoTotal = GetNominalDiskon(txtAgent.Text)
+        SaldoTotal = GetSisaSaldoAgent(txtAgent.Text)
         id = GetMaxIDHistoryTopup(txtAgent.Text)
         sSql = "update sysoffice_history_topup set SisaSaldo = '" & SaldoTotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & MySqlHelper.EscapeString(txtAgent.Text) & "' and kode_history='" & id & "'"
         EksekusiQuery(sSql)

@@ -354,7 +354,7 @@ Public Class frmCancelPasCheckin
     ''' This fills cmbPaymentType with the payment types the agent's flags allow.
     ''' </summary>
     Private Sub txtAgent_EditValueChanged(sender As Object, e As EventArgs) Handles txtAgent.EditValueChanged
-        Dim Num_AmbilNetAgent As Decimal = GetNominalDiskon(txtAgent.Text)
+        Dim Num_AmbilNetAgent As Decimal = GetSisaSaldoAgent(txtAgent.Text)
         Dim IndCash As Integer
         Dim IndCredit As Integer
         Dim IndSaldo As Integer

@@ -72,7 +72,7 @@ Public Class frmSupervisor
                 sSql = "insert into sysoffice_history_topup values ('','" & SqlTeks(xTicketNumber) & "','" & SqlTeks(NamaAgentHapus) & "','" & _
                   Format(Now, "yyyy-MM-dd") & "','" & 0 & "','" & 0 & "','" & 0 & "','0','0','" & keteranganny & "','" & SqlTeks(NamaSupervisor) & "')"
                 EksekusiQuery(sSql)
-                jumlahsaldo = GetNominalDiskon(NamaAgentHapus)
+                jumlahsaldo = GetSisaSaldoAgent(NamaAgentHapus)
                 KodeHistory = GetMaxIDHistoryTopup(NamaAgentHapus)
                 sSql = "update sysoffice_history_topup set SisaSaldo = '" & jumlahsaldo.ToString(System.Globalization.CultureInfo.InvariantCulture) & "' where nama_agent='" & SqlTeks(NamaAgentHapus) & "' and kode_history='" & _
                     SqlTeks(KodeHistory) & "'"
