@@ -88,10 +88,10 @@ Partial Public Class frmLaporanPickupDrop
                 latest_payment_amount_Driver_value = GridView5.GetRowCellValue(i, GridView5.Columns(18))
             End If
 
-            ' The delete runs before the fee check and has no PICKUP/DROP filter. Saving a row
-            ' with a zero or empty fee therefore removes any fee row stored under this key,
-            ' including a DROP row.
-            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & AmanSQL(TicketNumber) & "'"
+            ' The delete runs before the fee check and takes only the PICKUP fee row. Saving a
+            ' row with a zero or empty fee therefore removes the pickup fee stored under this key
+            ' and leaves a DROP row in place.
+            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & AmanSQL(TicketNumber) & "' and statusnya='PICKUP'"
             Call EksekusiQuery(sSql)
 
             ' Only these three exact strings give Lembongan. Any other text, including another
@@ -102,8 +102,8 @@ Partial Public Class frmLaporanPickupDrop
                 lokasi_driver = "Sanur"
             End If
 
-            ' Only a positive fee creates a row. Zero or DBNull leaves the ticket with no fee row
-            ' after the delete above.
+            ' Only a positive fee creates a row. Zero or DBNull leaves the ticket with no PICKUP fee
+            ' row after the delete above.
             If latest_payment_amount_Driver_value > 0 Then
                 ' Values are positional, so their order must match the table's column order. A new
                 ' fee row always starts as 'BELUM'.
@@ -263,10 +263,10 @@ Partial Public Class frmLaporanPickupDrop
                 latest_payment_amount_Driver_value = GridView6.GetRowCellValue(i, GridView6.Columns(17))
             End If
 
-            ' The delete runs before the fee check and has no PICKUP/DROP filter. Saving a row
-            ' with a zero or empty fee therefore removes any fee row stored under this key,
-            ' including a PICKUP row.
-            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & AmanSQL(TicketNumber) & "'"
+            ' The delete runs before the fee check and takes only the DROP fee row. Saving a row
+            ' with a zero or empty fee therefore removes the drop fee stored under this key and
+            ' leaves a PICKUP row in place.
+            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & AmanSQL(TicketNumber) & "' and statusnya='DROP'"
             Call EksekusiQuery(sSql)
 
             ' This is the reverse of the pickup mapping. Here 08:30, 12:30 and 16:00 give Sanur,

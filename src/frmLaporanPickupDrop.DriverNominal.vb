@@ -33,7 +33,7 @@ Partial Public Class frmLaporanPickupDrop
 
     ''' <summary>
     ''' Saves the fee on each visible pickup row for its ticket. A row with an empty or zero fee
-    ''' ends up with no stored fee.
+    ''' ends up with no stored pickup fee.
     ''' </summary>
     Private Sub btnSimpanNominalDriver_Click(sender As Object, e As EventArgs) Handles btnSimpanNominalDriver.Click
         'SIMPAN NOMINAL UNTUK DRIVER AGAR TERINPUT KE LAPORAN SISOFFICE UNTUK DRIVER------------
@@ -65,9 +65,9 @@ Partial Public Class frmLaporanPickupDrop
                 nom = GridView5.GetRowCellValue(i, GridView5.Columns(18))
 
             End If
-            ' Deleting first lets a repeated save replace the ticket's fee instead of adding a
-            ' second row.
-            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & SqlText(tiket_nomer) & "'"
+            ' Deleting first lets a repeated save replace the ticket's pickup fee instead of adding
+            ' a second row. A DROP fee row of the same ticket stays.
+            sSql = "delete from sysoffice_driver_nominal where tiket_nomer='" & SqlText(tiket_nomer) & "' and statusnya='PICKUP'"
             EksekusiQuery(sSql)
             ' Only a positive fee gets a new row, so entering 0 clears the old fee.
             chk = (nom > 0.0)

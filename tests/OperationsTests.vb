@@ -355,6 +355,33 @@ Public Class OperationsTests
     End Sub
 
     <Fact>
+    Public Sub PickupAndDropFeesOfOneTicketAreSavedWithoutTakingTheOther()
+        Hotel("h11b Hotel37", "h11b Area37")
+        Pickup("H11B3701", "2031-04-07", "h11b Hotel37")
+        Sql("INSERT INTO sysoffice_checkin (TicketNumber, TicketNumber_Count, Departure, DateDeparture, TimeDeparture, PassangerName, DropOffDep) VALUES ('H11B3701', 1, 'Sanur', '2031-04-07', '09:30', 'h11b guest', 'h11b Hotel37')")
+        ' The ticket also has a drop fee: each save replaces only the fee of its own grid.
+        Sql("INSERT INTO sysoffice_driver_nominal (tiket_nomer, nominal, statusnya) VALUES ('H11B3701', 30000, 'DROP')")
+        Dim fees = Function() CStr(Scalar("SELECT group_concat(concat(statusnya, '=', nominal) ORDER BY statusnya) FROM sysoffice_driver_nominal WHERE tiket_nomer='H11B3701'"))
+        Nav("NavBarItem5_LinkClicked")
+        Dim rep = Global.ZenneRix.My.MyProject.Forms.frmLaporanPickupDrop
+        rep.dtDateDepartFilter.Text = "2031-04-07"
+        rep.cmbTimePickup.Text = "09:30"
+        rep.cmbTimeDrop.Text = "09:30"
+        Dialogs(Sub() Handler(rep, "SimpleButton3_Click"))
+        Dim v = rep.GridView5
+        v.SetRowCellValue(RowOf(v, 1, "H11B3701"), v.Columns(18), 50000D)
+        Dialogs(Sub() Handler(rep, "btnSimpanDriverPickup_Click"))
+        Assert.Equal("DROP=30000,PICKUP=50000", fees())
+        v.SetRowCellValue(RowOf(v, 1, "H11B3701"), v.Columns(18), 55000D)
+        Dialogs(Sub() Handler(rep, "btnSimpanNominalDriver_Click"))
+        Assert.Equal("DROP=30000,PICKUP=55000", fees())
+        Dim d = rep.GridView6
+        d.SetRowCellValue(RowOf(d, 1, "H11B3701"), d.Columns(17), 40000D)
+        Dialogs(Sub() Handler(rep, "btnSimpanDriverDrop_Click"))
+        Assert.Equal("DROP=40000,PICKUP=55000", fees())
+    End Sub
+
+    <Fact>
     Public Sub PickupScheduleShowsThenStopsAtTheSqlServerStaging()
         Hotel("h11b Hotel28", "h11b Area28")
         Pickup("H11B2802", "2031-04-03", "h11b Hotel28", "h11b Driver28")
