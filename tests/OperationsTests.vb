@@ -459,6 +459,30 @@ Public Class OperationsTests
     End Sub
 
     <Fact>
+    Public Sub AChosenTimeNarrowsThePickupRowsOfBothReportTabs()
+        Hotel("h11b Hotel38", "h11b Area38")
+        Pickup("H11B3801", "2031-04-08", "h11b Hotel38")
+        Pickup("H11B3802", "2031-04-08", "h11b Hotel38")
+        Pickup("H11B3803", "2031-04-08", "h11b Hotel38")
+        Sql("UPDATE sysoffice_prebooking SET TimeDeparture='13:30' WHERE TicketNumber='H11B3802'")
+        Sql("UPDATE sysoffice_prebooking SET TimeDeparture='08:30' WHERE TicketNumber='H11B3803'")
+        ' Sanur lists the 09:30 and 13:30 pickups, Lembongan the 08:30 one; a chosen time keeps the others out.
+        Nav("NavBarItem17_LinkClicked")
+        Dim rep = Global.ZenneRix.My.MyProject.Forms.frmLaporanUmumDriver
+        rep.CKAll.Checked = False
+        rep.dtAwal.Text = "2031-04-08"
+        rep.dtAkhir.Text = "2031-04-08"
+        rep.cmbTime.Text = "09:30"
+        Dialogs(Sub() Handler(rep, "SimpleButton3_Click"))
+        Assert.True(RowOf(rep.GridView1, 1, "H11B3801") >= 0)
+        Assert.Equal(-1, RowOf(rep.GridView1, 1, "H11B3802"))
+        Assert.Equal(-1, RowOf(rep.GridView3, 12, "H11B3803"))
+        rep.cmbTime.Text = "08:30"
+        Dialogs(Sub() Handler(rep, "SimpleButton3_Click"))
+        Assert.True(RowOf(rep.GridView3, 12, "H11B3803") >= 0)
+    End Sub
+
+    <Fact>
     Public Sub AreaIsSavedWithPriceAndPickupTimesAndADynamicAreaGetsItsTimes()
         Sql("DELETE FROM sysoffice_extra WHERE lokasi='h11b Zone'")
         Sql("DELETE FROM sysoffice_area WHERE lokasi='h11b Zone'")
