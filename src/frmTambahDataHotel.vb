@@ -178,15 +178,12 @@ Public Class frmTambahDataHotel
 
     End Sub
 
-    ''' <summary>
-    ''' This query has no status_hide filter, so hidden hotels of the chosen area are listed too.
-    ''' </summary>
     Private Sub cmbLokasi_EditValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLokasi.EditValueChanged
         ' Kosong sets the area to "", and this guard keeps that from running an empty filter.
         If cmbLokasi.Text <> "" Then
             objDataSet = New DataSet
             ObjKoneksiMySQL.Close()
-            sSql = "select * from sysoffice_hotels where str_lokasi=@lokasi order by 2 asc"
+            sSql = "select * from sysoffice_hotels where str_lokasi=@lokasi and status_hide=0 order by 2 asc"
             objDataAdapter = New MySqlDataAdapter(sSql, ObjKoneksiMySQL)
             objDataAdapter.SelectCommand.Parameters.AddWithValue("@lokasi", cmbLokasi.Text)
             objDataAdapter.Fill(objDataSet, "Data")

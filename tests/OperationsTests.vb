@@ -555,6 +555,25 @@ Public Class OperationsTests
     End Sub
 
     <Fact>
+    Public Sub AChosenAreaListsNoHiddenHotel()
+        Hotel("h11b Shown", "h11b Area39")
+        Sql("DELETE FROM sysoffice_hotels WHERE str_nama_hotel='h11b Hidden'")
+        ' As the delete button leaves it (status_hide=1).
+        Sql("INSERT INTO sysoffice_hotels (str_lokasi, str_nama_hotel, status_hide) VALUES ('h11b Area39', 'h11b Hidden', 1)")
+        Nav("NavBarItem4_LinkClicked")
+        Dim h = Global.ZenneRix.My.MyProject.Forms.frmTambahDataHotel
+        Dialogs(Sub() Handler(h, "cmbLokasi_Click"),
+                onForm:=Sub(f)
+                            Dim p = DirectCast(f, frmPopUpArea)
+                            p.txtCari.Text = "h11b Area39"
+                            p.GridView1.FocusedRowHandle = RowOf(p.GridView1, 0, "h11b Area39")
+                            Handler(p, "GridData_DoubleClick")
+                        End Sub)
+        Assert.True(RowOf(h.GridView1, 2, "h11b Shown") >= 0)
+        Assert.Equal(-1, RowOf(h.GridView1, 2, "h11b Hidden"))
+    End Sub
+
+    <Fact>
     Public Sub MemberIsRegisteredDeactivatedGetsABarcodeAndTheCardStopsAtTheAccessStaging()
         Sql("DELETE FROM sysoffice_member WHERE nama_member='h11b Member'")
         Sql("DELETE FROM sysoffice_agent WHERE nama_agent='h11b Agent'")
