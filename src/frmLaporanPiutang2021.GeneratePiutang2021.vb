@@ -310,6 +310,10 @@ Partial Public Class frmLaporanPiutang2021
             EksekusiQuery(SQLCmd)
          End If
 
+         ' Remaining older commission: komisi_lama plus komisi_lalu minus the three older
+         ' commission payments stored just above.
+         SQLCmd = "update calvator_piutang_2021 set sisa_komisi_lalu = (komisi_lama + komisi_lalu - pembayaran_komisi_lalu - pembayaran_komisi_lalu_bca - pembayaran_komisi_lalu_bri) where nama_agent='" & NamaAgent & "' and periode_bulan='" & PeriodeBulan & "' and periode_tahun='" & PeriodeTahun & "'"
+         EksekusiQuery(SQLCmd)
 
          ' Only account payments go into this total. The commission payments stored just above
          ' stay in their own columns.

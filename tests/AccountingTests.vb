@@ -567,6 +567,24 @@ Public Class AccountingTests
         g.Close()
     End Sub
 
+    ' A fee on a ticket three months back is still owed to the agent in the aging's fee total.
+    <Fact>
+    Public Sub J43_AgingCountsTheOlderFeeStillOwed()
+        LoginAs("Akunting")
+        AddPendapatan("H12A-S43B", 0, 25000)
+        Sql("UPDATE sysoffice_pendapatan SET depart_date=@p0 WHERE ticket_number='H12A-S43B'", Format(Now.AddMonths(-3), "yyyy-MM-15"))
+        ' The agent's rows staged for the aging, as the collection board stages them: only this ticket.
+        Sql("DELETE FROM sysoffice_pendapatan_piutang WHERE agent=@p0", Agent)
+        Sql("INSERT INTO sysoffice_pendapatan_piutang SELECT * FROM sysoffice_pendapatan WHERE ticket_number='H12A-S43B'")
+        Dim f = Global.ZenneRix.My.MyProject.Forms.frmLaporanPiutang2021
+        Dialogs(Sub() Handler(Utama, "NavBarItem11_LinkClicked"))
+        f.cmbBulan.SelectedIndex = Now.Month - 1
+        f.cmbTahun.Text = Format(Now, "yyyy")
+        Click(f, "SimpleButton6_Click")
+        Assert.Equal(25000, Num("SELECT grand_total_sisa_komisi FROM calvator_piutang_2021 WHERE nama_agent=@p0 AND periode_bulan=@p1 AND periode_tahun=@p2", Agent, f.cmbBulan.Text, f.cmbTahun.Text))
+        f.Close()
+    End Sub
+
     ' ---- 44 EDC receivables ----
 
     Private Sub MakeEdc(ticket As String)
