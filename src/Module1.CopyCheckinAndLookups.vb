@@ -421,6 +421,7 @@ Partial Module Module1
             Loop
             dr.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
             ObjKoneksiMySQL.Close()
         End Try

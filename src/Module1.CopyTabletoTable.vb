@@ -127,9 +127,10 @@ Partial Module Module1
             Next
             ObjKoneksiOLEDB.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
-            ' Closes the shared connection even when a step fails. Errors are not passed to the
-            ' caller.
+            ' Closes the shared connection even when a step fails. An error is shown, not passed
+            ' to the caller.
             ObjKoneksiMySQL.Close()
         End Try
     End Sub

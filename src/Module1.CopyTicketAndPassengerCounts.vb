@@ -160,6 +160,7 @@ Partial Module Module1
             Next
             ObjKoneksiOLEDB.Close()
         Catch ex As Exception
+            MsgBox(ex.Message)
         Finally
 
             ObjKoneksiMySQL.Close()

@@ -291,6 +291,19 @@ Public Class BookingTests
         Dialogs(Sub() Handler(b, "PictureBox1_Click"))
     End Sub
 
+    ' Both double-clicks of the board copy the ticket to the MS Access print staging first; the
+    ' copy fails here (no OleDb provider) and its error shows before the confirmation opens.
+    <Fact>
+    Public Sub StagingCopyErrorShowsBeforeTheConfirmation()
+        Dim b = Board()
+        Fokus(b.GridView1, "TicketNumber", Prebooking(b, "h10a copy pre"))
+        Dim said = Dialogs(Sub() Handler(b, "GridData_DoubleClick"), onForm:=Sub(f) Handler(f, "PictureBox1_Click"))
+        Assert.Equal({"OleDb is not implemented.", "frmKonfirm"}, said.ToArray())
+        Fokus(b.GridView2, "TicketNumber", Checkin(b, "h10a copy ci"))
+        said = Dialogs(Sub() Handler(b, "GridDataCheckin_DoubleClick"), onForm:=Sub(f) Handler(f, "PictureBox1_Click"))
+        Assert.Equal({"OleDb is not implemented.", "OleDb is not implemented.", "frmKonfirmCheckin"}, said.ToArray())
+    End Sub
+
     ''' <summary>The password of the supervisor row frmSupervisor checks (CekSupervisor("", password)).</summary>
     Private Function Supervisor() As String
         Sql("INSERT INTO sysoffice_user (server_kode, password, nama_user, status_user, kantor, status_supervisor) VALUES ('', 'h10c_spv', 'h10c Spv', 'Owner', 'Office Sanur', 'YA') ON DUPLICATE KEY UPDATE status_supervisor='YA'")
