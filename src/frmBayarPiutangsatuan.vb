@@ -134,8 +134,18 @@ Public Class frmBayarPiutangsatuan
                 EksekusiQuery(sSql)
 
                 'simpan history pembayaran account
-                sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & TiketNumberBayarFee & "','" & Me.lblPrintDate.Text & "','" & CDbl(Me.txtJumlahdiBayarkan.Text) & "','" & Me.cmbJenisPembayaran.Text & "','" & Me.lblPrintBy.Text & "','ACCOUNT','" & Me.cmbBank.Text & "')"
-                EksekusiQuery(sSql)
+                sSql = "Insert into sysoffice_bayar_acc_fee value ('',@ticket,@tgl,@nominal,@jenis,@by,'ACCOUNT',@bank)"
+                Dim cmdBayar As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                cmdBayar.Parameters.AddWithValue("@ticket", TiketNumberBayarFee)
+                cmdBayar.Parameters.AddWithValue("@tgl", Me.lblPrintDate.Text)
+                cmdBayar.Parameters.AddWithValue("@nominal", CDbl(Me.txtJumlahdiBayarkan.Text))
+                cmdBayar.Parameters.AddWithValue("@jenis", Me.cmbJenisPembayaran.Text)
+                cmdBayar.Parameters.AddWithValue("@by", Me.lblPrintBy.Text)
+                cmdBayar.Parameters.AddWithValue("@bank", Me.cmbBank.Text)
+                ObjKoneksiMySQL9.Close()
+                ObjKoneksiMySQL9.Open()
+                cmdBayar.ExecuteNonQuery()
+                ObjKoneksiMySQL9.Close()
 
                 sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) - (InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI) " & _
                        " where ticket_number='" & TiketNumberBayarFee & "'"
@@ -155,8 +165,18 @@ Public Class frmBayarPiutangsatuan
                 EksekusiQuery(sSql)
 
                 'save history pembayaran
-                sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & TiketNumberBayarFee & "','" & Me.lblPrintDate.Text & "','" & CDbl(Me.txtJumlahdiBayarkan.Text) & "','" & Me.cmbJenisPembayaran.Text & "','" & Me.lblPrintBy.Text & "','ACCOUNT','" & Me.cmbBank.Text & "')"
-                EksekusiQuery(sSql)
+                sSql = "Insert into sysoffice_bayar_acc_fee value ('',@ticket,@tgl,@nominal,@jenis,@by,'ACCOUNT',@bank)"
+                Dim cmdBayar As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                cmdBayar.Parameters.AddWithValue("@ticket", TiketNumberBayarFee)
+                cmdBayar.Parameters.AddWithValue("@tgl", Me.lblPrintDate.Text)
+                cmdBayar.Parameters.AddWithValue("@nominal", CDbl(Me.txtJumlahdiBayarkan.Text))
+                cmdBayar.Parameters.AddWithValue("@jenis", Me.cmbJenisPembayaran.Text)
+                cmdBayar.Parameters.AddWithValue("@by", Me.lblPrintBy.Text)
+                cmdBayar.Parameters.AddWithValue("@bank", Me.cmbBank.Text)
+                ObjKoneksiMySQL9.Close()
+                ObjKoneksiMySQL9.Open()
+                cmdBayar.ExecuteNonQuery()
+                ObjKoneksiMySQL9.Close()
 
                 sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price  - (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) -  (InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI) " & _
                        " where ticket_number='" & TiketNumberBayarFee & "'"
@@ -175,8 +195,18 @@ Public Class frmBayarPiutangsatuan
                 EksekusiQuery(sSql)
 
                 'save history pembayaran
-                sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & TiketNumberBayarFee & "','" & Me.lblPrintDate.Text & "','" & CDbl(Me.txtJumlahdiBayarkan.Text) & "','" & Me.cmbJenisPembayaran.Text & "','" & Me.lblPrintBy.Text & "','ACCOUNT','" & Me.cmbBank.Text & "')"
-                EksekusiQuery(sSql)
+                sSql = "Insert into sysoffice_bayar_acc_fee value ('',@ticket,@tgl,@nominal,@jenis,@by,'ACCOUNT',@bank)"
+                Dim cmdBayar As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                cmdBayar.Parameters.AddWithValue("@ticket", TiketNumberBayarFee)
+                cmdBayar.Parameters.AddWithValue("@tgl", Me.lblPrintDate.Text)
+                cmdBayar.Parameters.AddWithValue("@nominal", CDbl(Me.txtJumlahdiBayarkan.Text))
+                cmdBayar.Parameters.AddWithValue("@jenis", Me.cmbJenisPembayaran.Text)
+                cmdBayar.Parameters.AddWithValue("@by", Me.lblPrintBy.Text)
+                cmdBayar.Parameters.AddWithValue("@bank", Me.cmbBank.Text)
+                ObjKoneksiMySQL9.Close()
+                ObjKoneksiMySQL9.Open()
+                cmdBayar.ExecuteNonQuery()
+                ObjKoneksiMySQL9.Close()
 
                 sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) - (InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI) " & _
                        " where ticket_number='" & TiketNumberBayarFee & "'"

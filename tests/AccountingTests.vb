@@ -182,6 +182,24 @@ Public Class AccountingTests
         Assert.Equal("BCA", CStr(Scalar("SELECT bank FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39A' AND jenis_payment='ACCOUNT'")))
     End Sub
 
+    ' The payment type and bank boxes take free text; an apostrophe in it is saved as typed.
+    <Fact>
+    Public Sub J39_PaymentTypeAndBankWithAnApostropheAreSaved()
+        LoginAs("Akunting")
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39G'")
+        AddPendapatan("H12A-S39G", 150000, 0)
+        Konfirm("H12A-S39G", Sub(k) Modal(Of frmBayarPiutangsatuan)(Sub() Handler(k, "SimpleButton2_Click"),
+                                                                    Sub(b)
+                                                                        b.cmbJenisPembayaran.Text = "Giro Ayu's Tour"
+                                                                        b.cmbBank.Text = "Ayu's Bank"
+                                                                        b.txtJumlahdiBayarkan.Text = "100000"
+                                                                        Click(b, "btnBayar_Click")
+                                                                    End Sub))
+        Assert.Contains(Said, Function(m) m.StartsWith("Proses Sukses"))
+        Assert.Equal(50000, Num("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12A-S39G'"))
+        Assert.Equal("Giro Ayu's Tour|Ayu's Bank", CStr(Scalar("SELECT CONCAT(payment_type, '|', bank) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39G' AND jenis_payment='ACCOUNT'")))
+    End Sub
+
     <Fact>
     Public Sub J39_CollectorPaysFromTheCollectionBoard()
         LoginAs("Collector")
