@@ -331,8 +331,15 @@ Public Class frmBayarPiutangsatuan
             ObjKoneksiMySQL.Open()
             Dim dr As MySqlDataReader = cmd.ExecuteReader
             While dr.Read
-                sSqlLaporan = "insert into sysoffice_pendapatan values ('" & dr.Item("depart_date") & "','" & dr.Item("depart_from") & "','" & dr.Item("depart_time") & "','" & dr.Item("ticket_number") & "','" & dr.Item("guest_name") & "','" & dr.Item("wna_adult") & "','" & dr.Item("wna_child") & "','" & dr.Item("wni_adult") & "','" & dr.Item("wni_child") & "','" & dr.Item("foc") & "','" & dr.Item("guide") & "','" & dr.Item("infant") & "','" & dr.Item("cargo") & "','" & dr.Item("type_trip") & "','" & dr.Item("nationality") & "','" & NamaAgent1 & "','" & dr.Item("nominal_cancellatin_fee") & "','" & dr.Item("nominal_total_price") & "','" & dr.Item("nominal_collect_cash") & "','" & dr.Item("nominal_collect_BCA") & "','" & dr.Item("nominal_collect_BRI") & "','" & dr.Item("nominal_account") & "','" & dr.Item("nominal_fee") & "','" & Format(Now, "yyyy-MM-dd HH:mm") & "','" & tlp & "','" & tlpCel & "','" & alamat & "','" & AutoNomer & "','" & Me.lblPrintBy.Text & "')"
-                EksekusiQuerySQL(sSqlLaporan)
+                sSqlLaporan = "insert into sysoffice_pendapatan values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28)"
+                Dim cmdLaporan As New OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
+                For Each Nilai As Object In New Object() {dr.Item("depart_date"), dr.Item("depart_from"), dr.Item("depart_time"), dr.Item("ticket_number"), dr.Item("guest_name"), dr.Item("wna_adult"), dr.Item("wna_child"), dr.Item("wni_adult"), dr.Item("wni_child"), dr.Item("foc"), dr.Item("guide"), dr.Item("infant"), dr.Item("cargo"), dr.Item("type_trip"), dr.Item("nationality"), NamaAgent1, dr.Item("nominal_cancellatin_fee"), dr.Item("nominal_total_price"), dr.Item("nominal_collect_cash"), dr.Item("nominal_collect_BCA"), dr.Item("nominal_collect_BRI"), dr.Item("nominal_account"), dr.Item("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(tlp, ""), If(tlpCel, ""), If(alamat, ""), AutoNomer, Me.lblPrintBy.Text}
+                    cmdLaporan.Parameters.AddWithValue("@p" & cmdLaporan.Parameters.Count, Nilai)
+                Next
+                ObjKoneksiOLEDB.Close()
+                ObjKoneksiOLEDB.Open()
+                cmdLaporan.ExecuteNonQuery()
+                ObjKoneksiOLEDB.Close()
             End While
             dr.Close()
         Catch myerror As Exception
