@@ -449,8 +449,14 @@ Public Class frmBalanceAcc
                     End If
                     NomerInvoice2 = Format(Now(), "dd") & "/FEE/" & NomerRomawi & "/" & Format(Now(), "yyyy") & "-" & Nomer
                     Try
-                        sSql = "insert into sysoffice_pendapatan_invoice Select  * from sysoffice_pendapatan where agent = '" & tempAgent2 & "' and  depart_date <= '" & dtDateDepartFilter.Text & "'  and nominal_fee>0  order by id_laporan asc"
-                        EksekusiQuery(sSql)
+                        sSql = "insert into sysoffice_pendapatan_invoice Select  * from sysoffice_pendapatan where agent = @agent and  depart_date <= @tgl  and nominal_fee>0  order by id_laporan asc"
+                        Dim CommandInvoice As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                        CommandInvoice.Parameters.AddWithValue("@agent", tempAgent2)
+                        CommandInvoice.Parameters.AddWithValue("@tgl", dtDateDepartFilter.Text)
+                        ObjKoneksiMySQL9.Close()
+                        ObjKoneksiMySQL9.Open()
+                        CommandInvoice.ExecuteNonQuery()
+                        ObjKoneksiMySQL9.Close()
 
                         sSql = "Select  * from sysoffice_pendapatan where agent = @agent and  depart_date <= @tgl  and nominal_fee>0  order by id_laporan asc"
                         Dim MysqlCommand2 As New MySqlCommand(sSql, ObjKoneksiMySQL)
