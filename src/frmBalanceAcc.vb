@@ -466,8 +466,15 @@ Public Class frmBalanceAcc
                         Dim MySQLReader2 As MySqlDataReader
                         MySQLReader2 = MysqlCommand2.ExecuteReader()
                         Do While MySQLReader2.Read
-                            sSqlLaporan = "insert into sysoffice_fee values ('" & MySQLReader2.Item("ticket_number") & "','" & MySQLReader2.Item("depart_date") & "','" & MySQLReader2.Item("guest_name") & "','" & MySQLReader2.Item("wna_adult") + MySQLReader2.Item("wna_child") + MySQLReader2.Item("wni_adult") + MySQLReader2.Item("wni_child") + MySQLReader2.Item("foc") + MySQLReader2.Item("guide") & " + " & MySQLReader2.Item("infant") & " infant" & "','" & MySQLReader2.Item("nominal_total_price") & "','" & MySQLReader2.Item("nominal_collect_cash") + MySQLReader2.Item("nominal_collect_BCA") + MySQLReader2.Item("nominal_collect_BRI") & "','" & MySQLReader2.Item("nominal_fee") & "','" & serverID & "','" & NamaygLogin & "','" & MySQLReader2.Item("agent") & "','" & remark & "')"
-                            EksekusiQuerySQL(sSqlLaporan)
+                            sSqlLaporan = "insert into sysoffice_fee values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10)"
+                            Dim CommandFee As New OleDb.OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
+                            For Each Nilai As Object In New Object() {MySQLReader2.Item("ticket_number"), MySQLReader2.Item("depart_date"), MySQLReader2.Item("guest_name"), MySQLReader2.Item("wna_adult") + MySQLReader2.Item("wna_child") + MySQLReader2.Item("wni_adult") + MySQLReader2.Item("wni_child") + MySQLReader2.Item("foc") + MySQLReader2.Item("guide") & " + " & MySQLReader2.Item("infant") & " infant", MySQLReader2.Item("nominal_total_price"), MySQLReader2.Item("nominal_collect_cash") + MySQLReader2.Item("nominal_collect_BCA") + MySQLReader2.Item("nominal_collect_BRI"), MySQLReader2.Item("nominal_fee"), serverID, NamaygLogin, MySQLReader2.Item("agent"), remark}
+                                CommandFee.Parameters.AddWithValue("@p" & CommandFee.Parameters.Count, Nilai)
+                            Next
+                            ObjKoneksiOLEDB.Close()
+                            ObjKoneksiOLEDB.Open()
+                            CommandFee.ExecuteNonQuery()
+                            ObjKoneksiOLEDB.Close()
                         Loop
                         MySQLReader2.Close()
                     Catch ex As Exception
