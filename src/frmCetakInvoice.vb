@@ -155,7 +155,7 @@ Public Class frmCetakInvoice
             Else
                 Try
                     Dim sSqlFee As String
-                    sSqlFee = "select id_laporan, nominal_fee - FeePaidRp as 'sisa',ticket_number from  sysoffice_pendapatan where nominal_fee>0 and ticket_number<>''  and agent = @agent and depart_date between @mulai and @akhir and nominal_fee>0  order by id_laporan asc "
+                    sSqlFee = "select id_laporan, nominal_fee as 'sisa',ticket_number from  sysoffice_pendapatan where nominal_fee>0 and ticket_number<>''  and agent = @agent and depart_date between @mulai and @akhir and nominal_fee>0  order by id_laporan asc "
                     Dim command As New MySqlCommand(sSqlFee, ObjKoneksiMySQL2)
                     command.Parameters.AddWithValue("@agent", cmbAgent.Text)
                     command.Parameters.AddWithValue("@mulai", dtDateDepartFilter.Text)
