@@ -433,10 +433,10 @@ Partial Public Class frmBookingList
     Public Sub IsiGridFee()
         objDataSet = New DataSet
         ObjKoneksiMySQL.Close()
-        ' Only fees still partly unpaid are listed. For example, nominal_fee 50000 with FeePaidRp
-        ' 30000 leaves 20000 and is shown. Fully paid or overpaid fees are hidden, and so is a
-        ' NULL in either column, because the difference is then NULL.
-        sSql = "Select * from sysoffice_pendapatan where (nominal_fee - FeePaidRp)>0"
+        ' Only fees still partly unpaid are listed. nominal_fee already holds what is left after
+        ' the payments, so nominal_fee 20000 with FeePaidRp 30000 is shown. Fully paid or
+        ' overpaid fees (nominal_fee 0 or below) are hidden, and so is a NULL nominal_fee.
+        sSql = "Select * from sysoffice_pendapatan where nominal_fee>0"
         objDataAdapter = New MySqlDataAdapter(sSql, ObjKoneksiMySQL)
         objDataAdapter.Fill(objDataSet, "Data")
         GridFeeAgent.DataSource = objDataSet.Tables(0)

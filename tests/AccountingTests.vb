@@ -413,6 +413,33 @@ Public Class AccountingTests
         Assert.Equal(40000, Num("SELECT saldo FROM sysoffice_agent WHERE nama_agent=@p0", Agent))
     End Sub
 
+    ' A fee paid in two parts through "Pengeluaran Fee" ends fully paid, and the booking board's
+    ' fee list keeps the partly paid ticket in between.
+    <Fact>
+    Public Sub J40_CetakInvoicePaysAFeeInTwoParts()
+        LoginAs("Akunting")
+        Sql("UPDATE sysoffice_pendapatan SET nominal_fee=0 WHERE agent=@p0", Agent)
+        AddPendapatan("H12A-S40G", 0, 30000, 130000)
+        Sql("UPDATE sysoffice_pendapatan SET nominal_total_price=100000 WHERE ticket_number='H12A-S40G'")
+        Dim f = OpenPendapatan()
+        Dim listed As New List(Of String)
+        Modal(Of frmCetakInvoice)(Sub() Handler(f, "SimpleButton2_Click"),
+                                  Sub(c)
+                                      c.cmbJenisPembayaran.Text = "Cash"
+                                      c.txtSisaPembayaran.Text = "20000"
+                                      Click(c, "SimpleButton1_Click")
+                                      Dim board = Global.ZenneRix.My.MyProject.Forms.frmBookingList
+                                      board.IsiGridFee()
+                                      listed = Tickets(board.GridFeeAgent)
+                                      c.cmbJenisPembayaran.Text = "Cash"
+                                      c.txtSisaPembayaran.Text = "10000"
+                                      Click(c, "SimpleButton1_Click")
+                                  End Sub)
+        Assert.Contains("H12A-S40G", listed)
+        Assert.Equal(30000, Num("SELECT FeePaidRp FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40G'"))
+        Assert.Equal(0, Num("SELECT nominal_fee FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40G'"))
+    End Sub
+
     ' ---- 41 print, balance and reprint invoices ----
 
     <Fact>
