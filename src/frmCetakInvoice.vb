@@ -112,11 +112,26 @@ Public Class frmCetakInvoice
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
                                     "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSql)
-                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominalsisa.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
-                                EksekusiQuery(sSql)
+                                sSql = "insert into sysoffice_history_topup values ('',@ticket,@agent,now(),0,0,0,@nominal,0,@note,@server)"
+                                Dim cmdHistory As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                                cmdHistory.Parameters.AddWithValue("@ticket", reader(2))
+                                cmdHistory.Parameters.AddWithValue("@agent", cmbAgent.Text)
+                                cmdHistory.Parameters.AddWithValue("@nominal", nominalsisa)
+                                cmdHistory.Parameters.AddWithValue("@note", "Untuk bayar Account Invoice : " & PIN)
+                                cmdHistory.Parameters.AddWithValue("@server", GetNama(xKodeLogin))
+                                ObjKoneksiMySQL9.Close()
+                                ObjKoneksiMySQL9.Open()
+                                cmdHistory.ExecuteNonQuery()
+                                ObjKoneksiMySQL9.Close()
 
-                                sSql = "update sysoffice_agent set saldo = saldo - " & nominalsisa.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & cmbAgent.Text & "'"
-                                EksekusiQuery(sSql)
+                                sSql = "update sysoffice_agent set saldo = saldo - @nominal where nama_agent=@agent"
+                                Dim cmdSaldo As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                                cmdSaldo.Parameters.AddWithValue("@nominal", nominalsisa)
+                                cmdSaldo.Parameters.AddWithValue("@agent", cmbAgent.Text)
+                                ObjKoneksiMySQL9.Close()
+                                ObjKoneksiMySQL9.Open()
+                                cmdSaldo.ExecuteNonQuery()
+                                ObjKoneksiMySQL9.Close()
 
                                 nominaltotal = nominaltotal - nominalsisa
                             ElseIf nominaltotal > 0 Then
@@ -128,11 +143,26 @@ Public Class frmCetakInvoice
                                   "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSql)
 
-                                sSql = "insert into sysoffice_history_topup values ('','" & reader(2) & "','" & cmbAgent.Text & "',now(),0,0,0,'" & nominaltotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & "',0,'Untuk bayar Account Invoice : " & PIN & "','" & GetNama(xKodeLogin) & "')"
-                                EksekusiQuery(sSql)
+                                sSql = "insert into sysoffice_history_topup values ('',@ticket,@agent,now(),0,0,0,@nominal,0,@note,@server)"
+                                Dim cmdHistory As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                                cmdHistory.Parameters.AddWithValue("@ticket", reader(2))
+                                cmdHistory.Parameters.AddWithValue("@agent", cmbAgent.Text)
+                                cmdHistory.Parameters.AddWithValue("@nominal", nominaltotal)
+                                cmdHistory.Parameters.AddWithValue("@note", "Untuk bayar Account Invoice : " & PIN)
+                                cmdHistory.Parameters.AddWithValue("@server", GetNama(xKodeLogin))
+                                ObjKoneksiMySQL9.Close()
+                                ObjKoneksiMySQL9.Open()
+                                cmdHistory.ExecuteNonQuery()
+                                ObjKoneksiMySQL9.Close()
 
-                                sSql = "update sysoffice_agent set saldo = saldo - " & nominaltotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & " where nama_agent='" & cmbAgent.Text & "'"
-                                EksekusiQuery(sSql)
+                                sSql = "update sysoffice_agent set saldo = saldo - @nominal where nama_agent=@agent"
+                                Dim cmdSaldo As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                                cmdSaldo.Parameters.AddWithValue("@nominal", nominaltotal)
+                                cmdSaldo.Parameters.AddWithValue("@agent", cmbAgent.Text)
+                                ObjKoneksiMySQL9.Close()
+                                ObjKoneksiMySQL9.Open()
+                                cmdSaldo.ExecuteNonQuery()
+                                ObjKoneksiMySQL9.Close()
 
                                 nominaltotal = 0
                             End If
@@ -140,8 +170,18 @@ Public Class frmCetakInvoice
                     End While
                     reader.Close()
 
-                    sSql = "Insert into sysoffice_bayar_acc_fee value ('','" & keterangan & "','" & lblPrintDate.Text & "','" & CDbl(txtSisaPembayaran.Text) & "','" & cmbJenisPembayaran.Text & "','" & lblPrintBy.Text & "','ACCOUNT','" & cmbBank.Text & "')"
-                    EksekusiQuery(sSql)
+                    sSql = "Insert into sysoffice_bayar_acc_fee value ('',@keterangan,@tanggal,@nominal,@jenis,@server,'ACCOUNT',@bank)"
+                    Dim cmdBayar As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+                    cmdBayar.Parameters.AddWithValue("@keterangan", keterangan)
+                    cmdBayar.Parameters.AddWithValue("@tanggal", lblPrintDate.Text)
+                    cmdBayar.Parameters.AddWithValue("@nominal", CDbl(txtSisaPembayaran.Text))
+                    cmdBayar.Parameters.AddWithValue("@jenis", cmbJenisPembayaran.Text)
+                    cmdBayar.Parameters.AddWithValue("@server", lblPrintBy.Text)
+                    cmdBayar.Parameters.AddWithValue("@bank", cmbBank.Text)
+                    ObjKoneksiMySQL9.Close()
+                    ObjKoneksiMySQL9.Open()
+                    cmdBayar.ExecuteNonQuery()
+                    ObjKoneksiMySQL9.Close()
 
                     sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where nominal_account > 0 and depart_date >= '2020-08-01'"
                     EksekusiQuery(sSql)
@@ -190,8 +230,18 @@ Public Class frmCetakInvoice
                     End While
                     reader.Close()
 
-                    sSqlFee = "Insert into sysoffice_bayar_acc_fee value ('','" & keterangan & "','" & lblPrintDate.Text & "','" & CDbl(txtSisaPembayaran.Text) & "','" & cmbJenisPembayaran.Text & "','" & lblPrintBy.Text & "','FEE','" & cmbBank.Text & "')"
-                    EksekusiQuery(sSqlFee)
+                    sSqlFee = "Insert into sysoffice_bayar_acc_fee value ('',@keterangan,@tanggal,@nominal,@jenis,@server,'FEE',@bank)"
+                    Dim cmdBayar As New MySqlCommand(sSqlFee, ObjKoneksiMySQL9)
+                    cmdBayar.Parameters.AddWithValue("@keterangan", keterangan)
+                    cmdBayar.Parameters.AddWithValue("@tanggal", lblPrintDate.Text)
+                    cmdBayar.Parameters.AddWithValue("@nominal", CDbl(txtSisaPembayaran.Text))
+                    cmdBayar.Parameters.AddWithValue("@jenis", cmbJenisPembayaran.Text)
+                    cmdBayar.Parameters.AddWithValue("@server", lblPrintBy.Text)
+                    cmdBayar.Parameters.AddWithValue("@bank", cmbBank.Text)
+                    ObjKoneksiMySQL9.Close()
+                    ObjKoneksiMySQL9.Open()
+                    cmdBayar.ExecuteNonQuery()
+                    ObjKoneksiMySQL9.Close()
                     sSqlFee = " update sysoffice_pendapatan set  nominal_fee =  (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) - nominal_total_price - FeePaidRp  where nominal_fee > 0 and depart_date >= '2020-08-01'"
                     EksekusiQuery(sSqlFee)
                 Catch ex As Exception
@@ -651,8 +701,17 @@ Public Class frmCetakInvoice
                         "Print By      : " & lblPrintBy.Text & vbCrLf & _
                         "Print Date   : " & lblPrintDate.Text)
 
-            sSql = "update sysoffice_pendapatan set InvoicePrintDate='" & lblPrintDate.Text & "', InvoicePrintBy='" & lblPrintBy.Text & "' where agent='" & cmbAgent.Text & "' and depart_date between '" & dtDateDepartFilter.Text & "' and '" & dtDateDepartFilterAkhir.Text & "' and nominal_account>0"
-            EksekusiQuery(sSql)
+            sSql = "update sysoffice_pendapatan set InvoicePrintDate=@tanggal, InvoicePrintBy=@printby where agent=@agent and depart_date between @mulai and @akhir and nominal_account>0"
+            Dim cmdPrint As New MySqlCommand(sSql, ObjKoneksiMySQL9)
+            cmdPrint.Parameters.AddWithValue("@tanggal", lblPrintDate.Text)
+            cmdPrint.Parameters.AddWithValue("@printby", lblPrintBy.Text)
+            cmdPrint.Parameters.AddWithValue("@agent", cmbAgent.Text)
+            cmdPrint.Parameters.AddWithValue("@mulai", dtDateDepartFilter.Text)
+            cmdPrint.Parameters.AddWithValue("@akhir", dtDateDepartFilterAkhir.Text)
+            ObjKoneksiMySQL9.Close()
+            ObjKoneksiMySQL9.Open()
+            cmdPrint.ExecuteNonQuery()
+            ObjKoneksiMySQL9.Close()
 
             'Membersihkan sysoffice_pendapatan yang sudah terpakai
             sSql = "delete from sysoffice_pendapatan"

@@ -440,6 +440,38 @@ Public Class AccountingTests
         Assert.Equal(0, Num("SELECT nominal_fee FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40G'"))
     End Sub
 
+    ' An agent whose name has an apostrophe is printed for and pays from its saldo.
+    <Fact>
+    Public Sub J40_CetakInvoicePrintsAndPaysFromSaldoForAnAgentWithAnApostrophe()
+        LoginAs("Akunting")
+        Const Ayu As String = "Ayu's Tour"
+        Sql("DELETE FROM sysoffice_agent WHERE nama_agent=@p0", Ayu)
+        Sql("INSERT INTO sysoffice_agent (nama_agent, alamat, telp, status_verifikasi, saldo) VALUES (@p0, 'Jl. H12A', '0361', 'Sudah', 100000)", Ayu)
+        Sql("DELETE FROM sysoffice_history_topup WHERE nama_agent=@p0", Ayu)
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE '%H12A-S40H%'")
+        Sql("UPDATE sysoffice_pendapatan SET nominal_account=0 WHERE agent=@p0", Ayu)
+        AddPendapatan("H12A-S40H", 60000, 0)
+        Sql("UPDATE sysoffice_pendapatan SET agent=@p0 WHERE ticket_number='H12A-S40H'", Ayu)
+        TanggalCetakMulai = Tgl
+        TanggalCetakSelesai = Tgl
+        NamaAgentCetak = Ayu
+        Dim failed As Exception = Nothing
+        Modal(Of frmCetakInvoice)(Sub() Handler(Utama, "NavBarItem9_LinkClicked"),
+                                  Sub(c)
+                                      failed = Record.Exception(Sub() Click(c, "SimpleButton2_Click"))
+                                      c.cmbJenisPembayaran.Text = "Saldo"
+                                      c.txtSisaPembayaran.Text = "60000"
+                                      Click(c, "SimpleButton1_Click")
+                                  End Sub)
+        ' The print marks the rows, then stops at the MS Access staging, which this machine lacks.
+        Assert.Contains("OleDb", failed?.Message)
+        Assert.Equal(Today, CDate(Scalar("SELECT InvoicePrintDate FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40H'")).ToString("yyyy-MM-dd"))
+        Assert.Equal(60000, Num("SELECT AccountPaidBySaldo FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40H'"))
+        Assert.Equal(40000, Num("SELECT saldo FROM sysoffice_agent WHERE nama_agent=@p0", Ayu))
+        Assert.Equal(60000, Num("SELECT SUM(SaldoOut) FROM sysoffice_history_topup WHERE nama_agent=@p0", Ayu))
+        Assert.Equal(1, Num("SELECT COUNT(*) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE '%H12A-S40H%' AND payment_type='Saldo'"))
+    End Sub
+
     ' ---- 41 print, balance and reprint invoices ----
 
     <Fact>
