@@ -797,8 +797,15 @@ Public Class frmCetakInvoice
                 ObjKoneksiMySQL.Open()
                 Dim reader As MySqlDataReader = command.ExecuteReader
                 While reader.Read()
-                    sSqlLaporan = "insert into sysoffice_pendapatan values ('" & reader("depart_date") & "','" & reader("depart_from") & "','" & reader("depart_time") & "','" & reader("ticket_number") & "','" & reader("guest_name") & "','" & reader("wna_adult") & "','" & reader("wna_child") & "','" & reader("wni_adult") & "','" & reader("wni_child") & "','" & reader("foc") & "','" & reader("guide") & "','" & reader("infant") & "','" & reader("cargo") & "','" & reader("type_trip") & "','" & reader("nationality") & "','" & tAgent & "','" & reader("nominal_cancellatin_fee") & "','" & reader("nominal_total_price") & "','" & reader("nominal_collect_cash") & "','" & reader("nominal_collect_BCA") & "','" & reader("nominal_collect_BRI") & "','" & reader("nominal_account") & "','" & reader("nominal_fee") & "','" & Format(Now, "yyyy-MM-dd HH:mm") & "','" & tEmail & "','" & xmemberemail & "','" & tAlamat & "','" & noinvoice & "','" & lblPrintBy.Text & "')"
-                    EksekusiQuerySQL(sSqlLaporan)
+                    sSqlLaporan = "insert into sysoffice_pendapatan values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, @p20, @p21, @p22, @p23, @p24, @p25, @p26, @p27, @p28)"
+                    Dim cmdLaporan As New OleDb.OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
+                    For Each nilai As Object In New Object() {reader("depart_date"), reader("depart_from"), reader("depart_time"), reader("ticket_number"), reader("guest_name"), reader("wna_adult"), reader("wna_child"), reader("wni_adult"), reader("wni_child"), reader("foc"), reader("guide"), reader("infant"), reader("cargo"), reader("type_trip"), reader("nationality"), tAgent, reader("nominal_cancellatin_fee"), reader("nominal_total_price"), reader("nominal_collect_cash"), reader("nominal_collect_BCA"), reader("nominal_collect_BRI"), reader("nominal_account"), reader("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(tEmail, ""), If(xmemberemail, ""), If(tAlamat, ""), noinvoice, lblPrintBy.Text}
+                        cmdLaporan.Parameters.AddWithValue("@p" & cmdLaporan.Parameters.Count, nilai)
+                    Next
+                    ObjKoneksiOLEDB.Close()
+                    ObjKoneksiOLEDB.Open()
+                    cmdLaporan.ExecuteNonQuery()
+                    ObjKoneksiOLEDB.Close()
                 End While
                 reader.Close()
             Catch ex As Exception
@@ -938,8 +945,15 @@ Public Class frmCetakInvoice
                 ObjKoneksiMySQL.Open()
                 Dim reader As MySqlDataReader = command.ExecuteReader
                 While reader.Read()
-                    sSqlLaporan = "insert into sysoffice_fee values ('" & reader("ticket_number") & "','" & reader("depart_date") & "','" & reader("guest_name") & "','" & (reader("wna_adult") + reader("wna_child") + reader("wni_adult") + reader("wni_child") + reader("foc") + reader("guide")) & " + " & reader("infant") & " infant" & "','" & reader("nominal_total_price") & "','" & (reader("nominal_collect_cash") + reader("nominal_collect_BCA") + reader("nominal_collect_BRI")) & "','" & reader("nominal_fee") & "','" & tserverid & "','" & lblPrintBy.Text & "','" & reader("agent") & "','" & tDepartRemark & "')"
-                    EksekusiQuerySQL(sSqlLaporan)
+                    sSqlLaporan = "insert into sysoffice_fee values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10)"
+                    Dim cmdFee As New OleDb.OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
+                    For Each nilai As Object In New Object() {reader("ticket_number"), reader("depart_date"), reader("guest_name"), (reader("wna_adult") + reader("wna_child") + reader("wni_adult") + reader("wni_child") + reader("foc") + reader("guide")) & " + " & reader("infant") & " infant", reader("nominal_total_price"), (reader("nominal_collect_cash") + reader("nominal_collect_BCA") + reader("nominal_collect_BRI")), reader("nominal_fee"), tserverid, lblPrintBy.Text, reader("agent"), tDepartRemark}
+                        cmdFee.Parameters.AddWithValue("@p" & cmdFee.Parameters.Count, nilai)
+                    Next
+                    ObjKoneksiOLEDB.Close()
+                    ObjKoneksiOLEDB.Open()
+                    cmdFee.ExecuteNonQuery()
+                    ObjKoneksiOLEDB.Close()
                 End While
                 reader.Close()
             Catch ex As Exception
