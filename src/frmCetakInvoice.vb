@@ -183,7 +183,7 @@ Public Class frmCetakInvoice
                     cmdBayar.ExecuteNonQuery()
                     ObjKoneksiMySQL9.Close()
 
-                    sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI)  where nominal_account > 0 and depart_date >= '2020-08-01'"
+                    sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where nominal_account > 0 and depart_date >= '2020-08-01'"
                     EksekusiQuery(sSql)
                     sSql = " update sysoffice_pendapatan set  nominal_account = 0  where nominal_account<0"
                     EksekusiQuery(sSql)
@@ -242,7 +242,7 @@ Public Class frmCetakInvoice
                     ObjKoneksiMySQL9.Open()
                     cmdBayar.ExecuteNonQuery()
                     ObjKoneksiMySQL9.Close()
-                    sSqlFee = " update sysoffice_pendapatan set  nominal_fee =  (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) - nominal_total_price - FeePaidRp  where nominal_fee > 0 and depart_date >= '2020-08-01'"
+                    sSqlFee = " update sysoffice_pendapatan set  nominal_fee =  (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) - nominal_total_price - FeePaidRp - FeePaidBCA - FeePaidBRI  where nominal_fee > 0 and depart_date >= '2020-08-01'"
                     EksekusiQuery(sSqlFee)
                 Catch ex As Exception
                     MsgBox(ex.Message)

@@ -368,6 +368,8 @@ Public Class AccountingTests
         Sql("UPDATE sysoffice_pendapatan SET nominal_account=0 WHERE agent=@p0", Agent)
         Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE '%H12A-S40E%'")
         AddPendapatan("H12A-S40E", 60000, 0)
+        AddPendapatan("H12A-S40F", 50000, 0, 30000)
+        Sql("UPDATE sysoffice_pendapatan SET depart_date=DATE_ADD(depart_date, INTERVAL 1 DAY) WHERE ticket_number='H12A-S40F'")
         TanggalCetakMulai = Tgl
         TanggalCetakSelesai = Tgl
         NamaAgentCetak = Agent
@@ -380,6 +382,8 @@ Public Class AccountingTests
                                   End Sub)
         Assert.Contains(Said, Function(m) m.Contains("Proses pembayaran sukses"))
         Assert.Equal(60000, Num("SELECT AccountPaidBySaldo FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40E'"))
+        Assert.Equal(0, Num("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40E'"))
+        Assert.Equal(50000, Num("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40F'"))
         Assert.Equal(40000, Num("SELECT saldo FROM sysoffice_agent WHERE nama_agent=@p0", Agent))
         Assert.Equal(60000, Num("SELECT SUM(SaldoOut) FROM sysoffice_history_topup WHERE nama_agent=@p0", Agent))
         Assert.Equal(1, Num("SELECT COUNT(*) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE '%H12A-S40E%' AND payment_type='Saldo'"))
@@ -420,7 +424,9 @@ Public Class AccountingTests
         LoginAs("Akunting")
         Sql("UPDATE sysoffice_pendapatan SET nominal_fee=0 WHERE agent=@p0", Agent)
         AddPendapatan("H12A-S40G", 0, 30000, 130000)
-        Sql("UPDATE sysoffice_pendapatan SET nominal_total_price=100000 WHERE ticket_number='H12A-S40G'")
+        AddPendapatan("H12A-S40H", 0, 5000, 130000)
+        Sql("UPDATE sysoffice_pendapatan SET nominal_total_price=100000 WHERE ticket_number IN ('H12A-S40G', 'H12A-S40H')")
+        Sql("UPDATE sysoffice_pendapatan SET FeePaidBCA=25000 WHERE ticket_number='H12A-S40H'")
         Dim f = OpenPendapatan()
         Dim listed As New List(Of String)
         Modal(Of frmCetakInvoice)(Sub() Handler(f, "SimpleButton2_Click"),
@@ -438,6 +444,7 @@ Public Class AccountingTests
         Assert.Contains("H12A-S40G", listed)
         Assert.Equal(30000, Num("SELECT FeePaidRp FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40G'"))
         Assert.Equal(0, Num("SELECT nominal_fee FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40G'"))
+        Assert.Equal(5000, Num("SELECT nominal_fee FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40H'"))
     End Sub
 
     ' An agent whose name has an apostrophe is printed for and pays from its saldo.
