@@ -433,10 +433,11 @@ Partial Public Class frmBookingList
     Public Sub IsiGridFee()
         objDataSet = New DataSet
         ObjKoneksiMySQL.Close()
-        ' Only fees still partly unpaid are listed. nominal_fee already holds what is left after
-        ' the payments, so nominal_fee 20000 with FeePaidRp 30000 is shown. Fully paid or
-        ' overpaid fees (nominal_fee 0 or below) are hidden, and so is a NULL nominal_fee.
-        sSql = "Select * from sysoffice_pendapatan where nominal_fee>0"
+        ' Only fees still partly unpaid are listed. From 2020-08-01 the payments recompute
+        ' nominal_fee as what is left, so nominal_fee 20000 with FeePaidRp 30000 is shown; an
+        ' earlier departure keeps its full fee, and FeePaidRp is taken off it here. Fully paid or
+        ' overpaid fees are hidden, and so is a NULL in either column.
+        sSql = "Select * from sysoffice_pendapatan where nominal_fee - IF(depart_date < '2020-08-01', FeePaidRp, 0)>0"
         objDataAdapter = New MySqlDataAdapter(sSql, ObjKoneksiMySQL)
         objDataAdapter.Fill(objDataSet, "Data")
         GridFeeAgent.DataSource = objDataSet.Tables(0)

@@ -195,7 +195,7 @@ Public Class frmCetakInvoice
             Else
                 Try
                     Dim sSqlFee As String
-                    sSqlFee = "select id_laporan, nominal_fee as 'sisa',ticket_number from  sysoffice_pendapatan where nominal_fee>0 and ticket_number<>''  and agent = @agent and depart_date between @mulai and @akhir and nominal_fee>0  order by id_laporan asc "
+                    sSqlFee = "select id_laporan, nominal_fee - IF(depart_date < '2020-08-01', FeePaidRp, 0) as 'sisa',ticket_number from  sysoffice_pendapatan where nominal_fee>0 and ticket_number<>''  and agent = @agent and depart_date between @mulai and @akhir and nominal_fee>0  order by id_laporan asc "
                     Dim command As New MySqlCommand(sSqlFee, ObjKoneksiMySQL2)
                     command.Parameters.AddWithValue("@agent", cmbAgent.Text)
                     command.Parameters.AddWithValue("@mulai", dtDateDepartFilter.Text)
@@ -799,7 +799,7 @@ Public Class frmCetakInvoice
                 While reader.Read()
                     sSqlLaporan = "insert into sysoffice_pendapatan values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, @p20, @p21, @p22, @p23, @p24, @p25, @p26, @p27, @p28)"
                     Dim cmdLaporan As New OleDb.OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
-                    For Each nilai As Object In New Object() {reader("depart_date"), reader("depart_from"), reader("depart_time"), reader("ticket_number"), reader("guest_name"), reader("wna_adult"), reader("wna_child"), reader("wni_adult"), reader("wni_child"), reader("foc"), reader("guide"), reader("infant"), reader("cargo"), reader("type_trip"), reader("nationality"), tAgent, reader("nominal_cancellatin_fee"), reader("nominal_total_price"), reader("nominal_collect_cash"), reader("nominal_collect_BCA"), reader("nominal_collect_BRI"), reader("nominal_account"), reader("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(tEmail, ""), If(xmemberemail, ""), If(tAlamat, ""), noinvoice, lblPrintBy.Text}
+                    For Each nilai As Object In New Object() {"" & reader("depart_date"), reader("depart_from"), reader("depart_time"), reader("ticket_number"), reader("guest_name"), reader("wna_adult"), reader("wna_child"), reader("wni_adult"), reader("wni_child"), reader("foc"), reader("guide"), reader("infant"), reader("cargo"), reader("type_trip"), reader("nationality"), tAgent, reader("nominal_cancellatin_fee"), reader("nominal_total_price"), reader("nominal_collect_cash"), reader("nominal_collect_BCA"), reader("nominal_collect_BRI"), reader("nominal_account"), reader("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(tEmail, ""), If(xmemberemail, ""), If(tAlamat, ""), noinvoice, lblPrintBy.Text}
                         cmdLaporan.Parameters.AddWithValue("@p" & cmdLaporan.Parameters.Count, nilai)
                     Next
                     ObjKoneksiOLEDB.Close()
@@ -947,7 +947,7 @@ Public Class frmCetakInvoice
                 While reader.Read()
                     sSqlLaporan = "insert into sysoffice_fee values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10)"
                     Dim cmdFee As New OleDb.OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
-                    For Each nilai As Object In New Object() {reader("ticket_number"), reader("depart_date"), reader("guest_name"), (reader("wna_adult") + reader("wna_child") + reader("wni_adult") + reader("wni_child") + reader("foc") + reader("guide")) & " + " & reader("infant") & " infant", reader("nominal_total_price"), (reader("nominal_collect_cash") + reader("nominal_collect_BCA") + reader("nominal_collect_BRI")), reader("nominal_fee"), tserverid, lblPrintBy.Text, reader("agent"), tDepartRemark}
+                    For Each nilai As Object In New Object() {reader("ticket_number"), "" & reader("depart_date"), reader("guest_name"), (reader("wna_adult") + reader("wna_child") + reader("wni_adult") + reader("wni_child") + reader("foc") + reader("guide")) & " + " & reader("infant") & " infant", reader("nominal_total_price"), (reader("nominal_collect_cash") + reader("nominal_collect_BCA") + reader("nominal_collect_BRI")), reader("nominal_fee"), tserverid, lblPrintBy.Text, reader("agent"), tDepartRemark}
                         cmdFee.Parameters.AddWithValue("@p" & cmdFee.Parameters.Count, nilai)
                     Next
                     ObjKoneksiOLEDB.Close()
