@@ -128,22 +128,34 @@ Partial Module Module1
         OBJKoneksiSQL.Close()
     End Sub
 
-    Public Sub EksekusiQuery(sSql As String)
+    ''' <summary>
+    ''' Runs sSql on MySQL. Values given after it are bound in order to @p0, @p1, ...
+    ''' </summary>
+    Public Sub EksekusiQuery(sSql As String, ParamArray Nilai() As Object)
         ObjKoneksiMySQL9.Close()
         ObjKoneksiMySQL9.Open()
 
         Dim objCommand As New MySql.Data.MySqlClient.MySqlCommand(sSql, ObjKoneksiMySQL9)
+        For i As Integer = 0 To Nilai.Length - 1
+            objCommand.Parameters.AddWithValue("@p" & i, Nilai(i))
+        Next
         objCommand.ExecuteNonQuery()
 
         ObjKoneksiMySQL9.Close()
     End Sub
 
-    Public Sub EksekusiQuerySQL(sSql As String)
+    ''' <summary>
+    ''' Runs sSql on the MS Access staging. Values given after it are bound in order to @p0, @p1, ...
+    ''' </summary>
+    Public Sub EksekusiQuerySQL(sSql As String, ParamArray Nilai() As Object)
         If ObjKoneksiOLEDB Is Nothing Then ObjKoneksiOLEDB = New System.Data.OleDb.OleDbConnection(OLEDB_ConnectionString)
         ObjKoneksiOLEDB.Close()
         ObjKoneksiOLEDB.Open()
 
         Dim objCommand As New OleDb.OleDbCommand(sSql, ObjKoneksiOLEDB)
+        For i As Integer = 0 To Nilai.Length - 1
+            objCommand.Parameters.AddWithValue("@p" & i, Nilai(i))
+        Next
         objCommand.ExecuteNonQuery()
 
         ObjKoneksiOLEDB.Close()

@@ -319,33 +319,11 @@ Public Class frmBalanceAcc
                         MySQLReader2 = MysqlCommand2.ExecuteReader()
                         Do While MySQLReader2.Read
                             sSqlLaporan = "insert into sysoffice_pendapatan values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28)"
-                            Dim CommandLaporan As New OleDb.OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
-                            For Each Nilai As Object In New Object() {"" & MySQLReader2.Item("depart_date"), MySQLReader2.Item("depart_from"), MySQLReader2.Item("depart_time"), MySQLReader2.Item("ticket_number"), MySQLReader2.Item("guest_name"), MySQLReader2.Item("wna_adult"), MySQLReader2.Item("wna_child"), MySQLReader2.Item("wni_adult"), MySQLReader2.Item("wni_child"), MySQLReader2.Item("foc"), MySQLReader2.Item("guide"), MySQLReader2.Item("infant"), MySQLReader2.Item("cargo"), MySQLReader2.Item("type_trip"), MySQLReader2.Item("nationality"), namaAgent, MySQLReader2.Item("nominal_cancellatin_fee"), MySQLReader2.Item("nominal_total_price"), MySQLReader2.Item("nominal_collect_cash"), MySQLReader2.Item("nominal_collect_BCA"), MySQLReader2.Item("nominal_collect_BRI"), MySQLReader2.Item("nominal_account"), MySQLReader2.Item("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(telp1, ""), If(telp2, ""), If(alamat, ""), NomerInvoice, NamaygLogin}
-                                CommandLaporan.Parameters.AddWithValue("@p" & CommandLaporan.Parameters.Count, Nilai)
-                            Next
-                            ObjKoneksiOLEDB.Close()
-                            ObjKoneksiOLEDB.Open()
-                            CommandLaporan.ExecuteNonQuery()
-                            ObjKoneksiOLEDB.Close()
-                            sSql = "update sysoffice_pendapatan set InvoicePrintDate=@tgl, InvoicePrintBy=@by, InvoiceNo=@nomer where ticket_number=@ticket"
-                            Dim CommandUpdate As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                            CommandUpdate.Parameters.AddWithValue("@tgl", Format(Now, "yyyy-MM-dd"))
-                            CommandUpdate.Parameters.AddWithValue("@by", NamaygLogin)
-                            CommandUpdate.Parameters.AddWithValue("@nomer", NomerInvoice)
-                            CommandUpdate.Parameters.AddWithValue("@ticket", MySQLReader2.Item("ticket_number"))
-                            ObjKoneksiMySQL9.Close()
-                            ObjKoneksiMySQL9.Open()
-                            CommandUpdate.ExecuteNonQuery()
-                            ObjKoneksiMySQL9.Close()
+                            EksekusiQuerySQL(sSqlLaporan, "" & MySQLReader2.Item("depart_date"), MySQLReader2.Item("depart_from"), MySQLReader2.Item("depart_time"), MySQLReader2.Item("ticket_number"), MySQLReader2.Item("guest_name"), MySQLReader2.Item("wna_adult"), MySQLReader2.Item("wna_child"), MySQLReader2.Item("wni_adult"), MySQLReader2.Item("wni_child"), MySQLReader2.Item("foc"), MySQLReader2.Item("guide"), MySQLReader2.Item("infant"), MySQLReader2.Item("cargo"), MySQLReader2.Item("type_trip"), MySQLReader2.Item("nationality"), namaAgent, MySQLReader2.Item("nominal_cancellatin_fee"), MySQLReader2.Item("nominal_total_price"), MySQLReader2.Item("nominal_collect_cash"), MySQLReader2.Item("nominal_collect_BCA"), MySQLReader2.Item("nominal_collect_BRI"), MySQLReader2.Item("nominal_account"), MySQLReader2.Item("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(telp1, ""), If(telp2, ""), If(alamat, ""), NomerInvoice, NamaygLogin)
+                            sSql = "update sysoffice_pendapatan set InvoicePrintDate=@p0, InvoicePrintBy=@p1, InvoiceNo=@p2 where ticket_number=@p3"
+                            EksekusiQuery(sSql, Format(Now, "yyyy-MM-dd"), NamaygLogin, NomerInvoice, MySQLReader2.Item("ticket_number"))
                             sSql = "insert sysoffice_pendapatan_invoice values ('',@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28,@p29,'0',@p30,@p31,@p32,@p33,@p34,@p35,@p36,@p37,@p38,@p39,@p40,@p41,@p42,@p43,@p44,@p45,@p46,@p47,@p48,@p49,@p50,@p51)"
-                            Dim CommandInvoice As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                            For Each Nilai As Object In New Object() {Format(CDate(MySQLReader2.Item("depart_date")), "yyyy-MM-dd"), MySQLReader2.Item("depart_from"), MySQLReader2.Item("depart_time"), MySQLReader2.Item("ticket_number"), MySQLReader2.Item("guest_name"), MySQLReader2.Item("wna_adult"), MySQLReader2.Item("wna_child"), MySQLReader2.Item("wni_adult"), MySQLReader2.Item("wni_child"), MySQLReader2.Item("foc"), MySQLReader2.Item("guide"), MySQLReader2.Item("infant"), MySQLReader2.Item("cargo"), MySQLReader2.Item("type_trip"), MySQLReader2.Item("nationality"), MySQLReader2.Item("agent"), MySQLReader2.Item("nominal_boat"), MySQLReader2.Item("nominal_activity"), MySQLReader2.Item("nominal_hotel"), MySQLReader2.Item("nominal_cargo"), MySQLReader2.Item("nominal_extra_charge"), MySQLReader2.Item("nominal_additional"), MySQLReader2.Item("nominal_cancellatin_fee"), MySQLReader2.Item("nominal_total_price"), MySQLReader2.Item("nominal_deposit"), MySQLReader2.Item("nominal_deposit_BCA"), MySQLReader2.Item("nominal_deposit_BRI"), MySQLReader2.Item("nominal_collect_cash"), MySQLReader2.Item("nominal_collect_BCA"), MySQLReader2.Item("nominal_collect_BRI"), MySQLReader2.Item("nominal_account"), MySQLReader2.Item("nominal_fee"), Format(Now(), "yyyy-MM-dd"), NamaygLogin, NomerInvoice, MySQLReader2.Item("InvoicePayment_Cash"), MySQLReader2.Item("InvoicePayment_BCA"), MySQLReader2.Item("InvoicePayment_BRI"), MySQLReader2.Item("PaidBy"), MySQLReader2.Item("PaidDate"), MySQLReader2.Item("AccountBalanceFee"), MySQLReader2.Item("AccountPaidBySaldo"), MySQLReader2.Item("FeePaidRp"), MySQLReader2.Item("FeePaidBCA"), MySQLReader2.Item("FeePaidBRI"), MySQLReader2.Item("FeePaidDate"), MySQLReader2.Item("TotalInvoice"), MySQLReader2.Item("TotalFee"), MySQLReader2.Item("periode_lock"), MySQLReader2.Item("lastUpdate"), MySQLReader2.Item("srcServer"), MySQLReader2.Item("booked_by")}
-                                CommandInvoice.Parameters.AddWithValue("@p" & CommandInvoice.Parameters.Count, Nilai)
-                            Next
-                            ObjKoneksiMySQL9.Close()
-                            ObjKoneksiMySQL9.Open()
-                            CommandInvoice.ExecuteNonQuery()
-                            ObjKoneksiMySQL9.Close()
+                            EksekusiQuery(sSql, Format(CDate(MySQLReader2.Item("depart_date")), "yyyy-MM-dd"), MySQLReader2.Item("depart_from"), MySQLReader2.Item("depart_time"), MySQLReader2.Item("ticket_number"), MySQLReader2.Item("guest_name"), MySQLReader2.Item("wna_adult"), MySQLReader2.Item("wna_child"), MySQLReader2.Item("wni_adult"), MySQLReader2.Item("wni_child"), MySQLReader2.Item("foc"), MySQLReader2.Item("guide"), MySQLReader2.Item("infant"), MySQLReader2.Item("cargo"), MySQLReader2.Item("type_trip"), MySQLReader2.Item("nationality"), MySQLReader2.Item("agent"), MySQLReader2.Item("nominal_boat"), MySQLReader2.Item("nominal_activity"), MySQLReader2.Item("nominal_hotel"), MySQLReader2.Item("nominal_cargo"), MySQLReader2.Item("nominal_extra_charge"), MySQLReader2.Item("nominal_additional"), MySQLReader2.Item("nominal_cancellatin_fee"), MySQLReader2.Item("nominal_total_price"), MySQLReader2.Item("nominal_deposit"), MySQLReader2.Item("nominal_deposit_BCA"), MySQLReader2.Item("nominal_deposit_BRI"), MySQLReader2.Item("nominal_collect_cash"), MySQLReader2.Item("nominal_collect_BCA"), MySQLReader2.Item("nominal_collect_BRI"), MySQLReader2.Item("nominal_account"), MySQLReader2.Item("nominal_fee"), Format(Now(), "yyyy-MM-dd"), NamaygLogin, NomerInvoice, MySQLReader2.Item("InvoicePayment_Cash"), MySQLReader2.Item("InvoicePayment_BCA"), MySQLReader2.Item("InvoicePayment_BRI"), MySQLReader2.Item("PaidBy"), MySQLReader2.Item("PaidDate"), MySQLReader2.Item("AccountBalanceFee"), MySQLReader2.Item("AccountPaidBySaldo"), MySQLReader2.Item("FeePaidRp"), MySQLReader2.Item("FeePaidBCA"), MySQLReader2.Item("FeePaidBRI"), MySQLReader2.Item("FeePaidDate"), MySQLReader2.Item("TotalInvoice"), MySQLReader2.Item("TotalFee"), MySQLReader2.Item("periode_lock"), MySQLReader2.Item("lastUpdate"), MySQLReader2.Item("srcServer"), MySQLReader2.Item("booked_by"))
                         Loop
                         MySQLReader2.Close()
                     Catch ex As Exception
@@ -449,14 +427,8 @@ Public Class frmBalanceAcc
                     End If
                     NomerInvoice2 = Format(Now(), "dd") & "/FEE/" & NomerRomawi & "/" & Format(Now(), "yyyy") & "-" & Nomer
                     Try
-                        sSql = "insert into sysoffice_pendapatan_invoice Select  * from sysoffice_pendapatan where agent = @agent and  depart_date <= @tgl  and nominal_fee>0  order by id_laporan asc"
-                        Dim CommandInvoice As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                        CommandInvoice.Parameters.AddWithValue("@agent", tempAgent2)
-                        CommandInvoice.Parameters.AddWithValue("@tgl", dtDateDepartFilter.Text)
-                        ObjKoneksiMySQL9.Close()
-                        ObjKoneksiMySQL9.Open()
-                        CommandInvoice.ExecuteNonQuery()
-                        ObjKoneksiMySQL9.Close()
+                        sSql = "insert into sysoffice_pendapatan_invoice Select  * from sysoffice_pendapatan where agent = @p0 and  depart_date <= @p1  and nominal_fee>0  order by id_laporan asc"
+                        EksekusiQuery(sSql, tempAgent2, dtDateDepartFilter.Text)
 
                         sSql = "Select  * from sysoffice_pendapatan where agent = @agent and  depart_date <= @tgl  and nominal_fee>0  order by id_laporan asc"
                         Dim MysqlCommand2 As New MySqlCommand(sSql, ObjKoneksiMySQL)
@@ -467,14 +439,7 @@ Public Class frmBalanceAcc
                         MySQLReader2 = MysqlCommand2.ExecuteReader()
                         Do While MySQLReader2.Read
                             sSqlLaporan = "insert into sysoffice_fee values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10)"
-                            Dim CommandFee As New OleDb.OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
-                            For Each Nilai As Object In New Object() {MySQLReader2.Item("ticket_number"), "" & MySQLReader2.Item("depart_date"), MySQLReader2.Item("guest_name"), MySQLReader2.Item("wna_adult") + MySQLReader2.Item("wna_child") + MySQLReader2.Item("wni_adult") + MySQLReader2.Item("wni_child") + MySQLReader2.Item("foc") + MySQLReader2.Item("guide") & " + " & MySQLReader2.Item("infant") & " infant", MySQLReader2.Item("nominal_total_price"), MySQLReader2.Item("nominal_collect_cash") + MySQLReader2.Item("nominal_collect_BCA") + MySQLReader2.Item("nominal_collect_BRI"), MySQLReader2.Item("nominal_fee"), serverID, NamaygLogin, MySQLReader2.Item("agent"), remark}
-                                CommandFee.Parameters.AddWithValue("@p" & CommandFee.Parameters.Count, Nilai)
-                            Next
-                            ObjKoneksiOLEDB.Close()
-                            ObjKoneksiOLEDB.Open()
-                            CommandFee.ExecuteNonQuery()
-                            ObjKoneksiOLEDB.Close()
+                            EksekusiQuerySQL(sSqlLaporan, MySQLReader2.Item("ticket_number"), "" & MySQLReader2.Item("depart_date"), MySQLReader2.Item("guest_name"), MySQLReader2.Item("wna_adult") + MySQLReader2.Item("wna_child") + MySQLReader2.Item("wni_adult") + MySQLReader2.Item("wni_child") + MySQLReader2.Item("foc") + MySQLReader2.Item("guide") & " + " & MySQLReader2.Item("infant") & " infant", MySQLReader2.Item("nominal_total_price"), MySQLReader2.Item("nominal_collect_cash") + MySQLReader2.Item("nominal_collect_BCA") + MySQLReader2.Item("nominal_collect_BRI"), MySQLReader2.Item("nominal_fee"), serverID, NamaygLogin, MySQLReader2.Item("agent"), remark)
                         Loop
                         MySQLReader2.Close()
                     Catch ex As Exception

@@ -134,18 +134,8 @@ Public Class frmBayarPiutangsatuan
                 EksekusiQuery(sSql)
 
                 'simpan history pembayaran account
-                sSql = "Insert into sysoffice_bayar_acc_fee value ('',@ticket,@tgl,@nominal,@jenis,@by,'ACCOUNT',@bank)"
-                Dim cmdBayar As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                cmdBayar.Parameters.AddWithValue("@ticket", TiketNumberBayarFee)
-                cmdBayar.Parameters.AddWithValue("@tgl", Me.lblPrintDate.Text)
-                cmdBayar.Parameters.AddWithValue("@nominal", CDbl(Me.txtJumlahdiBayarkan.Text))
-                cmdBayar.Parameters.AddWithValue("@jenis", Me.cmbJenisPembayaran.Text)
-                cmdBayar.Parameters.AddWithValue("@by", Me.lblPrintBy.Text)
-                cmdBayar.Parameters.AddWithValue("@bank", Me.cmbBank.Text)
-                ObjKoneksiMySQL9.Close()
-                ObjKoneksiMySQL9.Open()
-                cmdBayar.ExecuteNonQuery()
-                ObjKoneksiMySQL9.Close()
+                sSql = "Insert into sysoffice_bayar_acc_fee value ('',@p0,@p1,@p2,@p3,@p4,'ACCOUNT',@p5)"
+                EksekusiQuery(sSql, TiketNumberBayarFee, Me.lblPrintDate.Text, CDbl(Me.txtJumlahdiBayarkan.Text), Me.cmbJenisPembayaran.Text, Me.lblPrintBy.Text, Me.cmbBank.Text)
 
                 sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) - (InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI) " & _
                        " where ticket_number='" & TiketNumberBayarFee & "'"
@@ -165,18 +155,8 @@ Public Class frmBayarPiutangsatuan
                 EksekusiQuery(sSql)
 
                 'save history pembayaran
-                sSql = "Insert into sysoffice_bayar_acc_fee value ('',@ticket,@tgl,@nominal,@jenis,@by,'ACCOUNT',@bank)"
-                Dim cmdBayar As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                cmdBayar.Parameters.AddWithValue("@ticket", TiketNumberBayarFee)
-                cmdBayar.Parameters.AddWithValue("@tgl", Me.lblPrintDate.Text)
-                cmdBayar.Parameters.AddWithValue("@nominal", CDbl(Me.txtJumlahdiBayarkan.Text))
-                cmdBayar.Parameters.AddWithValue("@jenis", Me.cmbJenisPembayaran.Text)
-                cmdBayar.Parameters.AddWithValue("@by", Me.lblPrintBy.Text)
-                cmdBayar.Parameters.AddWithValue("@bank", Me.cmbBank.Text)
-                ObjKoneksiMySQL9.Close()
-                ObjKoneksiMySQL9.Open()
-                cmdBayar.ExecuteNonQuery()
-                ObjKoneksiMySQL9.Close()
+                sSql = "Insert into sysoffice_bayar_acc_fee value ('',@p0,@p1,@p2,@p3,@p4,'ACCOUNT',@p5)"
+                EksekusiQuery(sSql, TiketNumberBayarFee, Me.lblPrintDate.Text, CDbl(Me.txtJumlahdiBayarkan.Text), Me.cmbJenisPembayaran.Text, Me.lblPrintBy.Text, Me.cmbBank.Text)
 
                 sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price  - (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) -  (InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI) " & _
                        " where ticket_number='" & TiketNumberBayarFee & "'"
@@ -195,18 +175,8 @@ Public Class frmBayarPiutangsatuan
                 EksekusiQuery(sSql)
 
                 'save history pembayaran
-                sSql = "Insert into sysoffice_bayar_acc_fee value ('',@ticket,@tgl,@nominal,@jenis,@by,'ACCOUNT',@bank)"
-                Dim cmdBayar As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                cmdBayar.Parameters.AddWithValue("@ticket", TiketNumberBayarFee)
-                cmdBayar.Parameters.AddWithValue("@tgl", Me.lblPrintDate.Text)
-                cmdBayar.Parameters.AddWithValue("@nominal", CDbl(Me.txtJumlahdiBayarkan.Text))
-                cmdBayar.Parameters.AddWithValue("@jenis", Me.cmbJenisPembayaran.Text)
-                cmdBayar.Parameters.AddWithValue("@by", Me.lblPrintBy.Text)
-                cmdBayar.Parameters.AddWithValue("@bank", Me.cmbBank.Text)
-                ObjKoneksiMySQL9.Close()
-                ObjKoneksiMySQL9.Open()
-                cmdBayar.ExecuteNonQuery()
-                ObjKoneksiMySQL9.Close()
+                sSql = "Insert into sysoffice_bayar_acc_fee value ('',@p0,@p1,@p2,@p3,@p4,'ACCOUNT',@p5)"
+                EksekusiQuery(sSql, TiketNumberBayarFee, Me.lblPrintDate.Text, CDbl(Me.txtJumlahdiBayarkan.Text), Me.cmbJenisPembayaran.Text, Me.lblPrintBy.Text, Me.cmbBank.Text)
 
                 sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) - (InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI) " & _
                        " where ticket_number='" & TiketNumberBayarFee & "'"
@@ -332,14 +302,7 @@ Public Class frmBayarPiutangsatuan
             Dim dr As MySqlDataReader = cmd.ExecuteReader
             While dr.Read
                 sSqlLaporan = "insert into sysoffice_pendapatan values (@p0,@p1,@p2,@p3,@p4,@p5,@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13,@p14,@p15,@p16,@p17,@p18,@p19,@p20,@p21,@p22,@p23,@p24,@p25,@p26,@p27,@p28)"
-                Dim cmdLaporan As New OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
-                For Each Nilai As Object In New Object() {"" & dr.Item("depart_date"), dr.Item("depart_from"), dr.Item("depart_time"), dr.Item("ticket_number"), dr.Item("guest_name"), dr.Item("wna_adult"), dr.Item("wna_child"), dr.Item("wni_adult"), dr.Item("wni_child"), dr.Item("foc"), dr.Item("guide"), dr.Item("infant"), dr.Item("cargo"), dr.Item("type_trip"), dr.Item("nationality"), NamaAgent1, dr.Item("nominal_cancellatin_fee"), dr.Item("nominal_total_price"), dr.Item("nominal_collect_cash"), dr.Item("nominal_collect_BCA"), dr.Item("nominal_collect_BRI"), dr.Item("nominal_account"), dr.Item("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(tlp, ""), If(tlpCel, ""), If(alamat, ""), AutoNomer, Me.lblPrintBy.Text}
-                    cmdLaporan.Parameters.AddWithValue("@p" & cmdLaporan.Parameters.Count, Nilai)
-                Next
-                ObjKoneksiOLEDB.Close()
-                ObjKoneksiOLEDB.Open()
-                cmdLaporan.ExecuteNonQuery()
-                ObjKoneksiOLEDB.Close()
+                EksekusiQuerySQL(sSqlLaporan, "" & dr.Item("depart_date"), dr.Item("depart_from"), dr.Item("depart_time"), dr.Item("ticket_number"), dr.Item("guest_name"), dr.Item("wna_adult"), dr.Item("wna_child"), dr.Item("wni_adult"), dr.Item("wni_child"), dr.Item("foc"), dr.Item("guide"), dr.Item("infant"), dr.Item("cargo"), dr.Item("type_trip"), dr.Item("nationality"), NamaAgent1, dr.Item("nominal_cancellatin_fee"), dr.Item("nominal_total_price"), dr.Item("nominal_collect_cash"), dr.Item("nominal_collect_BCA"), dr.Item("nominal_collect_BRI"), dr.Item("nominal_account"), dr.Item("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(tlp, ""), If(tlpCel, ""), If(alamat, ""), AutoNomer, Me.lblPrintBy.Text)
             End While
             dr.Close()
         Catch myerror As Exception

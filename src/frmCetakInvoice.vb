@@ -112,26 +112,11 @@ Public Class frmCetakInvoice
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
                                     "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSql)
-                                sSql = "insert into sysoffice_history_topup values ('',@ticket,@agent,now(),0,0,0,@nominal,0,@note,@server)"
-                                Dim cmdHistory As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                                cmdHistory.Parameters.AddWithValue("@ticket", reader(2))
-                                cmdHistory.Parameters.AddWithValue("@agent", cmbAgent.Text)
-                                cmdHistory.Parameters.AddWithValue("@nominal", nominalsisa)
-                                cmdHistory.Parameters.AddWithValue("@note", "Untuk bayar Account Invoice : " & PIN)
-                                cmdHistory.Parameters.AddWithValue("@server", GetNama(xKodeLogin))
-                                ObjKoneksiMySQL9.Close()
-                                ObjKoneksiMySQL9.Open()
-                                cmdHistory.ExecuteNonQuery()
-                                ObjKoneksiMySQL9.Close()
+                                sSql = "insert into sysoffice_history_topup values ('',@p0,@p1,now(),0,0,0,@p2,0,@p3,@p4)"
+                                EksekusiQuery(sSql, reader(2), cmbAgent.Text, nominalsisa, "Untuk bayar Account Invoice : " & PIN, GetNama(xKodeLogin))
 
-                                sSql = "update sysoffice_agent set saldo = saldo - @nominal where nama_agent=@agent"
-                                Dim cmdSaldo As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                                cmdSaldo.Parameters.AddWithValue("@nominal", nominalsisa)
-                                cmdSaldo.Parameters.AddWithValue("@agent", cmbAgent.Text)
-                                ObjKoneksiMySQL9.Close()
-                                ObjKoneksiMySQL9.Open()
-                                cmdSaldo.ExecuteNonQuery()
-                                ObjKoneksiMySQL9.Close()
+                                sSql = "update sysoffice_agent set saldo = saldo - @p0 where nama_agent=@p1"
+                                EksekusiQuery(sSql, nominalsisa, cmbAgent.Text)
 
                                 nominaltotal = nominaltotal - nominalsisa
                             ElseIf nominaltotal > 0 Then
@@ -143,26 +128,11 @@ Public Class frmCetakInvoice
                                   "where id_laporan='" & IdLaporan & "'"
                                 EksekusiQuery(sSql)
 
-                                sSql = "insert into sysoffice_history_topup values ('',@ticket,@agent,now(),0,0,0,@nominal,0,@note,@server)"
-                                Dim cmdHistory As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                                cmdHistory.Parameters.AddWithValue("@ticket", reader(2))
-                                cmdHistory.Parameters.AddWithValue("@agent", cmbAgent.Text)
-                                cmdHistory.Parameters.AddWithValue("@nominal", nominaltotal)
-                                cmdHistory.Parameters.AddWithValue("@note", "Untuk bayar Account Invoice : " & PIN)
-                                cmdHistory.Parameters.AddWithValue("@server", GetNama(xKodeLogin))
-                                ObjKoneksiMySQL9.Close()
-                                ObjKoneksiMySQL9.Open()
-                                cmdHistory.ExecuteNonQuery()
-                                ObjKoneksiMySQL9.Close()
+                                sSql = "insert into sysoffice_history_topup values ('',@p0,@p1,now(),0,0,0,@p2,0,@p3,@p4)"
+                                EksekusiQuery(sSql, reader(2), cmbAgent.Text, nominaltotal, "Untuk bayar Account Invoice : " & PIN, GetNama(xKodeLogin))
 
-                                sSql = "update sysoffice_agent set saldo = saldo - @nominal where nama_agent=@agent"
-                                Dim cmdSaldo As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                                cmdSaldo.Parameters.AddWithValue("@nominal", nominaltotal)
-                                cmdSaldo.Parameters.AddWithValue("@agent", cmbAgent.Text)
-                                ObjKoneksiMySQL9.Close()
-                                ObjKoneksiMySQL9.Open()
-                                cmdSaldo.ExecuteNonQuery()
-                                ObjKoneksiMySQL9.Close()
+                                sSql = "update sysoffice_agent set saldo = saldo - @p0 where nama_agent=@p1"
+                                EksekusiQuery(sSql, nominaltotal, cmbAgent.Text)
 
                                 nominaltotal = 0
                             End If
@@ -170,18 +140,8 @@ Public Class frmCetakInvoice
                     End While
                     reader.Close()
 
-                    sSql = "Insert into sysoffice_bayar_acc_fee value ('',@keterangan,@tanggal,@nominal,@jenis,@server,'ACCOUNT',@bank)"
-                    Dim cmdBayar As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-                    cmdBayar.Parameters.AddWithValue("@keterangan", keterangan)
-                    cmdBayar.Parameters.AddWithValue("@tanggal", lblPrintDate.Text)
-                    cmdBayar.Parameters.AddWithValue("@nominal", CDbl(txtSisaPembayaran.Text))
-                    cmdBayar.Parameters.AddWithValue("@jenis", cmbJenisPembayaran.Text)
-                    cmdBayar.Parameters.AddWithValue("@server", lblPrintBy.Text)
-                    cmdBayar.Parameters.AddWithValue("@bank", cmbBank.Text)
-                    ObjKoneksiMySQL9.Close()
-                    ObjKoneksiMySQL9.Open()
-                    cmdBayar.ExecuteNonQuery()
-                    ObjKoneksiMySQL9.Close()
+                    sSql = "Insert into sysoffice_bayar_acc_fee value ('',@p0,@p1,@p2,@p3,@p4,'ACCOUNT',@p5)"
+                    EksekusiQuery(sSql, keterangan, lblPrintDate.Text, CDbl(txtSisaPembayaran.Text), cmbJenisPembayaran.Text, lblPrintBy.Text, cmbBank.Text)
 
                     sSql = " update sysoffice_pendapatan set  nominal_account = nominal_total_price - (nominal_deposit + nominal_deposit_BCA + nominal_deposit_BRI + nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI + InvoicePayment_Cash + InvoicePayment_BCA + InvoicePayment_BRI + AccountPaidBySaldo)  where nominal_account > 0 and depart_date >= '2020-08-01'"
                     EksekusiQuery(sSql)
@@ -230,18 +190,8 @@ Public Class frmCetakInvoice
                     End While
                     reader.Close()
 
-                    sSqlFee = "Insert into sysoffice_bayar_acc_fee value ('',@keterangan,@tanggal,@nominal,@jenis,@server,'FEE',@bank)"
-                    Dim cmdBayar As New MySqlCommand(sSqlFee, ObjKoneksiMySQL9)
-                    cmdBayar.Parameters.AddWithValue("@keterangan", keterangan)
-                    cmdBayar.Parameters.AddWithValue("@tanggal", lblPrintDate.Text)
-                    cmdBayar.Parameters.AddWithValue("@nominal", CDbl(txtSisaPembayaran.Text))
-                    cmdBayar.Parameters.AddWithValue("@jenis", cmbJenisPembayaran.Text)
-                    cmdBayar.Parameters.AddWithValue("@server", lblPrintBy.Text)
-                    cmdBayar.Parameters.AddWithValue("@bank", cmbBank.Text)
-                    ObjKoneksiMySQL9.Close()
-                    ObjKoneksiMySQL9.Open()
-                    cmdBayar.ExecuteNonQuery()
-                    ObjKoneksiMySQL9.Close()
+                    sSqlFee = "Insert into sysoffice_bayar_acc_fee value ('',@p0,@p1,@p2,@p3,@p4,'FEE',@p5)"
+                    EksekusiQuery(sSqlFee, keterangan, lblPrintDate.Text, CDbl(txtSisaPembayaran.Text), cmbJenisPembayaran.Text, lblPrintBy.Text, cmbBank.Text)
                     sSqlFee = " update sysoffice_pendapatan set  nominal_fee =  (nominal_collect_cash + nominal_collect_BCA + nominal_collect_BRI) - nominal_total_price - FeePaidRp - FeePaidBCA - FeePaidBRI  where nominal_fee > 0 and depart_date >= '2020-08-01'"
                     EksekusiQuery(sSqlFee)
                 Catch ex As Exception
@@ -701,17 +651,8 @@ Public Class frmCetakInvoice
                         "Print By      : " & lblPrintBy.Text & vbCrLf & _
                         "Print Date   : " & lblPrintDate.Text)
 
-            sSql = "update sysoffice_pendapatan set InvoicePrintDate=@tanggal, InvoicePrintBy=@printby where agent=@agent and depart_date between @mulai and @akhir and nominal_account>0"
-            Dim cmdPrint As New MySqlCommand(sSql, ObjKoneksiMySQL9)
-            cmdPrint.Parameters.AddWithValue("@tanggal", lblPrintDate.Text)
-            cmdPrint.Parameters.AddWithValue("@printby", lblPrintBy.Text)
-            cmdPrint.Parameters.AddWithValue("@agent", cmbAgent.Text)
-            cmdPrint.Parameters.AddWithValue("@mulai", dtDateDepartFilter.Text)
-            cmdPrint.Parameters.AddWithValue("@akhir", dtDateDepartFilterAkhir.Text)
-            ObjKoneksiMySQL9.Close()
-            ObjKoneksiMySQL9.Open()
-            cmdPrint.ExecuteNonQuery()
-            ObjKoneksiMySQL9.Close()
+            sSql = "update sysoffice_pendapatan set InvoicePrintDate=@p0, InvoicePrintBy=@p1 where agent=@p2 and depart_date between @p3 and @p4 and nominal_account>0"
+            EksekusiQuery(sSql, lblPrintDate.Text, lblPrintBy.Text, cmbAgent.Text, dtDateDepartFilter.Text, dtDateDepartFilterAkhir.Text)
 
             'Membersihkan sysoffice_pendapatan yang sudah terpakai
             sSql = "delete from sysoffice_pendapatan"
@@ -798,14 +739,7 @@ Public Class frmCetakInvoice
                 Dim reader As MySqlDataReader = command.ExecuteReader
                 While reader.Read()
                     sSqlLaporan = "insert into sysoffice_pendapatan values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10, @p11, @p12, @p13, @p14, @p15, @p16, @p17, @p18, @p19, @p20, @p21, @p22, @p23, @p24, @p25, @p26, @p27, @p28)"
-                    Dim cmdLaporan As New OleDb.OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
-                    For Each nilai As Object In New Object() {"" & reader("depart_date"), reader("depart_from"), reader("depart_time"), reader("ticket_number"), reader("guest_name"), reader("wna_adult"), reader("wna_child"), reader("wni_adult"), reader("wni_child"), reader("foc"), reader("guide"), reader("infant"), reader("cargo"), reader("type_trip"), reader("nationality"), tAgent, reader("nominal_cancellatin_fee"), reader("nominal_total_price"), reader("nominal_collect_cash"), reader("nominal_collect_BCA"), reader("nominal_collect_BRI"), reader("nominal_account"), reader("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(tEmail, ""), If(xmemberemail, ""), If(tAlamat, ""), noinvoice, lblPrintBy.Text}
-                        cmdLaporan.Parameters.AddWithValue("@p" & cmdLaporan.Parameters.Count, nilai)
-                    Next
-                    ObjKoneksiOLEDB.Close()
-                    ObjKoneksiOLEDB.Open()
-                    cmdLaporan.ExecuteNonQuery()
-                    ObjKoneksiOLEDB.Close()
+                    EksekusiQuerySQL(sSqlLaporan, "" & reader("depart_date"), reader("depart_from"), reader("depart_time"), reader("ticket_number"), reader("guest_name"), reader("wna_adult"), reader("wna_child"), reader("wni_adult"), reader("wni_child"), reader("foc"), reader("guide"), reader("infant"), reader("cargo"), reader("type_trip"), reader("nationality"), tAgent, reader("nominal_cancellatin_fee"), reader("nominal_total_price"), reader("nominal_collect_cash"), reader("nominal_collect_BCA"), reader("nominal_collect_BRI"), reader("nominal_account"), reader("nominal_fee"), Format(Now, "yyyy-MM-dd HH:mm"), If(tEmail, ""), If(xmemberemail, ""), If(tAlamat, ""), noinvoice, lblPrintBy.Text)
                 End While
                 reader.Close()
             Catch ex As Exception
@@ -946,14 +880,7 @@ Public Class frmCetakInvoice
                 Dim reader As MySqlDataReader = command.ExecuteReader
                 While reader.Read()
                     sSqlLaporan = "insert into sysoffice_fee values (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8, @p9, @p10)"
-                    Dim cmdFee As New OleDb.OleDbCommand(sSqlLaporan, ObjKoneksiOLEDB)
-                    For Each nilai As Object In New Object() {reader("ticket_number"), "" & reader("depart_date"), reader("guest_name"), (reader("wna_adult") + reader("wna_child") + reader("wni_adult") + reader("wni_child") + reader("foc") + reader("guide")) & " + " & reader("infant") & " infant", reader("nominal_total_price"), (reader("nominal_collect_cash") + reader("nominal_collect_BCA") + reader("nominal_collect_BRI")), reader("nominal_fee"), tserverid, lblPrintBy.Text, reader("agent"), tDepartRemark}
-                        cmdFee.Parameters.AddWithValue("@p" & cmdFee.Parameters.Count, nilai)
-                    Next
-                    ObjKoneksiOLEDB.Close()
-                    ObjKoneksiOLEDB.Open()
-                    cmdFee.ExecuteNonQuery()
-                    ObjKoneksiOLEDB.Close()
+                    EksekusiQuerySQL(sSqlLaporan, reader("ticket_number"), "" & reader("depart_date"), reader("guest_name"), (reader("wna_adult") + reader("wna_child") + reader("wni_adult") + reader("wni_child") + reader("foc") + reader("guide")) & " + " & reader("infant") & " infant", reader("nominal_total_price"), (reader("nominal_collect_cash") + reader("nominal_collect_BCA") + reader("nominal_collect_BRI")), reader("nominal_fee"), tserverid, lblPrintBy.Text, reader("agent"), tDepartRemark)
                 End While
                 reader.Close()
             Catch ex As Exception
