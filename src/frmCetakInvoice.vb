@@ -51,18 +51,18 @@ Public Class frmCetakInvoice
                                 If nominaltotal >= nominalsisa Then
                                     sSql = "update sysoffice_pendapatan set " & _
                                         "InvoicePayment_Cash =  InvoicePayment_Cash + '" & nominalsisa & "', " & _
-                                        "PaidBy='" & lblPrintBy.Text & "', " & _
+                                        "PaidBy=@p0, " & _
                                         "PaidDate ='" & lblPrintDate.Text & "' " & _
                                         "where id_laporan='" & IdLaporan & "'"
-                                    EksekusiQuery(sSql)
+                                    EksekusiQuery(sSql, lblPrintBy.Text)
                                     nominaltotal = nominaltotal - nominalsisa
                                 ElseIf nominaltotal > 0 Then
                                     sSql = "update sysoffice_pendapatan set " & _
                                         "InvoicePayment_Cash=  InvoicePayment_Cash + '" & nominaltotal & "', " & _
-                                        "PaidBy='" & lblPrintBy.Text & "', " & _
+                                        "PaidBy=@p0, " & _
                                         "PaidDate ='" & lblPrintDate.Text & "' " & _
                                         "where id_laporan='" & IdLaporan & "'"
-                                    EksekusiQuery(sSql)
+                                    EksekusiQuery(sSql, lblPrintBy.Text)
                                     nominaltotal = 0
                                 End If
                             ElseIf cmbJenisPembayaran.Text = "Bank" Then
@@ -70,36 +70,36 @@ Public Class frmCetakInvoice
                                     If nominaltotal >= nominalsisa Then
                                         sSql = "update sysoffice_pendapatan set " & _
                                             "InvoicePayment_BCA =  InvoicePayment_BCA + '" & nominalsisa & "', " & _
-                                            "PaidBy='" & lblPrintBy.Text & "', " & _
+                                            "PaidBy=@p0, " & _
                                             "PaidDate ='" & lblPrintDate.Text & "' " & _
                                             "where id_laporan='" & IdLaporan & "'"
-                                        EksekusiQuery(sSql)
+                                        EksekusiQuery(sSql, lblPrintBy.Text)
                                         nominaltotal = nominaltotal - nominalsisa
                                     ElseIf nominaltotal > 0 Then
                                         sSql = "update sysoffice_pendapatan set " & _
                                             "InvoicePayment_BCA =  InvoicePayment_BCA + '" & nominaltotal & "', " & _
-                                            "PaidBy='" & lblPrintBy.Text & "', " & _
+                                            "PaidBy=@p0, " & _
                                            "PaidDate ='" & lblPrintDate.Text & "' " & _
                                             "where id_laporan='" & IdLaporan & "'"
-                                        EksekusiQuery(sSql)
+                                        EksekusiQuery(sSql, lblPrintBy.Text)
                                         nominaltotal = 0
                                     End If
                                 Else
                                     If nominaltotal >= nominalsisa Then
                                         sSql = "update sysoffice_pendapatan set " & _
                                             "InvoicePayment_BRI =  InvoicePayment_BRI + '" & nominalsisa & "', " & _
-                                            "PaidBy='" & lblPrintBy.Text & "', " & _
+                                            "PaidBy=@p0, " & _
                                             "PaidDate ='" & lblPrintDate.Text & "' " & _
                                             "where id_laporan='" & IdLaporan & "'"
-                                        EksekusiQuery(sSql)
+                                        EksekusiQuery(sSql, lblPrintBy.Text)
                                         nominaltotal = nominaltotal - nominalsisa
                                     ElseIf nominaltotal > 0 Then
                                         sSql = "update sysoffice_pendapatan set " & _
                                             "InvoicePayment_BRI =  InvoicePayment_BRI + '" & nominaltotal & "', " & _
-                                            "PaidBy='" & lblPrintBy.Text & "', " & _
+                                            "PaidBy=@p0, " & _
                                            "PaidDate ='" & lblPrintDate.Text & "' " & _
                                             "where id_laporan='" & IdLaporan & "'"
-                                        EksekusiQuery(sSql)
+                                        EksekusiQuery(sSql, lblPrintBy.Text)
                                         nominaltotal = 0
                                     End If
                                 End If
@@ -108,10 +108,10 @@ Public Class frmCetakInvoice
                             If nominaltotal >= nominalsisa Then
                                 sSql = "update sysoffice_pendapatan set " & _
                                     "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominalsisa.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', " & _
-                                    "PaidBy='" & lblPrintBy.Text & "', " & _
+                                    "PaidBy=@p0, " & _
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
                                     "where id_laporan='" & IdLaporan & "'"
-                                EksekusiQuery(sSql)
+                                EksekusiQuery(sSql, lblPrintBy.Text)
                                 sSql = "insert into sysoffice_history_topup values ('',@p0,@p1,now(),0,0,0,@p2,0,@p3,@p4)"
                                 EksekusiQuery(sSql, reader(2), cmbAgent.Text, nominalsisa, "Untuk bayar Account Invoice : " & PIN, GetNama(xKodeLogin))
 
@@ -123,10 +123,10 @@ Public Class frmCetakInvoice
 
                                 sSql = "update sysoffice_pendapatan set " & _
                                   "AccountPaidBySaldo =  AccountPaidBySaldo + '" & nominaltotal.ToString(System.Globalization.CultureInfo.InvariantCulture) & "', " & _
-                                   "PaidBy='" & lblPrintBy.Text & "', " & _
+                                   "PaidBy=@p0, " & _
                                     "PaidDate ='" & lblPrintDate.Text & "' " & _
                                   "where id_laporan='" & IdLaporan & "'"
-                                EksekusiQuery(sSql)
+                                EksekusiQuery(sSql, lblPrintBy.Text)
 
                                 sSql = "insert into sysoffice_history_topup values ('',@p0,@p1,now(),0,0,0,@p2,0,@p3,@p4)"
                                 EksekusiQuery(sSql, reader(2), cmbAgent.Text, nominaltotal, "Untuk bayar Account Invoice : " & PIN, GetNama(xKodeLogin))
@@ -149,6 +149,7 @@ Public Class frmCetakInvoice
                     EksekusiQuery(sSql)
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    Exit Sub
                 Finally
                     ObjKoneksiMySQL2.Close()
                 End Try
@@ -186,6 +187,7 @@ Public Class frmCetakInvoice
                             End If
                         ElseIf cmbJenisPembayaran.Text = "Saldo" Then
                             Peringatan("Belum didiskusikan ada apa tidak metode ini")
+                            Exit Sub
                         End If
                     End While
                     reader.Close()
@@ -196,6 +198,7 @@ Public Class frmCetakInvoice
                     EksekusiQuery(sSqlFee)
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    Exit Sub
                 Finally
                     ObjKoneksiMySQL2.Close()
                 End Try
@@ -760,8 +763,8 @@ Public Class frmCetakInvoice
                         "Print By      : " & lblPrintBy.Text & vbCrLf & _
                         "Print Date   : " & lblPrintDate.Text)
 
-            sSql = "update sysoffice_pendapatan set InvoicePrintDate='" & lblPrintDate.Text & "', InvoicePrintBy='" & lblPrintBy.Text & "' where ticket_number='" & TiketNumberBayarFee & "'"
-            EksekusiQuery(sSql)
+            sSql = "update sysoffice_pendapatan set InvoicePrintDate=@p0, InvoicePrintBy=@p1 where ticket_number=@p2"
+            EksekusiQuery(sSql, lblPrintDate.Text, lblPrintBy.Text, TiketNumberBayarFee)
 
             'Membersihkan sysoffice_fee yang sudah terpakai
             sSql = "delete from sysoffice_fee"

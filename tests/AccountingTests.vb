@@ -479,6 +479,46 @@ Public Class AccountingTests
         Assert.Equal(1, Num("SELECT COUNT(*) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE '%H12A-S40H%' AND payment_type='Saldo'"))
     End Sub
 
+    ' Saldo, offered on the fee form, pays no fee: no payment is recorded and none is reported.
+    <Fact>
+    Public Sub J40_CetakInvoiceFeeBySaldoRecordsNoPayment()
+        LoginAs("Akunting")
+        Sql("UPDATE sysoffice_agent SET saldo=10000 WHERE nama_agent=@p0", Agent)
+        Sql("UPDATE sysoffice_pendapatan SET nominal_fee=0 WHERE agent=@p0", Agent)
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE '%H12A-S40J%'")
+        AddPendapatan("H12A-S40J", 0, 30000, 130000)
+        Dim f = OpenPendapatan()
+        Modal(Of frmCetakInvoice)(Sub() Handler(f, "SimpleButton2_Click"),
+                                  Sub(c)
+                                      c.cmbJenisPembayaran.Text = "Saldo"
+                                      c.txtSisaPembayaran.Text = "10000"
+                                      Click(c, "SimpleButton1_Click")
+                                  End Sub)
+        Assert.DoesNotContain(Said, Function(m) m.Contains("Proses pembayaran sukses"))
+        Assert.Equal(0, Num("SELECT COUNT(*) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer LIKE '%H12A-S40J%'"))
+    End Sub
+
+    ' A clerk whose name has an apostrophe pays an agent's receivable in cash.
+    <Fact>
+    Public Sub J40_CetakInvoicePaysInCashForAClerkWithAnApostrophe()
+        AddUser("t_maruf", "pw_t_maruf", "Akunting")
+        Sql("UPDATE sysoffice_user SET nama_user=@p0 WHERE server_kode='t_maruf'", "Ma'ruf")
+        Assert.Contains(Login("t_maruf", "pw_t_maruf"), Function(m) m.Contains("Login sukses"))
+        Sql("UPDATE sysoffice_pendapatan SET nominal_account=0 WHERE agent=@p0", Agent)
+        AddPendapatan("H12A-S40K", 60000, 0)
+        TanggalCetakMulai = Tgl
+        TanggalCetakSelesai = Tgl
+        NamaAgentCetak = Agent
+        Modal(Of frmCetakInvoice)(Sub() Handler(Utama, "NavBarItem9_LinkClicked"),
+                                  Sub(c)
+                                      c.cmbJenisPembayaran.Text = "Cash"
+                                      c.txtSisaPembayaran.Text = "60000"
+                                      Click(c, "SimpleButton1_Click")
+                                  End Sub)
+        Assert.Equal(60000, Num("SELECT InvoicePayment_Cash FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40K'"))
+        Assert.Equal("Ma'ruf", Scalar("SELECT PaidBy FROM sysoffice_pendapatan WHERE ticket_number='H12A-S40K'"))
+    End Sub
+
     ' ---- 41 print, balance and reprint invoices ----
 
     <Fact>
