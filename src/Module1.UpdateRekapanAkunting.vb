@@ -270,12 +270,12 @@ Partial Module Module1
 
             'pembayaran lalu
             '-------------bca--------------
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and depart_date < '" & Tahun4 & "-" & Bulan3 & "-01')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and depart_date < '" & Tahun4 & "-" & Bulan3 & "-01')  "
             ' Counts only payments made in the current month (Bulan/Tahun2) on tickets that
             ' departed before the first of month Bulan3. The kemarin and sekarang blocks cover
-            ' departures in Bulan2 and Bulan. The agent match is a prefix LIKE, so agent 'Sinar'
-            ' also picks up tickets of 'Sinar Jaya'. The subquery reads sysoffice_pendapatan, not
-            ' the staging table.
+            ' departures in Bulan2 and Bulan. The agent match is exact, so agent 'Sinar' does not
+            ' pick up tickets of 'Sinar Jaya'. The subquery reads sysoffice_pendapatan, not the
+            ' staging table.
             Dim perintahTotalTerbayar As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()
@@ -295,7 +295,7 @@ Partial Module Module1
 
 
             '-------------bri--------------
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BRI') and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and depart_date < '" & Tahun4 & "-" & Bulan3 & "-01')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BRI') and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and depart_date < '" & Tahun4 & "-" & Bulan3 & "-01')  "
             ' A BRI row needs both payment_type 'Bank' or 'Bank BRI' and bank='BRI'. A row with
             ' only one of the two is not counted.
             Dim perintahTotalTerbayarBRI As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
@@ -315,7 +315,7 @@ Partial Module Module1
             End If
 
             '-------------konfirmasi--------------
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and depart_date < '" & Tahun4 & "-" & Bulan3 & "-01')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and depart_date < '" & Tahun4 & "-" & Bulan3 & "-01')  "
             ' Payments of type Cash under ACCOUNT land in the cash_* columns.
             Dim perintahTotalTerbayarKonfirm As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
@@ -342,7 +342,7 @@ Partial Module Module1
             Call EksekusiQuery(QueryTambah5)
 
             'pembayaran komisi lalu
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "'  and jenis_payment='Fee' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and depart_date < '" & Tahun4 & "-" & Bulan3 & "-01')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "'  and jenis_payment='Fee' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and depart_date < '" & Tahun4 & "-" & Bulan3 & "-01')  "
             ' Fee payments are matched on jenis_payment='Fee' alone, whatever the payment type or
             ' bank.
             Dim perintahTotalTerbayarFee As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
@@ -412,7 +412,7 @@ Partial Module Module1
 
             'pembayaran kemarin
             '-------------bca--------------
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and MONTH(depart_date)='" & Bulan2 & "' and YEAR(depart_date)='" & Tahun3 & "')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and MONTH(depart_date)='" & Bulan2 & "' and YEAR(depart_date)='" & Tahun3 & "')  "
             Dim perintahTotalTerbayars As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()
@@ -431,7 +431,7 @@ Partial Module Module1
 
 
             '-------------bri--------------
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BRI') and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and MONTH(depart_date)='" & Bulan2 & "' and YEAR(depart_date)='" & Tahun3 & "')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BRI') and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and MONTH(depart_date)='" & Bulan2 & "' and YEAR(depart_date)='" & Tahun3 & "')  "
             Dim perintahTotalTerbayarsBRI As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()
@@ -449,7 +449,7 @@ Partial Module Module1
             End If
 
             '-------------konfirmasi--------------
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and MONTH(depart_date)='" & Bulan2 & "' and YEAR(depart_date)='" & Tahun3 & "')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and MONTH(depart_date)='" & Bulan2 & "' and YEAR(depart_date)='" & Tahun3 & "')  "
             Dim perintahTotalTerbayarsKonfirm As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()
@@ -474,7 +474,7 @@ Partial Module Module1
             Call EksekusiQuery(QueryTambah5)
 
             'pembayaran komisi kemarin
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "'  and jenis_payment='Fee' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and MONTH(depart_date)='" & Bulan2 & "' and YEAR(depart_date)='" & Tahun3 & "')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "'  and jenis_payment='Fee' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and MONTH(depart_date)='" & Bulan2 & "' and YEAR(depart_date)='" & Tahun3 & "')  "
             Dim perintahTotalTerbayarsFee As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()
@@ -570,7 +570,7 @@ Partial Module Module1
 
             'pembayaran bulan ini
             '-------------bca--------------
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and MONTH(depart_date)='" & Bulan & "' and YEAR(depart_date)='" & Tahun2 & "')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BCA') and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and MONTH(depart_date)='" & Bulan & "' and YEAR(depart_date)='" & Tahun2 & "')  "
             Dim perintahTotalTerbayar2 As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()
@@ -588,7 +588,7 @@ Partial Module Module1
             End If
 
             '-------------bri--------------
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BRI') and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and MONTH(depart_date)='" & Bulan & "' and YEAR(depart_date)='" & Tahun2 & "')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type in ('Bank','Bank BRI') and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and MONTH(depart_date)='" & Bulan & "' and YEAR(depart_date)='" & Tahun2 & "')  "
             Dim perintahTotalTerbayarBRI2 As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()
@@ -606,7 +606,7 @@ Partial Module Module1
             End If
 
             '-------------konfirmasi--------------
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and MONTH(depart_date)='" & Bulan & "' and YEAR(depart_date)='" & Tahun2 & "')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and MONTH(depart_date)='" & Bulan & "' and YEAR(depart_date)='" & Tahun2 & "')  "
             Dim perintahTotalTerbayarKonfirm2 As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()
@@ -650,7 +650,7 @@ Partial Module Module1
             End If
 
             'pembayaran komisi bulan ini
-            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "'  and jenis_payment='Fee' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & CariAgentSql & "%' and MONTH(depart_date)='" & Bulan & "' and YEAR(depart_date)='" & Tahun2 & "')  "
+            Sqls = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & Bulan & "' and YEAR(tangal_bayar)='" & Tahun2 & "'  and jenis_payment='Fee' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & CariAgentSql & "' and MONTH(depart_date)='" & Bulan & "' and YEAR(depart_date)='" & Tahun2 & "')  "
             Dim perintahTotalTerbayarFeeSekarang As New MySqlCommand(Sqls, ObjKoneksiMySQL2)
             ObjKoneksiMySQL2.Close()
             ObjKoneksiMySQL2.Open()

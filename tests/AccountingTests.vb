@@ -709,6 +709,22 @@ Public Class AccountingTests
         f.Close()
     End Sub
 
+    ' A payment on a ticket of another agent whose name starts with this agent's is not this agent's.
+    <Fact>
+    Public Sub J43_RecapLeavesOutTheAgentWhoseNameStartsTheSame()
+        LoginAs("Akunting")
+        AddPendapatan("H12A-S43C", 40000, 0)
+        AddPendapatan("H12A-S43D", 0, 0)
+        Sql("UPDATE sysoffice_pendapatan SET agent=@p0, depart_date=@p1 WHERE ticket_number='H12A-S43C'", "H12A Pre", Today)
+        Sql("UPDATE sysoffice_pendapatan SET agent=@p0, depart_date=@p1 WHERE ticket_number='H12A-S43D'", "H12A Pre Jaya", Today)
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S43D'")
+        Sql("INSERT INTO sysoffice_bayar_acc_fee VALUES ('', 'H12A-S43D', @p0, 5000, 'Cash', 'h12a', 'ACCOUNT', '')", Today)
+        Dim f = OpenPendapatan()
+        f.cmbFilterAgent.Text = "H12A Pre"
+        Dialogs(Sub() Handler(f, "SimpleButton5_Click"))
+        Assert.Equal(0, Num("SELECT cash_sekarang FROM calvator_piutang_2021 WHERE nama_agent='H12A Pre' ORDER BY id_piutang DESC LIMIT 1"))
+    End Sub
+
     ' ---- 44 EDC receivables ----
 
     Private Sub MakeEdc(ticket As String)
