@@ -60,8 +60,8 @@ Partial Public Class frmLaporanPiutang2021
         Module1.ObjKoneksiMySQL.Open()
         ReadAgent = cmdAgent.ExecuteReader
         Do While ReadAgent.Read
-            ' Every query below matches agent with LIKE name followed by %, so any agent value
-            ' that starts with this name is counted too.
+            ' Every query below matches agent on this exact name, so an agent whose name starts
+            ' with it is not counted too.
             Agent = Trim(ReadAgent(0).ToString)
             Sales = ReadAgent(1).ToString
             ' Only active agents get a row. Inactive ones still advance the progress bar.
@@ -82,7 +82,7 @@ Partial Public Class frmLaporanPiutang2021
                 ' is overwritten on every pass.
                 Dim Nomnom As Decimal
                 '============PIUTANG Bulan SEBELUM BERJALAN ========================================================
-                sqlnyas = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and depart_date <= last_day('" & TahunDahulu & "-" & BulanDahulu & "-01')"
+                sqlnyas = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent = '" & AgentAman & "' and depart_date <= last_day('" & TahunDahulu & "-" & BulanDahulu & "-01')"
                 cmdPiutang = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -104,7 +104,7 @@ Partial Public Class frmLaporanPiutang2021
 
 
                 'PIUTANG BULAN2
-                sqlnyas = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and month(depart_date) = " & BulanLama & " and year(depart_date) = " & TahunLama
+                sqlnyas = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent = '" & AgentAman & "' and month(depart_date) = " & BulanLama & " and year(depart_date) = " & TahunLama
                 cmdPiutang = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -130,7 +130,7 @@ Partial Public Class frmLaporanPiutang2021
                 Dim NomKomisi As Decimal
 
                 'KOMISI SEBELUM BULAN 2
-                sqlnyas = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and depart_date <'" & TahunLalu & "-" & BulanLalu & "-01' "
+                sqlnyas = "select ifnull(sum(nominal_fee),0) as 'TotalFee' from sysoffice_pendapatan_piutang where agent = '" & AgentAman & "' and depart_date <'" & TahunLalu & "-" & BulanLalu & "-01' "
                 cmdKomisi = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -146,7 +146,7 @@ Partial Public Class frmLaporanPiutang2021
                 End If
 
                 'komisi bulan 2
-                sqlnyas = "select ifnull(sum(nominal_fee + FeePaidRp),0) as 'TotalFee' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and month(depart_date) = " & BulanLalu & " and year(depart_date) = " & TahunLalu
+                sqlnyas = "select ifnull(sum(nominal_fee + FeePaidRp),0) as 'TotalFee' from sysoffice_pendapatan_piutang where agent = '" & AgentAman & "' and month(depart_date) = " & BulanLalu & " and year(depart_date) = " & TahunLalu
                 cmdKomisi = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -168,7 +168,7 @@ Partial Public Class frmLaporanPiutang2021
 
                 'update pembayaran dulu
                 'Bulan Bayar BCA Bulan 2
-                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Bank' and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & AgentAman & "%' and MONTH(depart_date)='" & BulanLalu & "' and YEAR(depart_date)='" & TahunLalu & "')  "
+                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Bank' and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & AgentAman & "' and MONTH(depart_date)='" & BulanLalu & "' and YEAR(depart_date)='" & TahunLalu & "')  "
                 Dim cmd As MySqlCommand
                 Dim ReadNom As MySqlDataReader
                 ' Declared inside the loop without a value. It is still reset for each agent
@@ -189,7 +189,7 @@ Partial Public Class frmLaporanPiutang2021
                 End If
 
 
-                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Bank' and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & AgentAman & "%' and MONTH(depart_date)='" & BulanLalu & "' and YEAR(depart_date)='" & TahunLalu & "')  "
+                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Bank' and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & AgentAman & "' and MONTH(depart_date)='" & BulanLalu & "' and YEAR(depart_date)='" & TahunLalu & "')  "
                 Dim NomBRI As Decimal
                 cmd = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
@@ -206,7 +206,7 @@ Partial Public Class frmLaporanPiutang2021
                 End If
 
                 Dim NomCash As Decimal
-                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & AgentAman & "%' and MONTH(depart_date)='" & BulanLalu & "' and YEAR(depart_date)='" & TahunLalu & "')  "
+                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & AgentAman & "' and MONTH(depart_date)='" & BulanLalu & "' and YEAR(depart_date)='" & TahunLalu & "')  "
                 cmd = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -228,9 +228,9 @@ Partial Public Class frmLaporanPiutang2021
 
                 '============PEMBAYARAN BULAN 2============================================================== 
                 Dim NomBayar As Decimal
-                ' NomBayar only decides whether the update below runs. The stored amount is bank
-                ' plus cash, not NomBayar.
-                sqlnyas = "select IFNULL(sum(FeePaidRp),0) as 'Jum' from sysoffice_pendapatan_piutang where  agent like '" & AgentAman & "%' and  ticket_number in (SELECT ticket_nomer FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "') and month(depart_date) = " & BulanLalu & " and year(depart_date) = " & TahunLalu & " "
+                ' NomBayar, or any bank or cash payment, decides whether the update below runs.
+                ' The stored amount is bank plus cash, not NomBayar.
+                sqlnyas = "select IFNULL(sum(FeePaidRp),0) as 'Jum' from sysoffice_pendapatan_piutang where  agent = '" & AgentAman & "' and  ticket_number in (SELECT ticket_nomer FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "') and month(depart_date) = " & BulanLalu & " and year(depart_date) = " & TahunLalu & " "
                 cmdPiutang = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -240,7 +240,7 @@ Partial Public Class frmLaporanPiutang2021
                 Loop
                 ReadPiutang.Close()
                 Module1.ObjKoneksiMySQL2.Close()
-                If NomBayar > 0 Then
+                If NomBayar > 0 Or NomBCA + NomBRI + NomCash > 0 Then
                     Sqlnya = "update calvator_piutang set pembayaran_piutang_bulan2 = (bca_bulan2 + bri_bulan2 + cash_bulan2) where nama_agent='" & AgentAman & "' and periode_bulan='" & BulanAman & "' and periode_tahun='" & TahunAman & "'"
                     Module1.EksekusiQuery(Sqlnya)
                 End If
@@ -259,7 +259,7 @@ Partial Public Class frmLaporanPiutang2021
                 'BULAN SEBELUM - BULAN AKAN GENERATE ======================================================================
                 Dim NomnomX As Decimal = 0
                 ' NomnomX is not stored by itself. It is only used in piutang_bulan1 further down.
-                sqlnyas = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and month(depart_date) = " & BulanSebelum & " and year(depart_date) = " & TahunSebelum
+                sqlnyas = "select ifnull(sum(nominal_account),0) as 'TotalInv' from sysoffice_pendapatan_piutang where agent = '" & AgentAman & "' and month(depart_date) = " & BulanSebelum & " and year(depart_date) = " & TahunSebelum
                 cmdPiutang = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -270,7 +270,7 @@ Partial Public Class frmLaporanPiutang2021
                 ReadPiutang.Close()
                 Module1.ObjKoneksiMySQL2.Close()
                 ' Nomnom is reused here for the BulanSebelum commission.
-                sqlnyas = "select ifnull(sum(nominal_fee + FeePaidRp),0) as 'TotalFee' from sysoffice_pendapatan_piutang where agent like '" & AgentAman & "%' and month(depart_date) = " & BulanSebelum & " and year(depart_date) = " & TahunSebelum
+                sqlnyas = "select ifnull(sum(nominal_fee + FeePaidRp),0) as 'TotalFee' from sysoffice_pendapatan_piutang where agent = '" & AgentAman & "' and month(depart_date) = " & BulanSebelum & " and year(depart_date) = " & TahunSebelum
                 cmdKomisi = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -289,7 +289,7 @@ Partial Public Class frmLaporanPiutang2021
                 Dim NomnomA As Decimal = 0
                 ' These are the same three payment sums as above, but for tickets departing in the
                 ' BulanSebelum/TahunSebelum month.
-                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Bank' and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & AgentAman & "%' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
+                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Bank' and bank='BCA' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & AgentAman & "' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
                 cmd = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -306,7 +306,7 @@ Partial Public Class frmLaporanPiutang2021
 
                 Dim NomnomB As Decimal
 
-                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Bank' and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & AgentAman & "%' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
+                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Bank' and bank='BRI' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & AgentAman & "' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
                 cmd = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
@@ -323,7 +323,7 @@ Partial Public Class frmLaporanPiutang2021
 
                 Dim NomnomC As Decimal
 
-                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent like '" & AgentAman & "%' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
+                sqlnyas = "SELECT IFNULL(sum(nominal),0) as 'Jum' FROM sysoffice_bayar_acc_fee WHERE MONTH(tangal_bayar)='" & BulanBerjalan & "' and YEAR(tangal_bayar)='" & TahunBerjalan & "' and payment_type='Cash' and jenis_payment='ACCOUNT' and ticket_nomer in (select ticket_number from sysoffice_pendapatan where agent = '" & AgentAman & "' and MONTH(depart_date)='" & BulanSebelum & "' and YEAR(depart_date)='" & TahunSebelum & "')  "
                 cmd = New MySqlCommand(sqlnyas, Module1.ObjKoneksiMySQL2)
                 Module1.ObjKoneksiMySQL2.Close()
                 Module1.ObjKoneksiMySQL2.Open()
