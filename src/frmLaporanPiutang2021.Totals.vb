@@ -309,12 +309,12 @@ Partial Public Class frmLaporanPiutang2021
             ObjKoneksiMySQL.Close()
         End Try
 
-        ' The current-month balance is sisa1 + BCAEDC + BRIEDC - sisa2, computed as Decimal and
-        ' then turned into text. For example, invoices of 10,000,000, BCAEDC of 150,000, BRIEDC of
-        ' 50,000 and payments of 4,000,000 show 6,200,000. If either query above fails, its
-        ' variable stays 0 and the balance is computed without it; only the message box signals
-        ' this.
-        txtSisaPiutangBerjalan.Text = sisa1 + BCAEDC + BRIEDC - sisa2
+        ' The current-month balance is sisa1 - sisa2, computed as Decimal and then turned into
+        ' text. For example, invoices of 10,000,000 and payments of 4,000,000 show 6,000,000. The
+        ' EDC sums are added by SimpleButton6_Click after the totals, once. If either query above
+        ' fails, its variable stays 0 and the balance is computed without it; only the message box
+        ' signals this.
+        txtSisaPiutangBerjalan.Text = sisa1 - sisa2
 
         Try
             ' The cutoff is day 31 of BulanLalu, the same day the account balance above uses.

@@ -725,6 +725,23 @@ Public Class AccountingTests
         Assert.Equal(0, Num("SELECT cash_sekarang FROM calvator_piutang_2021 WHERE nama_agent='H12A Pre' ORDER BY id_piutang DESC LIMIT 1"))
     End Sub
 
+    ' Pressing Proses again shows the same remaining receivable: this month's EDC receivable counts once.
+    <Fact>
+    Public Sub J43_AgingAddsTheEdcReceivableOnce()
+        LoginAs("Akunting")
+        Sql("DELETE FROM sysoffice_piutang_edc WHERE ticketnumber='H12A-S43E'")
+        Sql("INSERT INTO sysoffice_piutang_edc (tanggal, ticketnumber, bank, nominal) VALUES (NOW(), 'H12A-S43E', 'BCA', 7000)")
+        Dim f = Global.ZenneRix.My.MyProject.Forms.frmLaporanPiutang2021
+        Dialogs(Sub() Handler(Utama, "NavBarItem11_LinkClicked"))
+        f.cmbBulan.SelectedIndex = Now.Month - 1
+        f.cmbTahun.Text = Format(Now, "yyyy")
+        Click(f, "SimpleButton6_Click")
+        Dim first = f.txtSisaPiutangBerjalan.Text
+        Click(f, "SimpleButton6_Click")
+        Assert.Equal(first, f.txtSisaPiutangBerjalan.Text)
+        f.Close()
+    End Sub
+
     ' ---- 44 EDC receivables ----
 
     Private Sub MakeEdc(ticket As String)
