@@ -98,8 +98,10 @@ Public Class frmBalanceAcc
         ObjKoneksiMySQL.Close()
         ObjKoneksiMySQL.Open()
         dbRead = objCmd.ExecuteReader
+        CounterAcc = 0
         Do While dbRead.Read
             hasil = hasil + dbRead(1)
+            ReDim Preserve TicketAcc(CounterAcc), xNominalAcc(CounterAcc)
             TicketAcc(CounterAcc) = dbRead(0)
             xNominalAcc(CounterAcc) = dbRead(1)
             CounterAcc = CounterAcc + 1
@@ -120,8 +122,10 @@ Public Class frmBalanceAcc
         ObjKoneksiMySQL.Close()
         ObjKoneksiMySQL.Open()
         dbRead = objCmd.ExecuteReader
+        CounterFee = 0
         Do While dbRead.Read
             hasil = hasil + dbRead(1)
+            ReDim Preserve TicketFee(CounterFee), xNominalFee(CounterFee)
             TicketFee(CounterFee) = dbRead(0)
             xNominalFee(CounterFee) = dbRead(1)
             CounterFee = CounterFee + 1
