@@ -113,7 +113,7 @@ Public Class frmBayarPiutangsatuan
         If KonfirmasiBayar(sPesan) = False Then
             Exit Sub
         Else
-            If CDbl(Me.txtJumlahdiBayarkan.Text) = 0 Or Me.txtJumlahdiBayarkan.Text = "0" Then
+            If IsNumeric(Me.txtJumlahdiBayarkan.Text) = False OrElse CDbl(Me.txtJumlahdiBayarkan.Text) = 0 Or Me.txtJumlahdiBayarkan.Text = "0" Then
                 Peringatan("Silahkan input jumlah pembayaran")
                 Exit Sub
             End If
@@ -169,7 +169,7 @@ Public Class frmBayarPiutangsatuan
                 frmPendapatan.IsiGrid()
 
                 Me.Dispose()
-            Else
+            ElseIf Me.cmbBank.Text = "BRI" Then
                 'update ke sysoffice_pendapatan
                 sSql = "update sysoffice_pendapatan set InvoicePayment_BRI =  InvoicePayment_BRI + '" & CDbl(Me.txtJumlahdiBayarkan.Text) & "',  PaidDate ='" & Me.lblPrintDate.Text & "', PaidBy='" & Me.lblPrintBy.Text & "' where ticket_number='" & TiketNumberBayarFee & "'"
                 EksekusiQuery(sSql)
@@ -190,6 +190,8 @@ Public Class frmBayarPiutangsatuan
 
                 Me.Dispose()
 
+            Else
+                Peringatan("Tipe pembayaran belum dipilih")
             End If
         End If
 

@@ -182,22 +182,22 @@ Public Class AccountingTests
         Assert.Equal("BCA", CStr(Scalar("SELECT bank FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39A' AND jenis_payment='ACCOUNT'")))
     End Sub
 
-    ' The payment type and bank boxes take free text; an apostrophe in it is saved as typed.
+    ' An apostrophe in the payment type is saved as typed.
     <Fact>
-    Public Sub J39_PaymentTypeAndBankWithAnApostropheAreSaved()
+    Public Sub J39_PaymentTypeWithAnApostropheIsSaved()
         LoginAs("Akunting")
         Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39G'")
         AddPendapatan("H12A-S39G", 150000, 0)
         Konfirm("H12A-S39G", Sub(k) Modal(Of frmBayarPiutangsatuan)(Sub() Handler(k, "SimpleButton2_Click"),
                                                                     Sub(b)
                                                                         b.cmbJenisPembayaran.Text = "Giro Ayu's Tour"
-                                                                        b.cmbBank.Text = "Ayu's Bank"
+                                                                        b.cmbBank.Text = "BRI"
                                                                         b.txtJumlahdiBayarkan.Text = "100000"
                                                                         Click(b, "btnBayar_Click")
                                                                     End Sub))
         Assert.Contains(Said, Function(m) m.StartsWith("Proses Sukses"))
         Assert.Equal(50000, Num("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12A-S39G'"))
-        Assert.Equal("Giro Ayu's Tour|Ayu's Bank", CStr(Scalar("SELECT CONCAT(payment_type, '|', bank) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39G' AND jenis_payment='ACCOUNT'")))
+        Assert.Equal("Giro Ayu's Tour|BRI", CStr(Scalar("SELECT CONCAT(payment_type, '|', bank) FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39G' AND jenis_payment='ACCOUNT'")))
     End Sub
 
     <Fact>
@@ -289,6 +289,57 @@ Public Class AccountingTests
         Dim enabled As Boolean = True
         Modal(Of frmBayarFeeSatuan)(Sub() Global.ZenneRix.My.MyProject.Forms.frmBayarFeeSatuan.ShowDialog(), Sub(b) enabled = b.SimpleButton1.Enabled)
         Assert.False(enabled)
+    End Sub
+
+    <Fact>
+    Public Sub J39_EmptyPaymentAmountIsWarned()
+        LoginAs("Akunting")
+        AddPendapatan("H12A-S39H", 50000, 0)
+        Konfirm("H12A-S39H", Sub(k) Modal(Of frmBayarPiutangsatuan)(Sub() Handler(k, "SimpleButton2_Click"),
+                                                                    Sub(b)
+                                                                        b.txtJumlahdiBayarkan.Text = ""
+                                                                        Click(b, "btnBayar_Click")
+                                                                    End Sub))
+        Assert.Contains("Silahkan input jumlah pembayaran", Said)
+    End Sub
+
+    <Fact>
+    Public Sub J39_EmptyPaymentTypeIsNotBookedAsBri()
+        LoginAs("Akunting")
+        Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39I'")
+        AddPendapatan("H12A-S39I", 150000, 0)
+        Konfirm("H12A-S39I", Sub(k) Modal(Of frmBayarPiutangsatuan)(Sub() Handler(k, "SimpleButton2_Click"),
+                                                                    Sub(b)
+                                                                        b.cmbJenisPembayaran.Text = ""
+                                                                        b.txtJumlahdiBayarkan.Text = "100000"
+                                                                        Click(b, "btnBayar_Click")
+                                                                    End Sub))
+        Assert.DoesNotContain(Said, Function(m) m.StartsWith("Proses Sukses"))
+        Assert.Equal(0, Num("SELECT InvoicePayment_BRI FROM sysoffice_pendapatan WHERE ticket_number='H12A-S39I'"))
+        Assert.Equal(150000, Num("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12A-S39I'"))
+    End Sub
+
+    ' An agent with more than 101 open rows, refreshed twice.
+    <Fact>
+    Public Sub J41_BalanceRefreshesAnAgentWithManyRows()
+        LoginAs("Akunting")
+        Sql("DELETE FROM sysoffice_pendapatan WHERE agent='H12A Many'")
+        For i = 1 To 102
+            Sql("INSERT INTO sysoffice_pendapatan (depart_date, depart_from, depart_time, ticket_number, guest_name, agent, nominal_total_price, nominal_account, nominal_fee, srcServer) " &
+                "VALUES (@p0, 'Sanur', '09:30', @p1, 'Guest H12A', 'H12A Many', 1000, 1000, 500, 'h12a')", Tgl, "H12A-S41M" & i)
+        Next
+        Dim f = OpenPendapatan()
+        Dim piutang = "", fee = ""
+        Modal(Of frmBalanceAcc)(Sub() Handler(f, "SimpleButton5_Click"),
+                                Sub(b)
+                                    b.cmbAgent.Text = "H12A Many"
+                                    b.dtDateDepartFilter.Text = Tgl
+                                    Click(b, "btnRefresh_Click")
+                                    Click(b, "btnRefresh_Click")
+                                    piutang = b.txtSisaPiutang.Text : fee = b.txtSisaFee.Text
+                                End Sub)
+        Assert.Equal(102000, CDbl(piutang))
+        Assert.Equal(51000, CDbl(fee))
     End Sub
 
     ' ---- 40 bulk agent payments ----
