@@ -377,7 +377,7 @@ Partial Module Module1
     ''' Rebuilds the single revenue row for a chartered boat from sysoffice_chartered. It uses the
     ''' same delete-then-insert order as the cargo routine, so reruns replace the row.
     ''' </summary>
-    Public Sub GeneratePendapatanChartered(ByVal TicketNumber As String)
+    Public Sub GeneratePendapatanChartered(ByVal TicketNumber As String, Optional ByVal Bank As String = "")
         Dim JamBerangkat As String
         Dim TanggalBerangkat, Pelabuhan As String
         Dim JumlahItem As Integer = 0
@@ -447,7 +447,7 @@ Partial Module Module1
                 NominalDibayar = rd("nominal_bayar")
                 Deposit = 0
                 PaymentType = rd("payment_type")
-                FromBank = ""
+                FromBank = Bank
                 TotalDiBayar = rd("nominal_bayar")
                 ' Here the payment type is compared with "Cash", "Account" and "Transfer". For
                 ' Transfer, FromBank chooses the bank bucket. If neither bank matches,

@@ -208,7 +208,7 @@ Public Class frmTransaksiCharter
             EksekusiPerintah(sSql, Format(Now, "yyyy-MM-dd"), KodeCharter, txtBookedBy.Text, cmbAgent.Text, cmbDepart.Text, dtDateDepart.Text, cmbTimeDepart.Text, _
                    cmbPaymentType.Text, GetNamadariPassword(txtKodeServer.Text), CStr(CDbl(txtTotalBayar.Text)), cmbPaymentType.Text, CStr(CDbl(txtTotalBayar.Text)), txtBookedBy.Text & " (" & txtJumlahPax.Text & ") ", cmbPaymentType.Text)
             If GagalEksekusi Then Exit Sub
-            GeneratePendapatanChartered(KodeCharter)
+            GeneratePendapatanChartered(KodeCharter, cmbBank.Text)
             Dim akun As String = GetKodeUserdariPassword(txtKodeServer.Text)
             SaveLog(akun, "Simpan Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & KodeCharter)
             PesanProses("Simpan Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & KodeCharter)
@@ -230,7 +230,7 @@ Public Class frmTransaksiCharter
             EksekusiPerintah(sSql, Format(Now, "yyyy-MM-dd"), txtTicketNumber.Text, txtBookedBy.Text, cmbAgent.Text, cmbDepart.Text, dtDateDepart.Text, cmbTimeDepart.Text, _
                    cmbPaymentType.Text, GetNamadariPassword((txtKodeServer.Text)), CStr(CDbl(txtTotalBayar.Text)), cmbPaymentType.Text, CStr(CDbl(txtTotalBayar.Text)), txtBookedBy.Text & " (" & txtJumlahPax.Text & ") ", cmbPaymentType.Text)
             If GagalEksekusi Then Exit Sub
-            GeneratePendapatanChartered(txtTicketNumber.Text)
+            GeneratePendapatanChartered(txtTicketNumber.Text, cmbBank.Text)
             Dim akun As String = GetKodeUserdariPassword((txtKodeServer.Text))
             SaveLog(akun, "UPDATE Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & txtTicketNumber.Text)
             PesanProses("UPDATE Transaksi Chartered, Tanggal :" & dtDateDepart.Text & ", Nominal Bayar Rp. " & txtTotalBayar.Text & ". Kode Transaksi : " & txtTicketNumber.Text)

@@ -88,6 +88,30 @@ Public Class OperationsTests
         Assert.Equal(0L, CLng(Scalar("SELECT count(*) FROM sysoffice_pendapatan WHERE ticket_number=@p0", ticket)))
     End Sub
 
+    <Fact>
+    Public Sub CharterPaidByTransferIsBookedToTheBankChosen()
+        Sql("DELETE FROM sysoffice_chartered WHERE booking_by='h11 transfer'")
+        Nav("NavBarItem18_LinkClicked")
+        Dialogs(Sub() Handler(Global.ZenneRix.My.MyProject.Forms.frmInfoListCharter, "SimpleButton1_Click"),
+                onForm:=Sub(f)
+                    Dim t = DirectCast(f, frmTransaksiCharter)
+                    t.cmbBoatBrangkat.Text = "h11 Boat"
+                    t.cmbAgent.Text = "h11 Agent"
+                    t.txtBookedBy.Text = "h11 transfer"
+                    t.cmbDepart.Text = "Sanur"
+                    t.cmbTimeDepart.Text = "09:30"
+                    t.txtDestination.Text = "Lembongan"
+                    t.txtJumlahPax.Text = "12"
+                    t.cmbPaymentType.Text = "Transfer"
+                    t.cmbBank.Text = "BRI"
+                    t.txtTotalBayar.Text = "900000"
+                    t.txtKodeServer.Text = Pw
+                    Handler(t, "btnSimpanCargo_Click")
+                End Sub)
+        Dim ticket = CStr(Scalar("SELECT ticketnumber FROM sysoffice_chartered WHERE booking_by='h11 transfer'"))
+        Assert.Equal("0 0 900000", CStr(Scalar("SELECT concat(nominal_collect_cash, ' ', nominal_collect_BCA, ' ', nominal_collect_BRI) FROM sysoffice_pendapatan WHERE ticket_number=@p0", ticket)))
+    End Sub
+
     Private Shared Function RowOf(view As DevExpress.XtraGrid.Views.Grid.GridView, col As Integer, value As String) As Integer
         For r = 0 To view.RowCount - 1
             If CStr(view.GetRowCellValue(r, view.Columns(col))) = value Then Return r
