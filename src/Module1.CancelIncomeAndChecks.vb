@@ -418,7 +418,7 @@ Partial Module Module1
 
     ''' <summary>
     ''' cmd must be bound to ObjKoneksiMySQL, which this opens and closes. Errors are shown and
-    ''' swallowed, so the caller carries on with the next step.
+    ''' thrown again, so the caller stops before the next step.
     ''' </summary>
     Private Sub EksekusiPerintah(ByVal cmd As MySqlCommand)
         Try
@@ -426,6 +426,7 @@ Partial Module Module1
             cmd.ExecuteNonQuery()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         Finally
             ObjKoneksiMySQL.Close()
         End Try
