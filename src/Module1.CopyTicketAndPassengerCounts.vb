@@ -102,13 +102,13 @@ Partial Module Module1
 
                 ' This drops the trailing comma, e.g. " WNA Adult : 2, Infant : 1," becomes " WNA
                 ' Adult : 2, Infant : 1".
-                Keterangan = Keterangan.Substring(0, Keterangan.Length - 1)
+                Keterangan = Keterangan.TrimEnd(","c)
 
                 'Tyyp Tour
                 TyTour = ""
                 ' "YA" in column 20 means a return trip. Any other value, including NULL, is
                 ' treated as one way.
-                If dr(20) = "YA" Then
+                If dr(20).ToString = "YA" Then
                     TyTour = "Return"
                 Else
                     TyTour = "One Way"
