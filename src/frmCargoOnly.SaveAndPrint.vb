@@ -111,6 +111,14 @@ Partial Public Class frmCargoOnly
             Peringatan("Minimal harus isi 1 Item Cargo")
             Exit Sub
         End If
+        ' Every filled item row needs a numeric quantity, as the counts and receipt rows below
+        ' convert it.
+        If (txtItemCargo1.Text <> "" And Not IsNumeric(txtQtyCargo1.Text)) Or (txtItemCargo2.Text <> "" And Not IsNumeric(txtQtyCargo2.Text)) Or _
+            (txtItemCargo3.Text <> "" And Not IsNumeric(txtQtyCargo3.Text)) Or (txtItemCargo4.Text <> "" And Not IsNumeric(txtQtyCargo4.Text)) Or _
+            (txtItemCargo5.Text <> "" And Not IsNumeric(txtQtyCargo5.Text)) Or (txtItemCargo6.Text <> "" And Not IsNumeric(txtQtyCargo6.Text)) Then
+            Peringatan("Qty item cargo harus diisi angka")
+            Exit Sub
+        End If
 
         Dim hitungQty As Integer
         Dim cekServer As Boolean = False
@@ -170,8 +178,7 @@ Partial Public Class frmCargoOnly
         End Try
 
         ' hitungQty counts only rows whose item name is filled, even if a quantity was typed
-        ' elsewhere. Quantities of 2 and 3 give 5. An empty or non-numeric quantity on a filled
-        ' row makes CDbl throw.
+        ' elsewhere. Quantities of 2 and 3 give 5.
         hitungQty = 0
         If Not txtItemCargo1.Text = "" Then
             hitungQty = CInt(hitungQty + CDbl(txtQtyCargo1.Text))
@@ -187,6 +194,9 @@ Partial Public Class frmCargoOnly
         End If
         If Not txtItemCargo5.Text = "" Then
             hitungQty = CInt(hitungQty + CDbl(txtQtyCargo5.Text))
+        End If
+        If Not txtItemCargo6.Text = "" Then
+            hitungQty = CInt(hitungQty + CDbl(txtQtyCargo6.Text))
         End If
 
         ' Header, detail and receipt rows are written only when CkOtomatis is checked. When it is
@@ -213,6 +223,9 @@ Partial Public Class frmCargoOnly
             End If
             If Not txtItemCargo5.Text = "" Then
                 Barang = Barang + txtItemCargo5.Text + " (" + txtQtyCargo5.Text + "), "
+            End If
+            If Not txtItemCargo6.Text = "" Then
+                Barang = Barang + txtItemCargo6.Text + " (" + txtQtyCargo6.Text + "), "
             End If
 
 

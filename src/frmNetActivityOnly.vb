@@ -6,10 +6,11 @@ Public Class frmNetActivityOnly
 
     ''' <summary>
     ''' Clears the entry fields of both tabs together, so New on either tab also empties the other
-    ''' tab. xKodeAcc and xKodeAccDirect are not reset here, so they keep the last row picked by a
-    ''' double-click.
+    ''' tab, and forgets the rows picked by a double-click.
     ''' </summary>
     Sub Kosong()
+        xKodeAcc = ""
+        xKodeAccDirect = ""
         ' Assigning 0 raises EditValueChanged, which reformats the box to "0".
         txtharga.Text = 0
         txtNamaActivity.Text = ""

@@ -164,7 +164,7 @@ Public Class frmTransaksiPengeluaranAccounting
             ' Values are positional, so their order must match the table's column order. The first
             ' '' is the id column and now() fills last_update. lblStatus is stored in the kategori
             ' column.
-            sSql = "insert into accounting_transaksi_pengeluaran values ('','" & MySqlHelper.EscapeString(dtTanggalTransaksi.Text) & "','" & MySqlHelper.EscapeString(lblStatus.Text) & "','" & MySqlHelper.EscapeString(txtKategoriPengeluaran.Text) & "','" & MySqlHelper.EscapeString(txtAccountingLogin.Text) & "','" & MySqlHelper.EscapeString(txtUserBelanja.Text) & "','" & MySqlHelper.EscapeString(txtItemPengeluaran.Text) & "','" & MySqlHelper.EscapeString(txtQTY.Text) & "','" & CDbl(txtHargaSatuan.Text) & "','" & CDbl(txtSubtotal.Text) & "','" & MySqlHelper.EscapeString(cmbPayment.Text) & "','" & MySqlHelper.EscapeString(txtKeterangan.Text) & "',now())"
+            sSql = "insert into accounting_transaksi_pengeluaran values ('','" & MySqlHelper.EscapeString(dtTanggalTransaksi.Text) & "','" & MySqlHelper.EscapeString(lblStatus.Text) & "','" & MySqlHelper.EscapeString(txtKategoriPengeluaran.Text) & "','" & MySqlHelper.EscapeString(txtAccountingLogin.Text) & "','" & MySqlHelper.EscapeString(txtUserBelanja.Text) & "','" & MySqlHelper.EscapeString(txtItemPengeluaran.Text) & "','" & CDbl(txtQTY.Text) & "','" & CDbl(txtHargaSatuan.Text) & "','" & CDbl(txtSubtotal.Text) & "','" & MySqlHelper.EscapeString(cmbPayment.Text) & "','" & MySqlHelper.EscapeString(txtKeterangan.Text) & "',now())"
             SimpanUpdate = "SIMPAN"
 
         Else
@@ -324,7 +324,7 @@ Public Class frmTransaksiPengeluaranAccounting
         Dim id As String = GridView1.GetRowCellValue(GridView1.FocusedRowHandle, GridView1.Columns(0))
 
 
-        sSql = "select tanggal_transaksi from  accounting_transaksi_pengeluaran where id_transaksi_pengeluaran = '" & MySqlHelper.EscapeString(id) & "'"
+        sSql = "select tanggal_transaksi from  accounting_transaksi_pengeluaran where id_transaksi_pengeluaran = '" & MySqlHelper.EscapeString(id & "") & "'"
         Dim cmd As MySqlCommand = New MySqlCommand(sSql, ObjKoneksiMySQL)
         ObjKoneksiMySQL.Open()
 
@@ -343,11 +343,11 @@ Public Class frmTransaksiPengeluaranAccounting
 
         Dim ar() As String
         ar = tg.Split("-")
-        ' ar(1) is the month part of "yyyy-MM-dd", e.g. "2024-03-15" gives "03". Only the month is
-        ' compared with the current month's "MM".
-        Dim bulanAmbil As String = ar(1)
+        ' ar(0) and ar(1) are the year and month parts of "yyyy-MM-dd", e.g. "2024-03-15" gives
+        ' "2024-03", compared with the current "yyyy-MM".
+        Dim bulanAmbil As String = ar(0) & "-" & ar(1)
 
-        Dim byln As String = Format(Now(), "MM")
+        Dim byln As String = Format(Now(), "yyyy-MM")
         If bulanAmbil <> byln Then
             Call Peringatan("Transaksi ini tidak boleh di Edit karena berbeda Bulan")
             Exit Sub

@@ -159,6 +159,21 @@ Public Class LedgerSalesTests
         Assert.Single(Rows(Member(t, "GridData")).Select("item_pengeluaran='H12B solar'"))
     End Sub
 
+    ' A quantity of a thousand or more is stored whole, not cut at its group separator.
+    <Fact>
+    Public Sub PengeluaranKeepsAQuantityOfAThousandOrMore()
+        LoginAs("Akunting")
+        Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B baut'")
+        Handler(Utama, "NavBarItem50_LinkClicked")
+        Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
+        t.txtKategoriPengeluaran.Text = "H12B Bensin"
+        t.txtItemPengeluaran.Text = "H12B baut"
+        t.txtQTY.Text = "1500"
+        t.txtHargaSatuan.Text = "200"
+        Dialogs(Sub() Handler(t, "btnSimpanTransaksi_Click"))
+        Assert.Equal(1500.0, CDbl(Scalar("SELECT qty FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B baut'")))
+    End Sub
+
     ' "Tarik Data Fee" copies the month's paid agent fees into the expenses.
     <Fact>
     Public Sub TarikDataFeeCopiesPaidFees()
@@ -211,6 +226,33 @@ Public Class LedgerSalesTests
         said = Dialogs(Sub() Handler(t, "btnSimpanTransaksi_Click"))
         Assert.Contains(said, Function(m) m.Contains("sukses UPDATE"))
         Assert.Equal(7000.0, CDbl(Scalar("SELECT sub_total FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B edit ini'")))
+    End Sub
+
+    ' A double-click on the grid of a month with no entries does nothing.
+    <Fact>
+    Public Sub PengeluaranDoubleClickOnAnEmptyGrid()
+        LoginAs("Akunting")
+        Handler(Utama, "NavBarItem50_LinkClicked")
+        Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
+        t.cmbTahun.Text = "2099"
+        Handler(t, "SimpleButton3_Click")
+        Assert.Empty(Dialogs(Sub() Handler(t, "GridData_DoubleClick")))
+        Assert.Equal("OTOMATIS", t.txtKodeTransaksiHidden.Text)
+    End Sub
+
+    ' This month of an earlier year is closed as well.
+    <Fact>
+    Public Sub PengeluaranOfThisMonthLastYearIsNotEdited()
+        LoginAs("Akunting")
+        Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B edit tahun lalu'")
+        Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, accounting_simpan, user_belanja, item_pengeluaran, qty, harga_satuan, sub_total, bank, keterangan) VALUES (CURDATE() - INTERVAL 1 YEAR, 'Pengeluaran', 'H12B Bensin', 'x', 'x', 'H12B edit tahun lalu', 1, 5000, 5000, 'Cash', '-')")
+        Handler(Utama, "NavBarItem50_LinkClicked")
+        Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
+        t.cmbBulan.SelectedIndex = Today.Month - 1
+        t.cmbTahun.Text = CStr(Today.Year - 1)
+        Handler(t, "SimpleButton3_Click")
+        Assert.Contains("Transaksi ini tidak boleh di Edit karena berbeda Bulan", Dialogs(Sub() Pilih(t, "item_pengeluaran", "H12B edit tahun lalu")))
+        Assert.Equal("OTOMATIS", t.txtKodeTransaksiHidden.Text)
     End Sub
 
     ' The month's journal is built from expenses and fee payments, and the recap sums it.
@@ -382,6 +424,22 @@ Public Class LedgerSalesTests
         Dialogs(Sub() Handler(f, "SimpleButton2_Click"))
         Assert.Equal(0L, CLng(Scalar("SELECT COUNT(*) FROM sysoffice_activity_only_direct WHERE nama_act='H12B Snorkel Direct'")))
         Assert.Empty(Rows(f.GridDataDirect).Select("nama_act='H12B Snorkel Direct'"))
+    End Sub
+
+    ' New forgets the row picked before it, so an Update then leaves that row as it was.
+    <Fact>
+    Public Sub NetActivityOnlyNewForgetsThePickedRow()
+        LoginAs("Sales")
+        Sql("DELETE FROM sysoffice_activity_only WHERE nama_act LIKE 'H12B %'")
+        Sql("INSERT INTO sysoffice_activity_only (nama_act, harga) VALUES ('H12B Diving', 100000)")
+        Handler(Utama, "btnActivityOnly_LinkClicked")
+        Dim f = Global.ZenneRix.My.MyProject.Forms.frmNetActivityOnly
+        Pilih(f, "nama_act", "H12B Diving")
+        Handler(f, "btnNew_Click_1")
+        f.txtNamaActivity.Text = "H12B Kayak"
+        f.txtharga.Text = "90000"
+        Dialogs(Sub() Handler(f, "SimpleButton3_Click_1"))
+        Assert.Equal(100000.0, CDbl(Scalar("SELECT harga FROM sysoffice_activity_only WHERE nama_act='H12B Diving'")))
     End Sub
 
     ' Pax per agent and trip type of one sales person, without locals and cargo.

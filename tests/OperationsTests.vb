@@ -159,6 +159,22 @@ Public Class OperationsTests
         Assert.Equal(before + 1, CLng(Scalar("SELECT cargo_sanur FROM sysoffice_tiket_cargo")))
         Assert.Contains("OleDb", failure?.Message)
     End Sub
+
+    <Fact>
+    Public Sub CargoSaveAsksForTheQuantityOfAFilledItem()
+        Login("h11", Pw)
+        Dim said = Dialogs(Sub() Handler(Utama, "NavBarItem38_LinkClicked"),
+            onForm:=Sub(f)
+                If TypeOf f Is frmCargoOnly Then
+                    Dim c = DirectCast(f, frmCargoOnly)
+                    c.txtItemCargo1.Text = "h11 Box"
+                    c.txtQtyCargo1.Text = ""
+                    Handler(c, "btnSimpanCargo_Click_1")
+                End If
+            End Sub)
+        Assert.Contains("Qty item cargo harus diisi angka", said)
+    End Sub
+
     <Fact>
     Public Sub CargoReportFindsTheMissingTicketAndDeletesACargo()
         Sql("DELETE FROM sysoffice_cargoonly WHERE DateDeparture='2031-03-11'")
