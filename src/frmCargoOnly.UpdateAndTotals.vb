@@ -40,6 +40,12 @@ Partial Public Class frmCargoOnly
             Peringatan("Minimal harus isi 1 Item Cargo")
             Exit Sub
         End If
+        If (txtItemCargo1.Text <> "" And Not IsNumeric(txtQtyCargo1.Text)) Or (txtItemCargo2.Text <> "" And Not IsNumeric(txtQtyCargo2.Text)) Or _
+            (txtItemCargo3.Text <> "" And Not IsNumeric(txtQtyCargo3.Text)) Or (txtItemCargo4.Text <> "" And Not IsNumeric(txtQtyCargo4.Text)) Or _
+            (txtItemCargo5.Text <> "" And Not IsNumeric(txtQtyCargo5.Text)) Then
+            Peringatan("Qty item cargo harus diisi angka")
+            Exit Sub
+        End If
 
         Dim cekPassword As Boolean = False
 

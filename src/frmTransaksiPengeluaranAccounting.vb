@@ -164,7 +164,7 @@ Public Class frmTransaksiPengeluaranAccounting
             ' Values are positional, so their order must match the table's column order. The first
             ' '' is the id column and now() fills last_update. lblStatus is stored in the kategori
             ' column.
-            sSql = "insert into accounting_transaksi_pengeluaran values ('','" & MySqlHelper.EscapeString(dtTanggalTransaksi.Text) & "','" & MySqlHelper.EscapeString(lblStatus.Text) & "','" & MySqlHelper.EscapeString(txtKategoriPengeluaran.Text) & "','" & MySqlHelper.EscapeString(txtAccountingLogin.Text) & "','" & MySqlHelper.EscapeString(txtUserBelanja.Text) & "','" & MySqlHelper.EscapeString(txtItemPengeluaran.Text) & "','" & CDbl(txtQTY.Text) & "','" & CDbl(txtHargaSatuan.Text) & "','" & CDbl(txtSubtotal.Text) & "','" & MySqlHelper.EscapeString(cmbPayment.Text) & "','" & MySqlHelper.EscapeString(txtKeterangan.Text) & "',now())"
+            sSql = "insert into accounting_transaksi_pengeluaran values ('','" & MySqlHelper.EscapeString(dtTanggalTransaksi.Text) & "','" & MySqlHelper.EscapeString(lblStatus.Text) & "','" & MySqlHelper.EscapeString(txtKategoriPengeluaran.Text) & "','" & MySqlHelper.EscapeString(txtAccountingLogin.Text) & "','" & MySqlHelper.EscapeString(txtUserBelanja.Text) & "','" & MySqlHelper.EscapeString(txtItemPengeluaran.Text) & "','" & If(IsNumeric(txtQTY.Text), CDbl(txtQTY.Text), 0) & "','" & CDbl(txtHargaSatuan.Text) & "','" & CDbl(txtSubtotal.Text) & "','" & MySqlHelper.EscapeString(cmbPayment.Text) & "','" & MySqlHelper.EscapeString(txtKeterangan.Text) & "',now())"
             SimpanUpdate = "SIMPAN"
 
         Else

@@ -170,9 +170,10 @@ Public Class OperationsTests
                     c.txtItemCargo1.Text = "h11 Box"
                     c.txtQtyCargo1.Text = ""
                     Handler(c, "btnSimpanCargo_Click_1")
+                    Handler(c, "btnUpdate_Click_1")
                 End If
             End Sub)
-        Assert.Contains("Qty item cargo harus diisi angka", said)
+        Assert.Equal(2, said.Where(Function(m) m = "Qty item cargo harus diisi angka").Count())
     End Sub
 
     <Fact>
