@@ -291,29 +291,21 @@ Public Class AccountingTests
         Assert.False(enabled)
     End Sub
 
+    ' An emptied amount is warned, and no payment type books nothing.
     <Fact>
-    Public Sub J39_EmptyPaymentAmountIsWarned()
-        LoginAs("Akunting")
-        AddPendapatan("H12A-S39H", 50000, 0)
-        Konfirm("H12A-S39H", Sub(k) Modal(Of frmBayarPiutangsatuan)(Sub() Handler(k, "SimpleButton2_Click"),
-                                                                    Sub(b)
-                                                                        b.txtJumlahdiBayarkan.Text = ""
-                                                                        Click(b, "btnBayar_Click")
-                                                                    End Sub))
-        Assert.Contains("Silahkan input jumlah pembayaran", Said)
-    End Sub
-
-    <Fact>
-    Public Sub J39_EmptyPaymentTypeIsNotBookedAsBri()
+    Public Sub J39_PaymentWithoutAmountOrTypeIsRefused()
         LoginAs("Akunting")
         Sql("DELETE FROM sysoffice_bayar_acc_fee WHERE ticket_nomer='H12A-S39I'")
         AddPendapatan("H12A-S39I", 150000, 0)
         Konfirm("H12A-S39I", Sub(k) Modal(Of frmBayarPiutangsatuan)(Sub() Handler(k, "SimpleButton2_Click"),
                                                                     Sub(b)
+                                                                        b.txtJumlahdiBayarkan.Text = ""
+                                                                        Click(b, "btnBayar_Click")
                                                                         b.cmbJenisPembayaran.Text = ""
                                                                         b.txtJumlahdiBayarkan.Text = "100000"
                                                                         Click(b, "btnBayar_Click")
                                                                     End Sub))
+        Assert.Contains("Silahkan input jumlah pembayaran", Said)
         Assert.DoesNotContain(Said, Function(m) m.StartsWith("Proses Sukses"))
         Assert.Equal(0, Num("SELECT InvoicePayment_BRI FROM sysoffice_pendapatan WHERE ticket_number='H12A-S39I'"))
         Assert.Equal(150000, Num("SELECT nominal_account FROM sysoffice_pendapatan WHERE ticket_number='H12A-S39I'"))

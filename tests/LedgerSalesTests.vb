@@ -201,6 +201,7 @@ Public Class LedgerSalesTests
         Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran LIKE 'H12B edit%'")
         Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, accounting_simpan, user_belanja, item_pengeluaran, qty, harga_satuan, sub_total, bank, keterangan) VALUES (CURDATE(), 'Pengeluaran', 'H12B Bensin', 'x', 'x', 'H12B edit ini', 1, 5000, 5000, 'Cash', '-')")
         Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, item_pengeluaran, qty, harga_satuan, sub_total, bank) VALUES (CURDATE() - INTERVAL 1 MONTH, 'Pengeluaran', 'H12B Bensin', 'H12B edit lalu', 1, 5000, 5000, 'Cash')")
+        Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, item_pengeluaran, qty, harga_satuan, sub_total, bank) VALUES (CURDATE() - INTERVAL 1 YEAR, 'Pengeluaran', 'H12B Bensin', 'H12B edit tahun lalu', 1, 5000, 5000, 'Cash')")
         Handler(Utama, "NavBarItem50_LinkClicked")
         Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
         Handler(t, "btnClear_Click")
@@ -216,6 +217,12 @@ Public Class LedgerSalesTests
         Handler(t, "SimpleButton3_Click")
         Dim said = Dialogs(Sub() Pilih(t, "item_pengeluaran", "H12B edit lalu"))
         Assert.Contains("Transaksi ini tidak boleh di Edit karena berbeda Bulan", said)
+        Assert.Equal("OTOMATIS", t.txtKodeTransaksiHidden.Text)
+        ' This month of an earlier year is closed as well.
+        t.cmbBulan.SelectedIndex = Today.Month - 1
+        t.cmbTahun.Text = CStr(Today.Year - 1)
+        Handler(t, "SimpleButton3_Click")
+        Assert.Contains("Transaksi ini tidak boleh di Edit karena berbeda Bulan", Dialogs(Sub() Pilih(t, "item_pengeluaran", "H12B edit tahun lalu")))
         Assert.Equal("OTOMATIS", t.txtKodeTransaksiHidden.Text)
 
         t.cmbBulan.SelectedIndex = Today.Month - 1
@@ -237,21 +244,6 @@ Public Class LedgerSalesTests
         t.cmbTahun.Text = "2099"
         Handler(t, "SimpleButton3_Click")
         Assert.Empty(Dialogs(Sub() Handler(t, "GridData_DoubleClick")))
-        Assert.Equal("OTOMATIS", t.txtKodeTransaksiHidden.Text)
-    End Sub
-
-    ' This month of an earlier year is closed as well.
-    <Fact>
-    Public Sub PengeluaranOfThisMonthLastYearIsNotEdited()
-        LoginAs("Akunting")
-        Sql("DELETE FROM accounting_transaksi_pengeluaran WHERE item_pengeluaran='H12B edit tahun lalu'")
-        Sql("INSERT INTO accounting_transaksi_pengeluaran (tanggal_transaksi, kategori, kategori_pengeluaran, accounting_simpan, user_belanja, item_pengeluaran, qty, harga_satuan, sub_total, bank, keterangan) VALUES (CURDATE() - INTERVAL 1 YEAR, 'Pengeluaran', 'H12B Bensin', 'x', 'x', 'H12B edit tahun lalu', 1, 5000, 5000, 'Cash', '-')")
-        Handler(Utama, "NavBarItem50_LinkClicked")
-        Dim t = Global.ZenneRix.My.MyProject.Forms.frmTransaksiPengeluaranAccounting
-        t.cmbBulan.SelectedIndex = Today.Month - 1
-        t.cmbTahun.Text = CStr(Today.Year - 1)
-        Handler(t, "SimpleButton3_Click")
-        Assert.Contains("Transaksi ini tidak boleh di Edit karena berbeda Bulan", Dialogs(Sub() Pilih(t, "item_pengeluaran", "H12B edit tahun lalu")))
         Assert.Equal("OTOMATIS", t.txtKodeTransaksiHidden.Text)
     End Sub
 
